@@ -1,0 +1,57 @@
+Partial Class Form_02_Binary_Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_MdTcpFc01Qty As Label
+    Friend WithEvents Lbl_MdTcpFc01Address As Label
+    Friend WithEvents Timer_ModbusTCP_FC01 As Timer
+    Friend WithEvents CkBox_MdTcpFc01Log As CheckBox
+    Friend WithEvents CkBox_MdTcpFc04Active As CheckBox
+    Friend WithEvents Btn_RtuFc033Read As Button
+    Friend WithEvents GroupBox_ModbusTcp As GroupBox
+    Friend WithEvents CheckBox_ModbusRTU_Active As CheckBox
+    Friend WithEvents Timer_ModbusRTU_Active As Timer
+    Friend WithEvents GpBox_MdTcpFc06 As GroupBox
+    Friend WithEvents Btn_MdTcpFc06Write As Button
+    Friend WithEvents Lbl_MdTcpFc06SetValue As Label
+    Friend WithEvents Lbl_MdTcpFc06Errors As Label
+    Friend WithEvents Txt_MdTcpFc06Errors As TextBox
+    Friend WithEvents Lbl_MdTcpFc06ReceiveMsg As Label
+    Friend WithEvents Txt_MdTcpFc06ReceiveMsg As TextBox
+    Friend WithEvents Label74 As Label
+    Friend WithEvents Txt_MdTcpFc06SendMsg As TextBox
+    Friend WithEvents NmrUD_MdTcpFc06SetValue As NumericUpDown
+    Friend WithEvents Lbl_MdTcpFc06Address As Label
+    Friend WithEvents NmrUD_MdTcpFc06Address As NumericUpDown
+    Friend WithEvents GpBox_MdTcpFc05 As GroupBox
+    Friend WithEvents Btn_MdTcpFc05Off As Button
+    Friend WithEvents NmrUD_MdTcpFc05Address As NumericUpDown
+    Friend WithEvents Lbl_MdTcpFc05Address As Label
+    Friend WithEvents Btn_MdTcpFc05On As Button
+    Friend WithEvents Lbl_MdTcpFc05OnOff As Label
+    Friend WithEvents Lbl_MdTcpFc05Errors As Label
+    Friend WithEvents Txt_MdTcpFc05Errors As TextBox
+    Friend WithEvents Lbl_MdTcpFc05ReceiveMsg As Label
+    Friend WithEvents Txt_MdTcpFc05ReceiveMsg As TextBox
+    Friend WithEvents Lbl_MdTcpFc05SendMsg As Label
+    Friend WithEvents Txt_MdTcpFc05SendMsg As TextBox
+    Friend WithEvents GpBox_MdTcpFc02 As GroupBox
+    Friend WithEvents CkBox_MdTcpFc02Log As CheckBox
+    Friend WithEvents Lbl_MdTcpFc02Qty As Label
+    Friend WithEvents Lbl_MdTcpFc02Address As Label
+    Friend WithEvents Lbl_MdTcpFc02RecordTimesCurrently As Label
+    Friend WithEvents Lbl_MdTcpFc02RecordTimes As Label
+    Friend WithEvents CkBox_MdTcpFc02Active As CheckBox
+    Friend WithEvents Btn_MdTcpFc02ClearDgv As Button
+    Friend WithEvents txtResult_FC02_CRLF As TextBox
+    Friend WithEvents Txt_MdTcpFc02Result As TextBox
+    Friend WithEvents Dgv_MdTcpFc02 As DataGridView
+    Friend WithEvents Txt_MdTcpFc02ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdTcpFc02SendMSg As TextBox
+    Friend WithEvents Btn_MdTcpFc02Read As Button
+    Friend WithEvents Lbl_MdTcpFc02ReceiveMsg As Label
+    Friend WithEvents Lbl_MdTcpFc02SendMsg As Label
+    Friend WithEvents GpBox_MdTcpFc03 As GroupBox
+    Friend WithEvents CkBox_MdTcpFc03Active As CheckBox
+    Friend WithEvents Lbl_MdTcpFc03Qty As Label
+    Friend WithEvents Lbl_MdTcpFc03Address As Label
+End Class

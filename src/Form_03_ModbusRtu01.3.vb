@@ -1,0 +1,26 @@
+Imports System.Threading.Thread
+Imports System.IO.Ports
+Imports System.Security.Cryptography
+Imports System.Data.OleDb
+Imports System.Math
+Partial Public Class Form_03_ModbusRtu01
+    Inherits System.Windows.Forms.Form
+
+
+#Region "功能码04个数设置"
+    '接收的数据
+    '发送的数据
+#End Region
+
+#Region "功能码05写单个 线圈"
+    '接收的数据
+    '发送的数据
+#End Region
+
+#Region "功能码06写单个 保持寄存器"
+    '接收的数据
+    '发送的数据
+#End Region
+
+
+End Class

@@ -1,0 +1,625 @@
+Partial Class Form_03_ModbusRtu01
+    Inherits System.Windows.Forms.Form
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart5()
+        Dim DataGridViewCellStyle2 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle3 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle4 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Dim DataGridViewCellStyle5 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()
+        Lbl_MdRtuFc16AddressHex.Size = New Size(31, 16)
+        Lbl_MdRtuFc16AddressHex.TabIndex = 154
+        Lbl_MdRtuFc16AddressHex.Text = "Hex"
+        Lbl_MdRtuFc16AddressHex.TextAlign = ContentAlignment.MiddleCenter
+        NmrUD_MdRtuFc16AddressHex.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc16AddressHex.Hexadecimal = True
+        NmrUD_MdRtuFc16AddressHex.Location = New Point(172, 67)
+        NmrUD_MdRtuFc16AddressHex.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc16AddressHex.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        NmrUD_MdRtuFc16AddressHex.Name = "NmrUD_MdRtuFc16AddressHex"
+        NmrUD_MdRtuFc16AddressHex.Size = New Size(62, 22)
+        NmrUD_MdRtuFc16AddressHex.TabIndex = 153
+        NmrUD_MdRtuFc16AddressHex.TextAlign = HorizontalAlignment.Right
+        Txt_MdRtuFc16ReadFile.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_MdRtuFc16ReadFile.Location = New Point(394, 57)
+        Txt_MdRtuFc16ReadFile.Margin = New Padding(2, 3, 2, 3)
+        Txt_MdRtuFc16ReadFile.Name = "Txt_MdRtuFc16ReadFile"
+        Txt_MdRtuFc16ReadFile.Size = New Size(296, 22)
+        Txt_MdRtuFc16ReadFile.TabIndex = 130
+        Txt_MdRtuFc16SaveFileName.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_MdRtuFc16SaveFileName.Location = New Point(5, 353)
+        Txt_MdRtuFc16SaveFileName.Margin = New Padding(2, 3, 2, 3)
+        Txt_MdRtuFc16SaveFileName.Name = "Txt_MdRtuFc16SaveFileName"
+        Txt_MdRtuFc16SaveFileName.ReadOnly = True
+        Txt_MdRtuFc16SaveFileName.Size = New Size(296, 22)
+        Txt_MdRtuFc16SaveFileName.TabIndex = 129
+        Txt_MdRtuFc16SaveFileName.Text = "RTU_FC16_YYYYMMDD_hhmmss.CSV"
+        Btn_MdRtuFc16SaveCsv.AutoSize = True
+        Btn_MdRtuFc16SaveCsv.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_MdRtuFc16SaveCsv.Location = New Point(328, 349)
+        Btn_MdRtuFc16SaveCsv.Margin = New Padding(2, 3, 2, 3)
+        Btn_MdRtuFc16SaveCsv.Name = "Btn_MdRtuFc16SaveCsv"
+        Btn_MdRtuFc16SaveCsv.Size = New Size(92, 26)
+        Btn_MdRtuFc16SaveCsv.TabIndex = 128
+        Btn_MdRtuFc16SaveCsv.Text = "Save to CSV"
+        Btn_MdRtuFc16SaveCsv.UseVisualStyleBackColor = True
+        Btn_MdRtuFc16ReadFile.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_MdRtuFc16ReadFile.Location = New Point(394, 24)
+        Btn_MdRtuFc16ReadFile.Margin = New Padding(2, 3, 2, 3)
+        Btn_MdRtuFc16ReadFile.Name = "Btn_MdRtuFc16ReadFile"
+        Btn_MdRtuFc16ReadFile.Size = New Size(75, 27)
+        Btn_MdRtuFc16ReadFile.TabIndex = 101
+        Btn_MdRtuFc16ReadFile.Text = "Read File"
+        Btn_MdRtuFc16ReadFile.UseVisualStyleBackColor = True
+        NmrUD_MdRtuFc16Qty.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc16Qty.Location = New Point(250, 34)
+        NmrUD_MdRtuFc16Qty.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc16Qty.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
+        NmrUD_MdRtuFc16Qty.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        NmrUD_MdRtuFc16Qty.Name = "NmrUD_MdRtuFc16Qty"
+        NmrUD_MdRtuFc16Qty.Size = New Size(62, 22)
+        NmrUD_MdRtuFc16Qty.TabIndex = 100
+        NmrUD_MdRtuFc16Qty.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc16Qty.Value = New Decimal(New Integer() {16, 0, 0, 0})
+        NmrUD_MdRtuFc16Address.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc16Address.Location = New Point(172, 34)
+        NmrUD_MdRtuFc16Address.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc16Address.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        NmrUD_MdRtuFc16Address.Name = "NmrUD_MdRtuFc16Address"
+        NmrUD_MdRtuFc16Address.Size = New Size(62, 22)
+        NmrUD_MdRtuFc16Address.TabIndex = 99
+        NmrUD_MdRtuFc16Address.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc16Station.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc16Station.Location = New Point(17, 34)
+        NmrUD_MdRtuFc16Station.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc16Station.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        NmrUD_MdRtuFc16Station.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        NmrUD_MdRtuFc16Station.Name = "NmrUD_MdRtuFc16Station"
+        NmrUD_MdRtuFc16Station.Size = New Size(62, 22)
+        NmrUD_MdRtuFc16Station.TabIndex = 98
+        NmrUD_MdRtuFc16Station.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc16Station.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Txt_MdRtuFc16ResultMsg.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_MdRtuFc16ResultMsg.Location = New Point(559, 122)
+        Txt_MdRtuFc16ResultMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_MdRtuFc16ResultMsg.Multiline = True
+        Txt_MdRtuFc16ResultMsg.Name = "Txt_MdRtuFc16ResultMsg"
+        Txt_MdRtuFc16ResultMsg.ReadOnly = True
+        Txt_MdRtuFc16ResultMsg.Size = New Size(94, 62)
+        Txt_MdRtuFc16ResultMsg.TabIndex = 95
+        Txt_MdRtuFc16ResultMsg.Visible = False
+        Txt_RtuFc16ReceiMsg.Enabled = False
+        Txt_RtuFc16ReceiMsg.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc16ReceiMsg.Location = New Point(5, 402)
+        Txt_RtuFc16ReceiMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc16ReceiMsg.Name = "Txt_RtuFc16ReceiMsg"
+        Txt_RtuFc16ReceiMsg.ReadOnly = True
+        Txt_RtuFc16ReceiMsg.Size = New Size(543, 22)
+        Txt_RtuFc16ReceiMsg.TabIndex = 94
+        Txt_RtuFc16SendMsg.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc16SendMsg.Location = New Point(5, 378)
+        Txt_RtuFc16SendMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc16SendMsg.Name = "Txt_RtuFc16SendMsg"
+        Txt_RtuFc16SendMsg.ReadOnly = True
+        Txt_RtuFc16SendMsg.Size = New Size(543, 22)
+        Txt_RtuFc16SendMsg.TabIndex = 93
+        Txt_RtuFc16SendMsg.Visible = False
+        CheckBox23.AutoSize = True
+        CheckBox23.BackColor = SystemColors.Control
+        CheckBox23.Location = New Point(489, 11)
+        CheckBox23.Margin = New Padding(2, 3, 2, 3)
+        CheckBox23.Name = "CheckBox23"
+        CheckBox23.Size = New Size(92, 20)
+        CheckBox23.TabIndex = 92
+        CheckBox23.Text = "Continuous"
+        CheckBox23.UseVisualStyleBackColor = False
+        CheckBox23.Visible = False
+        Btn_MdRtuFc16Write.AutoSize = True
+        Btn_MdRtuFc16Write.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_MdRtuFc16Write.Location = New Point(319, 32)
+        Btn_MdRtuFc16Write.Margin = New Padding(2, 3, 2, 3)
+        Btn_MdRtuFc16Write.Name = "Btn_MdRtuFc16Write"
+        Btn_MdRtuFc16Write.Size = New Size(55, 26)
+        Btn_MdRtuFc16Write.TabIndex = 91
+        Btn_MdRtuFc16Write.Text = "Write"
+        Btn_MdRtuFc16Write.UseVisualStyleBackColor = True
+        Lbl_MdRtuFc16RecordTimesCurrently.AutoSize = True
+        Lbl_MdRtuFc16RecordTimesCurrently.BackColor = SystemColors.Control
+        Lbl_MdRtuFc16RecordTimesCurrently.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_MdRtuFc16RecordTimesCurrently.Location = New Point(557, 265)
+        Lbl_MdRtuFc16RecordTimesCurrently.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc16RecordTimesCurrently.Name = "Lbl_MdRtuFc16RecordTimesCurrently"
+        Lbl_MdRtuFc16RecordTimesCurrently.Size = New Size(86, 16)
+        Lbl_MdRtuFc16RecordTimesCurrently.TabIndex = 90
+        Lbl_MdRtuFc16RecordTimesCurrently.Text = "Current times"
+        Lbl_MdRtuFc16RecordTimesCurrently.TextAlign = ContentAlignment.MiddleLeft
+        Lbl_MdRtuFc16RecordTimesCurrently.Visible = False
+        Lbl_MdRtuFc16Qty.AutoSize = True
+        Lbl_MdRtuFc16Qty.BackColor = SystemColors.Control
+        Lbl_MdRtuFc16Qty.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_MdRtuFc16Qty.Location = New Point(250, 14)
+        Lbl_MdRtuFc16Qty.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc16Qty.Name = "Lbl_MdRtuFc16Qty"
+        Lbl_MdRtuFc16Qty.Size = New Size(29, 16)
+        Lbl_MdRtuFc16Qty.TabIndex = 83
+        Lbl_MdRtuFc16Qty.Text = "Qty"
+        Lbl_MdRtuFc16Qty.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_MdRtuFc16Address.AutoSize = True
+        Lbl_MdRtuFc16Address.BackColor = SystemColors.Control
+        Lbl_MdRtuFc16Address.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_MdRtuFc16Address.Location = New Point(172, 14)
+        Lbl_MdRtuFc16Address.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc16Address.Name = "Lbl_MdRtuFc16Address"
+        Lbl_MdRtuFc16Address.Size = New Size(56, 16)
+        Lbl_MdRtuFc16Address.TabIndex = 82
+        Lbl_MdRtuFc16Address.Text = "Address"
+        Lbl_MdRtuFc16Address.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_MdRtuFc16Function.AutoSize = True
+        Lbl_MdRtuFc16Function.BackColor = SystemColors.Control
+        Lbl_MdRtuFc16Function.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_MdRtuFc16Function.Location = New Point(94, 14)
+        Lbl_MdRtuFc16Function.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc16Function.Name = "Lbl_MdRtuFc16Function"
+        Lbl_MdRtuFc16Function.Size = New Size(38, 16)
+        Lbl_MdRtuFc16Function.TabIndex = 81
+        Lbl_MdRtuFc16Function.Text = "Code"
+        Lbl_MdRtuFc16Function.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_MdRtuFc16Station.AutoSize = True
+        Lbl_MdRtuFc16Station.BackColor = SystemColors.Control
+        Lbl_MdRtuFc16Station.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_MdRtuFc16Station.Location = New Point(17, 14)
+        Lbl_MdRtuFc16Station.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc16Station.Name = "Lbl_MdRtuFc16Station"
+        Lbl_MdRtuFc16Station.Size = New Size(49, 16)
+        Lbl_MdRtuFc16Station.TabIndex = 80
+        Lbl_MdRtuFc16Station.Text = "Station"
+        Lbl_MdRtuFc16Station.TextAlign = ContentAlignment.MiddleCenter
+        Txt_MdRtuFc16Function.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_MdRtuFc16Function.Location = New Point(94, 34)
+        Txt_MdRtuFc16Function.Margin = New Padding(2, 3, 2, 3)
+        Txt_MdRtuFc16Function.Name = "Txt_MdRtuFc16Function"
+        Txt_MdRtuFc16Function.ReadOnly = True
+        Txt_MdRtuFc16Function.Size = New Size(32, 22)
+        Txt_MdRtuFc16Function.TabIndex = 75
+        Txt_MdRtuFc16Function.Text = "16"
+        Txt_MdRtuFc16Function.TextAlign = HorizontalAlignment.Right
+        Btn_MdRtuFc16ClearDgv.AutoSize = True
+        Btn_MdRtuFc16ClearDgv.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_MdRtuFc16ClearDgv.Location = New Point(465, 349)
+        Btn_MdRtuFc16ClearDgv.Margin = New Padding(2, 3, 2, 3)
+        Btn_MdRtuFc16ClearDgv.Name = "Btn_MdRtuFc16ClearDgv"
+        Btn_MdRtuFc16ClearDgv.Size = New Size(86, 26)
+        Btn_MdRtuFc16ClearDgv.TabIndex = 71
+        Btn_MdRtuFc16ClearDgv.Text = "clear record"
+        Btn_MdRtuFc16ClearDgv.UseVisualStyleBackColor = True
+        CheckBox24.AutoSize = True
+        CheckBox24.BackColor = SystemColors.Control
+        CheckBox24.Location = New Point(489, 37)
+        CheckBox24.Margin = New Padding(2, 3, 2, 3)
+        CheckBox24.Name = "CheckBox24"
+        CheckBox24.Size = New Size(68, 20)
+        CheckBox24.TabIndex = 8
+        CheckBox24.Text = "Record"
+        CheckBox24.UseVisualStyleBackColor = False
+        CheckBox24.Visible = False
+        DataGridViewCellStyle2.Alignment = DataGridViewContentAlignment.MiddleRight
+        Dgv_MdRtuFc16.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle2
+        Dgv_MdRtuFc16.Anchor = AnchorStyles.Top Or AnchorStyles.Left Or AnchorStyles.Right
+        Dgv_MdRtuFc16.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        DataGridViewCellStyle3.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle3.BackColor = SystemColors.Window
+        DataGridViewCellStyle3.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        DataGridViewCellStyle3.ForeColor = SystemColors.ControlText
+        DataGridViewCellStyle3.SelectionBackColor = SystemColors.Highlight
+        DataGridViewCellStyle3.SelectionForeColor = SystemColors.HighlightText
+        DataGridViewCellStyle3.WrapMode = DataGridViewTriState.[False]
+        Dgv_MdRtuFc16.DefaultCellStyle = DataGridViewCellStyle3
+        Dgv_MdRtuFc16.Location = New Point(5, 94)
+        Dgv_MdRtuFc16.Margin = New Padding(2, 3, 2, 3)
+        Dgv_MdRtuFc16.Name = "Dgv_MdRtuFc16"
+        Dgv_MdRtuFc16.RowTemplate.Height = 24
+        Dgv_MdRtuFc16.Size = New Size(550, 250)
+        Dgv_MdRtuFc16.TabIndex = 70
+        TabPage08.BackColor = SystemColors.Control
+        TabPage08.Controls.Add(GpBox_MdRtuFc08)
+        TabPage08.Location = New Point(4, 25)
+        TabPage08.Margin = New Padding(2, 3, 2, 3)
+        TabPage08.Name = "TabPage08"
+        TabPage08.Size = New Size(712, 441)
+        TabPage08.TabIndex = 9
+        TabPage08.Text = "08  Diagnostics"
+        GpBox_MdRtuFc08.BackColor = SystemColors.Control
+        GpBox_MdRtuFc08.Controls.Add(NmrUD_MdRtuFc08Station)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_MdRtuFc08Function)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_MdRtuFc08Station)
+        GpBox_MdRtuFc08.Controls.Add(Txt_MdRtuFc08Function)
+        GpBox_MdRtuFc08.Controls.Add(NmrUD_MdRtuFc08Address)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_MdRtuFc08Address)
+        GpBox_MdRtuFc08.Controls.Add(NmrUD_MdRtuFc08SetValue)
+        GpBox_MdRtuFc08.Controls.Add(Btn_MdRtuFc08Write)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_MdRtuFc08SetValue)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_RtuFc08ErrorMsg)
+        GpBox_MdRtuFc08.Controls.Add(Txt_RtuFc08ErrorMsg)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_MdRtuFc08ReceiveMsg)
+        GpBox_MdRtuFc08.Controls.Add(Txt_RtuFc08ReceiveMsg)
+        GpBox_MdRtuFc08.Controls.Add(Lbl_RtuFc08SendMsg)
+        GpBox_MdRtuFc08.Controls.Add(Txt_RtuFc08SendMsg)
+        GpBox_MdRtuFc08.Location = New Point(5, 5)
+        GpBox_MdRtuFc08.Margin = New Padding(2, 3, 2, 3)
+        GpBox_MdRtuFc08.Name = "GpBox_MdRtuFc08"
+        GpBox_MdRtuFc08.Padding = New Padding(2, 3, 2, 3)
+        GpBox_MdRtuFc08.Size = New Size(700, 430)
+        GpBox_MdRtuFc08.TabIndex = 1
+        GpBox_MdRtuFc08.TabStop = False
+        NmrUD_MdRtuFc08Station.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc08Station.Location = New Point(117, 50)
+        NmrUD_MdRtuFc08Station.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc08Station.Maximum = New Decimal(New Integer() {99, 0, 0, 0})
+        NmrUD_MdRtuFc08Station.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        NmrUD_MdRtuFc08Station.Name = "NmrUD_MdRtuFc08Station"
+        NmrUD_MdRtuFc08Station.Size = New Size(62, 22)
+        NmrUD_MdRtuFc08Station.TabIndex = 124
+        NmrUD_MdRtuFc08Station.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc08Station.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Lbl_MdRtuFc08Function.AutoSize = True
+        Lbl_MdRtuFc08Function.BackColor = SystemColors.Control
+        Lbl_MdRtuFc08Function.Location = New Point(194, 30)
+        Lbl_MdRtuFc08Function.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc08Function.Name = "Lbl_MdRtuFc08Function"
+        Lbl_MdRtuFc08Function.Size = New Size(38, 16)
+        Lbl_MdRtuFc08Function.TabIndex = 123
+        Lbl_MdRtuFc08Function.Text = "Code"
+        Lbl_MdRtuFc08Function.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_MdRtuFc08Station.AutoSize = True
+        Lbl_MdRtuFc08Station.BackColor = SystemColors.Control
+        Lbl_MdRtuFc08Station.Location = New Point(117, 30)
+        Lbl_MdRtuFc08Station.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc08Station.Name = "Lbl_MdRtuFc08Station"
+        Lbl_MdRtuFc08Station.Size = New Size(49, 16)
+        Lbl_MdRtuFc08Station.TabIndex = 122
+        Lbl_MdRtuFc08Station.Text = "Station"
+        Lbl_MdRtuFc08Station.TextAlign = ContentAlignment.MiddleCenter
+        Txt_MdRtuFc08Function.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_MdRtuFc08Function.Location = New Point(194, 50)
+        Txt_MdRtuFc08Function.Margin = New Padding(2, 3, 2, 3)
+        Txt_MdRtuFc08Function.Name = "Txt_MdRtuFc08Function"
+        Txt_MdRtuFc08Function.ReadOnly = True
+        Txt_MdRtuFc08Function.Size = New Size(63, 22)
+        Txt_MdRtuFc08Function.TabIndex = 121
+        Txt_MdRtuFc08Function.Text = "08"
+        Txt_MdRtuFc08Function.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc08Address.Enabled = False
+        NmrUD_MdRtuFc08Address.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc08Address.Location = New Point(272, 50)
+        NmrUD_MdRtuFc08Address.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc08Address.Maximum = New Decimal(New Integer() {65535, 0, 0, 0})
+        NmrUD_MdRtuFc08Address.Name = "NmrUD_MdRtuFc08Address"
+        NmrUD_MdRtuFc08Address.Size = New Size(62, 22)
+        NmrUD_MdRtuFc08Address.TabIndex = 120
+        NmrUD_MdRtuFc08Address.TextAlign = HorizontalAlignment.Right
+        Lbl_MdRtuFc08Address.AutoSize = True
+        Lbl_MdRtuFc08Address.BackColor = SystemColors.Control
+        Lbl_MdRtuFc08Address.ImageAlign = ContentAlignment.MiddleLeft
+        Lbl_MdRtuFc08Address.Location = New Point(272, 30)
+        Lbl_MdRtuFc08Address.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc08Address.Name = "Lbl_MdRtuFc08Address"
+        Lbl_MdRtuFc08Address.Size = New Size(56, 16)
+        Lbl_MdRtuFc08Address.TabIndex = 119
+        Lbl_MdRtuFc08Address.Text = "Address"
+        Lbl_MdRtuFc08Address.TextAlign = ContentAlignment.MiddleCenter
+        NmrUD_MdRtuFc08SetValue.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        NmrUD_MdRtuFc08SetValue.Location = New Point(350, 50)
+        NmrUD_MdRtuFc08SetValue.Margin = New Padding(2, 3, 2, 3)
+        NmrUD_MdRtuFc08SetValue.Maximum = New Decimal(New Integer() {32767, 0, 0, 0})
+        NmrUD_MdRtuFc08SetValue.Minimum = New Decimal(New Integer() {32768, 0, 0, -2147483648})
+        NmrUD_MdRtuFc08SetValue.Name = "NmrUD_MdRtuFc08SetValue"
+        NmrUD_MdRtuFc08SetValue.Size = New Size(62, 22)
+        NmrUD_MdRtuFc08SetValue.TabIndex = 117
+        NmrUD_MdRtuFc08SetValue.TextAlign = HorizontalAlignment.Right
+        NmrUD_MdRtuFc08SetValue.Value = New Decimal(New Integer() {1234, 0, 0, 0})
+        Btn_MdRtuFc08Write.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_MdRtuFc08Write.Location = New Point(428, 50)
+        Btn_MdRtuFc08Write.Margin = New Padding(2, 3, 2, 3)
+        Btn_MdRtuFc08Write.Name = "Btn_MdRtuFc08Write"
+        Btn_MdRtuFc08Write.Size = New Size(62, 26)
+        Btn_MdRtuFc08Write.TabIndex = 98
+        Btn_MdRtuFc08Write.Text = "Test"
+        Btn_MdRtuFc08Write.UseVisualStyleBackColor = True
+        Lbl_MdRtuFc08SetValue.AutoSize = True
+        Lbl_MdRtuFc08SetValue.BackColor = SystemColors.Control
+        Lbl_MdRtuFc08SetValue.ImageAlign = ContentAlignment.MiddleLeft
+        Lbl_MdRtuFc08SetValue.Location = New Point(350, 30)
+        Lbl_MdRtuFc08SetValue.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc08SetValue.Name = "Lbl_MdRtuFc08SetValue"
+        Lbl_MdRtuFc08SetValue.Size = New Size(40, 16)
+        Lbl_MdRtuFc08SetValue.TabIndex = 116
+        Lbl_MdRtuFc08SetValue.Text = "Value"
+        Lbl_MdRtuFc08SetValue.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_RtuFc08ErrorMsg.BackColor = SystemColors.Control
+        Lbl_RtuFc08ErrorMsg.ImageAlign = ContentAlignment.MiddleLeft
+        Lbl_RtuFc08ErrorMsg.Location = New Point(17, 173)
+        Lbl_RtuFc08ErrorMsg.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc08ErrorMsg.Name = "Lbl_RtuFc08ErrorMsg"
+        Lbl_RtuFc08ErrorMsg.Size = New Size(101, 30)
+        Lbl_RtuFc08ErrorMsg.TabIndex = 114
+        Lbl_RtuFc08ErrorMsg.Text = "Error"
+        Lbl_RtuFc08ErrorMsg.TextAlign = ContentAlignment.MiddleLeft
+        Lbl_RtuFc08ErrorMsg.Visible = False
+        Txt_RtuFc08ErrorMsg.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc08ErrorMsg.Location = New Point(124, 169)
+        Txt_RtuFc08ErrorMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc08ErrorMsg.Name = "Txt_RtuFc08ErrorMsg"
+        Txt_RtuFc08ErrorMsg.ReadOnly = True
+        Txt_RtuFc08ErrorMsg.Size = New Size(357, 22)
+        Txt_RtuFc08ErrorMsg.TabIndex = 113
+        Lbl_MdRtuFc08ReceiveMsg.BackColor = SystemColors.Control
+        Lbl_MdRtuFc08ReceiveMsg.ImageAlign = ContentAlignment.MiddleLeft
+        Lbl_MdRtuFc08ReceiveMsg.Location = New Point(18, 142)
+        Lbl_MdRtuFc08ReceiveMsg.Margin = New Padding(2, 0, 2, 0)
+        Lbl_MdRtuFc08ReceiveMsg.Name = "Lbl_MdRtuFc08ReceiveMsg"
+        Lbl_MdRtuFc08ReceiveMsg.Size = New Size(101, 30)
+        Lbl_MdRtuFc08ReceiveMsg.TabIndex = 112
+        Lbl_MdRtuFc08ReceiveMsg.Text = "Receiver Message"
+        Lbl_MdRtuFc08ReceiveMsg.TextAlign = ContentAlignment.MiddleLeft
+        Txt_RtuFc08ReceiveMsg.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc08ReceiveMsg.Location = New Point(124, 140)
+        Txt_RtuFc08ReceiveMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc08ReceiveMsg.Name = "Txt_RtuFc08ReceiveMsg"
+        Txt_RtuFc08ReceiveMsg.ReadOnly = True
+        Txt_RtuFc08ReceiveMsg.Size = New Size(357, 22)
+        Txt_RtuFc08ReceiveMsg.TabIndex = 111
+        Lbl_RtuFc08SendMsg.BackColor = SystemColors.Control
+        Lbl_RtuFc08SendMsg.ImageAlign = ContentAlignment.MiddleLeft
+        Lbl_RtuFc08SendMsg.Location = New Point(18, 111)
+        Lbl_RtuFc08SendMsg.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc08SendMsg.Name = "Lbl_RtuFc08SendMsg"
+        Lbl_RtuFc08SendMsg.Size = New Size(101, 30)
+        Lbl_RtuFc08SendMsg.TabIndex = 110
+        Lbl_RtuFc08SendMsg.Text = "Send Message"
+        Lbl_RtuFc08SendMsg.TextAlign = ContentAlignment.MiddleLeft
+        Txt_RtuFc08SendMsg.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc08SendMsg.Location = New Point(124, 111)
+        Txt_RtuFc08SendMsg.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc08SendMsg.Name = "Txt_RtuFc08SendMsg"
+        Txt_RtuFc08SendMsg.ReadOnly = True
+        Txt_RtuFc08SendMsg.Size = New Size(357, 22)
+        Txt_RtuFc08SendMsg.TabIndex = 109
+        TabPageRTU033.BackColor = SystemColors.Control
+        TabPageRTU033.Controls.Add(GroupBox_ModbusRTU_Grid)
+        TabPageRTU033.Location = New Point(4, 25)
+        TabPageRTU033.Margin = New Padding(2, 3, 2, 3)
+        TabPageRTU033.Name = "TabPageRTU033"
+        TabPageRTU033.Padding = New Padding(2, 3, 2, 3)
+        TabPageRTU033.Size = New Size(712, 441)
+        TabPageRTU033.TabIndex = 0
+        TabPageRTU033.Text = "        "
+        GroupBox_ModbusRTU_Grid.BackColor = SystemColors.Control
+        GroupBox_ModbusRTU_Grid.Controls.Add(CheckBox_ModbusRTU_Active)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Btn_RtuFc033Read)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Label_ModbusToExcel_Record_times_Currently)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Label68)
+        GroupBox_ModbusRTU_Grid.Controls.Add(TextBox_ModbusToExcel_Record_times)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Lbl_RtuFc033ReceiveByte)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Label_Receive_Byte_Modbus_02)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Label_Receive_Byte_Modbus_01)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Lbl_RtuFc033Qty)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Lbl_RtuFc033Address)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Lbl_RtuFc033Function)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Lbl_RtuFc033Station)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Txt_RtuFc033Function)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Txt_RtuFc033Qty)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Txt_RtuFc033Address)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Txt_RtuFc033Station)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Btn_RtuFc033ClearDgv)
+        GroupBox_ModbusRTU_Grid.Controls.Add(Dgv_RtuFc033)
+        GroupBox_ModbusRTU_Grid.Controls.Add(CheckBox_ModbusRTU_Log)
+        GroupBox_ModbusRTU_Grid.Location = New Point(12, 20)
+        GroupBox_ModbusRTU_Grid.Margin = New Padding(2, 3, 2, 3)
+        GroupBox_ModbusRTU_Grid.Name = "GroupBox_ModbusRTU_Grid"
+        GroupBox_ModbusRTU_Grid.Padding = New Padding(2, 3, 2, 3)
+        GroupBox_ModbusRTU_Grid.Size = New Size(875, 550)
+        GroupBox_ModbusRTU_Grid.TabIndex = 70
+        GroupBox_ModbusRTU_Grid.TabStop = False
+        GroupBox_ModbusRTU_Grid.Text = "03 Read Holding Registers"
+        GroupBox_ModbusRTU_Grid.Visible = False
+        CheckBox_ModbusRTU_Active.AutoSize = True
+        CheckBox_ModbusRTU_Active.BackColor = SystemColors.Control
+        CheckBox_ModbusRTU_Active.Location = New Point(16, 154)
+        CheckBox_ModbusRTU_Active.Margin = New Padding(2, 3, 2, 3)
+        CheckBox_ModbusRTU_Active.Name = "CheckBox_ModbusRTU_Active"
+        CheckBox_ModbusRTU_Active.Size = New Size(131, 20)
+        CheckBox_ModbusRTU_Active.TabIndex = 92
+        CheckBox_ModbusRTU_Active.Text = "連續讀取=覆蓋"
+        CheckBox_ModbusRTU_Active.UseVisualStyleBackColor = False
+        Btn_RtuFc033Read.Font = New Font("新細明體", 12.0!)
+        Btn_RtuFc033Read.Location = New Point(394, 29)
+        Btn_RtuFc033Read.Margin = New Padding(2, 3, 2, 3)
+        Btn_RtuFc033Read.Name = "Btn_RtuFc033Read"
+        Btn_RtuFc033Read.Size = New Size(94, 30)
+        Btn_RtuFc033Read.TabIndex = 91
+        Btn_RtuFc033Read.Text = "單次讀取"
+        Btn_RtuFc033Read.UseVisualStyleBackColor = True
+        Label_ModbusToExcel_Record_times_Currently.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Label_ModbusToExcel_Record_times_Currently.Location = New Point(13, 457)
+        Label_ModbusToExcel_Record_times_Currently.Margin = New Padding(2, 0, 2, 0)
+        Label_ModbusToExcel_Record_times_Currently.Name = "Label_ModbusToExcel_Record_times_Currently"
+        Label_ModbusToExcel_Record_times_Currently.Size = New Size(112, 26)
+        Label_ModbusToExcel_Record_times_Currently.TabIndex = 90
+        Label_ModbusToExcel_Record_times_Currently.Text = "目前次數"
+        Label_ModbusToExcel_Record_times_Currently.TextAlign = ContentAlignment.MiddleLeft
+        Label68.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Label68.Location = New Point(19, 243)
+        Label68.Margin = New Padding(2, 0, 2, 0)
+        Label68.Name = "Label68"
+        Label68.Size = New Size(70, 25)
+        Label68.TabIndex = 88
+        Label68.Text = "紀錄次數"
+        Label68.TextAlign = ContentAlignment.MiddleCenter
+        TextBox_ModbusToExcel_Record_times.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        TextBox_ModbusToExcel_Record_times.Location = New Point(21, 271)
+        TextBox_ModbusToExcel_Record_times.Margin = New Padding(2, 3, 2, 3)
+        TextBox_ModbusToExcel_Record_times.Name = "TextBox_ModbusToExcel_Record_times"
+        TextBox_ModbusToExcel_Record_times.Size = New Size(71, 27)
+        TextBox_ModbusToExcel_Record_times.TabIndex = 87
+        TextBox_ModbusToExcel_Record_times.Text = "30"
+        TextBox_ModbusToExcel_Record_times.TextAlign = HorizontalAlignment.Right
+        Lbl_RtuFc033ReceiveByte.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Lbl_RtuFc033ReceiveByte.Font = New Font("Inconsolata", 12.0!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Lbl_RtuFc033ReceiveByte.Location = New Point(165, 474)
+        Lbl_RtuFc033ReceiveByte.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc033ReceiveByte.Name = "Lbl_RtuFc033ReceiveByte"
+        Lbl_RtuFc033ReceiveByte.Size = New Size(562, 51)
+        Lbl_RtuFc033ReceiveByte.TabIndex = 86
+        Lbl_RtuFc033ReceiveByte.Visible = False
+        Label_Receive_Byte_Modbus_02.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Label_Receive_Byte_Modbus_02.Location = New Point(784, 474)
+        Label_Receive_Byte_Modbus_02.Margin = New Padding(2, 0, 2, 0)
+        Label_Receive_Byte_Modbus_02.Name = "Label_Receive_Byte_Modbus_02"
+        Label_Receive_Byte_Modbus_02.Size = New Size(40, 26)
+        Label_Receive_Byte_Modbus_02.TabIndex = 85
+        Label_Receive_Byte_Modbus_02.TextAlign = ContentAlignment.MiddleRight
+        Label_Receive_Byte_Modbus_02.Visible = False
+        Label_Receive_Byte_Modbus_01.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Label_Receive_Byte_Modbus_01.Location = New Point(732, 474)
+        Label_Receive_Byte_Modbus_01.Margin = New Padding(2, 0, 2, 0)
+        Label_Receive_Byte_Modbus_01.Name = "Label_Receive_Byte_Modbus_01"
+        Label_Receive_Byte_Modbus_01.Size = New Size(40, 26)
+        Label_Receive_Byte_Modbus_01.TabIndex = 84
+        Label_Receive_Byte_Modbus_01.TextAlign = ContentAlignment.MiddleRight
+        Label_Receive_Byte_Modbus_01.Visible = False
+        Lbl_RtuFc033Qty.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Lbl_RtuFc033Qty.Location = New Point(320, 32)
+        Lbl_RtuFc033Qty.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc033Qty.Name = "Lbl_RtuFc033Qty"
+        Lbl_RtuFc033Qty.Size = New Size(70, 25)
+        Lbl_RtuFc033Qty.TabIndex = 83
+        Lbl_RtuFc033Qty.Text = "接收數量"
+        Lbl_RtuFc033Qty.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_RtuFc033Address.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Lbl_RtuFc033Address.Location = New Point(243, 32)
+        Lbl_RtuFc033Address.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc033Address.Name = "Lbl_RtuFc033Address"
+        Lbl_RtuFc033Address.Size = New Size(70, 25)
+        Lbl_RtuFc033Address.TabIndex = 82
+        Lbl_RtuFc033Address.Text = "起始位置"
+        Lbl_RtuFc033Address.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_RtuFc033Function.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Lbl_RtuFc033Function.Location = New Point(168, 32)
+        Lbl_RtuFc033Function.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc033Function.Name = "Lbl_RtuFc033Function"
+        Lbl_RtuFc033Function.Size = New Size(70, 25)
+        Lbl_RtuFc033Function.TabIndex = 81
+        Lbl_RtuFc033Function.Text = "功能"
+        Lbl_RtuFc033Function.TextAlign = ContentAlignment.MiddleCenter
+        Lbl_RtuFc033Station.BackColor = Color.FromArgb(CByte(255), CByte(224), CByte(192))
+        Lbl_RtuFc033Station.Location = New Point(93, 32)
+        Lbl_RtuFc033Station.Margin = New Padding(2, 0, 2, 0)
+        Lbl_RtuFc033Station.Name = "Lbl_RtuFc033Station"
+        Lbl_RtuFc033Station.Size = New Size(70, 25)
+        Lbl_RtuFc033Station.TabIndex = 80
+        Lbl_RtuFc033Station.Text = "站號"
+        Lbl_RtuFc033Station.TextAlign = ContentAlignment.MiddleCenter
+        Txt_RtuFc033Function.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc033Function.Location = New Point(168, 61)
+        Txt_RtuFc033Function.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc033Function.Name = "Txt_RtuFc033Function"
+        Txt_RtuFc033Function.ReadOnly = True
+        Txt_RtuFc033Function.Size = New Size(71, 27)
+        Txt_RtuFc033Function.TabIndex = 75
+        Txt_RtuFc033Function.Text = "03"
+        Txt_RtuFc033Function.TextAlign = HorizontalAlignment.Right
+        Txt_RtuFc033Qty.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc033Qty.Location = New Point(320, 61)
+        Txt_RtuFc033Qty.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc033Qty.Name = "Txt_RtuFc033Qty"
+        Txt_RtuFc033Qty.Size = New Size(71, 27)
+        Txt_RtuFc033Qty.TabIndex = 74
+        Txt_RtuFc033Qty.Text = "0014"
+        Txt_RtuFc033Qty.TextAlign = HorizontalAlignment.Right
+        Txt_RtuFc033Address.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc033Address.Location = New Point(243, 61)
+        Txt_RtuFc033Address.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc033Address.Name = "Txt_RtuFc033Address"
+        Txt_RtuFc033Address.Size = New Size(71, 27)
+        Txt_RtuFc033Address.TabIndex = 73
+        Txt_RtuFc033Address.Text = "0000"
+        Txt_RtuFc033Address.TextAlign = HorizontalAlignment.Right
+        Txt_RtuFc033Station.Font = New Font("Inconsolata", 14.25!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Txt_RtuFc033Station.Location = New Point(93, 61)
+        Txt_RtuFc033Station.Margin = New Padding(2, 3, 2, 3)
+        Txt_RtuFc033Station.Name = "Txt_RtuFc033Station"
+        Txt_RtuFc033Station.Size = New Size(71, 27)
+        Txt_RtuFc033Station.TabIndex = 72
+        Txt_RtuFc033Station.Text = "01"
+        Txt_RtuFc033Station.TextAlign = HorizontalAlignment.Right
+        Btn_RtuFc033ClearDgv.Font = New Font("新細明體", 12.0!)
+        Btn_RtuFc033ClearDgv.Location = New Point(786, 436)
+        Btn_RtuFc033ClearDgv.Margin = New Padding(2, 3, 2, 3)
+        Btn_RtuFc033ClearDgv.Name = "Btn_RtuFc033ClearDgv"
+        Btn_RtuFc033ClearDgv.Size = New Size(77, 47)
+        Btn_RtuFc033ClearDgv.TabIndex = 71
+        Btn_RtuFc033ClearDgv.Text = "Clear Grid"
+        Btn_RtuFc033ClearDgv.UseVisualStyleBackColor = True
+        DataGridViewCellStyle4.Alignment = DataGridViewContentAlignment.MiddleRight
+        Dgv_RtuFc033.AlternatingRowsDefaultCellStyle = DataGridViewCellStyle4
+        Dgv_RtuFc033.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        DataGridViewCellStyle5.Alignment = DataGridViewContentAlignment.MiddleRight
+        DataGridViewCellStyle5.BackColor = SystemColors.Window
+        DataGridViewCellStyle5.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        DataGridViewCellStyle5.ForeColor = SystemColors.ControlText
+        DataGridViewCellStyle5.SelectionBackColor = SystemColors.Highlight
+        DataGridViewCellStyle5.SelectionForeColor = SystemColors.HighlightText
+        DataGridViewCellStyle5.WrapMode = DataGridViewTriState.[False]
+        Dgv_RtuFc033.DefaultCellStyle = DataGridViewCellStyle5
+        Dgv_RtuFc033.Location = New Point(93, 100)
+        Dgv_RtuFc033.Margin = New Padding(2, 3, 2, 3)
+        Dgv_RtuFc033.Name = "Dgv_RtuFc033"
+        Dgv_RtuFc033.RowTemplate.Height = 24
+        Dgv_RtuFc033.Size = New Size(770, 330)
+        Dgv_RtuFc033.TabIndex = 70
+        CheckBox_ModbusRTU_Log.AutoSize = True
+        CheckBox_ModbusRTU_Log.BackColor = SystemColors.Control
+        CheckBox_ModbusRTU_Log.Location = New Point(16, 180)
+        CheckBox_ModbusRTU_Log.Margin = New Padding(2, 3, 2, 3)
+        CheckBox_ModbusRTU_Log.Name = "CheckBox_ModbusRTU_Log"
+        CheckBox_ModbusRTU_Log.Size = New Size(131, 20)
+        CheckBox_ModbusRTU_Log.TabIndex = 8
+        CheckBox_ModbusRTU_Log.Text = "連續讀取=紀錄"
+        CheckBox_ModbusRTU_Log.UseVisualStyleBackColor = False
+        GroupBox_RTUcomSetup.BackColor = SystemColors.Control
+        GroupBox_RTUcomSetup.Controls.Add(Btn_CloseRtuCom)
+        GroupBox_RTUcomSetup.Controls.Add(Lbl_Baud)
+        GroupBox_RTUcomSetup.Controls.Add(ComboBox_RTUdatabit)
+        GroupBox_RTUcomSetup.Controls.Add(ComboBox_RTUstopbit)
+        GroupBox_RTUcomSetup.Controls.Add(Btn_OpenRtuCom)
+        GroupBox_RTUcomSetup.Controls.Add(Lbl_DataBit)
+        GroupBox_RTUcomSetup.Controls.Add(ComboBox_RTUbaud)
+        GroupBox_RTUcomSetup.Controls.Add(ComboBox_RTUcom)
+        GroupBox_RTUcomSetup.Controls.Add(Lbl_StopBit)
+        GroupBox_RTUcomSetup.Controls.Add(ComboBox_RTUParity)
+        GroupBox_RTUcomSetup.Controls.Add(Lbl_ParityBit)
+        GroupBox_RTUcomSetup.Controls.Add(Lbl_ComSelect)
+        GroupBox_RTUcomSetup.Location = New Point(10, 10)
+        GroupBox_RTUcomSetup.Margin = New Padding(2, 3, 2, 3)
+        GroupBox_RTUcomSetup.Name = "GroupBox_RTUcomSetup"
+        GroupBox_RTUcomSetup.Padding = New Padding(2, 3, 2, 3)
+        GroupBox_RTUcomSetup.Size = New Size(418, 81)
+        GroupBox_RTUcomSetup.TabIndex = 74
+        GroupBox_RTUcomSetup.TabStop = False
+        Btn_CloseRtuCom.AutoSize = True
+        Btn_CloseRtuCom.Font = New Font("Arial", 9.75!, FontStyle.Regular, GraphicsUnit.Point, CByte(0))
+        Btn_CloseRtuCom.Location = New Point(354, 18)
+        Btn_CloseRtuCom.Margin = New Padding(2, 3, 2, 3)
+        Btn_CloseRtuCom.Name = "Btn_CloseRtuCom"
+        Btn_CloseRtuCom.Size = New Size(51, 26)
+        Btn_CloseRtuCom.TabIndex = 97
+        Btn_CloseRtuCom.Text = "Close"
+        Btn_CloseRtuCom.UseVisualStyleBackColor = True
+        Lbl_Baud.AutoSize = True
+        Lbl_Baud.BackColor = SystemColors.Control
+    End Sub
+
+End Class

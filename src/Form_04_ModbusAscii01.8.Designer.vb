@@ -1,0 +1,60 @@
+Partial Class Form_04_ModbusAscii01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents CkBox_MdAsciiFc01AutoSaveCsv As System.Windows.Forms.CheckBox
+    Friend WithEvents NmrUD_MdAsciiFc01RecordTimes As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RdBtn_MdAsciiFc01Down As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBtn_MdAsciiFc01Up As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_MdAsciiFc01SamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_MdAsciiFc01SamplingSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_MdAsciiFc01SaveFileName As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdAsciiFc01SaveCsv As System.Windows.Forms.Button
+    Friend WithEvents NmrUD_MdAsciiFc01Qty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc01Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc01Station As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_MdAsciiFc01ResultMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdAsciiFc01ReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdAsciiFc01SendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CkBox_MdAsciiFc01Active As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdAsciiFc01Read As System.Windows.Forms.Button
+    Friend WithEvents Lbl_MdAsciiFc01RecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc01RecordTimes As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc01Qty As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc01Address As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc01Function As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc01Station As System.Windows.Forms.Label
+    Friend WithEvents Txt_MdAsciiFc01Function As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdAsciiFc01ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents Dgv_MdAsciiFc01 As System.Windows.Forms.DataGridView
+    Friend WithEvents CkBox_MdAsciiFc01Log As System.Windows.Forms.CheckBox
+    Friend WithEvents GpBox_MdAsciiFc05 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_MdAsciiFc05SamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_MdAsciiFc05SamplingSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CkBox_MdAsciiFc05Log As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdAsciiFc05Off As System.Windows.Forms.Button
+    Friend WithEvents NmrUD_MdAsciiFc05RecordTimes As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc05Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc05Station As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_MdRtuFc05Result As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdAsciiFc05ReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdAsciiFc05SendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CkBox_MdAsciiFc05Active As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdAsciiFc05On As System.Windows.Forms.Button
+    Friend WithEvents Label146 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc05RecordTimes As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc05OnOff As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc05Address As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc05Function As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdAsciiFc05Station As System.Windows.Forms.Label
+    Friend WithEvents Txt_MdAsciiFc05Function As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdAsciiFc05ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents Btn_MdAsciiFc05 As System.Windows.Forms.DataGridView
+    Friend WithEvents GpBox_MdAsciiFc02 As System.Windows.Forms.GroupBox
+    Friend WithEvents NmrUD_MdAsciiFc02RecordTimes As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CkBox_MdAsciiFc02AutoSaveCsv As System.Windows.Forms.CheckBox
+    Friend WithEvents RdBtn_MdAsciiFc02Down As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBtn_MdAsciiFc02Up As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_MdAsciiFc02SamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_MdAsciiFc02SamplingSec As System.Windows.Forms.NumericUpDown
+
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form_04_ModbusAscii01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Txt_MdAsciiFc02SaveFileName As TextBox
+    Friend WithEvents Btn_MdAsciiFc02SaveCsv As Button
+    Friend WithEvents NmrUD_MdAsciiFc02Qty As NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc02Address As NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc02Station As NumericUpDown
+    Friend WithEvents Txt_MdAsciiFc02ResultMsg As TextBox
+    Friend WithEvents Txt_MdAsciiFc02ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdAsciiFc02SendMsg As TextBox
+    Friend WithEvents CkBox_MdAsciiFc02Active As CheckBox
+    Friend WithEvents Btn_MdAsciiFc02Read As Button
+    Friend WithEvents Lbl_MdAsciiFc02RecordTimesCurrently As Label
+    Friend WithEvents Lbl_MdAsciiFc02RecordTimes As Label
+    Friend WithEvents Lbl_MdAsciiFc02Qty As Label
+    Friend WithEvents Lbl_MdAsciiFc02Address As Label
+    Friend WithEvents Lbl_MdAsciiFc02Function As Label
+    Friend WithEvents Lbl_MdAsciiFc02Station As Label
+    Friend WithEvents Txt_MdAsciiFc02Function As TextBox
+    Friend WithEvents Btn_MdAsciiFc02ClearDgv As Button
+    Friend WithEvents Dgv_MdAsciiFc02 As DataGridView
+    Friend WithEvents CkBox_MdAsciiFc02Log As CheckBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents TabPageAsciiFC16 As TabPage
+    Friend WithEvents GpBox_MdAsciiFc16 As GroupBox
+    Friend WithEvents Txt_MdAsciiFc16ReadFile As TextBox
+    Friend WithEvents Txt_MdAsciiFc16SaveFileName As TextBox
+    Friend WithEvents Btn_MdAsciiFc16SaveCsv As Button
+    Friend WithEvents Btn_MdAsciiFc16ReadFile As Button
+    Friend WithEvents NmrUD_MdAsciiFc16Qty As NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc16Address As NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc16Station As NumericUpDown
+    Friend WithEvents Txt_MdAsciiFc16ResultMsg As TextBox
+    Friend WithEvents Txt_MdAsciiFc16ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdAsciiFc16SendMsg As TextBox
+    Friend WithEvents CheckBox1 As CheckBox
+    Friend WithEvents Btn_MdAsciiFc16Write As Button
+    Friend WithEvents Lbl_MdAsciiFc16RecordTimesCurrently As Label
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Lbl_MdAsciiFc16Qty As Label
+    Friend WithEvents Lbl_MdAsciiFc16Address As Label
+    Friend WithEvents Lbl_MdAsciiFc16Function As Label
+    Friend WithEvents Lbl_MdAsciiFc16Station As Label
+    Friend WithEvents Txt_MdAsciiFc16Function As TextBox
+    Friend WithEvents Btn_MdAsciiFc16ClearDgv As Button
+    Friend WithEvents CheckBox2 As CheckBox
+    Friend WithEvents Dgv_MdAsciiFc16 As DataGridView
+    Friend WithEvents GpBox_MdAsciiFc15 As GroupBox
+    Friend WithEvents Txt_MdAsciiFc15ReadFile As TextBox
+    Friend WithEvents Txt_MdAsciiFc15SaveFileName As TextBox
+    Friend WithEvents Btn_MdAsciiFc15SaveCsv As Button
+    Friend WithEvents Btn_MdAsciiFc15ReadFile As Button
+    Friend WithEvents NmrUD_MdAsciiFc15Qty As NumericUpDown
+    Friend WithEvents NmrUD_MdAsciiFc15Address As NumericUpDown
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form_05_ModbusTcp01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents TabControl_base As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage_Modbus_TCP As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox_ModbusTcp As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_MdTcp01 As System.Windows.Forms.Label
+    Friend WithEvents Btn_ConnectMdTcpSlave As System.Windows.Forms.Button
+    Friend WithEvents Lbl_MdTcpSlaveIP As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpSlavePort As System.Windows.Forms.Label
+    Friend WithEvents Txt_MdTcpIP As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpSlavePort As System.Windows.Forms.TextBox
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPageTcpFc01 As System.Windows.Forms.TabPage
+    Friend WithEvents GpBox_MdTcpFc01 As System.Windows.Forms.GroupBox
+    Friend WithEvents Lbl_MdTcpFc01SamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_MdTcpFc01SamplingSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RdBtn_MdTcpFc01Down As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBtn_MdTcpFc01Up As System.Windows.Forms.RadioButton
+    Friend WithEvents CkBox_MdTcpFc01AutoSaveCsv As System.Windows.Forms.CheckBox
+    Friend WithEvents Txt_MdTcpFc01SaveFileNameDate As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc01SaveCsv As System.Windows.Forms.Button
+    Friend WithEvents NmrUD_MdTcpFc01RecordTimes As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc01Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc01Qty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CkBox_MdTcpFc01Log As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_MdTcpFc01Qty As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc01Address As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc01RecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc01RecordTimes As System.Windows.Forms.Label
+    Friend WithEvents CkBox_MdTcpFc01Active As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdTcpFc01ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents Txt_MdTcpFc01ResultCrLf As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc01Result As System.Windows.Forms.TextBox
+    Friend WithEvents Dgv_MdTcpFc01 As System.Windows.Forms.DataGridView
+    Friend WithEvents Txt_MdTcpFc01ReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc01SendMSg As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc01Read As System.Windows.Forms.Button
+    Friend WithEvents Lbl_MdTcpFc01ReceiveMsg As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc01SendMsg As System.Windows.Forms.Label
+    Friend WithEvents TabPageTcpFc02 As System.Windows.Forms.TabPage
+    Friend WithEvents GpBox_MdTcpFc02 As System.Windows.Forms.GroupBox
+    Friend WithEvents CkBox_MdTcpFc02AutoSaveCsv As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_MdTcpFc02SamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_MdTcpFc02SamplingSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents RdBtn_MdTcpFc02Down As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBtn_MdTcpFc02Up As System.Windows.Forms.RadioButton
+    Friend WithEvents Txt_MdTcpFc02SaveFileNameDate As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc02SaveCsv As System.Windows.Forms.Button
+    Friend WithEvents NmrUD_MdTcpFc02RecordTimes As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc02Qty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc02Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CkBox_MdTcpFc02Log As System.Windows.Forms.CheckBox
+    Friend WithEvents Lbl_MdTcpFc02Qty As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc02Address As System.Windows.Forms.Label
+End Class

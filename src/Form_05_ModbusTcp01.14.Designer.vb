@@ -1,0 +1,56 @@
+Partial Class Form_05_ModbusTcp01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer_ModbusTCP_FC01 As System.Windows.Forms.Timer
+    Friend WithEvents Timer_ModbusTcp_Fc02 As System.Windows.Forms.Timer
+    Friend WithEvents Timer_ModbusTcp_Fc03 As System.Windows.Forms.Timer
+    Friend WithEvents Timer_ModbusTCP_FC04 As System.Windows.Forms.Timer
+    Friend WithEvents TabPageTcpFc16 As System.Windows.Forms.TabPage
+    Friend WithEvents GpBox_MdTcpFc16 As System.Windows.Forms.GroupBox
+    Friend WithEvents NmrUD_MdTcpFc16Qty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc16Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc16Station As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_MdTcpFc06ResultMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc16ReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc16SendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox23 As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdTcpFc16Write As System.Windows.Forms.Button
+    Friend WithEvents Lbl_MdTcpFc16RecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Label210 As System.Windows.Forms.Label
+    Friend WithEvents TextBox42 As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_MdTcpFc16Qty As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc16Address As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc16Function As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc16Station As System.Windows.Forms.Label
+    Friend WithEvents Txt_MdTcpFc16Function As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc16ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents CheckBox24 As System.Windows.Forms.CheckBox
+    Friend WithEvents Dgv_MdTcpFc16 As System.Windows.Forms.DataGridView
+    Friend WithEvents Btn_DisConnectMdTcpSlave As System.Windows.Forms.Button
+    Friend WithEvents GpBox_MdTcpFc15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_MdTcpFc15ReadFile As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc15SaveFileNameDate As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc15SaveCsv As System.Windows.Forms.Button
+    Friend WithEvents Btn_MdTcpFc15ReadFile As System.Windows.Forms.Button
+    Friend WithEvents NmrUD_MdTcpFc15Qty As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc15Address As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc15Station As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_MdTcpFc15ReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc15SendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_MdTcpFc15Write As System.Windows.Forms.Button
+    Friend WithEvents Lbl_MdTcpFc15RecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc15Qty As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc15Address As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc15Function As System.Windows.Forms.Label
+    Friend WithEvents Lbl_MdTcpFc15Station As System.Windows.Forms.Label
+    Friend WithEvents Txt_MdTcpFc15Function As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc15ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents CheckBox4 As System.Windows.Forms.CheckBox
+    Friend WithEvents Dgv_MdTcpFc15 As System.Windows.Forms.DataGridView
+    Friend WithEvents Txt_MdTcpFc15ResultMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_MdTcpFc16SaveFileNameDate As System.Windows.Forms.TextBox
+    Friend WithEvents Btn_MdTcpFc16SaveCsv As System.Windows.Forms.Button
+    Friend WithEvents Txt_MdTcpFc16ReadFile As System.Windows.Forms.TextBox
+End Class

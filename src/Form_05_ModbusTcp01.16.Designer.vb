@@ -1,0 +1,49 @@
+Partial Class Form_05_ModbusTcp01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button248 As Button
+    Friend WithEvents Button249 As Button
+    Friend WithEvents Button250 As Button
+    Friend WithEvents Button251 As Button
+    Friend WithEvents Button252 As Button
+    Friend WithEvents Button253 As Button
+    Friend WithEvents Button254 As Button
+    Friend WithEvents Button255 As Button
+    Friend WithEvents Button256 As Button
+    Friend WithEvents GroupBox5 As GroupBox
+    Friend WithEvents Button257 As Button
+    Friend WithEvents Button258 As Button
+    Friend WithEvents Button259 As Button
+    Friend WithEvents Button260 As Button
+    Friend WithEvents Button261 As Button
+    Friend WithEvents Button262 As Button
+    Friend WithEvents Button263 As Button
+    Friend WithEvents Button264 As Button
+    Friend WithEvents Button265 As Button
+    Friend WithEvents Button266 As Button
+    Friend WithEvents Button267 As Button
+    Friend WithEvents Button268 As Button
+    Friend WithEvents Button269 As Button
+    Friend WithEvents Button270 As Button
+    Friend WithEvents Button271 As Button
+    Friend WithEvents Button272 As Button
+    Friend WithEvents Button273 As Button
+    Friend WithEvents Button274 As Button
+    Friend WithEvents Button275 As Button
+    Friend WithEvents Button276 As Button
+    Friend WithEvents Button277 As Button
+    Friend WithEvents Button278 As Button
+    Friend WithEvents Button279 As Button
+    Friend WithEvents Button280 As Button
+    Friend WithEvents Button281 As Button
+    Friend WithEvents Button282 As Button
+    Friend WithEvents Button283 As Button
+    Friend WithEvents Button284 As Button
+    Friend WithEvents Button285 As Button
+    Friend WithEvents Button286 As Button
+    Friend WithEvents Button287 As Button
+    Friend WithEvents Button288 As Button
+    Friend WithEvents Button289 As Button
+    Friend WithEvents Button290 As Button
+    Friend WithEvents Button291 As Button
+End Class

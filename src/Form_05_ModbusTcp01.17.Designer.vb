@@ -1,0 +1,49 @@
+Partial Class Form_05_ModbusTcp01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button292 As System.Windows.Forms.Button
+    Friend WithEvents Button293 As System.Windows.Forms.Button
+    Friend WithEvents Button294 As System.Windows.Forms.Button
+    Friend WithEvents Button295 As System.Windows.Forms.Button
+    Friend WithEvents Button296 As System.Windows.Forms.Button
+    Friend WithEvents Button297 As System.Windows.Forms.Button
+    Friend WithEvents Button298 As System.Windows.Forms.Button
+    Friend WithEvents Button299 As System.Windows.Forms.Button
+    Friend WithEvents Button300 As System.Windows.Forms.Button
+    Friend WithEvents Button301 As System.Windows.Forms.Button
+    Friend WithEvents Button302 As System.Windows.Forms.Button
+    Friend WithEvents Button303 As System.Windows.Forms.Button
+    Friend WithEvents Button304 As System.Windows.Forms.Button
+    Friend WithEvents Button305 As System.Windows.Forms.Button
+    Friend WithEvents Button306 As System.Windows.Forms.Button
+    Friend WithEvents Button307 As System.Windows.Forms.Button
+    Friend WithEvents Button308 As System.Windows.Forms.Button
+    Friend WithEvents Button309 As System.Windows.Forms.Button
+    Friend WithEvents Button310 As System.Windows.Forms.Button
+    Friend WithEvents Button311 As System.Windows.Forms.Button
+    Friend WithEvents Button312 As System.Windows.Forms.Button
+    Friend WithEvents Button313 As System.Windows.Forms.Button
+    Friend WithEvents Button314 As System.Windows.Forms.Button
+    Friend WithEvents Button315 As System.Windows.Forms.Button
+    Friend WithEvents Button316 As System.Windows.Forms.Button
+    Friend WithEvents Button317 As System.Windows.Forms.Button
+    Friend WithEvents Button318 As System.Windows.Forms.Button
+    Friend WithEvents Button319 As System.Windows.Forms.Button
+    Friend WithEvents Button320 As System.Windows.Forms.Button
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button321 As System.Windows.Forms.Button
+    Friend WithEvents Button381 As System.Windows.Forms.Button
+    Friend WithEvents Button322 As System.Windows.Forms.Button
+    Friend WithEvents Button323 As System.Windows.Forms.Button
+    Friend WithEvents Button324 As System.Windows.Forms.Button
+    Friend WithEvents Button325 As System.Windows.Forms.Button
+    Friend WithEvents Button326 As System.Windows.Forms.Button
+    Friend WithEvents Button327 As System.Windows.Forms.Button
+    Friend WithEvents Button328 As System.Windows.Forms.Button
+    Friend WithEvents Button329 As System.Windows.Forms.Button
+    Friend WithEvents Button330 As System.Windows.Forms.Button
+    Friend WithEvents Button331 As System.Windows.Forms.Button
+    Friend WithEvents Button332 As System.Windows.Forms.Button
+    Friend WithEvents Button333 As System.Windows.Forms.Button
+    Friend WithEvents Button334 As System.Windows.Forms.Button
+End Class

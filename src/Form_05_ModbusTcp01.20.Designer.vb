@@ -1,0 +1,55 @@
+Partial Class Form_05_ModbusTcp01
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Lbl_MdTcpFc08ID As Label
+    Friend WithEvents Txt_MdTcpFc01SaveFileNameInput As TextBox
+    Friend WithEvents Txt_MdTcpFc01SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc02SaveFileNameInput As TextBox
+    Friend WithEvents Txt_MdTcpFc03SaveFileNameInput As TextBox
+    Friend WithEvents Txt_MdTcpFc04SaveFileNameInput As TextBox
+    Friend WithEvents Txt_MdTcpFc02SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc03SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc04SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc15SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc15SaveFileNameInput As TextBox
+    Friend WithEvents Txt_MdTcpFc16SaveFileName As TextBox
+    Friend WithEvents Txt_MdTcpFc16SaveFileNameInput As TextBox
+    Friend WithEvents NmrUD_MdTcpFc01AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc02AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc03AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc04AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc05AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc06AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc15AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc16AddressHex As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc08AddressHex As NumericUpDown
+    Friend WithEvents Lbl_MdTcpFc01AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc02AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc03AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc04AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc05AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc06AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc15AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc16AddressHex As Label
+    Friend WithEvents Lbl_MdTcpFc08AddressHex As Label
+    Friend WithEvents Btn_Chinese As Button
+    Friend WithEvents Btn_English As Button
+    Friend WithEvents NmrUD_MdTcp_WaitTime As NumericUpDown
+    Friend WithEvents Label1 As Label
+    Friend WithEvents Lbl_FC03_byte_length As Label
+    Friend WithEvents Lbl_FC04_byte_length As Label
+    Friend WithEvents Lbl_FC02_byte_length As Label
+    Friend WithEvents Lbl_FC01_byte_length As Label
+    Friend WithEvents Lbl_connection_status As Label
+    Friend WithEvents Timer_connection_status As Timer
+    Friend WithEvents Btn_MdTcpFc03SavePDF As Button
+    Friend WithEvents Dgv_MdTcpFc03_straight As DataGridView
+    Friend WithEvents Dgv_MdTcpFc04_straight As DataGridView
+    Friend WithEvents Dgv_MdTcpFc01_straight As DataGridView
+    Friend WithEvents Dgv_MdTcpFc02_straight As DataGridView
+    Friend WithEvents NmrUD_MdTcpFc06SetHexValue2word As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc06SetHexValue1word As NumericUpDown
+    Friend WithEvents Label3 As Label
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents Label4 As Label
+End Class

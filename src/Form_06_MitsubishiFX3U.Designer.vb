@@ -1,0 +1,832 @@
+Partial Class Form_06_MitsubishiFX3U
+    Inherits System.Windows.Forms.Form
+
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Me.TabControl_ALL = New System.Windows.Forms.TabControl()
+        Me.TabPage_FX = New System.Windows.Forms.TabPage()
+        Me.Txt_PcHaveComPort = New System.Windows.Forms.TextBox()
+        Me.Btn_refresh_comport = New System.Windows.Forms.Button()
+        Me.TabControl1 = New System.Windows.Forms.TabControl()
+        Me.TabPage_FX3UReadX = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadX = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadX = New System.Windows.Forms.Button()
+        Me.Txt_XXnumber = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadX_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadX_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadX_send = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadX_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadX_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadX_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadX_ETX = New System.Windows.Forms.TextBox()
+        Me.Label24 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadX_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadX_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadX_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadX_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadX_Address = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadX_Active = New System.Windows.Forms.CheckBox()
+        Me.Lbl_FX3UReadX_Qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadX_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadX_Function = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadX_Funtion = New System.Windows.Forms.TextBox()
+        Me.Btn_FX3UReadX_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadX = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadY = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadY = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadY_ClearDgv = New System.Windows.Forms.Button()
+        Me.Btn_FX3UReadY = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadY_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadY_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadY_send = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadY_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.Label16 = New System.Windows.Forms.Label()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label12 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadY_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadY_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadY_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadY_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadY_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadY_Address = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadY_Active = New System.Windows.Forms.CheckBox()
+        Me.Txt_FX3UReadY_ETX = New System.Windows.Forms.TextBox()
+        Me.Dgv_FX3UReadY = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadT = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3uReadTbit = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadTbit = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadTbit_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTbit_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTbit_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadTbit_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadTbit_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadTbit_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTbit_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadTbit_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadTbit_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadTbit_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX_Address_TT = New System.Windows.Forms.Label()
+        Me.Lbl_FX_Read_TT = New System.Windows.Forms.Label()
+        Me.Lbl_FX_STX_TT = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadTbit_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTbit_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadTbit_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadTbit_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadTbit_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadTbit_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadTbit = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadM = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadM = New System.Windows.Forms.GroupBox()
+        Me.GpBox4_FX3USetM = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3U_SetM_OFF = New System.Windows.Forms.Button()
+        Me.Btn_FX3U_SetM_ON = New System.Windows.Forms.Button()
+        Me.NmrUD_FX3USetMAddress = New System.Windows.Forms.NumericUpDown()
+        Me.Btn_FX3UReadM = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadM_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadM_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadM_send = New System.Windows.Forms.TextBox()
+        Me.Label1 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadM_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadM_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadM_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadM_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label6 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadM_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadM_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadM__SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadM_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadM_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadM_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadM = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadC = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadCbit = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadCbit = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadCbit_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCbit_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCbit_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCbit_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCbit_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadCbit_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCbit_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadCbit_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadCbit_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadCbit_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCbit_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCbit_Function = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCbit_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadCbit_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCbit_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCbit_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadCbit_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadCbit_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadCbit_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadCbit = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadSM = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadSM = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadSM = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadSM_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSM_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSM_send = New System.Windows.Forms.TextBox()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadSM_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSM_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadSM_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadSM_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.Label30 = New System.Windows.Forms.Label()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.Label32 = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadSM_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSM_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadSM_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadSM_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadSM_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadSM_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadSM = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadTEV = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadTEV = New System.Windows.Forms.GroupBox()
+        Me.Txt_FX3UReadTEV_number = New System.Windows.Forms.TextBox()
+        Me.Btn_FX3UReadTEV = New System.Windows.Forms.Button()
+        Me.Txt_FX3UReadTEV_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTEV_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTEV_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadTEV_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadTEV_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadTEV_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTEV_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadTEV_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadTEV_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadTEV_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadTEV_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadTEV_Function = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadTEV_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadTEV_Read = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadTEV_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadTEV_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadTEV_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadTEV_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadTEV_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadTEV = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadCEV = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadCEV = New System.Windows.Forms.GroupBox()
+        Me.Txt_FX3UReadCEV_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCEV_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCEV_number = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCEV_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCEV_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCEV_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadCEV_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCEV_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadCEV_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX_Address_CEV = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadCEV_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCEV_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCEV_Read = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCEV_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX_Read_CEV = New System.Windows.Forms.TextBox()
+        Me.Txt_FX_STX_CEV = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCEV_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadCEV_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadCEV_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadCEV = New System.Windows.Forms.Button()
+        Me.Btn_FX3UReadCEV_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadCEV = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadCCEV = New System.Windows.Forms.TabPage()
+        Me.GpBox_FXReadCCEV = New System.Windows.Forms.GroupBox()
+        Me.Txt_FX3UReadCCEV_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCCEV_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCCEV_number = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCCEV_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCCEV_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCCEV_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadCCEV_Checksum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCCEV_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadCCEV_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadCCEV_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadCCEV_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCCEV_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCCEV_Function = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadCCEV_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadCCEV_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadCCEV_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadCCEV_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadCCEV_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadCCEV_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadCCEV = New System.Windows.Forms.Button()
+        Me.Btn_FX3UReadCCEV_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadCCEV = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadD8000 = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadSD = New System.Windows.Forms.GroupBox()
+        Me.Txt_FX3UReadSD_Receive2 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSD_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSD_number = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSD_send = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadSD_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadSD_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadSD_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSD_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadSD_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadSD_Address = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3UReadSD_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadSD_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadSD_Function = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadSD_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadSD_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadSD_STX = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadSD_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadSD_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadSD_Active = New System.Windows.Forms.CheckBox()
+        Me.Btn_FX3UReadSD = New System.Windows.Forms.Button()
+        Me.Btn_FX3UReadSD_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadSD = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadD = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadD = New System.Windows.Forms.GroupBox()
+        Me.Btn_FX3UReadD_ClearDgv = New System.Windows.Forms.Button()
+        Me.Btn_FX3UReadD = New System.Windows.Forms.Button()
+        Me.GpBox_FX3USetD = New System.Windows.Forms.GroupBox()
+        Me.NmrUD_FX3USetDValue1Word = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3USetDAddress = New System.Windows.Forms.Label()
+        Me.Lbl_FX3USetDValue = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3USetDValue2Word = New System.Windows.Forms.NumericUpDown()
+        Me.Btn_FX3USetD = New System.Windows.Forms.Button()
+        Me.NmrUD_FX3USetDAddress = New System.Windows.Forms.NumericUpDown()
+        Me.RdBtn_FX3USetD_1wordDec = New System.Windows.Forms.RadioButton()
+        Me.RdBtn_FX3USetD_2wordDec = New System.Windows.Forms.RadioButton()
+        Me.Lbl_FX3UReadD_SamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadD_SamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.Txt_FX3UReadD_Receive = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadD_number = New System.Windows.Forms.TextBox()
+        Me.Txt_send_DD = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadD_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadD_ETX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadD_CheckSum = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadD_ETX = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadD_qty = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3UReadD_Address = New System.Windows.Forms.NumericUpDown()
+        Me.CheckBox_FX3UReadD_Active = New System.Windows.Forms.CheckBox()
+        Me.Lbl_FX3UReadD_qty = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadD_Address = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadD_Function = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadD_STX = New System.Windows.Forms.Label()
+        Me.Txt_FX3UReadD_Function = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadD_STX = New System.Windows.Forms.TextBox()
+        Me.Dgv_FX3UReadD = New System.Windows.Forms.DataGridView()
+        Me.TabPage_FX3UReadR = New System.Windows.Forms.TabPage()
+        Me.GpBox_FX3UReadRWord = New System.Windows.Forms.GroupBox()
+        Me.CkBox_FX3UReadRWordAutoSaveCsv = New System.Windows.Forms.CheckBox()
+        Me.Txt_FX3UReadRWordSaveFileName = New System.Windows.Forms.TextBox()
+        Me.btn_FX3UReadRWordSaveCsv = New System.Windows.Forms.Button()
+        Me.Btn_FX3U_Read_RWord = New System.Windows.Forms.Button()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.Lbl_FX3USetRAddress = New System.Windows.Forms.Label()
+        Me.Lbl_FX3USetRValue = New System.Windows.Forms.Label()
+        Me.Btn_FX3U_Set_Rword = New System.Windows.Forms.Button()
+        Me.NmrUD_FX3USetRValue2Word = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3USetRAddress = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3USetRValue1Word = New System.Windows.Forms.NumericUpDown()
+        Me.RdBtn_FX3USetR_2wordDec = New System.Windows.Forms.RadioButton()
+        Me.RdBtn_FX3USetR_1wordDec = New System.Windows.Forms.RadioButton()
+        Me.Txt_Receive2_RWord = New System.Windows.Forms.TextBox()
+        Me.Txt_Receive_RWord = New System.Windows.Forms.TextBox()
+        Me.Txt_RWordnumber = New System.Windows.Forms.TextBox()
+        Me.Txt_send_RWord = New System.Windows.Forms.TextBox()
+        Me.Lbl_FX3UReadRWord_CheckSum = New System.Windows.Forms.Label()
+        Me.Lbl_FX3U_ETX_RWord = New System.Windows.Forms.Label()
+        Me.Txt_FX3U_CheckSum_RWord = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3U_ETX_RWord = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3U_qty_RWord = New System.Windows.Forms.NumericUpDown()
+        Me.NmrUD_FX3U_Address_RWord = New System.Windows.Forms.NumericUpDown()
+        Me.Lbl_FX3U_qty_RWord = New System.Windows.Forms.Label()
+        Me.Lbl_FX3U_Address_RWord = New System.Windows.Forms.Label()
+        Me.Lbl_FX_Read_RWord = New System.Windows.Forms.Label()
+        Me.Lbl_FX3U_STX_RWord = New System.Windows.Forms.Label()
+        Me.Txt_FX3U_Read_RWord = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3U_STX_RWord = New System.Windows.Forms.TextBox()
+        Me.NmrUD_FX3UReadRWordTime = New System.Windows.Forms.NumericUpDown()
+        Me.RdBtn_FX3UReadRWordDown = New System.Windows.Forms.RadioButton()
+        Me.RdBtn_FX3UReadRWordUp = New System.Windows.Forms.RadioButton()
+        Me.Lbl_FX3UReadRWordSamplingSec = New System.Windows.Forms.Label()
+        Me.NmrUD_FX3UReadRWordSamplingSec = New System.Windows.Forms.NumericUpDown()
+        Me.Txt_FX3UReadRWordResult1 = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadRWordReceiveMsg = New System.Windows.Forms.TextBox()
+        Me.Txt_FX3UReadRWordSendMsg = New System.Windows.Forms.TextBox()
+        Me.CheckBox_FX3UReadRWord_Active = New System.Windows.Forms.CheckBox()
+        Me.Lbl_FX3UReadRWordRecordTimesCurrently = New System.Windows.Forms.Label()
+        Me.Lbl_FX3UReadRWordRecordTimes = New System.Windows.Forms.Label()
+        Me.Btn_FX3UReadRWord_ClearDgv = New System.Windows.Forms.Button()
+        Me.Dgv_FX3UReadRWord = New System.Windows.Forms.DataGridView()
+        Me.CheckBox_FX3UReadRWord_Log = New System.Windows.Forms.CheckBox()
+        Me.GroupBox_Setup = New System.Windows.Forms.GroupBox()
+        Me.Label_MitsubishiFX = New System.Windows.Forms.Label()
+        Me.Label_Baud = New System.Windows.Forms.Label()
+        Me.CmbDataBit = New System.Windows.Forms.ComboBox()
+        Me.BtnOpenComport = New System.Windows.Forms.Button()
+        Me.CmbStopBit = New System.Windows.Forms.ComboBox()
+        Me.BtnCloseComport = New System.Windows.Forms.Button()
+        Me.Label_DataBit = New System.Windows.Forms.Label()
+        Me.CmbBaud = New System.Windows.Forms.ComboBox()
+        Me.CmbCOM = New System.Windows.Forms.ComboBox()
+        Me.Label_StopBit = New System.Windows.Forms.Label()
+        Me.CmbParity = New System.Windows.Forms.ComboBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.Label1_select = New System.Windows.Forms.Label()
+        Me.TabPage_Specification = New System.Windows.Forms.TabPage()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.TabPage_ComportAllMode = New System.Windows.Forms.TabPage()
+        Me.GroupBox_All_mode = New System.Windows.Forms.GroupBox()
+        Me.GroupBox_send_hex_word_hex = New System.Windows.Forms.GroupBox()
+        Me.Txt_checksum = New System.Windows.Forms.TextBox()
+        Me.CheckBox_continue_SendText_allmode = New System.Windows.Forms.CheckBox()
+        Me.TxtSend_Text_head = New System.Windows.Forms.TextBox()
+        Me.TxtSend_Text_tail = New System.Windows.Forms.TextBox()
+        Me.TxtSend_Text = New System.Windows.Forms.TextBox()
+        Me.BtnSend_Text = New System.Windows.Forms.Button()
+        Me.GroupBox_SendTime = New System.Windows.Forms.GroupBox()
+        Me.NumericUpDown_continue_time_allmode = New System.Windows.Forms.NumericUpDown()
+        Me.Label_continus_send_allmode = New System.Windows.Forms.Label()
+        Me.GroupBox_send_ModbusAsscii = New System.Windows.Forms.GroupBox()
+        Me.Button_LRC_cal_allmode = New System.Windows.Forms.Button()
+        Me.Label_num3_allmode = New System.Windows.Forms.Label()
+        Me.Label_num2_allmode = New System.Windows.Forms.Label()
+        Me.Label_num1_allmode = New System.Windows.Forms.Label()
+        Me.Label_LRC_ok_allmode = New System.Windows.Forms.Label()
+        Me.Label_num0_allmode = New System.Windows.Forms.Label()
+        Me.TextBox_send_ModbusAscii_allmode = New System.Windows.Forms.TextBox()
+        Me.Button_SendModbusAscii_allmode = New System.Windows.Forms.Button()
+        Me.CheckBox_continue_SendAscii_allmode = New System.Windows.Forms.CheckBox()
+        Me.GroupBox_3_ModbusRTU = New System.Windows.Forms.GroupBox()
+        Me.Button_CRC_cal_allmode = New System.Windows.Forms.Button()
+        Me.Text_send_modbusRTU_allmode = New System.Windows.Forms.TextBox()
+        Me.CheckBox_continue_SendRTU_allmode = New System.Windows.Forms.CheckBox()
+        Me.Button_SendModbusRTU_allmode = New System.Windows.Forms.Button()
+        Me.label_crc_16_byte_allmode = New System.Windows.Forms.Label()
+        Me.Label_CRC_16_L_allmode = New System.Windows.Forms.Label()
+        Me.Label_CRC_16_H_contrary_allmode = New System.Windows.Forms.Label()
+        Me.Label_CRC_16_H_allmode = New System.Windows.Forms.Label()
+        Me.Label_crc_ok_allmode = New System.Windows.Forms.Label()
+        Me.Label_CRC_16_L_contrary_allmode = New System.Windows.Forms.Label()
+        Me.GroupBox_2_sendHEX = New System.Windows.Forms.GroupBox()
+        Me.TxtSend_HEX = New System.Windows.Forms.TextBox()
+        Me.BtnSend_Hex = New System.Windows.Forms.Button()
+        Me.CheckBox_continue_SendHEX_allmode = New System.Windows.Forms.CheckBox()
+        Me.GroupBox_RS232_Pin_Detect = New System.Windows.Forms.GroupBox()
+        Me.Label17 = New System.Windows.Forms.Label()
+        Me.PicOFFF = New System.Windows.Forms.PictureBox()
+        Me.Label_DTR = New System.Windows.Forms.Label()
+        Me.PicONN = New System.Windows.Forms.PictureBox()
+        Me.BtnDTR = New System.Windows.Forms.Button()
+        Me.PicOFF = New System.Windows.Forms.PictureBox()
+        Me.BtnRTS = New System.Windows.Forms.Button()
+        Me.PicON = New System.Windows.Forms.PictureBox()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.PicRed = New System.Windows.Forms.PictureBox()
+        Me.PicDTR = New System.Windows.Forms.PictureBox()
+        Me.PicGreen = New System.Windows.Forms.PictureBox()
+        Me.PicRTS = New System.Windows.Forms.PictureBox()
+        Me.PicRI = New System.Windows.Forms.PictureBox()
+        Me.PicDCD = New System.Windows.Forms.PictureBox()
+        Me.Label23 = New System.Windows.Forms.Label()
+        Me.PicCTS = New System.Windows.Forms.PictureBox()
+        Me.Label22 = New System.Windows.Forms.Label()
+        Me.PicDSR = New System.Windows.Forms.PictureBox()
+        Me.Label21 = New System.Windows.Forms.Label()
+        Me.Label18 = New System.Windows.Forms.Label()
+        Me.Label20 = New System.Windows.Forms.Label()
+        Me.Label19 = New System.Windows.Forms.Label()
+        Me.GroupBox_allmode_Receive = New System.Windows.Forms.GroupBox()
+        Me.TxtReceive_2 = New System.Windows.Forms.TextBox()
+        Me.NumericUpDown_allmode_ClearReceive_Length = New System.Windows.Forms.NumericUpDown()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.Label59 = New System.Windows.Forms.Label()
+        Me.Label60 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.TxtReceiveHex = New System.Windows.Forms.TextBox()
+        Me.TxtReceive = New System.Windows.Forms.TextBox()
+        Me.Lbl_ReceiveByte = New System.Windows.Forms.Label()
+        Me.BtnClearReceive = New System.Windows.Forms.Button()
+        Me.GroupBox_Encoding = New System.Windows.Forms.GroupBox()
+        Me.rbn_Default = New System.Windows.Forms.RadioButton()
+        Me.rbn_BigEndianUnicode = New System.Windows.Forms.RadioButton()
+        Me.rbn_UTF7 = New System.Windows.Forms.RadioButton()
+        Me.rbn_Unicode = New System.Windows.Forms.RadioButton()
+        Me.rbn_ASCII = New System.Windows.Forms.RadioButton()
+        Me.rbn_UTF32 = New System.Windows.Forms.RadioButton()
+        Me.rbn_UTF8 = New System.Windows.Forms.RadioButton()
+        Me.Timer_PinDetectComportAllmode = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_continue_send_allmode = New System.Windows.Forms.Timer(Me.components)
+        Me.BkWorker = New System.ComponentModel.BackgroundWorker()
+        Me.Timer_all_Receive = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_all_send = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_T_Contact = New System.Windows.Forms.Timer(Me.components)
+        Me.Timer_C_Contact = New System.Windows.Forms.Timer(Me.components)
+        Me.TabControl_ALL.SuspendLayout()
+        Me.TabPage_FX.SuspendLayout()
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage_FX3UReadX.SuspendLayout()
+        Me.GpBox_FX3UReadX.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadX_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadX_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadX_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadX, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadY.SuspendLayout()
+        Me.GpBox_FX3UReadY.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadY_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadY_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadY_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadY, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadT.SuspendLayout()
+        Me.GpBox_FX3uReadTbit.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadTbit_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadTbit_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadTbit_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadTbit, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadM.SuspendLayout()
+        Me.GpBox_FX3UReadM.SuspendLayout()
+        Me.GpBox4_FX3USetM.SuspendLayout()
+        CType(Me.NmrUD_FX3USetMAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadM_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadM_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadM_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadM, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadC.SuspendLayout()
+        Me.GpBox_FX3UReadCbit.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadCbit_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadCbit_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadCbit_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadCbit, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadSM.SuspendLayout()
+        Me.GpBox_FX3UReadSM.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadSM_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadSM_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadSM_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadSM, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadTEV.SuspendLayout()
+        Me.GpBox_FX3UReadTEV.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadTEV_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadTEV_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadTEV_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadTEV, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadCEV.SuspendLayout()
+        Me.GpBox_FX3UReadCEV.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadCEV_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX_Address_CEV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadCEV_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadCEV, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadCCEV.SuspendLayout()
+        Me.GpBox_FXReadCCEV.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadCCEV_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadCCEV_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadCCEV_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadCCEV, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadD8000.SuspendLayout()
+        Me.GpBox_FX3UReadSD.SuspendLayout()
+        CType(Me.NmrUD_FX3UReadSD_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadSD_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadSD_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadSD, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadD.SuspendLayout()
+        Me.GpBox_FX3UReadD.SuspendLayout()
+        Me.GpBox_FX3USetD.SuspendLayout()
+        CType(Me.NmrUD_FX3USetDValue1Word, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3USetDValue2Word, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3USetDAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadD_SamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadD_qty, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadD_Address, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadD, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_FX3UReadR.SuspendLayout()
+        Me.GpBox_FX3UReadRWord.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.NmrUD_FX3USetRValue2Word, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3USetRAddress, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3USetRValue1Word, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3U_qty_RWord, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3U_Address_RWord, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadRWordTime, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.NmrUD_FX3UReadRWordSamplingSec, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Dgv_FX3UReadRWord, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox_Setup.SuspendLayout()
+        Me.TabPage_Specification.SuspendLayout()
+        Me.TabPage_ComportAllMode.SuspendLayout()
+        Me.GroupBox_All_mode.SuspendLayout()
+        Me.GroupBox_send_hex_word_hex.SuspendLayout()
+        Me.GroupBox_SendTime.SuspendLayout()
+        CType(Me.NumericUpDown_continue_time_allmode, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox_send_ModbusAsscii.SuspendLayout()
+        Me.GroupBox_3_ModbusRTU.SuspendLayout()
+        Me.GroupBox_2_sendHEX.SuspendLayout()
+        Me.GroupBox_RS232_Pin_Detect.SuspendLayout()
+        CType(Me.PicOFFF, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicONN, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicOFF, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicON, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicRed, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicDTR, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicGreen, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicRTS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicRI, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicDCD, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicCTS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PicDSR, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox_allmode_Receive.SuspendLayout()
+        CType(Me.NumericUpDown_allmode_ClearReceive_Length, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox_Encoding.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'TabControl_ALL
+        '
+        Me.TabControl_ALL.Controls.Add(Me.TabPage_FX)
+        Me.TabControl_ALL.Controls.Add(Me.TabPage_Specification)
+        Me.TabControl_ALL.Controls.Add(Me.TabPage_ComportAllMode)
+        Me.TabControl_ALL.Location = New System.Drawing.Point(0, 0)
+        Me.TabControl_ALL.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.TabControl_ALL.Name = "TabControl_ALL"
+        Me.TabControl_ALL.SelectedIndex = 0
+        Me.TabControl_ALL.Size = New System.Drawing.Size(774, 579)
+        Me.TabControl_ALL.TabIndex = 2
+        '
+        'TabPage_FX
+        '
+        Me.TabPage_FX.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage_FX.Controls.Add(Me.Txt_PcHaveComPort)
+        Me.TabPage_FX.Controls.Add(Me.Btn_refresh_comport)
+        Me.TabPage_FX.Controls.Add(Me.TabControl1)
+        Me.TabPage_FX.Controls.Add(Me.GroupBox_Setup)
+        Me.TabPage_FX.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage_FX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.TabPage_FX.Name = "TabPage_FX"
+        Me.TabPage_FX.Padding = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.TabPage_FX.Size = New System.Drawing.Size(766, 550)
+        Me.TabPage_FX.TabIndex = 1
+        Me.TabPage_FX.Text = "Mitsubishi FX3U"
+        '
+        'Txt_PcHaveComPort
+        '
+        Me.Txt_PcHaveComPort.Font = New System.Drawing.Font("新細明體", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(136, Byte))
+        Me.Txt_PcHaveComPort.Location = New System.Drawing.Point(628, 13)
+        Me.Txt_PcHaveComPort.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_PcHaveComPort.Multiline = True
+        Me.Txt_PcHaveComPort.Name = "Txt_PcHaveComPort"
+        Me.Txt_PcHaveComPort.ReadOnly = True
+        Me.Txt_PcHaveComPort.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.Txt_PcHaveComPort.Size = New System.Drawing.Size(133, 85)
+        Me.Txt_PcHaveComPort.TabIndex = 51
+        '
+        'Btn_refresh_comport
+        '
+        Me.Btn_refresh_comport.Location = New System.Drawing.Point(556, 13)
+        Me.Btn_refresh_comport.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Btn_refresh_comport.Name = "Btn_refresh_comport"
+        Me.Btn_refresh_comport.Size = New System.Drawing.Size(68, 85)
+        Me.Btn_refresh_comport.TabIndex = 28
+        Me.Btn_refresh_comport.Text = "Refresh " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Com " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Port"
+        Me.Btn_refresh_comport.UseVisualStyleBackColor = True
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadX)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadY)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadT)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadM)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadC)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadSM)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadTEV)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadCEV)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadCCEV)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadD8000)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadD)
+        Me.TabControl1.Controls.Add(Me.TabPage_FX3UReadR)
+        Me.TabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
+        Me.TabControl1.Location = New System.Drawing.Point(4, 110)
+        Me.TabControl1.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(760, 442)
+        Me.TabControl1.TabIndex = 76
+        Me.TabControl1.Visible = False
+        '
+        'TabPage_FX3UReadX
+        '
+        Me.TabPage_FX3UReadX.BackColor = System.Drawing.SystemColors.Control
+        Me.TabPage_FX3UReadX.Controls.Add(Me.GpBox_FX3UReadX)
+        Me.TabPage_FX3UReadX.Location = New System.Drawing.Point(4, 25)
+        Me.TabPage_FX3UReadX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.TabPage_FX3UReadX.Name = "TabPage_FX3UReadX"
+        Me.TabPage_FX3UReadX.Size = New System.Drawing.Size(752, 413)
+        Me.TabPage_FX3UReadX.TabIndex = 2
+        Me.TabPage_FX3UReadX.Text = "   X   "
+        '
+        'GpBox_FX3UReadX
+        '
+        Me.GpBox_FX3UReadX.BackColor = System.Drawing.SystemColors.Control
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Btn_FX3UReadX)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_XXnumber)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_Receive2)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_Receive)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_send)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_CheckSum)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_CheckSum)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_ETX)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_ETX)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Label24)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_STX)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_SamplingSec)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.NmrUD_FX3UReadX_SamplingSec)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.NmrUD_FX3UReadX_qty)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.NmrUD_FX3UReadX_Address)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.CheckBox_FX3UReadX_Active)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_Qty)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_Address)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Lbl_FX3UReadX_Function)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Txt_FX3UReadX_Funtion)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Btn_FX3UReadX_ClearDgv)
+        Me.GpBox_FX3UReadX.Controls.Add(Me.Dgv_FX3UReadX)
+        Me.GpBox_FX3UReadX.Location = New System.Drawing.Point(8, 10)
+        Me.GpBox_FX3UReadX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.GpBox_FX3UReadX.Name = "GpBox_FX3UReadX"
+        Me.GpBox_FX3UReadX.Padding = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.GpBox_FX3UReadX.Size = New System.Drawing.Size(748, 409)
+        Me.GpBox_FX3UReadX.TabIndex = 72
+        Me.GpBox_FX3UReadX.TabStop = False
+        Me.GpBox_FX3UReadX.Text = "Read X"
+        '
+        'Btn_FX3UReadX
+        '
+        Me.Btn_FX3UReadX.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Btn_FX3UReadX.Location = New System.Drawing.Point(360, 40)
+        Me.Btn_FX3UReadX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Btn_FX3UReadX.Name = "Btn_FX3UReadX"
+        Me.Btn_FX3UReadX.Size = New System.Drawing.Size(70, 26)
+        Me.Btn_FX3UReadX.TabIndex = 91
+        Me.Btn_FX3UReadX.Text = "Read"
+        Me.Btn_FX3UReadX.UseVisualStyleBackColor = True
+        '
+        'Txt_XXnumber
+        '
+        Me.Txt_XXnumber.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_XXnumber.Location = New System.Drawing.Point(770, 91)
+        Me.Txt_XXnumber.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_XXnumber.MaxLength = 2000
+        Me.Txt_XXnumber.Name = "Txt_XXnumber"
+        Me.Txt_XXnumber.Size = New System.Drawing.Size(45, 22)
+        Me.Txt_XXnumber.TabIndex = 175
+        Me.Txt_XXnumber.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Txt_XXnumber.Visible = False
+        '
+        'Txt_FX3UReadX_Receive2
+        '
+        Me.Txt_FX3UReadX_Receive2.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_Receive2.Location = New System.Drawing.Point(652, 62)
+        Me.Txt_FX3UReadX_Receive2.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_Receive2.Name = "Txt_FX3UReadX_Receive2"
+        Me.Txt_FX3UReadX_Receive2.Size = New System.Drawing.Size(111, 22)
+        Me.Txt_FX3UReadX_Receive2.TabIndex = 174
+        Me.Txt_FX3UReadX_Receive2.Visible = False
+        '
+        'Txt_FX3UReadX_Receive
+        '
+        Me.Txt_FX3UReadX_Receive.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_Receive.Location = New System.Drawing.Point(652, 39)
+        Me.Txt_FX3UReadX_Receive.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_Receive.MaxLength = 2000
+        Me.Txt_FX3UReadX_Receive.Name = "Txt_FX3UReadX_Receive"
+        Me.Txt_FX3UReadX_Receive.Size = New System.Drawing.Size(111, 22)
+        Me.Txt_FX3UReadX_Receive.TabIndex = 173
+        Me.Txt_FX3UReadX_Receive.Visible = False
+        '
+        'Txt_FX3UReadX_send
+        '
+        Me.Txt_FX3UReadX_send.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_send.Location = New System.Drawing.Point(652, 17)
+        Me.Txt_FX3UReadX_send.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_send.MaxLength = 2000
+        Me.Txt_FX3UReadX_send.Name = "Txt_FX3UReadX_send"
+        Me.Txt_FX3UReadX_send.Size = New System.Drawing.Size(111, 22)
+        Me.Txt_FX3UReadX_send.TabIndex = 172
+        Me.Txt_FX3UReadX_send.Visible = False
+        '
+        'Txt_FX3UReadX_CheckSum
+        '
+        Me.Txt_FX3UReadX_CheckSum.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_CheckSum.Location = New System.Drawing.Point(288, 44)
+        Me.Txt_FX3UReadX_CheckSum.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_CheckSum.MaxLength = 2000
+        Me.Txt_FX3UReadX_CheckSum.Name = "Txt_FX3UReadX_CheckSum"
+        Me.Txt_FX3UReadX_CheckSum.Size = New System.Drawing.Size(72, 22)
+        Me.Txt_FX3UReadX_CheckSum.TabIndex = 171
+        Me.Txt_FX3UReadX_CheckSum.Visible = False
+        '
+        'Lbl_FX3UReadX_CheckSum
+        '
+        Me.Lbl_FX3UReadX_CheckSum.AutoSize = True
+        Me.Lbl_FX3UReadX_CheckSum.BackColor = System.Drawing.SystemColors.Control
+        Me.Lbl_FX3UReadX_CheckSum.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_FX3UReadX_CheckSum.Location = New System.Drawing.Point(290, 23)
+        Me.Lbl_FX3UReadX_CheckSum.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Lbl_FX3UReadX_CheckSum.Name = "Lbl_FX3UReadX_CheckSum"
+        Me.Lbl_FX3UReadX_CheckSum.Size = New System.Drawing.Size(72, 16)
+        Me.Lbl_FX3UReadX_CheckSum.TabIndex = 170
+        Me.Lbl_FX3UReadX_CheckSum.Text = "CheckSum"
+        Me.Lbl_FX3UReadX_CheckSum.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Lbl_FX3UReadX_CheckSum.Visible = False
+        '
+        'Lbl_FX3UReadX_ETX
+        '
+        Me.Lbl_FX3UReadX_ETX.AutoSize = True
+        Me.Lbl_FX3UReadX_ETX.BackColor = System.Drawing.SystemColors.Control
+        Me.Lbl_FX3UReadX_ETX.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_FX3UReadX_ETX.Location = New System.Drawing.Point(238, 23)
+        Me.Lbl_FX3UReadX_ETX.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Lbl_FX3UReadX_ETX.Name = "Lbl_FX3UReadX_ETX"
+        Me.Lbl_FX3UReadX_ETX.Size = New System.Drawing.Size(40, 16)
+        Me.Lbl_FX3UReadX_ETX.TabIndex = 169
+        Me.Lbl_FX3UReadX_ETX.Text = "尾碼"
+        Me.Lbl_FX3UReadX_ETX.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Lbl_FX3UReadX_ETX.Visible = False
+        '
+        'Txt_FX3UReadX_ETX
+        '
+        Me.Txt_FX3UReadX_ETX.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_ETX.Location = New System.Drawing.Point(233, 44)
+        Me.Txt_FX3UReadX_ETX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_ETX.Name = "Txt_FX3UReadX_ETX"
+        Me.Txt_FX3UReadX_ETX.ReadOnly = True
+        Me.Txt_FX3UReadX_ETX.Size = New System.Drawing.Size(37, 22)
+        Me.Txt_FX3UReadX_ETX.TabIndex = 168
+        Me.Txt_FX3UReadX_ETX.Text = "03"
+        Me.Txt_FX3UReadX_ETX.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Txt_FX3UReadX_ETX.Visible = False
+        '
+        'Label24
+        '
+        Me.Label24.AutoSize = True
+        Me.Label24.BackColor = System.Drawing.SystemColors.Control
+        Me.Label24.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Label24.Location = New System.Drawing.Point(26, 23)
+        Me.Label24.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Label24.Name = "Label24"
+        Me.Label24.Size = New System.Drawing.Size(40, 16)
+        Me.Label24.TabIndex = 163
+        Me.Label24.Text = "頭碼"
+        Me.Label24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        Me.Label24.Visible = False
+        '
+        'Txt_FX3UReadX_STX
+        '
+        Me.Txt_FX3UReadX_STX.BackColor = System.Drawing.SystemColors.Control
+        Me.Txt_FX3UReadX_STX.Enabled = False
+        Me.Txt_FX3UReadX_STX.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Txt_FX3UReadX_STX.Location = New System.Drawing.Point(29, 44)
+        Me.Txt_FX3UReadX_STX.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.Txt_FX3UReadX_STX.Name = "Txt_FX3UReadX_STX"
+        Me.Txt_FX3UReadX_STX.Size = New System.Drawing.Size(33, 22)
+        Me.Txt_FX3UReadX_STX.TabIndex = 162
+        Me.Txt_FX3UReadX_STX.Text = "02"
+        Me.Txt_FX3UReadX_STX.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.Txt_FX3UReadX_STX.Visible = False
+        '
+        'Lbl_FX3UReadX_SamplingSec
+        '
+        Me.Lbl_FX3UReadX_SamplingSec.AutoSize = True
+        Me.Lbl_FX3UReadX_SamplingSec.BackColor = System.Drawing.SystemColors.Control
+        Me.Lbl_FX3UReadX_SamplingSec.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Lbl_FX3UReadX_SamplingSec.Location = New System.Drawing.Point(540, 20)
+        Me.Lbl_FX3UReadX_SamplingSec.Margin = New System.Windows.Forms.Padding(2, 0, 2, 0)
+        Me.Lbl_FX3UReadX_SamplingSec.Name = "Lbl_FX3UReadX_SamplingSec"
+        Me.Lbl_FX3UReadX_SamplingSec.Size = New System.Drawing.Size(77, 32)
+        Me.Lbl_FX3UReadX_SamplingSec.TabIndex = 146
+        Me.Lbl_FX3UReadX_SamplingSec.Text = "Continuous " & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Interval"
+        Me.Lbl_FX3UReadX_SamplingSec.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'NmrUD_FX3UReadX_SamplingSec
+        '
+        Me.NmrUD_FX3UReadX_SamplingSec.Font = New System.Drawing.Font("Arial", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NmrUD_FX3UReadX_SamplingSec.Location = New System.Drawing.Point(540, 60)
+        Me.NmrUD_FX3UReadX_SamplingSec.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.NmrUD_FX3UReadX_SamplingSec.Maximum = New Decimal(New Integer() {60, 0, 0, 0})
+        Me.NmrUD_FX3UReadX_SamplingSec.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NmrUD_FX3UReadX_SamplingSec.Name = "NmrUD_FX3UReadX_SamplingSec"
+        Me.NmrUD_FX3UReadX_SamplingSec.Size = New System.Drawing.Size(58, 22)
+        Me.NmrUD_FX3UReadX_SamplingSec.TabIndex = 145
+        Me.NmrUD_FX3UReadX_SamplingSec.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        Me.NmrUD_FX3UReadX_SamplingSec.Value = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.InitializeComponentPart2()
+        Me.InitializeComponentPart3()
+        Me.InitializeComponentPart4()
+        Me.InitializeComponentPart5()
+        Me.InitializeComponentPart6()
+        Me.InitializeComponentPart7()
+        Me.InitializeComponentPart8()
+
+    End Sub
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class Form_07_FX3UENETADP
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents LstOutput_TN As ListBox
+    Friend WithEvents TxtRxResponse_TN As TextBox
+    Friend WithEvents Btn_clear_DGV_TS As Button
+    Friend WithEvents DGV_TS As DataGridView
+    Friend WithEvents Lbl_Address_TS As Label
+    Friend WithEvents NumUD_Address_TS As NumericUpDown
+    Friend WithEvents Btn_Read_TS As Button
+    Friend WithEvents LstOutput_TS As ListBox
+    Friend WithEvents TxtRxResponse_TS As TextBox
+    Friend WithEvents Btn_clear_DGV_CN As Button
+    Friend WithEvents DGV_CN As DataGridView
+    Friend WithEvents Lbl_Address_CN As Label
+    Friend WithEvents NumUD_Address_CN As NumericUpDown
+    Friend WithEvents Btn_Read_CN As Button
+    Friend WithEvents LstOutput_CN As ListBox
+    Friend WithEvents TxtRxResponse_CN As TextBox
+    Friend WithEvents Btn_clear_DGV_CS As Button
+    Friend WithEvents DGV_CS As DataGridView
+    Friend WithEvents Lbl_Address_CS As Label
+    Friend WithEvents NumUD_Address_CS As NumericUpDown
+    Friend WithEvents Btn_Read_CS As Button
+    Friend WithEvents LstOutput_CS As ListBox
+    Friend WithEvents TxtRxResponse_CS As TextBox
+
+    Friend WithEvents TabPage_D8000 As TabPage
+    Friend WithEvents TabPage_CN200 As TabPage
+    Friend WithEvents TabPage_M8000 As TabPage
+    Friend WithEvents Btn_clear_DGV_M8000 As Button
+    Friend WithEvents DGV_M8000 As DataGridView
+    Friend WithEvents Lbl_Address_M8000 As Label
+    Friend WithEvents NumUD_Address_M8000 As NumericUpDown
+    Friend WithEvents Btn_Read_M8000 As Button
+    Friend WithEvents LstOutput_M8000 As ListBox
+    Friend WithEvents TxtRxResponse_M8000 As TextBox
+    Friend WithEvents Btn_clear_DGV_D8000 As Button
+    Friend WithEvents DGV_D8000 As DataGridView
+    Friend WithEvents Lbl_Address_D8000 As Label
+    Friend WithEvents NumUD_Address_D8000 As NumericUpDown
+    Friend WithEvents Btn_Read_D8000 As Button
+    Friend WithEvents LstOutput_D8000 As ListBox
+    Friend WithEvents TxtRxResponse_D8000 As TextBox
+    Friend WithEvents Btn_clear_DGV_CN200 As Button
+    Friend WithEvents DGV_CN200 As DataGridView
+    Friend WithEvents Lbl_Address_CN200 As Label
+    Friend WithEvents NumUD_Address_CN200 As NumericUpDown
+    Friend WithEvents Btn_Read_CN200 As Button
+    Friend WithEvents LstOutput_CN200 As ListBox
+    Friend WithEvents TxtRxResponse_CN200 As TextBox
+    Friend WithEvents Btn_Write_D As Button
+    Friend WithEvents Label3 As Label
+    Friend WithEvents Label_D_address As Label
+    Friend WithEvents NumUD_value_D_1word As NumericUpDown
+    Friend WithEvents lbl_write_D_value_1word As Label
+    Friend WithEvents NumUD_Address_Write_D As NumericUpDown
+    Friend WithEvents Label4 As Label
+    Friend WithEvents lbl_write_D_value_2word As Label
+    Friend WithEvents NumUD_value_D_2word As NumericUpDown
+End Class

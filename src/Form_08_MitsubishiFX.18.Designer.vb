@@ -1,0 +1,65 @@
+Partial Class Form_08_MitsubishiFX
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btn_FXReadCCSaveCsv As System.Windows.Forms.Button
+    Friend WithEvents Txt_FXReadCCResult1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FXReadCCReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FXReadCCSendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_FXReadCC_Active As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_FX_Read_CC As System.Windows.Forms.Button
+    Friend WithEvents Lbl_FXReadCCRecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FXReadCCRecordTimes As System.Windows.Forms.Label
+    Friend WithEvents Btn_FXReadCC_ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents Dgv_FXReadCC As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox_FXReadCC_Log As System.Windows.Forms.CheckBox
+
+    Friend WithEvents Timer_all_send As System.Windows.Forms.Timer
+    Friend WithEvents Timer_all_Receive As System.Windows.Forms.Timer
+    Friend WithEvents TabPage_FxReadTEV As System.Windows.Forms.TabPage
+    Friend WithEvents GpBox_FXReadTEV As System.Windows.Forms.GroupBox
+    Friend WithEvents Txt_Receive2_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_Receive_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_TEVnumber As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_send_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents Lbl_FX_CheckSum_TEV As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FX_ETX_TEV As System.Windows.Forms.Label
+    Friend WithEvents Txt_FX_CheckSum_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FX_ETX_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents NmrUD_FX_qty_TEV As System.Windows.Forms.NumericUpDown
+    Friend WithEvents NmrUD_FX_Address_TEV As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Lbl_FX_qty_TEV As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FX_Address_TEV As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FX_Read_TEV As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FX_STX_TEV As System.Windows.Forms.Label
+    Friend WithEvents Txt_FX_Read_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FX_STX_TEV As System.Windows.Forms.TextBox
+    Friend WithEvents NmrUD_FXReadTEVTime As System.Windows.Forms.NumericUpDown
+    Friend WithEvents CkBox_FXReadTEVAutoSaveCsv As System.Windows.Forms.CheckBox
+    Friend WithEvents RdBtn_FXReadTEVDown As System.Windows.Forms.RadioButton
+    Friend WithEvents RdBtn_FXReadTEVUp As System.Windows.Forms.RadioButton
+    Friend WithEvents Lbl_MFXReadTEVSamplingSec As System.Windows.Forms.Label
+    Friend WithEvents NmrUD_FXReadTEVSamplingSec As System.Windows.Forms.NumericUpDown
+    Friend WithEvents Txt_FXReadTEVSaveFileName As System.Windows.Forms.TextBox
+    Friend WithEvents btn_FXReadTEVSaveCsv As System.Windows.Forms.Button
+    Friend WithEvents Txt_FXReadTEVResult1 As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FXReadTEVReceiveMsg As System.Windows.Forms.TextBox
+    Friend WithEvents Txt_FXReadTEVSendMsg As System.Windows.Forms.TextBox
+    Friend WithEvents CheckBox_FXReadTEV_Active As System.Windows.Forms.CheckBox
+    Friend WithEvents Btn_FX_Read_TEV As System.Windows.Forms.Button
+    Friend WithEvents Lbl_FXReadTEVRecordTimesCurrently As System.Windows.Forms.Label
+    Friend WithEvents Lbl_FXReadTEVRecordTimes As System.Windows.Forms.Label
+    Friend WithEvents Btn_FXReadTEV_ClearDgv As System.Windows.Forms.Button
+    Friend WithEvents Dgv_FXReadTEV As System.Windows.Forms.DataGridView
+    Friend WithEvents CheckBox_FXReadTEV_Log As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage_FxReadCEV As TabPage
+    Friend WithEvents TabPage_FXReadD8000 As TabPage
+    Friend WithEvents TabPage_FXReadR As TabPage
+    Friend WithEvents GpBox_FXReadCEV As GroupBox
+    Friend WithEvents Txt_Receive2_CEV As TextBox
+    Friend WithEvents Txt_Receive_CEV As TextBox
+    Friend WithEvents Txt_CEVnumber As TextBox
+    Friend WithEvents Txt_send_CEV As TextBox
+    Friend WithEvents Lbl_FX_CheckSum_CEV As Label
+    Friend WithEvents Lbl_FX_ETX_CEV As Label
+    Friend WithEvents Txt_FX_CheckSum_CEV As TextBox
+End Class

@@ -1,0 +1,343 @@
+Imports System.IO.Ports
+Imports System.Threading
+
+Partial Public Class Form_08_MitsubishiFX
+    Inherits System.Windows.Forms.Form
+
+    Public Delegate Sub SetTextCallback(value As String)
+    Public Delegate Sub PinStateCallback(pinState As SerialPinChange)
+    Private Delegate Sub UpdateFormDelegate()
+
+
+    '-------------------------------------------------------------------
+    ' FX Read TEV
+    Private Sub Btn_FXReadTEV_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadTEV_ClearDgv.Click
+        Try
+            '刪除資料
+            Dgv_FXReadTEV.Rows.Clear()
+
+            'Dgv_FXReadTEV 相關設定
+            Dgv_FXReadTEV.Enabled = True
+            Dgv_FXReadTEV.ReadOnly = True
+
+            Dgv_FXReadTEV.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable  ''不可被複製
+
+            ' Row 0 is the header row and rows 1 to 512 hold T0 to T511, so 513 rows are used and
+            ' the last 7 stay blank.
+            Dgv_FXReadTEV.RowCount = 520  ''列數
+            Dgv_FXReadTEV.ColumnCount = 4  ''欄數  
+
+            ' DataGridView rejects a width below 4. The exception goes to the catch, which leaves
+            ' the grid only partly set up.
+            Dgv_FXReadTEV.RowHeadersWidth = set_RowHeadersWidth  ''DGV表頭的寬度
+
+            'DataGridView 顯示方式= 自動依儲存格內容及標題調整大小
+            Dgv_FXReadTEV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            Dgv_FXReadTEV.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+
+            Dgv_FXReadTEV.TopLeftHeaderCell.Value = ""  ''DataGridView 最左上角的儲存格標題文字
+            Dgv_FXReadTEV.Rows(0).HeaderCell.Style.BackColor = Color.Aqua  '設定表頭顏色
+
+            ' Freezing column 1 also freezes column 0, so the row labels stay visible when
+            ' scrolling sideways.
+            Dgv_FXReadTEV.Columns(1).Frozen = True  ''固定第2欄
+            ' Keeps the aqua header row in view while scrolling down through the registers.
+            Dgv_FXReadTEV.Rows(0).Frozen = True  ''固定第1列
+
+            ' Resets the read counter so it matches the empty grid.
+            ReadTEV_time = 0 '接收記錄次數歸0
+            ' U+3000 is a full-width space, so the label shows no count after a reset.
+            Lbl_FXReadTEVRecordTimesCurrently.Text = "目前次數:" & ChrW(&H3000) '目前次數歸0
+
+            '設定欄位名稱--不可Sort
+            For i As Integer = 0 To 3
+                Dgv_FXReadTEV.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable  ''標題不可按下改變排序 
+                ' Row 0 acts as a coloured heading row inside the grid, which is why the data loop
+                ' writes to row i + 1.
+                Dgv_FXReadTEV(i, 0).Style.BackColor = Color.Aqua
+            Next i
+
+            Dgv_FXReadTEV.Columns(2).HeaderText = " Elapsed value "
+
+            For i As Integer = 0 To 511 '(0~511)
+                ' Str puts a leading space before a non-negative number, so i = 5 gives "T  5"
+                ' with two spaces, and the first label lands in row 1.
+                Dgv_FXReadTEV(1, i + 1).Value = "T " & Str(i)
+            Next i
+
+            Show_TEV_DateTime()
+
+        Catch ex As Exception
+            ' Grid setup errors are shown to the user instead of ending the program.
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CheckBox_FXReadTEV_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadTEV_Active.CheckedChanged
+        If CheckBox_FXReadTEV_Active.Checked Then
+            Receive_kind = "TEV" '接收種類設成TEV
+            ' All four grids share this one timer and the single Receive_kind, so the most
+            ' recently checked box decides what every tick reads.
+            Timer_all_send.Enabled = True '開啟timer
+        Else
+            ' Unchecking any of the four boxes stops polling for all of them, even if another box
+            ' is still checked.
+            Timer_all_send.Enabled = False '關閉timer
+        End If
+    End Sub
+
+    '-------------------------------------------------------------------
+    ' FX Read CEV
+    Private Sub Btn_FXReadCEV_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadCEV_ClearDgv.Click
+        Try
+            '刪除資料
+            Dgv_FXReadCEV.Rows.Clear()
+
+            'Dgv_FXReadCEV 相關設定
+            Dgv_FXReadCEV.Enabled = True
+            Dgv_FXReadCEV.ReadOnly = True
+
+            Dgv_FXReadCEV.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable  ''不可被複製
+
+            ' Row 0 plus C0 to C199 uses 201 rows, leaving 4 blank.
+            Dgv_FXReadCEV.RowCount = 205  ''列數
+            Dgv_FXReadCEV.ColumnCount = 4  ''欄數  
+
+            Dgv_FXReadCEV.RowHeadersWidth = set_RowHeadersWidth  ''DGV表頭的寬度
+
+            'DataGridView 顯示方式= 自動依儲存格內容及標題調整大小
+            Dgv_FXReadCEV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            Dgv_FXReadCEV.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+
+            Dgv_FXReadCEV.TopLeftHeaderCell.Value = ""  ''DataGridView 最左上角的儲存格標題文字
+            Dgv_FXReadCEV.Rows(0).HeaderCell.Style.BackColor = Color.Aqua  '設定表頭顏色
+
+            Dgv_FXReadCEV.Columns(1).Frozen = True  ''固定第2欄
+            Dgv_FXReadCEV.Rows(0).Frozen = True  ''固定第1列
+
+            ReadCEV_time = 0 '接收記錄次數歸0
+            Lbl_FXReadCEVRecordTimesCurrently.Text = "目前次數:" & ChrW(&H3000) '目前次數歸0
+
+            '設定欄位名稱--不可Sort
+            For i As Integer = 0 To 3
+                Dgv_FXReadCEV.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable  ''標題不可按下改變排序 
+                Dgv_FXReadCEV(i, 0).Style.BackColor = Color.Aqua
+            Next i
+
+            Dgv_FXReadCEV.Columns(2).HeaderText = " Elapsed value "
+
+            For i As Integer = 0 To 199 '(0~199)
+                Dgv_FXReadCEV(1, i + 1).Value = "C " & Str(i)
+            Next i
+
+            Show_CEV_DateTime()
+
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CheckBox_FXReadCEV_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadCEV_Active.CheckedChanged
+        If CheckBox_FXReadCEV_Active.Checked Then
+            Receive_kind = "CEV" '接收種類設成CEV
+            Timer_all_send.Enabled = True '開啟timer
+        Else
+            Timer_all_send.Enabled = False '關閉timer
+        End If
+    End Sub
+
+    Private Sub Btn_FX_Read_CEV_Click(sender As Object, e As EventArgs) Handles Btn_FX_Read_CEV.Click
+        Try
+            Receive_kind = "CEV" '接收種類設成CEV
+
+            ' Calls the tick handler directly for one immediate read. If polling is on, later
+            ' ticks also keep reading CEV because Receive_kind stays changed.
+            Timer_all_send_Tick(sender, e)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    '-------------------------------------------------------------------
+    ' FX Read CCEV
+    Private Sub CheckBox_FXReadCCEV_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadCCEV_Active.CheckedChanged
+        If CheckBox_FXReadCCEV_Active.Checked Then
+            Receive_kind = "CCEV" '接收種類設成CCEV
+            Timer_all_send.Enabled = True '開啟timer
+        Else
+            Timer_all_send.Enabled = False '關閉timer
+        End If
+    End Sub
+
+    Private Sub Btn_FX_Read_CCEV_Click(sender As Object, e As EventArgs) Handles Btn_FX_Read_CCEV.Click
+        Try
+            Receive_kind = "CCEV" '接收種類設成CCEV
+
+            Timer_all_send_Tick(sender, e)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Btn_FXReadCCEV_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadCCEV_ClearDgv.Click
+        Try
+            '刪除資料
+            Dgv_FXReadCCEV.Rows.Clear()
+
+            'Dgv_FXReadCCEV 相關設定
+            Dgv_FXReadCCEV.Enabled = True
+            Dgv_FXReadCCEV.ReadOnly = True
+
+            Dgv_FXReadCCEV.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable  ''不可被複製
+
+            ' Row 0 plus C200 to C255 uses 57 rows, leaving 3 blank.
+            Dgv_FXReadCCEV.RowCount = 60  ''列數
+            Dgv_FXReadCCEV.ColumnCount = 4  ''欄數  
+
+            Dgv_FXReadCCEV.RowHeadersWidth = set_RowHeadersWidth  ''DGV表頭的寬度
+
+            'DataGridView 顯示方式= 自動依儲存格內容及標題調整大小
+            Dgv_FXReadCCEV.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            Dgv_FXReadCCEV.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+
+            Dgv_FXReadCCEV.TopLeftHeaderCell.Value = ""  ''DataGridView 最左上角的儲存格標題文字
+            Dgv_FXReadCCEV.Rows(0).HeaderCell.Style.BackColor = Color.Aqua  '設定表頭顏色
+
+            Dgv_FXReadCCEV.Columns(1).Frozen = True  ''固定第2欄
+            Dgv_FXReadCCEV.Rows(0).Frozen = True  ''固定第1列
+
+            ReadCCEV_time = 0 '接收記錄次數歸0
+            Lbl_FXReadCCEVRecordTimesCurrently.Text = "目前次數:" & ChrW(&H3000) '目前次數歸0
+
+            '設定欄位名稱--不可Sort
+            For i As Integer = 0 To 3
+                Dgv_FXReadCCEV.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable  ''標題不可按下改變排序 
+                Dgv_FXReadCCEV(i, 0).Style.BackColor = Color.Aqua
+            Next i
+
+            Dgv_FXReadCCEV.Columns(2).HeaderText = " Elapsed value "
+
+            For i As Integer = 0 To 55 '(0~55)
+                ' Going through CDbl drops the leading space that Str adds: i = 5 gives "C 205",
+                ' with one space.
+                Dgv_FXReadCCEV(1, i + 1).Value = "C " & CStr(CDbl(Str(i)) + 200) '加上200
+            Next i
+
+            Show_CCEV_DateTime()
+
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    '-------------------------------------------------------------------
+    ' FX Read SpecialD
+    Private Sub Btn_FX_Read_SpecialD_Click(sender As Object, e As EventArgs) Handles Btn_FX_Read_SpecialD.Click
+        Try
+            Receive_kind = "SpecialD" '接收種類設成SpecialD
+
+            Timer_all_send_Tick(sender, e)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Btn_FXReadSpecialD_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadSpecialD_ClearDgv.Click
+        Try
+            '刪除資料
+            Dgv_FXReadSpecialD.Rows.Clear()
+
+            'Dgv_FXReadSpecialD 相關設定
+            Dgv_FXReadSpecialD.Enabled = True
+            Dgv_FXReadSpecialD.ReadOnly = True
+
+            Dgv_FXReadSpecialD.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable  ''不可被複製
+
+            ' Row 0 plus D8000 to D8511 uses 513 rows, leaving 7 blank.
+            Dgv_FXReadSpecialD.RowCount = 520  ''列數
+            Dgv_FXReadSpecialD.ColumnCount = 4  ''欄數  
+
+            Dgv_FXReadSpecialD.RowHeadersWidth = set_RowHeadersWidth  ''DGV表頭的寬度
+
+            'DataGridView 顯示方式= 自動依儲存格內容及標題調整大小
+            Dgv_FXReadSpecialD.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            Dgv_FXReadSpecialD.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+
+            Dgv_FXReadSpecialD.TopLeftHeaderCell.Value = ""  ''DataGridView 最左上角的儲存格標題文字
+            Dgv_FXReadSpecialD.Rows(0).HeaderCell.Style.BackColor = Color.Aqua  '設定表頭顏色
+
+            Dgv_FXReadSpecialD.Columns(1).Frozen = True  ''固定第2欄
+            Dgv_FXReadSpecialD.Rows(0).Frozen = True  ''固定第1列
+
+            ReadSpecialD_time = 0 '接收記錄次數歸0
+            Lbl_FXReadSpecialDRecordTimesCurrently.Text = "目前次數:" & ChrW(&H3000) '目前次數歸0
+
+            '設定欄位名稱--不可Sort
+            For i As Integer = 0 To 3
+                Dgv_FXReadSpecialD.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable  ''標題不可按下改變排序 
+                Dgv_FXReadSpecialD(i, 0).Style.BackColor = Color.Aqua
+            Next i
+
+            Dgv_FXReadSpecialD.Columns(2).HeaderText = "  D 8000 ~ 8511   "
+
+            For i As Integer = 0 To 511 '(0~511)
+                ' Same offset as the CCEV labels: i = 0 gives "D 8000" and i = 511 gives "D 8511".
+                Dgv_FXReadSpecialD(1, i + 1).Value = "D " & CStr(CDbl(Str(i)) + 8000) '加上8000
+            Next i
+
+            Show_SpecialD_DateTime()
+
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub CheckBox_FXReadSpecialD_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadSpecialD_Active.CheckedChanged
+        If CheckBox_FXReadSpecialD_Active.Checked Then
+            Receive_kind = "SpecialD" '接收種類設成SpecialD
+            Timer_all_send.Enabled = True '開啟timer
+        Else
+            Timer_all_send.Enabled = False '關閉timer
+        End If
+    End Sub
+
+    '-------------------------------------------------------------------
+    ' Tab setting
+    Private Sub TabControl1_DrawItem(sender As Object, e As DrawItemEventArgs) Handles TabControl1.DrawItem
+        ' This only runs when the tab control is owner-drawn. Each call paints one tab.
+        Dim mytab As TabPage = TabControl1.TabPages(e.Index)
+        Dim tabrect As Rectangle = TabControl1.GetTabRect(e.Index)
+        Dim backBrush As New SolidBrush(Color.LightGray)
+        Dim foreBrush As New SolidBrush(Color.Black)
+        Dim stringF As New StringFormat()
+        stringF.Alignment = StringAlignment.Center
+        stringF.LineAlignment = StringAlignment.Center
+
+        If (e.State And DrawItemState.Selected) <> 0 Then
+            backBrush.Color = Color.Yellow
+            foreBrush.Color = Color.Black
+            ' The selected tab grows by 2 pixels on every side, so a width of 80 becomes 84.
+            tabrect.Inflate(2, 2)
+        End If
+        ' For vertical tabs.
+        If TabControl1.Alignment = TabAlignment.Left Or TabControl1.Alignment = TabAlignment.Right Then
+            Dim angle As Single = 90
+            ' Left-aligned tabs turn the other way (270 degrees) so the text reads bottom to top.
+            If TabControl1.Alignment = TabAlignment.Left Then angle = 270
+            ' Integer division keeps the centre point on whole pixels before rotating.
+            Dim pt As New PointF(tabrect.Left + tabrect.Width \ 2, tabrect.Top + tabrect.Height \ 2)
+            e.Graphics.TranslateTransform(pt.X, pt.Y)
+            e.Graphics.RotateTransform(angle)
+            ' After rotating about the centre, the rectangle is rebuilt around the origin with its
+            ' width and height swapped. A 30 by 100 tab becomes a 100 by 30 box at (-50, -15).
+            tabrect = New Rectangle(0 - tabrect.Height \ 2, 0 - tabrect.Width \ 2, tabrect.Height, tabrect.Width)
+        End If
+        e.Graphics.FillRectangle(backBrush, tabrect)
+        e.Graphics.DrawString(mytab.Text, e.Font, foreBrush, tabrect, stringF)
+        ' Undoes the translate and rotate so later drawing on this shared Graphics is not rotated.
+        e.Graphics.ResetTransform()
+        backBrush.Dispose()
+        foreBrush.Dispose()
+    End Sub
+
+End Class

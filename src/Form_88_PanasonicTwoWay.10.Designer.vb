@@ -1,0 +1,63 @@
+Partial Class Form_88_PanasonicTwoWay
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents NmrUD_MdTcpFc15Station As NumericUpDown
+    Friend WithEvents Txt_MdTcpFc15ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdTcpFc15SendMsg As TextBox
+    Friend WithEvents CheckBox3 As CheckBox
+    Friend WithEvents Btn_MdTcpFc15Write As Button
+    Friend WithEvents Lbl_MdTcpFc15RecordTimesCurrently As Label
+    Friend WithEvents Label2 As Label
+    Friend WithEvents Lbl_MdTcpFc15Qty As Label
+    Friend WithEvents Lbl_MdTcpFc15Address As Label
+    Friend WithEvents Lbl_MdTcpFc15Function As Label
+    Friend WithEvents Lbl_MdTcpFc15Station As Label
+    Friend WithEvents Txt_MdTcpFc15Function As TextBox
+    Friend WithEvents Btn_MdTcpFc15ClearDgv As Button
+    Friend WithEvents CheckBox4 As CheckBox
+    Friend WithEvents Dgv_MdTcpFc15 As DataGridView
+    Friend WithEvents Txt_MdTcpFc15ResultMsg As TextBox
+    Friend WithEvents TabPageTcpFc16 As TabPage
+    Friend WithEvents GpBox_MdTcpFc16 As GroupBox
+    Friend WithEvents Txt_MdTcpFc16ReadFile As TextBox
+    Friend WithEvents Btn_MdTcpFc16ReadFile As Button
+    Friend WithEvents Txt_MdTcpFc16SaveFileName As TextBox
+    Friend WithEvents Btn_MdTcpFc16SaveCsv As Button
+    Friend WithEvents NmrUD_MdTcpFc16Qty As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc16Address As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc16Station As NumericUpDown
+    Friend WithEvents Txt_MdTcpFc06ResultMsg As TextBox
+    Friend WithEvents Txt_MdTcpFc16ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdTcpFc16SendMsg As TextBox
+    Friend WithEvents CheckBox23 As CheckBox
+    Friend WithEvents Btn_MdTcpFc16Write As Button
+    Friend WithEvents Lbl_MdTcpFc16RecordTimesCurrently As Label
+    Friend WithEvents Label210 As Label
+    Friend WithEvents TextBox42 As TextBox
+    Friend WithEvents Lbl_MdTcpFc16Value As Label
+    Friend WithEvents Lbl_MdTcpFc16Address As Label
+    Friend WithEvents Lbl_MdTcpFc16Function As Label
+    Friend WithEvents Lbl_MdTcpFc16Station As Label
+    Friend WithEvents Txt_MdTcpFc16Function As TextBox
+    Friend WithEvents Btn_MdTcpFc16ClearDgv As Button
+    Friend WithEvents CheckBox24 As CheckBox
+    Friend WithEvents Dgv_MdTcpFc16 As DataGridView
+    Friend WithEvents TabPageTcpFc08 As TabPage
+    Friend WithEvents GpBox_MdTcpFc08 As GroupBox
+    Friend WithEvents Lbl_MdTcpFc08Address As Label
+    Friend WithEvents Btn_MdTcpFc08Write As Button
+    Friend WithEvents NmrUD_MdTcpFc08Address As NumericUpDown
+    Friend WithEvents Txt_MdTcpFc08SendMsg As TextBox
+    Friend WithEvents Lbl_MdTcpFc08SendMsg As Label
+    Friend WithEvents NmrUD_MdTcpFc08SetValue As NumericUpDown
+    Friend WithEvents Txt_MdTcpFc08ReceiveMsg As TextBox
+    Friend WithEvents Lbl_MdTcpFc08ReceiveMsg As Label
+    Friend WithEvents Lbl_MdTcpFc08SetValue As Label
+    Friend WithEvents Txt_MdTcpFc08ErrorMsg As TextBox
+    Friend WithEvents Lbl_MdTcpFc08ErrorMsg As Label
+    Friend WithEvents TabPageTcpFc07 As TabPage
+    Friend WithEvents TabPageTcpFc09 As TabPage
+    Friend WithEvents TabPageTcpFc10 As TabPage
+    Friend WithEvents TabPageTcpFc11 As TabPage
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form_88_PanasonicTwoWay
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button171 As System.Windows.Forms.Button
+    Friend WithEvents Button172 As System.Windows.Forms.Button
+    Friend WithEvents Button173 As System.Windows.Forms.Button
+    Friend WithEvents Button174 As System.Windows.Forms.Button
+    Friend WithEvents Button175 As System.Windows.Forms.Button
+    Friend WithEvents Button176 As System.Windows.Forms.Button
+    Friend WithEvents Button177 As System.Windows.Forms.Button
+    Friend WithEvents Button178 As System.Windows.Forms.Button
+    Friend WithEvents Button179 As System.Windows.Forms.Button
+    Friend WithEvents Button180 As System.Windows.Forms.Button
+    Friend WithEvents Button181 As System.Windows.Forms.Button
+    Friend WithEvents Button182 As System.Windows.Forms.Button
+    Friend WithEvents Button183 As System.Windows.Forms.Button
+    Friend WithEvents Button184 As System.Windows.Forms.Button
+    Friend WithEvents Button185 As System.Windows.Forms.Button
+    Friend WithEvents Button186 As System.Windows.Forms.Button
+    Friend WithEvents Button187 As System.Windows.Forms.Button
+    Friend WithEvents Button188 As System.Windows.Forms.Button
+    Friend WithEvents Button189 As System.Windows.Forms.Button
+    Friend WithEvents Button190 As System.Windows.Forms.Button
+    Friend WithEvents Button191 As System.Windows.Forms.Button
+    Friend WithEvents Button192 As System.Windows.Forms.Button
+    Friend WithEvents TabPage_Coil_193_256 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button193 As System.Windows.Forms.Button
+    Friend WithEvents Button194 As System.Windows.Forms.Button
+    Friend WithEvents Button195 As System.Windows.Forms.Button
+    Friend WithEvents Button196 As System.Windows.Forms.Button
+    Friend WithEvents Button197 As System.Windows.Forms.Button
+    Friend WithEvents Button198 As System.Windows.Forms.Button
+    Friend WithEvents Button199 As System.Windows.Forms.Button
+    Friend WithEvents Button200 As System.Windows.Forms.Button
+    Friend WithEvents Button201 As System.Windows.Forms.Button
+    Friend WithEvents Button202 As System.Windows.Forms.Button
+    Friend WithEvents Button203 As System.Windows.Forms.Button
+    Friend WithEvents Button204 As System.Windows.Forms.Button
+    Friend WithEvents Button205 As System.Windows.Forms.Button
+    Friend WithEvents Button206 As System.Windows.Forms.Button
+    Friend WithEvents Button207 As System.Windows.Forms.Button
+    Friend WithEvents Button208 As System.Windows.Forms.Button
+    Friend WithEvents Button209 As System.Windows.Forms.Button
+    Friend WithEvents Button210 As System.Windows.Forms.Button
+    Friend WithEvents Button211 As System.Windows.Forms.Button
+    Friend WithEvents Button212 As System.Windows.Forms.Button
+    Friend WithEvents Button213 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,49 @@
+Partial Class Form_88_PanasonicTwoWay
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button214 As Button
+    Friend WithEvents Button215 As Button
+    Friend WithEvents Button216 As Button
+    Friend WithEvents Button217 As Button
+    Friend WithEvents Button218 As Button
+    Friend WithEvents Button219 As Button
+    Friend WithEvents Button220 As Button
+    Friend WithEvents Button221 As Button
+    Friend WithEvents Button222 As Button
+    Friend WithEvents Button223 As Button
+    Friend WithEvents Button224 As Button
+    Friend WithEvents Button225 As Button
+    Friend WithEvents Button226 As Button
+    Friend WithEvents Button227 As Button
+    Friend WithEvents Button228 As Button
+    Friend WithEvents Button229 As Button
+    Friend WithEvents Button230 As Button
+    Friend WithEvents Button231 As Button
+    Friend WithEvents Button232 As Button
+    Friend WithEvents Button233 As Button
+    Friend WithEvents Button234 As Button
+    Friend WithEvents Button235 As Button
+    Friend WithEvents Button236 As Button
+    Friend WithEvents Button237 As Button
+    Friend WithEvents Button238 As Button
+    Friend WithEvents Button239 As Button
+    Friend WithEvents Button240 As Button
+    Friend WithEvents Button241 As Button
+    Friend WithEvents Button242 As Button
+    Friend WithEvents Button243 As Button
+    Friend WithEvents Button244 As Button
+    Friend WithEvents Button245 As Button
+    Friend WithEvents Button246 As Button
+    Friend WithEvents Button247 As Button
+    Friend WithEvents Button248 As Button
+    Friend WithEvents Button249 As Button
+    Friend WithEvents Button250 As Button
+    Friend WithEvents Button251 As Button
+    Friend WithEvents Button252 As Button
+    Friend WithEvents Button253 As Button
+    Friend WithEvents Button254 As Button
+    Friend WithEvents Button255 As Button
+    Friend WithEvents Button256 As Button
+    Friend WithEvents TabPage_Coil_257_320 As TabPage
+    Friend WithEvents GroupBox5 As GroupBox
+End Class

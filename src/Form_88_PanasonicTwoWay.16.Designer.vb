@@ -1,0 +1,49 @@
+Partial Class Form_88_PanasonicTwoWay
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button301 As System.Windows.Forms.Button
+    Friend WithEvents Button302 As System.Windows.Forms.Button
+    Friend WithEvents Button303 As System.Windows.Forms.Button
+    Friend WithEvents Button304 As System.Windows.Forms.Button
+    Friend WithEvents Button305 As System.Windows.Forms.Button
+    Friend WithEvents Button306 As System.Windows.Forms.Button
+    Friend WithEvents Button307 As System.Windows.Forms.Button
+    Friend WithEvents Button308 As System.Windows.Forms.Button
+    Friend WithEvents Button309 As System.Windows.Forms.Button
+    Friend WithEvents Button310 As System.Windows.Forms.Button
+    Friend WithEvents Button311 As System.Windows.Forms.Button
+    Friend WithEvents Button312 As System.Windows.Forms.Button
+    Friend WithEvents Button313 As System.Windows.Forms.Button
+    Friend WithEvents Button314 As System.Windows.Forms.Button
+    Friend WithEvents Button315 As System.Windows.Forms.Button
+    Friend WithEvents Button316 As System.Windows.Forms.Button
+    Friend WithEvents Button317 As System.Windows.Forms.Button
+    Friend WithEvents Button318 As System.Windows.Forms.Button
+    Friend WithEvents Button319 As System.Windows.Forms.Button
+    Friend WithEvents Button320 As System.Windows.Forms.Button
+    Friend WithEvents TabPage_Coil_321_384 As System.Windows.Forms.TabPage
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button321 As System.Windows.Forms.Button
+    Friend WithEvents Button381 As System.Windows.Forms.Button
+    Friend WithEvents Button322 As System.Windows.Forms.Button
+    Friend WithEvents Button323 As System.Windows.Forms.Button
+    Friend WithEvents Button324 As System.Windows.Forms.Button
+    Friend WithEvents Button325 As System.Windows.Forms.Button
+    Friend WithEvents Button326 As System.Windows.Forms.Button
+    Friend WithEvents Button327 As System.Windows.Forms.Button
+    Friend WithEvents Button328 As System.Windows.Forms.Button
+    Friend WithEvents Button329 As System.Windows.Forms.Button
+    Friend WithEvents Button330 As System.Windows.Forms.Button
+    Friend WithEvents Button331 As System.Windows.Forms.Button
+    Friend WithEvents Button332 As System.Windows.Forms.Button
+    Friend WithEvents Button333 As System.Windows.Forms.Button
+    Friend WithEvents Button334 As System.Windows.Forms.Button
+    Friend WithEvents Button335 As System.Windows.Forms.Button
+    Friend WithEvents Button336 As System.Windows.Forms.Button
+    Friend WithEvents Button337 As System.Windows.Forms.Button
+    Friend WithEvents Button338 As System.Windows.Forms.Button
+    Friend WithEvents Button339 As System.Windows.Forms.Button
+    Friend WithEvents Button340 As System.Windows.Forms.Button
+    Friend WithEvents Button341 As System.Windows.Forms.Button
+    Friend WithEvents Button342 As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,56 @@
+Partial Class Form_88_PanasonicTwoWay
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Timer_ModbusTCP_FC01 As Timer
+    Friend WithEvents Timer_ModbusTCP_FC04 As Timer
+    Friend WithEvents Timer_ModbusTcp_Fc03 As Timer
+    Friend WithEvents Timer_ModbusTcp_Fc02 As Timer
+    Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents TabPage_Modbus_TCP As TabPage
+    Friend WithEvents GroupBox_ModbusTcp As GroupBox
+    Friend WithEvents Btn_DisConnectMdTcpSlave As Button
+    Friend WithEvents Lbl_MdTcp01 As Label
+    Friend WithEvents Btn_ConnectMdTcpSlave As Button
+    Friend WithEvents Lbl_MdTcpSlaveIP As Label
+    Friend WithEvents Lbl_MdTcpSlavePort As Label
+    Friend WithEvents Txt_MdTcpIP As TextBox
+    Friend WithEvents Txt_MdTcpSlavePort As TextBox
+    Friend WithEvents TabControl_ModbusTCP As TabControl
+    Friend WithEvents TabPageTcpFc01 As TabPage
+    Friend WithEvents GpBox_MdTcpFc01 As GroupBox
+    Friend WithEvents Lbl_MdTcpFc01SamplingSec As Label
+    Friend WithEvents NmrUD_MdTcpFc01SamplingSec As NumericUpDown
+    Friend WithEvents RdBtn_MdTcpFc01Down As RadioButton
+    Friend WithEvents RdBtn_MdTcpFc01Up As RadioButton
+    Friend WithEvents CkBox_MdTcpFc01AutoSaveCsv As CheckBox
+    Friend WithEvents Txt_MdTcpFc01SaveFileName As TextBox
+    Friend WithEvents Btn_MdTcpFc01SaveCsv As Button
+    Friend WithEvents NmrUD_MdTcpFc01RecordTimes As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc01Address As NumericUpDown
+    Friend WithEvents NmrUD_MdTcpFc01Qty As NumericUpDown
+    Friend WithEvents CkBox_MdTcpFc01Log As CheckBox
+    Friend WithEvents Lbl_MdTcpFc01Qty As Label
+    Friend WithEvents Lbl_MdTcpFc01Address As Label
+    Friend WithEvents Lbl_MdTcpFc01RecordTimesCurrently As Label
+    Friend WithEvents Lbl_MdTcpFc01RecordTimes As Label
+    Friend WithEvents CkBox_MdTcpFc01Active As CheckBox
+    Friend WithEvents Btn_MdTcpFc01ClearDgv As Button
+    Friend WithEvents Txt_MdTcpFc01ResultCrLf As TextBox
+    Friend WithEvents Txt_MdTcpFc01Result As TextBox
+    Friend WithEvents Dgv_MdTcpFc01 As DataGridView
+    Friend WithEvents Txt_MdTcpFc01ReceiveMsg As TextBox
+    Friend WithEvents Txt_MdTcpFc01SendMSg As TextBox
+    Friend WithEvents Btn_MdTcpFc01Read As Button
+    Friend WithEvents Lbl_MdTcpFc01ReceiveMsg As Label
+    Friend WithEvents Lbl_MdTcpFc01SendMsg As Label
+    Friend WithEvents TabPageTcpFc02 As TabPage
+    Friend WithEvents GpBox_MdTcpFc02 As GroupBox
+    Friend WithEvents CkBox_MdTcpFc02AutoSaveCsv As CheckBox
+    Friend WithEvents Lbl_MdTcpFc02SamplingSec As Label
+    Friend WithEvents NmrUD_MdTcpFc02SamplingSec As NumericUpDown
+    Friend WithEvents RdBtn_MdTcpFc02Down As RadioButton
+    Friend WithEvents RdBtn_MdTcpFc02Up As RadioButton
+    Friend WithEvents Txt_MdTcpFc02SaveFileName As TextBox
+    Friend WithEvents Btn_MdTcpFc02SaveCsv As Button
+    Friend WithEvents NmrUD_MdTcpFc02RecordTimes As NumericUpDown
+End Class
