@@ -64,6 +64,7 @@ Public Class Form_00_index
             Mac_Address_note(19) = "  "
             Mac_Address_note(20) = "  "
             number_test = 0
+            PcMac = GetMacAddress()
 
             Mac_Address_Correct = False
             For i = 1 To 20
@@ -212,11 +213,13 @@ Public Class Form_00_index
     End Sub
 
     Private Sub Btn_ZhenZhanForm_Click(sender As Object, e As EventArgs) Handles Btn_ZhenZhanForm.Click
-        Form_ZhenZhan.Visible = set_on
+        Form_02_Binary_Main.TabControl1.SelectedTab = Form_02_Binary_Main.TabPage_ZhenZhan
+        Form_02_Binary_Main.Visible = set_on
     End Sub
 
     Private Sub Btn_HD200MForm_Click(sender As Object, e As EventArgs) Handles Btn_HD200MForm.Click
-        Form_HD200M.Visible = set_on
+        Form_02_Binary_Main.TabControl1.SelectedTab = Form_02_Binary_Main.TabPage_Eikon_HD_200M
+        Form_02_Binary_Main.Visible = set_on
     End Sub
     Private Sub Btn_PanasonicOpiuForm_Click(sender As Object, e As EventArgs) Handles Btn_PanasonicOpiuForm.Click
         Form_88_PanasonicTwoWay.Visible = set_on
@@ -412,7 +415,7 @@ Public Class Form_00_index
     ''' Win32_PhysicalMedia.Tag="\\\\.\\PHYSICALDRIVE0", with the backslashes doubled as the object
     ''' path requires.
     ''' </summary>
-    Private Function Get_PscDrv_SNo(DrvIdx As Byte) As String
+    Public Shared Function Get_PscDrv_SNo(DrvIdx As Byte) As String
         Dim PhyMedia
         Dim PscDrvObj As String
         Dim PscDrvTag As String
@@ -425,7 +428,7 @@ Public Class Form_00_index
     ''' Looks up the base board instance by its Tag key. WMI errors are not caught here and reach
     ''' the caller.
     ''' </summary>
-    Private Function Get_MB_SNo() As String
+    Public Shared Function Get_MB_SNo() As String
         Dim SysBaseBrd
         Dim BaseBrdObj As String
         Dim BaseBrdTag As String

@@ -114,9 +114,9 @@ Partial Class Form_02_Binary_Main
         Me.GroupBox_Net.SuspendLayout()
         Me.TabPage_Eikon_HD_200M.SuspendLayout()
         Me.GroupBox_HD_200M.SuspendLayout()
-        Me.TabPage_WelvaVik.SuspendLayout()
-        Me.GroupBox_WelvaVik.SuspendLayout()
-        CType(Me.DataGridView_WelvaVik, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.TabPage_ZhenZhan.SuspendLayout()
+        Me.GroupBox_ZhenZhan.SuspendLayout()
+        CType(Me.DataGridView_ZhenZhan, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -131,7 +131,7 @@ Partial Class Form_02_Binary_Main
         Me.TabControl1.Controls.Add(Me.TabPage_Modbus_TCP)
         Me.TabControl1.Controls.Add(Me.TabPage_Net)
         Me.TabControl1.Controls.Add(Me.TabPage_Eikon_HD_200M)
-        Me.TabControl1.Controls.Add(Me.TabPage_WelvaVik)
+        Me.TabControl1.Controls.Add(Me.TabPage_ZhenZhan)
         Me.TabControl1.Dock = System.Windows.Forms.DockStyle.Top
         Me.TabControl1.DrawMode = System.Windows.Forms.TabDrawMode.OwnerDrawFixed
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)

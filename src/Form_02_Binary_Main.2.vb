@@ -68,7 +68,7 @@ Partial Public Class Form_02_Binary_Main
             PicRTS.Image = PicOFFF.Image
         End If
     End Sub
-    Private Sub RS232_PinChanged(sender As Object, e As SerialPinChangedEventArgs)
+    Private Sub RS232_PinChanged(sender As Object, e As SerialPinChangedEventArgs) Handles RS232.PinChanged
         'pin狀態改變事件，詳見VB說明文件
         Dim PinState As SerialPinChange = e.EventType
         DisplayPinState(PinState)
@@ -490,7 +490,7 @@ Partial Public Class Form_02_Binary_Main
 
     End Sub
 
-    Private Sub Form01Main_FormClosing(sender As Object, e As FormClosingEventArgs)
+    Private Sub Form01Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             Call Button_CloseComPort_Click(sender, e)
             If (Not (SerialPort1 Is Nothing)) AndAlso SerialPort1.IsOpen = True Then
@@ -530,7 +530,7 @@ Partial Public Class Form_02_Binary_Main
 
             MessageBox.Show(Me, ex.Message, "Connect Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
-            ModbusTCP_Connect_flag = True
+            ModbusTCP_Connect_flag = False
             ' On failure the TCP tabs are hidden and all eight polling options are unchecked.
             TabControl_ModbusTCP.Visible = False
             CkBox_MdTcpFc01Log.Checked = False
@@ -567,6 +567,335 @@ Partial Public Class Form_02_Binary_Main
         CkBox_MdTcpFc02Log.Checked = False
         CkBox_MdTcpFc03Log.Checked = False
         CkBox_MdTcpFc04Log.Checked = False
+    End Sub
+
+    '------------- Load, port lists
+    Private Sub Form_02_Binary_Main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        FillComboBoxes(ComboBox_com, ComboBox_Baud, ComboBox_databit, ComboBox_Parity, ComboBox_StopBit)
+        FillComboBoxes(CmbCOM, CmbBaud, CmbDataBit, CmbParity, CmbStopBit)
+        FillComboBoxes(ComboBox_RTUcom, ComboBox_RTUbaud, ComboBox_RTUdatabit, ComboBox_RTUParity, ComboBox_RTUstopbit)
+        Button_ReFreshComPort_Click(sender, e)
+        Button_Clear_DataGridView_Modbus_Click(sender, e)
+        Button_clearDataGrid_Click(sender, e)
+    End Sub
+    ''' <summary>
+    ''' The parity and stop bit items keep the index order the open code maps: Even, Mark, None,
+    ''' Odd, Space and None, One, OnePointFive, Two.
+    ''' </summary>
+    Private Sub FillComboBoxes(com As ComboBox, baud As ComboBox, dataBit As ComboBox, parity As ComboBox, stopBit As ComboBox)
+        com.Items.AddRange(SerialPort.GetPortNames())
+        If com.Items.Count > 0 Then com.SelectedIndex = 0
+        baud.Items.AddRange({"1200", "2400", "4800", "9600", "19200", "38400", "57600", "115200"})
+        baud.SelectedItem = "9600"
+        dataBit.Items.AddRange({"7", "8"})
+        dataBit.SelectedItem = "8"
+        parity.Items.AddRange({"Even", "Mark", "None", "Odd", "Space"})
+        parity.SelectedIndex = 2
+        stopBit.Items.AddRange({"None", "One", "OnePointFive", "Two"})
+        stopBit.SelectedIndex = 1
+    End Sub
+    Private Sub Button_ReFreshComPort_Click(sender As Object, e As EventArgs) Handles Button_ReFreshComPort.Click
+        Txt_PcHaveComPort.Text = "Current ComPort" & vbCrLf
+        ComboBox_com.Items.Clear()
+        For Each p As String In SerialPort.GetPortNames()
+            Txt_PcHaveComPort.Text &= p & vbCrLf
+            ComboBox_com.Items.Add(p)
+        Next
+        If ComboBox_com.Items.Count > 0 Then ComboBox_com.SelectedIndex = 0
+    End Sub
+    Private Sub Button_ReFreshComPort_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_ReFreshComPort.MouseDown
+        Txt_PcHaveComPort.Clear()
+    End Sub
+
+    ''' <summary>Hex pairs, spaces allowed, e.g. "41 42" gives {&amp;H41, &amp;H42}.</summary>
+    Private Function HexToBytes(hexText As String) As Byte()
+        Dim s As String = hexText.Replace(" ", "")
+        Dim b(s.Length \ 2 - 1) As Byte
+        For i As Integer = 0 To b.Length - 1
+            b(i) = Convert.ToByte(s.Substring(2 * i, 2), 16)
+        Next
+        Return b
+    End Function
+    ''' <summary>
+    ''' Frame + CRC through CRC(): L/H hold the low and high byte, the "contrary" labels show them
+    ''' in sending order, the byte label the frame length and ok the whole frame as hex.
+    ''' </summary>
+    Private Sub ShowCrc(hexText As String, lblL As Label, lblH As Label, lblHc As Label, lblLc As Label, lblByte As Label, lblOk As Label)
+        Dim frame As Byte() = HexToBytes(hexText)
+        ReDim Preserve frame(frame.Length + 1)
+        Dim c As Byte() = CRC(frame)
+        lblL.Text = c(0).ToString("X2") : lblH.Text = c(1).ToString("X2")
+        lblHc.Text = lblL.Text : lblLc.Text = lblH.Text
+        lblByte.Text = frame.Length
+        lblOk.Text = hexText.Replace(" ", "") & lblL.Text & lblH.Text
+    End Sub
+
+    '------------- AllMode (RS232)
+    Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
+        Try
+            Call RS232_Setup()
+            mReceiveByte = 0
+            RS232.Open()
+            If rbn_ASCII.Checked = True Then RS232.Encoding = New System.Text.ASCIIEncoding
+            If rbn_UTF7.Checked = True Then RS232.Encoding = New System.Text.UTF7Encoding
+            If rbn_UTF8.Checked = True Then RS232.Encoding = New System.Text.UTF8Encoding
+            If rbn_UTF32.Checked = True Then RS232.Encoding = New System.Text.UTF32Encoding
+            If rbn_Unicode.Checked = True Then RS232.Encoding = New System.Text.UnicodeEncoding
+            If rbn_BigEndianUnicode.Checked = True Then RS232.Encoding = System.Text.Encoding.BigEndianUnicode
+            If rbn_Default.Checked = True Then RS232.Encoding = System.Text.Encoding.Default
+            BkWorker.WorkerSupportsCancellation = True
+            BkWorker.RunWorkerAsync()
+            Timer_PinDetectComportAllmode.Enabled = True
+            Timer_continue_send_allmode.Enabled = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub RS232_Setup()
+        Dim mParity As Parity() = {Parity.Even, Parity.Mark, Parity.None, Parity.Odd, Parity.Space}
+        Dim mStopBits As StopBits() = {StopBits.None, StopBits.One, StopBits.OnePointFive, StopBits.Two}
+        RS232 = New SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem.ToString, mParity(CmbParity.SelectedIndex), CmbDataBit.SelectedItem.ToString, mStopBits(CmbStopBit.SelectedIndex))
+    End Sub
+    Private Sub BtnCloseComport_Click(sender As Object, e As EventArgs) Handles BtnCloseComport.Click
+        BkWorker.CancelAsync()
+        Timer_PinDetectComportAllmode.Enabled = False
+        Timer_continue_send_allmode.Enabled = False
+        If RS232 IsNot Nothing Then RS232.Close()
+    End Sub
+    Private Sub Timer_PinDetectComportAllmode_Tick(sender As Object, e As EventArgs) Handles Timer_PinDetectComportAllmode.Tick
+        If Not RS232.IsOpen Then Exit Sub
+        DisplayPinState(SerialPinChange.CDChanged)
+        DisplayPinState(SerialPinChange.CtsChanged)
+        DisplayPinState(SerialPinChange.DsrChanged)
+    End Sub
+    Private Sub BtnSend_Text_Click(sender As Object, e As EventArgs) Handles BtnSend_Text.Click
+        Dim frame As Byte() = HexToBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(HexToBytes(TxtSend_Text_tail.Text)).ToArray()
+        RS232.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub BtnSend_Hex_Click(sender As Object, e As EventArgs) Handles BtnSend_Hex.Click
+        Dim frame As Byte() = HexToBytes(TxtSend_HEX.Text)
+        RS232.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
+        ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
+    End Sub
+    Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
+        Button_CRC_cal_allmode_Click(sender, e)
+        Dim frame As Byte() = HexToBytes(Label_crc_ok_allmode.Text)
+        RS232.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
+        Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+    End Sub
+    Private Sub Button_SendModbusAscii_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusAscii_allmode.Click
+        ' The first character is skipped as the frame start character, and the rest must be whole
+        ' hex pairs.
+        If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2, Len(TextBox_send_ModbusAscii_allmode.Text) - 1)) Mod 2 = 1 Then
+            CheckBox_continue_SendText_allmode.Checked = False
+            CheckBox_continue_SendHEX_allmode.Checked = False
+            CheckBox_continue_SendRTU_allmode.Checked = False
+            CheckBox_continue_SendAscii_allmode.Checked = False
+            MsgBox(" 輸入字串長度不正確, 請修改 ")
+            Exit Sub
+        End If
+        Button_LRC_cal_allmode_Click(sender, e)
+        RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+    End Sub
+
+    '------------- Binary tab (SerialPort1)
+    Private Sub Button_OpenComPort_Click(sender As Object, e As EventArgs) Handles Button_OpenComPort.Click
+        Try
+            SerialPort1.PortName = ComboBox_com.SelectedItem.ToString
+            SerialPort1.BaudRate = ComboBox_Baud.SelectedItem.ToString
+            SerialPort1.DataBits = ComboBox_databit.SelectedItem.ToString
+            SerialPort1.Parity = {Parity.Even, Parity.Mark, Parity.None, Parity.Odd, Parity.Space}(ComboBox_Parity.SelectedIndex)
+            SerialPort1.StopBits = {StopBits.None, StopBits.One, StopBits.OnePointFive, StopBits.Two}(ComboBox_StopBit.SelectedIndex)
+            SerialPort1.Open()
+            SerialPort1_mReceiveByte = 0
+            Button_OpenComPort.Enabled = False
+            Timer_SerialPort_Binary_pin_Detect.Enabled = True
+            Timer_continue_send_Binary.Enabled = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub Button_CloseComPort_Click(sender As Object, e As EventArgs) Handles Button_CloseComPort.Click
+        Timer_continue_send_Binary.Enabled = False
+        Timer_SerialPort_Binary_pin_Detect.Enabled = False
+        Timer_ModbusRTU_log.Enabled = False
+        Timer_ModbusRTU_Active.Enabled = False
+        CheckBox_continue_SendText.Checked = False
+        CheckBox_continue_SendHEX.Checked = False
+        CheckBox_continue_SendRTU.Checked = False
+        CheckBox_continue_SendAscii.Checked = False
+        SerialPort1.Close()
+        Button_OpenComPort.Enabled = True
+        For Each lamp As PictureBox In {Picture_CD, Picture_CTS, Picture_DSR, Picture_RI, Picture_DTR, Picture_RTS}
+            lamp.Image = PicOFFF.Image
+        Next
+    End Sub
+    Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
+        UpdateFormDelegate1 = New UpdateFormDelegate(AddressOf UpdateDisplay)
+        iii = SerialPort1.BytesToRead
+        ReDim comBuffer(0 To iii - 1)
+        SerialPort1.Read(comBuffer, 0, iii)
+        ' Invoke waits until UpdateDisplay is done, so comBuffer and iii are not replaced meanwhile.
+        Me.Invoke(UpdateFormDelegate1)
+    End Sub
+    ''' <summary>
+    ''' Shows the bytes as hex (wrapped every NumericUpDown_wordwrap bytes, and in one line) and as
+    ''' text, clears past NumericUpDown_Receive_Length, and feeds the HD-200M, ZhenZhan and RTU 03
+    ''' log pages.
+    ''' </summary>
+    Private Sub UpdateDisplay()
+        For ii As Integer = 0 To iii - 1
+            SerialPort1_mReceiveByte += 1
+            If SerialPort1_mReceiveByte > NumericUpDown_Receive_Length.Value Then
+                logTextBox_Hex.Text = ""
+                logTextBox_Hex_Horizontal.Text = ""
+                TextBox_ReceiveText.Text = ""
+                SerialPort1_mReceiveByte = 1
+            End If
+            Dim hexText As String = comBuffer(ii).ToString("X2") & " "
+            Dim ch As String = If(comBuffer(ii) <= 31 Or comBuffer(ii) >= 128, ".", Chr(comBuffer(ii)))
+            logTextBox_Hex.Text &= hexText
+            logTextBox_Hex_Horizontal.Text &= hexText
+            TextBox_ReceiveText.Text &= ch
+            If SerialPort1_mReceiveByte Mod NumericUpDown_wordwrap.Value = 0 Then logTextBox_Hex.Text &= vbNewLine
+            If CheckBox_HD_200M.Checked Then
+                TextBox_HD_200M_TotalText.Text &= hexText
+                TextBox_HD_200M_TotalText_test01.Text &= hexText
+                SerialPort1_mReceiveByte_HD_200M += 1
+                Label_ReceiveByte_HD_200M.Text = SerialPort1_mReceiveByte_HD_200M
+            End If
+            If CheckBox_zhenzhan_start_Read.Checked Then TextBox_LLLLL.Text &= ch
+        Next
+        Label_Binary_ReceiveByte.Text = SerialPort1_mReceiveByte
+        If ModbusRTU_flag AndAlso SerialPort1_mReceiveByte >= Receive_Byte_ModbusRTU Then
+            Lbl_RtuFc033ReceiveByte.Text = logTextBox_Hex_Horizontal.Text
+            Show_ModbusRtu_to_Grid()
+        End If
+    End Sub
+    Private Sub Btn_ClearReceive_Click(sender As Object, e As EventArgs) Handles Btn_ClearReceive.Click
+        logTextBox_Hex.Text = ""
+        logTextBox_Hex_Horizontal.Text = ""
+        TextBox_ReceiveText.Text = ""
+        SerialPort1_mReceiveByte = 0
+        Label_Binary_ReceiveByte.Text = SerialPort1_mReceiveByte
+    End Sub
+    Private Sub Btn_Send_Text_Click(sender As Object, e As EventArgs) Handles Btn_Send_Text.Click
+        Dim frame As Byte() = HexToBytes(TextBox_Headcode.Text).Concat(SerialPort1.Encoding.GetBytes(TextBox_SendText.Text)).Concat(HexToBytes(TextBox_Endcode.Text)).ToArray()
+        SerialPort1.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub Btn_Send_Hex_Click(sender As Object, e As EventArgs) Handles Btn_Send_Hex.Click
+        Dim frame As Byte() = HexToBytes(TextBox_SendHex.Text)
+        SerialPort1.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub Button_CRC_cal_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal.Click
+        ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
+    End Sub
+    Private Sub Button_CRC_cal_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_CRC_cal.MouseDown
+        For Each lbl As Label In {Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok}
+            lbl.Text = ""
+        Next
+    End Sub
+    Private Sub Button_SendModbusRTU_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusRTU.Click
+        Button_CRC_cal_Click(sender, e)
+        Dim frame As Byte() = HexToBytes(Label_crc_ok.Text)
+        SerialPort1.Write(frame, 0, frame.Length)
+    End Sub
+    Private Sub Button_LRC_cal_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal.Click
+        Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
+        Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
+    End Sub
+    Private Sub Button_LRC_cal_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_LRC_cal.MouseDown
+        Label_num3_show_LRC.Text = ""
+        Label_LRC_ok.Text = ""
+    End Sub
+    Private Sub Btn_SendModbusAscii_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusAscii.Click
+        Button_LRC_cal_Click(sender, e)
+        SerialPort1.Write(Label_LRC_ok.Text & vbCrLf)
+    End Sub
+    Private Sub Timer_continue_send_Binary_Tick(sender As Object, e As EventArgs) Handles Timer_continue_send_Binary.Tick
+        ' Same half-period send / reset cycle as Timer_continue_send_allmode_Tick.
+        Timer_continue_send_Binary.Interval = CInt(NumericUpDown_continue_time.Value / 2)
+        If continus_flag = 1 Then
+            continus_flag = 2
+            If CheckBox_continue_SendText.Checked Then Btn_Send_Text_Click(sender, e) : CheckBox_continue_SendText.BackColor = Drawing.Color.Yellow
+            If CheckBox_continue_SendHEX.Checked Then Btn_Send_Hex_Click(sender, e) : CheckBox_continue_SendHEX.BackColor = Drawing.Color.Yellow
+            If CheckBox_continue_SendRTU.Checked Then Button_SendModbusRTU_Click(sender, e) : CheckBox_continue_SendRTU.BackColor = Drawing.Color.Yellow
+            If CheckBox_continue_SendAscii.Checked Then Btn_SendModbusAscii_Click(sender, e) : CheckBox_continue_SendAscii.BackColor = Drawing.Color.Yellow
+        Else
+            continus_flag = 1
+            CheckBox_continue_SendText.BackColor = Drawing.Color.Empty
+            CheckBox_continue_SendHEX.BackColor = Drawing.Color.Empty
+            CheckBox_continue_SendRTU.BackColor = Drawing.Color.Empty
+            CheckBox_continue_SendAscii.BackColor = Drawing.Color.Empty
+        End If
+    End Sub
+    Private Sub Timer_SerialPort_Binary_pin_Detect_Tick(sender As Object, e As EventArgs) Handles Timer_SerialPort_Binary_pin_Detect.Tick
+        If Not SerialPort1.IsOpen Then Exit Sub
+        Picture_CD.Image = If(SerialPort1.CDHolding, PicONN.Image, PicOFFF.Image)
+        Picture_CTS.Image = If(SerialPort1.CtsHolding, PicONN.Image, PicOFFF.Image)
+        Picture_DSR.Image = If(SerialPort1.DsrHolding, PicONN.Image, PicOFFF.Image)
+        Picture_DTR.Image = If(SerialPort1.DtrEnable, PicONN.Image, PicOFFF.Image)
+        Picture_RTS.Image = If(SerialPort1.RtsEnable, PicONN.Image, PicOFFF.Image)
+    End Sub
+    Private Sub Button_DTR_Click(sender As Object, e As EventArgs) Handles Button_DTR.Click
+        SerialPort1.DtrEnable = Not SerialPort1.DtrEnable
+        Picture_DTR.Image = If(SerialPort1.DtrEnable, PicONN.Image, PicOFFF.Image)
+    End Sub
+    Private Sub Button_RTS_Click(sender As Object, e As EventArgs) Handles Button_RTS.Click
+        SerialPort1.RtsEnable = Not SerialPort1.RtsEnable
+        Picture_RTS.Image = If(SerialPort1.RtsEnable, PicONN.Image, PicOFFF.Image)
+    End Sub
+    Private Sub Btn_Chinese_Click(sender As Object, e As EventArgs) Handles Btn_Chinese.Click, Btn_English.Click
+        Dim ctls As Control() = {Lbl_ComSelect, Lbl_Baud, Lbl_DataBit, Lbl_ParityBit, Lbl_StopBit, Lbl_ContinuosInterval, Lbl_wordwrap, Lbl_CurrentlyReceiving, Lbl_ReceiveClear, Lbl_AdjustReceive, GroupBox_Binary_Receive, GroupBox_Binary_9_pin, Button_OpenComPort, Button_CloseComPort, Button_ReFreshComPort}
+        Dim zh As String() = {"選擇通訊埠", "選擇鮑率", "資料位元", "同位 檢查", "停止 位元", "連續傳送" & vbCrLf & "間隔時間", "換行", "目前" & vbCrLf & "接收", "接收區自動清除", "接收數量調整", "接收區", " 9 Pin  訊號 偵測", "開啟", "關閉", "更新通訊埠"}
+        Dim en As String() = {"Com Port", "Baud", "Data Bit", "Parity Bit", "Stop Bit", "Continuous " & vbCrLf & "Interval" & vbCrLf, "WordWrap", "Currently " & vbCrLf & "Receiving", "Receiving area, Auto clear", "Adjust received bytes", "Receiving area", "9 Pin Signal Detection", "Open", "Close", "Refresh Com Port"}
+        For i As Integer = 0 To ctls.Length - 1
+            ctls(i).Text = If(sender Is Btn_Chinese, zh(i), en(i))
+        Next
+    End Sub
+
+    '------------- ZhenZhan tab: records of 10 signed fields ("0069996, ... -000020, ") from SerialPort1
+    Private Sub CheckBox_zhenzhan_start_Read_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_zhenzhan_start_Read.CheckedChanged
+        If CheckBox_zhenzhan_start_Read.Checked Then
+            zhenzhantime = 0
+            Label_ZhenZhan_Receive.Text = ""
+            TextBox_LLLLL.Text = ""
+            CheckBox_zhenzhan_start_Read.BackColor = Drawing.Color.Yellow
+            Timer_zhenzhan.Enabled = True
+        Else
+            Timer_zhenzhan.Enabled = False
+            CheckBox_zhenzhan_start_Read.BackColor = Drawing.Color.Silver
+        End If
+    End Sub
+    ''' <summary>
+    ''' Takes one record of TextBox_input_size_length_ZhenZhan characters (the 90 of the fields and
+    ''' the line end, shown as ".") from the received text into a grid row: date, time, 10 values.
+    ''' </summary>
+    Private Sub Timer_zhenzhan_Tick(sender As Object, e As EventArgs) Handles Timer_zhenzhan.Tick
+        Dim size As Integer = TextBox_input_size_length_ZhenZhan.Text
+        TextBox_LLLLL.Text = TextBox_LLLLL.Text.TrimStart("."c, " "c)
+        If Len(TextBox_LLLLL.Text) < size Then Exit Sub
+        Label_ZhenZhan_Receive.Text = Mid(TextBox_LLLLL.Text, 1, size)
+        TextBox_LLLLL.Text = Mid(TextBox_LLLLL.Text, size + 1)
+        Dim row As New List(Of Object) From {Format(Now, "d"), Format(Now, "T")}
+        For Each field As String In Label_ZhenZhan_Receive.Text.Split(","c).Take(10)
+            row.Add(CInt(field))
+        Next
+        DataGridView_ZhenZhan.Rows.Add(row.ToArray())
+        zhenzhantime += 1
+        If zhenzhantime >= Val(TextBox_input_time_ZhenZhan.Text) Then CheckBox_zhenzhan_start_Read.Checked = False
+    End Sub
+    Private Sub Button_clearDataGrid_Click(sender As Object, e As EventArgs) Handles Button_clearDataGrid.Click
+        DataGridView_ZhenZhan.Rows.Clear()
+        DataGridView_ZhenZhan.ColumnCount = 12
+        DataGridView_ZhenZhan.Columns(0).HeaderText = " Date "
+        DataGridView_ZhenZhan.Columns(1).HeaderText = " Time "
+        zhenzhantime = 0
     End Sub
 
 End Class

@@ -717,4 +717,54 @@ Partial Public Class Form_02_Binary_Main
 
 	End Sub
 
+	' CSV save, as in Form_88/Form_05: "TCP_FC0x_yyyyMMdd_HHmmss.csv" in the current directory.
+	Private Sub Btn_MdTcpFc01SaveCsv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc01SaveCsv.Click
+		SaveDgvCsv(Dgv_MdTcpFc01, "TCP_FC01_", Txt_MdTcpFc01SaveFileName, ModbusTCP_FC01_Record_times_Currently)
+	End Sub
+	Private Sub Btn_MdTcpFc02SaveCsv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc02SaveCsv.Click
+		SaveDgvCsv(Dgv_MdTcpFc02, "TCP_FC02_", Txt_MdTcpFc02SaveFileName, ModbusTCP_FC02_Record_times_Currently)
+	End Sub
+	Private Sub Btn_MdTcpFc03SaveCsv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc03SaveCsv.Click
+		SaveDgvCsv(Dgv_MdTcpFc03, "TCP_FC03_", Txt_MdTcpFc03SaveFileName, ModbusTCP_FC03_Record_times_Currently)
+	End Sub
+	Private Sub Btn_MdTcpFc04SaveCsv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc04SaveCsv.Click
+		SaveDgvCsv(Dgv_MdTcpFc04, "TCP_FC04_", Txt_MdTcpFc04SaveFileName, ModbusTCP_FC04_Record_times_Currently)
+	End Sub
+	Private Sub SaveDgvCsv(dgv As DataGridView, prefix As String, fileNameBox As TextBox, recordTimesCurrently As Integer)
+		Try
+			Dim timestamp = prefix & Format(Now, "yyyyMMdd_HHmmss") & ".csv"
+			fileNameBox.Text = timestamp
+			Dim Timer_Array(recordTimesCurrently + DataGridRow_show) As String
+			Timer_Array(0) = dgv.TopLeftHeaderCell.Value & ","
+			For i = 0 To dgv.Columns.Count - 1
+				Timer_Array(0) = Timer_Array(0) & dgv.Columns(i).HeaderText & ","
+			Next
+			For j = 1 To dgv.Rows.Count - 1
+				Timer_Array(j) = dgv.Rows(j - 1).HeaderCell.Value & ","
+				For i = 0 To dgv.Columns.Count - 1 - 1
+					Timer_Array(j) = Timer_Array(j) & dgv.Item(i, j - 1).Value & ","
+				Next
+			Next
+			Form_05_ModbusTcp01.SaveUtf8WithBom(timestamp, String.Join(vbCrLf, Timer_Array) & vbCrLf)
+			fileNameBox.Text = timestamp & "     存檔完成"
+		Catch ex As Exception
+			MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+		End Try
+	End Sub
+	Private Sub Btn_MdTcpFc01SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc01SaveCsv.MouseDown
+		Txt_MdTcpFc01SaveFileName.Clear()
+	End Sub
+	Private Sub Btn_MdTcpFc02SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc02SaveCsv.MouseDown
+		Txt_MdTcpFc02SaveFileName.Clear()
+	End Sub
+	Private Sub Btn_MdTcpFc03SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc03SaveCsv.MouseDown
+		Txt_MdTcpFc03SaveFileName.Clear()
+	End Sub
+	Private Sub Btn_MdTcpFc04SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc04SaveCsv.MouseDown
+		Txt_MdTcpFc04SaveFileName.Clear()
+	End Sub
+	Private Sub CkBox_MdTcpFcAutoSaveCsv_CheckedChanged(sender As Object, e As EventArgs) Handles CkBox_MdTcpFc01AutoSaveCsv.CheckedChanged, CkBox_MdTcpFc02AutoSaveCsv.CheckedChanged, CkBox_MdTcpFc03AutoSaveCsv.CheckedChanged, CkBox_MdTcpFc04AutoSaveCsv.CheckedChanged
+		sender.BackColor = If(sender.Checked, Color.Yellow, Color.Silver)
+	End Sub
+
 End Class

@@ -674,4 +674,81 @@ Partial Public Class Form_02_Binary_Main
 
     End Sub
 
+    '〔 Rtu Function Code 05 / 06 : Write Single Coil / Register 〕
+    Private Sub Btn_RtuFc05On_Click(sender As Object, e As EventArgs) Handles Btn_RtuFc05On.Click, Btn_RtuFc05Off.Click
+        ' ON is sent as FF 00 and OFF as 00 00.
+        Dim value As UShort = If(sender Is Btn_RtuFc05On, &HFF00US, 0US)
+        RtuWriteSingle(5, NmrUD_RtuFc05Station.Text, NmrUD_RtuFc05Address.Text, value, txtSendMsg_RtuFc05, txtReceiMsg_RtuFc05)
+        txtResult_RtuFc05.Text = If(value = 0, "OFF", "ON")
+    End Sub
+    Private Sub Btn_RtuFc06Write_Click(sender As Object, e As EventArgs) Handles Btn_RtuFc06Write.Click
+        Dim value As Integer = NmrUD_RtuFc06SetValue.Value
+        ' Negative values go out in 16-bit two's complement, so -1 is sent as FF FF.
+        If value < 0 Then value = value + &H10000
+        RtuWriteSingle(6, NmrUD_RtuFc06Station.Text, NmrUD_RtuFc06Address.Text, value, txtSendMsg_RtuFc06, txtReceiMsg_RtuFc06)
+        txtResult_RtuFc06.Text = NmrUD_RtuFc06SetValue.Value
+    End Sub
+    ''' <summary>
+    ''' FC05 and FC06 frames have the read frame's layout with the value in place of the quantity;
+    ''' the slave echoes the 8 bytes.
+    ''' </summary>
+    Private Sub RtuWriteSingle(functionCode As Byte, station As Byte, address As UShort, value As UShort, sendBox As TextBox, receiveBox As TextBox)
+        Try
+            Dim dataMessage As Byte() = RtuReadHoldingRegister(station, functionCode, address, value)
+            sendBox.Text = DisplayValue(dataMessage)
+            RtuSerialPort.Write(dataMessage, 0, dataMessage.Length)
+            System.Threading.Thread.Sleep(150)
+            If RtuSerialPort.BytesToRead >= 7 Then
+                Dim receivedData As Byte() = New Byte(RtuSerialPort.BytesToRead) {}
+                RtuSerialPort.Read(receivedData, 0, receivedData.Length)
+                receiveBox.Text = DisplayReceiveValue(receivedData)
+            End If
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub Btn_RtuFc02Read_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_RtuFc02Read.MouseDown
+        txtSendMsg_RtuFc02.Text = "" : txtReceiMsg_RtuFc02.Text = "" : txtResult_RtuFc02.Text = ""
+    End Sub
+    Private Sub Btn_RtuFc03Read_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_RtuFc03Read.MouseDown
+        txtSendMsg_RtuFc03.Text = "" : txtReceiMsg_RtuFc03.Text = "" : txtResult_RtuFc03.Text = ""
+    End Sub
+    Private Sub Btn_RtuFc04Read_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_RtuFc04Read.MouseDown
+        txtSendMsg_RtuFc04.Text = "" : txtReceiMsg_RtuFc04.Text = "" : txtResult_RtuFc04.Text = ""
+    End Sub
+    Private Sub Btn_RtuFc05_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_RtuFc05On.MouseDown, Btn_RtuFc05Off.MouseDown
+        txtSendMsg_RtuFc05.Text = "" : txtReceiMsg_RtuFc05.Text = "" : txtResult_RtuFc05.Text = ""
+    End Sub
+    Private Sub Btn_RtuFc06Write_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_RtuFc06Write.MouseDown
+        txtSendMsg_RtuFc06.Text = "" : txtReceiMsg_RtuFc06.Text = "" : txtResult_RtuFc06.Text = ""
+    End Sub
+    Private Sub Btn_AsciiFc03Read_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_AsciiFc03Read.MouseDown
+        txtSendMsg_AsciiFc03.Text = "" : txtReceiveMsg_AsciiFc03.Text = "" : txtResultMsg_AsciiFc03.Text = ""
+    End Sub
+    Private Sub Btn_AsciiFc06Write_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_AsciiFc06Write.MouseDown
+        txtSendMsg_AsciiFc06.Text = "" : txtReceiveMsg_AsciiFc06.Text = "" : txtResultMsg_AsciiFc06.Text = ""
+    End Sub
+
+    '〔 ComPort Information (WMI), as Form_09's Btn_Com_info_Click 〕
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        TextBox2.Clear()
+        TextBox2.AppendText("ComPort_Information" + vbCrLf + vbCrLf)
+        Dim searcher As New ManagementObjectSearcher("SELECT * FROM Win32_PnPEntity WHERE ConfigManagerErrorCode = 0 AND PNPClass = 'Ports'")
+        Try
+            For Each obj As ManagementObject In searcher.Get()
+                Dim caption As String = obj("Caption").ToString()
+                If caption.Contains("(COM") Then
+                    TextBox2.AppendText("COM Port: " + caption.Substring(caption.IndexOf("(COM") + 4).TrimEnd(")"c) + vbCrLf)
+                    TextBox2.AppendText("Caption:       " + caption + vbCrLf)
+                    TextBox2.AppendText("Name:          " + obj("Name").ToString() + vbCrLf)
+                    TextBox2.AppendText("Manufacturer:  " + obj("Manufacturer").ToString() + vbCrLf)
+                    TextBox2.AppendText("PNP Device ID: " + obj("PNPDeviceID").ToString() + vbCrLf)
+                    TextBox2.AppendText("-----------------------------------------------" + vbCrLf)
+                End If
+            Next
+        Catch ex As Exception
+            TextBox2.AppendText("無法取得 RS-232 COM Port 完整資訊: " + ex.Message + vbCrLf)
+        End Try
+    End Sub
+
 End Class

@@ -1,7 +1,4 @@
 Imports System.IO.Ports
-Partial Public Class Form_02_Binary_Main
-    Inherits System.Windows.Forms.Form
-
     ''' <summary>
     ''' Controls may only be changed from the thread that created them, so a text update from
     ''' another thread goes through Invoke.
@@ -9,11 +6,10 @@ Partial Public Class Form_02_Binary_Main
     Public Delegate Sub SetTextCallback(value As String)
 
     ' 用委托声明更新窗体的组件的方法
-    Private Delegate Sub UpdateFormDelegate()
+    Friend Delegate Sub UpdateFormDelegate()
 
     ''' <summary>
     ''' SerialPinChange is the value SerialPort.PinChanged reports, and that event runs on a worker
     ''' thread, so controls must be updated through Invoke.
     ''' </summary>
     Public Delegate Sub PinStateCallback(pinState As SerialPinChange)
-End Class

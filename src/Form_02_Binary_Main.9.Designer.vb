@@ -1,6 +1,116 @@
 Partial Class Form_02_Binary_Main
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The controls no other part places: the rest of TCP FC04, FC05, FC06, TabPage7-15, Net,
+    ''' HD-200M and the ZhenZhan group's first controls. Part10 finishes their layout.
+    ''' </summary>
+    <System.Diagnostics.DebuggerStepThrough()>
+    Private Sub InitializeComponentPart9()
+        Me.NmrUD_MdTcpFc04RecordTimes.Location = New System.Drawing.Point(15, 260)
+        Me.NmrUD_MdTcpFc04RecordTimes.Maximum = 900 : Me.NmrUD_MdTcpFc04RecordTimes.Minimum = 1 : Me.NmrUD_MdTcpFc04RecordTimes.Value = 10
+        Me.NmrUD_MdTcpFc04Qty.Maximum = 16 : Me.NmrUD_MdTcpFc04Qty.Minimum = 1 : Me.NmrUD_MdTcpFc04Qty.Value = 1
+        Me.NmrUD_MdTcpFc04Address.Maximum = 7999
+        Place(Nothing, Me.NmrUD_MdTcpFc04Qty, "", 230, 60, 90, 26)
+        Place(Nothing, Me.NmrUD_MdTcpFc04Address, "", 120, 60, 90, 26)
+        Place(Nothing, Me.CkBox_MdTcpFc04Active, "連續", 15, 160, 95, 20)
+        Place(Nothing, Me.CkBox_MdTcpFc04Log, "連續 紀錄", 15, 190, 95, 20)
+        Place(Nothing, Me.Lbl_MdTcpFc04Qty, "讀取數量", 230, 30, 72, 16)
+        Place(Nothing, Me.Lbl_MdTcpFc04Address, "起始位置", 120, 30, 72, 16)
+        Place(Nothing, Me.LaLbl_MdTcpFc04RecordTimesCurrently, "目前次數", 1008, 479, 100, 16)
+        Place(Nothing, Me.Lbl_MdTcpFc04RecordTimes, "連續 次數", 15, 240, 76, 16)
+        Place(Nothing, Me.Btn_MdTcpFc04ClearDgv, "清除表格紀錄", 1000, 440, 114, 30)
+        Place(Nothing, Me.Txt_MdTcpFc04Result1, "", 819, 26, 88, 133)
+        Place(Nothing, Me.Txt_MdTcpFc04Result2, "", 912, 26, 90, 133)
+        Place(Nothing, Me.Txt_MdTcpFc04Result3, "", 1012, 26, 90, 133)
+        Me.Txt_MdTcpFc04Result1.Visible = False : Me.Txt_MdTcpFc04Result2.Visible = False : Me.Txt_MdTcpFc04Result3.Visible = False
+        Me.Txt_MdTcpFc04Result2.Multiline = True : Me.Txt_MdTcpFc04Result3.Multiline = True
+        Place(Nothing, Me.Dgv_MdTcpFc04, "", 120, 100, 990, 330)
+        Place(Nothing, Me.Txt_MdTcpFc04SendMSg, "", 174, 479, 829, 30)
+        Place(Nothing, Me.Txt_MdTcpFc04ReceiveMsg, "", 174, 508, 829, 34)
+        Place(Nothing, Me.Btn_MdTcpFc04Read, "讀取 資料", 339, 60, 100, 26)
+        Place(Nothing, Me.Lbl_MdTcpFc04SendMsg, "Send Message", 12, 480, 156, 26)
+        Place(Nothing, Me.Lbl_MdTcpFc04ReceiveMsg, "Receiver Message", 12, 516, 156, 26)
+        Place(Me.TabPage5, Me.GpBox_MdTcpFc05, "05  Write Single Coil", 15, 15, 700, 300)
+        Me.TabPage5.Text = "05  Write Single Coil       "
+        Place(Me.GpBox_MdTcpFc05, Me.Lbl_MdTcpFc05Address, "位置", 20, 40, 100, 20)
+        Place(Me.GpBox_MdTcpFc05, Me.NmrUD_MdTcpFc05Address, "", 130, 38, 90, 26)
+        Me.NmrUD_MdTcpFc05Address.Maximum = 7999
+        Place(Me.GpBox_MdTcpFc05, Me.Lbl_MdTcpFc05OnOff, "ON / OFF", 20, 80, 100, 20)
+        Place(Me.GpBox_MdTcpFc05, Me.Btn_MdTcpFc05On, "ON", 130, 75, 80, 30)
+        Place(Me.GpBox_MdTcpFc05, Me.Btn_MdTcpFc05Off, "OFF", 220, 75, 80, 30)
+        Place(Me.GpBox_MdTcpFc05, Me.Lbl_MdTcpFc05SendMsg, "Send Message", 20, 130, 140, 20)
+        Place(Me.GpBox_MdTcpFc05, Me.Txt_MdTcpFc05SendMsg, "", 170, 127, 500, 27)
+        Place(Me.GpBox_MdTcpFc05, Me.Lbl_MdTcpFc05ReceiveMsg, "Receiver Message", 20, 170, 140, 20)
+        Place(Me.GpBox_MdTcpFc05, Me.Txt_MdTcpFc05ReceiveMsg, "", 170, 167, 500, 27)
+        Place(Me.GpBox_MdTcpFc05, Me.Lbl_MdTcpFc05Errors, "Errors", 20, 210, 140, 20)
+        Place(Me.GpBox_MdTcpFc05, Me.Txt_MdTcpFc05Errors, "", 170, 207, 500, 27)
+        Place(Me.TabPage6, Me.GpBox_MdTcpFc06, "06  Write Single Register", 15, 15, 700, 300)
+        Me.TabPage6.Text = "06  Write Single Register       "
+        Place(Me.GpBox_MdTcpFc06, Me.Lbl_MdTcpFc06Address, "位置", 20, 40, 100, 20)
+        Place(Me.GpBox_MdTcpFc06, Me.NmrUD_MdTcpFc06Address, "", 130, 38, 90, 26)
+        Me.NmrUD_MdTcpFc06Address.Maximum = 7999
+        Place(Me.GpBox_MdTcpFc06, Me.Lbl_MdTcpFc06SetValue, "數值", 20, 80, 100, 20)
+        Place(Me.GpBox_MdTcpFc06, Me.NmrUD_MdTcpFc06SetValue, "", 130, 78, 90, 26)
+        Me.NmrUD_MdTcpFc06SetValue.Maximum = 32767 : Me.NmrUD_MdTcpFc06SetValue.Minimum = -32768
+        Place(Me.GpBox_MdTcpFc06, Me.Btn_MdTcpFc06Write, "寫入", 240, 75, 80, 30)
+        Place(Me.GpBox_MdTcpFc06, Me.Label74, "Send Message", 20, 130, 140, 20)
+        Place(Me.GpBox_MdTcpFc06, Me.Txt_MdTcpFc06SendMsg, "", 170, 127, 500, 27)
+        Place(Me.GpBox_MdTcpFc06, Me.Lbl_MdTcpFc06ReceiveMsg, "Receiver Message", 20, 170, 140, 20)
+        Place(Me.GpBox_MdTcpFc06, Me.Txt_MdTcpFc06ReceiveMsg, "", 170, 167, 500, 27)
+        Place(Me.GpBox_MdTcpFc06, Me.Lbl_MdTcpFc06Errors, "Errors", 20, 210, 140, 20)
+        Place(Me.GpBox_MdTcpFc06, Me.Txt_MdTcpFc06Errors, "", 170, 207, 500, 27)
+        For Each tp As System.Windows.Forms.TabPage In {Me.TabPage7, Me.TabPage8, Me.TabPage9, Me.TabPage10, Me.TabPage11, Me.TabPage12, Me.TabPage13, Me.TabPage14, Me.TabPage15}
+            tp.Text = "    "
+        Next
+        Me.TabPage_Net.Text = "Net"
+        Place(Me.TabPage_Net, Me.GroupBox_Net, "Net", 6, 6, 725, 570)
+        Place(Me.GroupBox_Net, Me.Btn_GetIP, "Get IP", 15, 30, 120, 30)
+        Place(Me.GroupBox_Net, Me.Txt_showIP, "", 150, 32, 300, 27)
+        Place(Me.GroupBox_Net, Me.Txt_ShowAllIP, "", 15, 70, 340, 200)
+        Place(Me.GroupBox_Net, Me.Txt_ShowIPV4, "", 365, 70, 340, 200)
+        Place(Me.GroupBox_Net, Me.Btn_GetMac, "Get MAC / OS", 15, 285, 120, 30)
+        Place(Me.GroupBox_Net, Me.Txt_ShowMac, "", 150, 287, 300, 27)
+        Place(Me.GroupBox_Net, Me.Txt_ShowOs, "", 15, 325, 690, 150)
+        Me.Txt_ShowAllIP.Multiline = True : Me.Txt_ShowIPV4.Multiline = True : Me.Txt_ShowOs.Multiline = True
+        Me.TabPage_Eikon_HD_200M.Text = "HD-200M"
+        Place(Me.TabPage_Eikon_HD_200M, Me.GroupBox_HD_200M, "HD-200M", 6, 6, 725, 570)
+        Place(Me.GroupBox_HD_200M, Me.CheckBox_HD_200M, "開始接收", 15, 30, 120, 24)
+        Place(Me.GroupBox_HD_200M, Me.Button_Clear_HD_200M_TextBox, "清除", 150, 27, 80, 30)
+        Place(Me.GroupBox_HD_200M, Me.Label_ReceiveByte_HD_200M, "", 250, 32, 100, 20)
+        Place(Me.GroupBox_HD_200M, Me.Label_ReceiveByte_HD_200M_ING, "", 360, 32, 200, 20)
+        Place(Me.GroupBox_HD_200M, Me.TextBox_HD_200M_TotalText, "", 15, 70, 690, 60)
+        Place(Me.GroupBox_HD_200M, Me.TextBox_HD_200M_TotalText_test01, "", 15, 135, 690, 60)
+        Place(Me.GroupBox_HD_200M, Me.TextBox_HD_200M_TotalText_test02, "", 15, 200, 690, 27)
+        Me.TextBox_HD_200M_TotalText.Multiline = True : Me.TextBox_HD_200M_TotalText_test01.Multiline = True
+        Place(Me.GroupBox_HD_200M, Me.Label_29, "", 15, 235, 340, 20)
+        Place(Me.GroupBox_HD_200M, Me.Label_90, "", 365, 235, 340, 20)
+        Dim names() As String = {"MAP", "SYS", "DIA", "PLS", "Date", "Time"}
+        Dim cols()() As System.Windows.Forms.Label = {New System.Windows.Forms.Label() {Me.Label67, Me.Label_MAP, Me.Label_MAP_10}, New System.Windows.Forms.Label() {Me.Label66, Me.Label_SYS, Me.Label_SYS_10}, New System.Windows.Forms.Label() {Me.Label65, Me.Label_DIA, Me.Label_DIA_10}, New System.Windows.Forms.Label() {Me.Label64, Me.Label_PLS, Me.Label_PLS_10}, New System.Windows.Forms.Label() {Me.Label63, Me.Label_Date, Me.Label_Date_10}, New System.Windows.Forms.Label() {Me.Label62, Me.Label_Time, Me.Label_Time_10}}
+        For i As Integer = 0 To 5
+            Place(Me.GroupBox_HD_200M, cols(i)(0), names(i), 15, 270 + 40 * i, 80, 30)
+            Place(Me.GroupBox_HD_200M, cols(i)(1), "", 100, 270 + 40 * i, 120, 30)
+            Place(Me.GroupBox_HD_200M, cols(i)(2), "", 230, 270 + 40 * i, 150, 30)
+        Next
+        Me.TabPage_ZhenZhan.Text = "ZhenZhan"
+        Place(Me.TabPage_ZhenZhan, Me.GroupBox_ZhenZhan, "ZhenZhan", 6, 6, 1090, 660)
+        Place(Me.GroupBox_ZhenZhan, Me.CheckBox_zhenzhan_start_Read, "開始接收", 141, 20, 120, 24)
+        Place(Me.GroupBox_ZhenZhan, Me.TextBox_LLLLL, "", 300, 20, 600, 27)
+        Place(Me.GroupBox_ZhenZhan, Me.Label_save_filename, "", 10, 600, 300, 20)
+        Place(Me.GroupBox_ZhenZhan, Me.TextBox_Folder, "", 10, 620, 300, 27)
+        Place(Me.GroupBox_ZhenZhan, Me.Button_Folder, "Folder", 320, 615, 80, 35)
+        Place(Me.GroupBox_ZhenZhan, Me.Button_save_to_new_excel, "存新檔", 410, 615, 100, 35)
+        Me.Button_Folder.Visible = False : Me.Button_save_to_new_excel.Visible = False
+        Me.GroupBox_ZhenZhan.Controls.AddRange(New System.Windows.Forms.Control() {Me.Label_ZhenZhan_Receive, Me.Label9, Me.TextBox_input_size_length_ZhenZhan, Me.Label5, Me.DataGridView_ZhenZhan, Me.TextBox_input_time_ZhenZhan, Me.Label6, Me.Button_clearDataGrid, Me.TextBox_ZhenZhan_text, Me.Button_SavetoFile})
+    End Sub
+
+    Private Sub Place(parent As System.Windows.Forms.Control, c As System.Windows.Forms.Control, text As String, x As Integer, y As Integer, w As Integer, h As Integer)
+        c.Text = text
+        c.Location = New System.Drawing.Point(x, y)
+        c.Size = New System.Drawing.Size(w, h)
+        If parent IsNot Nothing Then parent.Controls.Add(c)
+    End Sub
+
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart10()
         Dim DataGridViewCellStyle141 As System.Windows.Forms.DataGridViewCellStyle = New System.Windows.Forms.DataGridViewCellStyle()

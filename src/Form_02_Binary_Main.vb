@@ -61,10 +61,9 @@ Partial Public Class Form_02_Binary_Main
     ''' </summary>
     Private buffSend() As Byte
     ''' <summary>
-    ''' Nothing until an array is assigned. Same rule as buffSend: a Nothing array and an empty one
-    ''' behave differently.
+    ''' The 256-byte receive buffer that Read_FC01 and Read_02 fill in place.
     ''' </summary>
-    Private buffRecei() As Byte
+    Private buffRecei(READ_BUFFER_SIZE - 1) As Byte
     ''' <summary>
     ''' Stays Nothing until a Socket is created. Reassigning the field does not close the previous
     ''' Socket: its connection stays open until Close or Dispose is called on it or it is collected.
@@ -167,13 +166,13 @@ Partial Public Class Form_02_Binary_Main
     Private ModbusTCP_FC03_Record_times_Currently As Integer
     ''' <summary>
     ''' ReadOnly fields can be assigned only in their declaration or in a constructor of this class.
-    ''' With no initializer here, it stays 0 unless a constructor sets it.
+    ''' 25 columns: date, time and up to 23 values (the RTU 03 log page labels 24).
     ''' </summary>
-    Private ReadOnly DataGridColumn_show As Integer
+    Private ReadOnly DataGridColumn_show As Integer = 25
     ''' <summary>
-    ''' Same ReadOnly rule as DataGridColumn_show: it stays 0 unless a constructor assigns it.
+    ''' Same ReadOnly rule as DataGridColumn_show. The RTU 03 log page numbers rows 1 to 34.
     ''' </summary>
-    Private ReadOnly DataGridRow_show As Integer
+    Private ReadOnly DataGridRow_show As Integer = 35
 
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer

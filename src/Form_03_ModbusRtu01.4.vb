@@ -62,5 +62,62 @@ Partial Public Class Form_03_ModbusRtu01
 
     End Sub
 
+    Private Sub Initial_RTUSerialPort_Setup()
+        Initial_SerialPort_Combos(ComboBox_RTUcom, ComboBox_RTUbaud, ComboBox_RTUdatabit, ComboBox_RTUParity, ComboBox_RTUstopbit)
+    End Sub
+
+    ''' <summary>
+    ''' Fills the port setting combos (Form_04 uses it too). Parity and stop bits hold the enum
+    ''' names that the open handlers parse; the port is left for the user to choose.
+    ''' </summary>
+    Friend Shared Sub Initial_SerialPort_Combos(com As ComboBox, baud As ComboBox, databit As ComboBox, parity As ComboBox, stopbit As ComboBox)
+        com.Items.AddRange(System.IO.Ports.SerialPort.GetPortNames())
+        baud.Items.AddRange({"2400", "4800", "9600", "19200", "38400", "57600", "115200"})
+        databit.Items.AddRange({"7", "8"})
+        parity.Items.AddRange({"Even", "Mark", "None", "Odd", "Space"})
+        stopbit.Items.AddRange({"None", "One", "OnePointFive", "Two"})
+        baud.SelectedIndex = 2 : databit.SelectedIndex = 1 : parity.SelectedIndex = 2 : stopbit.SelectedIndex = 1
+    End Sub
+
+    ''' <summary>Builds every grid, so the read and write handlers find their rows and columns.</summary>
+    Private Sub Initial_Setup()
+        Btn_MDRtuFc01ClearDgv_Click(Me, EventArgs.Empty)
+        Btn_MdRtuFc02ClearDgv_Click(Me, EventArgs.Empty)
+        Btn_MdRtuFc03ClearDgv_Click(Me, EventArgs.Empty)
+        Btn_MdRtuFc04ClearDgv_Click(Me, EventArgs.Empty)
+        Btn_MdRtuFc15ClearDgv_Click(Me, EventArgs.Empty)
+        Btn_MdRtuFc16ClearDgv_Click(Me, EventArgs.Empty)
+    End Sub
+
+    Private Sub Btn_OpenRtuCom_Click(sender As Object, e As EventArgs) Handles Btn_OpenRtuCom.Click
+        Try
+            RtuSerialPort = New System.IO.Ports.SerialPort(ComboBox_RTUcom.Text, ComboBox_RTUbaud.Text, [Enum].Parse(GetType(System.IO.Ports.Parity), ComboBox_RTUParity.Text), ComboBox_RTUdatabit.Text, [Enum].Parse(GetType(System.IO.Ports.StopBits), ComboBox_RTUstopbit.Text))
+            RtuSerialPort.Open()
+            Btn_OpenRtuCom.Enabled = False
+            TabControl1.Visible = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Btn_CloseRtuCom_Click(sender As Object, e As EventArgs) Handles Btn_CloseRtuCom.Click
+        Try
+            ConnectError()
+            RtuSerialPort.Close()
+            TabControl1.Visible = False
+            Btn_OpenRtuCom.Enabled = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>Closing only hides the form, with the port closed, and shows the start form again.</summary>
+    Private Sub FormModbusRtu01_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        If RtuSerialPort IsNot Nothing AndAlso RtuSerialPort.IsOpen Then Btn_CloseRtuCom_Click(sender, e)
+        e.Cancel = True
+        Me.Hide()
+        Form_00_index.Show()
+    End Sub
+
 
 End Class

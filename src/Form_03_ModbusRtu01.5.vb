@@ -57,6 +57,79 @@ Partial Public Class Form_03_ModbusRtu01
         End Try
     End Sub
 
+    ''' <summary>FC01 Read Coil Status: the FC02 read below with function code 1 and the FC01 controls.</summary>
+    Private Sub Btn_MdRtuFc01Read_Click(sender As Object, e As EventArgs) Handles Btn_MdRtuFc01Read.Click
+        Try
+            Dim station As Byte = CByte(NmrUD_MdRtuFc01Station.Text)
+            Dim Address As UInt16 = CUShort(NmrUD_MdRtuFc01Address.Text)
+            Dim numberOfPoints As UInt16 = CUShort(NmrUD_MdRtuFc01Qty.Text)
+            Dim sendCmd = RtuReadInputStatus(station, 1, Address, numberOfPoints)
+            Txt_RtuFc01SendMsg.Text = DisplayValue(sendCmd)
+            RtuSerialPort.Write(sendCmd, 0, sendCmd.Length)
+            Application.DoEvents()
+            Thread.Sleep(150)
+            Application.DoEvents()
+            If RtuSerialPort.BytesToRead >= 6 Then
+                Dim readValueBytes(RtuSerialPort.BytesToRead) As Byte
+                RtuSerialPort.Read(readValueBytes, 0, readValueBytes.Length)
+                Txt_RtuFc01ReceiMsg.Text = DisplayReceiveValue(readValueBytes)
+                Dim realValueArray(readValueBytes.Length - 7) As Byte
+                Array.Copy(readValueBytes, 3, realValueArray, 0, realValueArray.Length)
+                Dim boolRevelue() As Boolean = RTUConvertByteArrayToBooleanArray(realValueArray)
+                Txt_MdRtuFc01Result1.Text = String.Empty
+                ModbusRtu_FC01_Record_times_Currently += 1
+                Lbl_MdRtuFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC01_Record_times_Currently
+                Dim RecordTimes As Integer = ModbusRtu_FC01_Record_times_Currently
+                Dim RowsNumber As Integer = 1
+                Dgv_MdRtuFc01.Visible = False
+                If CkBox_MdRtuFc01Log.Checked = True Then
+                    If RdBtn_MdRtuFc01Up.Checked = True Then
+                        Dgv_MdRtuFc01.Rows.Insert(1, 1)
+                    End If
+                    If RdBtn_MdRtuFc01Down.Checked = True Then
+                        RowsNumber = RecordTimes
+                        Dgv_MdRtuFc01.Rows.Add()
+                    End If
+                End If
+                Dgv_MdRtuFc01.CurrentCell = Dgv_MdRtuFc01(1, RowsNumber)
+                Dgv_MdRtuFc01.Rows(RowsNumber).HeaderCell.Value = Convert.ToString(RecordTimes)
+                Dgv_MdRtuFc01(0, RowsNumber).Value = Format(Now(), "d") & "  "
+                Dim vMil As String = My.Computer.Clock.TickCount.ToString()
+                Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(Now(), "T") & "." & vMil.Substring(Len(vMil) - 3, 3)
+                For datatimes As Integer = 0 To numberOfPoints - 1
+                    Txt_MdRtuFc01Result1.Text += String.Format("{0}/ ", boolRevelue(datatimes))
+                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Value = If(boolRevelue(datatimes), "ON", "OFF")
+                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Style.BackColor = If(boolRevelue(datatimes), Color.Yellow, Color.Silver)
+                    Dgv_MdRtuFc01(datatimes + 2, 0).Value = (Address + datatimes)
+                Next
+                For datatimes As Integer = numberOfPoints + 2 To 18 Step 1
+                    Dgv_MdRtuFc01(datatimes, RowsNumber).Value = ""
+                    Dgv_MdRtuFc01(datatimes, RowsNumber).Style.BackColor = Color.Empty
+                Next datatimes
+            End If
+            Dgv_MdRtuFc01.Visible = True
+
+            If CkBox_MdRtuFc01Log.Checked = True Then
+                If ModbusRtu_FC01_Record_times_Currently >= ModbusRtu_FC01_Record_times Then
+                    If CkBox_MdRtuFc01AutoSaveCsv.Checked = True Then
+                        Call btn_MdRtuFc01SaveCsv_Click(sender, e)
+                        ModbusRtu_FC01_Record_times_Currently = 0
+                        Call Btn_MDRtuFc01ClearDgv_Click(sender, e)
+                    End If
+                End If
+            End If
+        Catch ex As Exception
+            ConnectError()
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub Btn_MdRtuFc01Read_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdRtuFc01Read.MouseDown
+        Txt_RtuFc01SendMsg.Text = ""
+        Txt_RtuFc01ReceiMsg.Text = ""
+        Txt_MdRtuFc01Result1.Text = ""
+    End Sub
+
 #End Region
 
 #Region "Function code 02 "
@@ -150,12 +223,12 @@ Partial Public Class Form_03_ModbusRtu01
             End If
             Dgv_MdRtuFc02.Visible = True
 
-            If CkBox_MdRtuFc01Log.Checked = True Then
-                If ModbusRtu_FC01_Record_times_Currently >= ModbusRtu_FC01_Record_times Then
-                    If CkBox_MdRtuFc01AutoSaveCsv.Checked = True Then
-                        Call btn_MdRtuFc01SaveCsv_Click(sender, e)
-                        ModbusRtu_FC01_Record_times_Currently = 0
-                        Call Btn_MDRtuFc01ClearDgv_Click(sender, e)
+            If CkBox_MdRtuFc02Log.Checked = True Then
+                If ModbusRtu_FC02_Record_times_Currently >= ModbusRtu_FC02_Record_times Then
+                    If CkBox_MdRtuFc02AutoSaveCsv.Checked = True Then
+                        Call Btn_MdRtuFc02SaveCsv_Click(sender, e)
+                        ModbusRtu_FC02_Record_times_Currently = 0
+                        Call Btn_MdRtuFc02ClearDgv_Click(sender, e)
                     End If
                 End If
             End If

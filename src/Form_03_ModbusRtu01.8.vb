@@ -520,7 +520,7 @@ Partial Public Class Form_03_ModbusRtu01
     End Sub
 
     Private Sub Btn_MdRtuFc04SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles btn_MdRtuFc04SaveCsv.MouseDown
-        Txt_MdRtuFc02SaveFileName.Clear()
+        Txt_MdRtuFc04SaveFileName.Clear()
 
     End Sub
 

@@ -297,7 +297,7 @@ Partial Public Class Form_04_ModbusAscii01
         End Try
     End Sub
 
-    Private Function AsciiConvertByteArrayToBooleanArray(values As Byte()) As Boolean()
+    Friend Shared Function AsciiConvertByteArrayToBooleanArray(values As Byte()) As Boolean()
         ' BitArray takes bit 0 of the first byte first, the same low-bit-first order in which
         ' Modbus packs coils, so element n is coil address + n.
         Dim bitArray As New BitArray(values)

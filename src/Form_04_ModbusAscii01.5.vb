@@ -514,7 +514,7 @@ Partial Public Class Form_04_ModbusAscii01
 #End Region
 
 #Region "Ascii Fc15"
-    Private Sub Btn_MdAsciiFc15ClearDgv_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_MdAsciiFc15ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_MdAsciiFc15ClearDgv.Click
         Try
             Dgv_MdAsciiFc15.Visible = False
             Dgv_MdAsciiFc15.Rows.Clear()

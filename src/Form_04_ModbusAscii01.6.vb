@@ -4,7 +4,7 @@ Imports System.IO
 Partial Public Class Form_04_ModbusAscii01
     Inherits Form
 
-    Private Sub Btn_MdAsciiFc15Write_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_MdAsciiFc15Write_Click(sender As Object, e As EventArgs) Handles Btn_MdAsciiFc15Write.Click
 
         Try
             ' A station value above 255 makes Convert.ToByte throw, and the Catch reports it.
@@ -100,7 +100,7 @@ Partial Public Class Form_04_ModbusAscii01
     ''' MouseDown fires before Click, so the message boxes and the timestamp cells are blank before
     ''' the write starts.
     ''' </summary>
-    Private Sub Btn_MdAsciiFc15Write_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Btn_MdAsciiFc15Write_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdAsciiFc15Write.MouseDown
         Txt_MdAsciiFc15SendMsg.Clear()
         Txt_MdAsciiFc15ReceiveMsg.Clear()
         Dgv_MdAsciiFc15.Item(0, 1).Value = " "
@@ -309,7 +309,7 @@ Partial Public Class Form_04_ModbusAscii01
     Private Sub Btn_MdAsciiFc16SaveCsv_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdAsciiFc16SaveCsv.MouseDown
         Txt_MdAsciiFc16SaveFileName.Clear()
     End Sub
-    Private Sub Btn_refresh_comport_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_refresh_comport_Click(sender As Object, e As EventArgs) Handles Btn_refresh_comport.Click
         Try
             Txt_PcHaveComPort.Clear()
             Txt_PcHaveComPort.Text = "Current ComPort" & vbNewLine
@@ -324,7 +324,7 @@ Partial Public Class Form_04_ModbusAscii01
         End Try
     End Sub
 
-    Private Sub Btn_refresh_comport_MouseDown(sender As Object, e As MouseEventArgs)
+    Private Sub Btn_refresh_comport_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_refresh_comport.MouseDown
         Txt_PcHaveComPort.Clear()
     End Sub
 
@@ -337,7 +337,7 @@ Partial Public Class Form_04_ModbusAscii01
     ''' <summary>
     ''' The Save to CSV captions stay in English.
     ''' </summary>
-    Private Sub Btn_Chinese_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_Chinese_Click(sender As Object, e As EventArgs) Handles Btn_Chinese.Click
         Btn_OpenAsciiCom.Text = "開啟"
         Btn_CloseAsciiCom.Text = "關閉"
         GroupBox_AsciicomSetup.Text = "設定"

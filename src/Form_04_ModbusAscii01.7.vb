@@ -14,7 +14,7 @@ Partial Public Class Form_04_ModbusAscii01
     ''' Sets only the Text of each control to its English caption. Layout, values and state stay
     ''' unchanged, so this can run at any time, including while the port is open.
     ''' </summary>
-    Private Sub Btn_English_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_English_Click(sender As Object, e As EventArgs) Handles Btn_English.Click
         Btn_OpenAsciiCom.Text = "Open"
         Btn_CloseAsciiCom.Text = "Close"
         GroupBox_AsciicomSetup.Text = "Setup"

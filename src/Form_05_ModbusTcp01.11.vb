@@ -260,7 +260,7 @@ Partial Public Class Form_05_ModbusTcp01
     ''' are written explicitly first. Readers that rely on a BOM then decode the non-ASCII text as
     ''' UTF-8. FileMode.Create overwrites any existing file of the same name.
     ''' </summary>
-    Private Sub SaveUtf8WithBom(ByVal savename As String, ByVal data As String)
+    Friend Shared Sub SaveUtf8WithBom(ByVal savename As String, ByVal data As String)
         Dim utf8Enc = New System.Text.UTF8Encoding(True)
         '將全部內容轉成byte[]
         Dim bytes As Byte() = utf8Enc.GetBytes(data)

@@ -456,7 +456,7 @@ Partial Public Class Form_05_ModbusTcp01
     End Function
 
 
-    Private Function Display_FC04(frame As Byte()) As String
+    Friend Shared Function Display_FC04(frame As Byte()) As String
         Dim StrNmbr As String = String.Empty
         For Each b As Byte In frame
             ' The hex digits are lowercase here, and the caller uppercases them.
@@ -493,7 +493,7 @@ Partial Public Class Form_05_ModbusTcp01
         Next
         Txt_MdTcpFc03ReceiveMsg.Text = str_j
     End Sub
-    Private Function Display_FC03(frame As Byte()) As String
+    Friend Shared Function Display_FC03(frame As Byte()) As String
         Dim StrNmbr As String = String.Empty
         For Each b As Byte In frame
             StrNmbr += String.Format("{0:X2}", b)

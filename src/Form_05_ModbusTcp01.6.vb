@@ -97,7 +97,7 @@ Partial Public Class Form_05_ModbusTcp01
             ' Row i is labelled start address - 2 + i, so address 100 gives 99 on row 1 and 100 on
             ' row 2. DataGridRow_show must not exceed the 20 rows set above.
             For i As Integer = 1 To DataGridRow_show - 1
-                Dgv_MdTcpFc04_straight.Rows(i).HeaderCell.Value = (NmrUD_MdTcpFc04Address.Value - 2) + i
+                Dgv_MdTcpFc04_straight.Rows(i).HeaderCell.Value = CStr((NmrUD_MdTcpFc04Address.Value - 2) + i)
             Next
 
             Dgv_MdTcpFc04_straight.Columns(0).HeaderText = ""
@@ -300,7 +300,7 @@ Partial Public Class Form_05_ModbusTcp01
     ''' Returns 8 entries per input byte, low bit first. {&amp;H05} gives True, False, True, False,
     ''' False, False, False, False. An empty array gives an empty result.
     ''' </summary>
-    Private Function ConvertByteArrayToBooleanArray(data() As Byte) As Boolean()
+    Friend Shared Function ConvertByteArrayToBooleanArray(data() As Byte) As Boolean()
         Dim boolList As New List(Of Boolean)
         Dim bits As New BitArray(data)
         For Each _bit As Boolean In bits
@@ -411,7 +411,7 @@ Partial Public Class Form_05_ModbusTcp01
             ' Row i is labelled start address - 2 + i, so row 2 shows the start address. A read
             ' outside log mode relabels the rows it fills as "coil N".
             For i As Integer = 1 To DataGridRow_show - 1
-                Dgv_MdTcpFc01_straight.Rows(i).HeaderCell.Value = (NmrUD_MdTcpFc01Address.Value - 2) + i
+                Dgv_MdTcpFc01_straight.Rows(i).HeaderCell.Value = CStr((NmrUD_MdTcpFc01Address.Value - 2) + i)
             Next
 
             Dgv_MdTcpFc01_straight.Columns(0).HeaderText = ""

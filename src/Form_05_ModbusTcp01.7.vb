@@ -130,7 +130,7 @@ Partial Public Class Form_05_ModbusTcp01
     ''' This builds the 12-byte Write Single Register request: transaction id, protocol 0, length 6,
     ''' unit, function code, address and value, all high byte first.
     ''' </summary>
-    Private Function MdTcpWriteSingleRegister(ByVal id As UInt16, ByVal station As Byte,
+    Friend Shared Function MdTcpWriteSingleRegister(ByVal id As UInt16, ByVal station As Byte,
                                                ByVal Address As UInt16, ByVal functionCode As Byte, ByVal data As UInt16) As Byte()
         Dim frame(11) As Byte
         Dim tmp() As Byte = BitConverter.GetBytes(data)
@@ -332,7 +332,7 @@ Partial Public Class Form_05_ModbusTcp01
     ''' This builds the 12-byte Write Single Coil request with the same header layout as the FC06
     ''' frame.
     ''' </summary>
-    Private Function WriteSingleCoil(ByVal id As UInt16, ByVal Station As Byte, ByVal Address As UInt16, ByVal functionCode As Byte, ByVal data As Byte) As Byte()
+    Friend Shared Function WriteSingleCoil(ByVal id As UInt16, ByVal Station As Byte, ByVal Address As UInt16, ByVal functionCode As Byte, ByVal data As Byte) As Byte()
         Dim frame(11) As Byte
         '封包標頭  MBAP   Header  
 
@@ -712,7 +712,7 @@ Partial Public Class Form_05_ModbusTcp01
             ' Row i is labelled Address + (i − 2), matching the row headers the read handler
             ' writes. DataGridRow_show must not exceed this grid's 20 rows.
             For i As Integer = 1 To DataGridRow_show - 1
-                Dgv_MdTcpFc02_straight.Rows(i).HeaderCell.Value = (NmrUD_MdTcpFc02Address.Value - 2) + i
+                Dgv_MdTcpFc02_straight.Rows(i).HeaderCell.Value = CStr((NmrUD_MdTcpFc02Address.Value - 2) + i)
             Next
             Dgv_MdTcpFc02_straight.Columns(0).HeaderText = ""
             Dgv_MdTcpFc02_straight.Columns(1).HeaderText = ""

@@ -99,7 +99,7 @@ Partial Public Class Form_05_ModbusTcp01
             Dgv_MdTcpFc03_straight.Rows(0).Frozen = True
 
             For i = 1 To DataGridRow_show - 1
-                Dgv_MdTcpFc03_straight.Rows(i).HeaderCell.Value = NmrUD_MdTcpFc03Address.Value - 2 + i
+                Dgv_MdTcpFc03_straight.Rows(i).HeaderCell.Value = CStr(NmrUD_MdTcpFc03Address.Value - 2 + i)
             Next
 
             Dgv_MdTcpFc03_straight.Columns(0).HeaderText = ""

@@ -171,15 +171,15 @@ Partial Public Class Form_05_ModbusTcp01
             Dim pdfDocWriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, New FileStream(S_day, FileMode.Create))
 
             '設定字體大小與顏色
-            Dim colfont6 As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 6, 0, BaseColor.BLACK)
-            Dim colfont8 As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 8, 0, BaseColor.BLACK)
-            Dim colfont10 As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 10, 0, BaseColor.BLACK)
-            Dim colfont12 As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 12, 0, BaseColor.BLACK)
-            Dim colfont14 As Font = New Font(iTextSharp.text.Font.FontFamily.HELVETICA, 14, 0, BaseColor.BLACK)
-            Dim colfont16 As Font = New Font(iTextSharp.text.Font.FontFamily.TIMES_ROMAN, 16, 0, BaseColor.BLACK)
+            Dim colfont6 As Font = New Font(iTextSharp.text.Font.HELVETICA, 6, 0, BaseColor.BLACK)
+            Dim colfont8 As Font = New Font(iTextSharp.text.Font.HELVETICA, 8, 0, BaseColor.BLACK)
+            Dim colfont10 As Font = New Font(iTextSharp.text.Font.HELVETICA, 10, 0, BaseColor.BLACK)
+            Dim colfont12 As Font = New Font(iTextSharp.text.Font.HELVETICA, 12, 0, BaseColor.BLACK)
+            Dim colfont14 As Font = New Font(iTextSharp.text.Font.HELVETICA, 14, 0, BaseColor.BLACK)
+            Dim colfont16 As Font = New Font(iTextSharp.text.Font.TIMES_ROMAN, 16, 0, BaseColor.BLACK)
 
             ' ---設定使用不同的 Windows 字體     使用細明體----
-            FontFactory.Register("C:\Windows\Fonts\mingliu.ttc")
+            FontFactory.Register("/usr/share/fonts/truetype/wqy/wqy-zenhei.ttc,0", "細明體")
             ' Now you can access the newly registered font using the "細明體" font family name by font size 
             Dim ChineseFont6 As Font = FontFactory.GetFont("細明體", BaseFont.IDENTITY_H, 6)
             Dim ChineseFont7 As Font = FontFactory.GetFont("細明體", BaseFont.IDENTITY_H, 7)
@@ -194,7 +194,7 @@ Partial Public Class Form_05_ModbusTcp01
             Dim ChineseFont16 As Font = FontFactory.GetFont("細明體", BaseFont.IDENTITY_H, 16)
 
             '設定使用 標楷體 大小
-            FontFactory.Register("C:\Windows\Fonts\kaiu.ttf")
+            FontFactory.Register("/usr/share/fonts/truetype/wqy/wqy-zenhei.ttc,0", "標楷體")
             ' Now you can access the newly registered font using the "標楷體" font family name by font size
             Dim ChineseFontT6 As Font = FontFactory.GetFont("標楷體", BaseFont.IDENTITY_H, 6)
             Dim ChineseFontT8 As Font = FontFactory.GetFont("標楷體", BaseFont.IDENTITY_H, 8)
@@ -332,7 +332,7 @@ Partial Public Class Form_05_ModbusTcp01
 
             ' The path is relative to the current directory. A missing image throws after the
             ' table is added, and the error box is shown.
-            Dim pic As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance("picture\yy_01.jpg")
+            Dim pic As iTextSharp.text.Image = iTextSharp.text.Image.GetInstance(File.ReadAllBytes("picture\yy_01.jpg"))
 
             pic.Alignment = Element.ALIGN_CENTER                       '水平位置
             pic.ScaleToFit(60, 45)                                     '設定圖片 長寬   

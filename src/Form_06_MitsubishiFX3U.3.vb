@@ -19,7 +19,7 @@ Partial Public Class Form_06_MitsubishiFX3U
             Exit Sub
         End If
 
-        Dim num1 As String = Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+        Dim num1 As String = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
         Label_num3_allmode.Text = num1
 
         Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & num1
@@ -106,7 +106,7 @@ Partial Public Class Form_06_MitsubishiFX3U
     ''' <summary>
     ''' PinChanged is raised off the UI thread. DisplayPinState marshals each case back with Invoke.
     ''' </summary>
-    Private Sub RS232_PinChanged(sender As Object, e As SerialPinChangedEventArgs)
+    Private Sub RS232_PinChanged(sender As Object, e As SerialPinChangedEventArgs) Handles RS232.PinChanged
         DisplayPinState(e.EventType)
     End Sub
 

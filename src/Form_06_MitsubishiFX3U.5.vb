@@ -88,7 +88,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadX_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadX_send.Text)
+                    Txt_FX3UReadX_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadX_send.Text)
                     ' Only the request text was passed to the checksum, not the STX or ETX bytes.
                     ' Its characters are sent as text, like the request.
                     Dim jjj = Len(Txt_FX3UReadX_CheckSum.Text)
@@ -138,7 +138,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadY_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadY_send.Text)
+                    Txt_FX3UReadY_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadY_send.Text)
                     Dim jjj = Len(Txt_FX3UReadY_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadY_CheckSum.Text, i, 1)))
@@ -183,7 +183,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadM_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
+                    Txt_FX3UReadM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
                     Dim jjj = Len(Txt_FX3UReadM_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
@@ -226,7 +226,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadTbit_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
+                    Txt_FX3UReadTbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
                     Dim jjj = Len(Txt_FX3UReadTbit_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_CheckSum.Text, i, 1)))
@@ -269,7 +269,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadCbit_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
+                    Txt_FX3UReadCbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
                     Dim jjj = Len(Txt_FX3UReadCbit_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_CheckSum.Text, i, 1)))
@@ -312,7 +312,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadSM_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadSM_send.Text)
+                    Txt_FX3UReadSM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadSM_send.Text)
                     Dim jjj = Len(Txt_FX3UReadSM_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSM_CheckSum.Text, i, 1)))
@@ -359,7 +359,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadD_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_send_DD.Text)
+                    Txt_FX3UReadD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_DD.Text)
                     Dim jjj = Len(Txt_FX3UReadD_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadD_CheckSum.Text, i, 1)))
@@ -403,7 +403,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadTEV_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadTEV_send.Text)
+                    Txt_FX3UReadTEV_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTEV_send.Text)
                     Dim jjj = Len(Txt_FX3UReadTEV_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTEV_CheckSum.Text, i, 1)))
@@ -448,7 +448,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadCEV_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadCEV_send.Text)
+                    Txt_FX3UReadCEV_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCEV_send.Text)
                     Dim jjj = Len(Txt_FX3UReadCEV_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCEV_CheckSum.Text, i, 1)))
@@ -495,7 +495,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadCCEV_Checksum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadCCEV_send.Text)
+                    Txt_FX3UReadCCEV_Checksum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCCEV_send.Text)
                     Dim jjj = Len(Txt_FX3UReadCCEV_Checksum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCCEV_Checksum.Text, i, 1)))
@@ -539,7 +539,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3UReadSD_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadSD_send.Text)
+                    Txt_FX3UReadSD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadSD_send.Text)
                     Dim jjj = Len(Txt_FX3UReadSD_CheckSum.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSD_CheckSum.Text, i, 1)))
@@ -585,7 +585,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     End If
 
                     'checksum
-                    Txt_FX3U_CheckSum_RWord.Text = Mitsubishi_FX_checkSum(Txt_send_RWord.Text)
+                    Txt_FX3U_CheckSum_RWord.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_RWord.Text)
                     Dim jjj = Len(Txt_FX3U_CheckSum_RWord.Text)
                     For i = 1 To jjj
                         checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3U_CheckSum_RWord.Text, i, 1)))

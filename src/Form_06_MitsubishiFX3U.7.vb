@@ -155,14 +155,14 @@ Partial Public Class Form_06_MitsubishiFX3U
             Dgv_FX3UReadCCEV.Item(2, 0).Value = " Elapsed value "
 
             For i As Integer = 0 To 55
-                Dgv_FX3UReadCCEV.Item(1, i + 1).Value = "C " + (Str(i) + (200))
+                Dgv_FX3UReadCCEV.Item(1, i + 1).Value = "C " & Str(i + 200)
             Next
             Show_CCEV_DateTime()
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub Btn_FX_Read_SpecialD_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_FX_Read_SpecialD_Click(sender As Object, e As EventArgs) Handles Btn_FX3UReadSD.Click
         Try
             Receive_kind = "SpecialD"
             Timer_all_send_Tick(sender, e)
@@ -170,7 +170,7 @@ Partial Public Class Form_06_MitsubishiFX3U
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub Btn_FXReadSpecialD_ClearDgv_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_FXReadSpecialD_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FX3UReadSD_ClearDgv.Click
         Try
             Dgv_FX3UReadSD.Rows.Clear()
             Dgv_FX3UReadSD.Enabled = True
@@ -193,14 +193,14 @@ Partial Public Class Form_06_MitsubishiFX3U
             Dgv_FX3UReadSD.Item(2, 0).Value = "   Value   "
 
             For i As Integer = 0 To 511
-                Dgv_FX3UReadSD.Item(1, i + 1).Value = "D " + (Str(i) + (8000))
+                Dgv_FX3UReadSD.Item(1, i + 1).Value = "D " & Str(i + 8000)
             Next
             Show_SpecialD_DateTime()
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
-    Private Sub CheckBox_FXReadSpecialD_Active_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub CheckBox_FXReadSpecialD_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FX3UReadSD_Active.CheckedChanged
         If CheckBox_FX3UReadSD_Active.Checked = True Then
             Receive_kind = "SpecialD"
             Timer_all_send.Enabled = True
@@ -335,7 +335,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         End If
         ' The checksum covers the command text only, not STX or ETX, and goes out after ETX as
         ' ASCII characters.
-        Txt_FX3UReadTbit_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
+        Txt_FX3UReadTbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
         For StartP = 1 To Len(Txt_FX3UReadTbit_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_CheckSum.Text, StartP, 1)))
             SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)
@@ -386,7 +386,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                 SendArray(StartP - 1 + Hstart + HstartStop) = ETX_Hex(StartP)
             Next
         End If
-        Txt_FX3UReadCbit_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
+        Txt_FX3UReadCbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
         For StartP = 1 To Len(Txt_FX3UReadCbit_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_CheckSum.Text, StartP, 1)))
             SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)
@@ -465,7 +465,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                 SendArray(StartP - 1 + Hstart + HstartStop) = ETX_Hex(StartP)
             Next
         End If
-        Txt_FX3UReadD_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_send_DD.Text)
+        Txt_FX3UReadD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_DD.Text)
         For StartP = 1 To Len(Txt_FX3UReadD_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadD_CheckSum.Text, StartP, 1)))
             SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)

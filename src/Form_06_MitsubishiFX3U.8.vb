@@ -107,7 +107,7 @@ Partial Public Class Form_06_MitsubishiFX3U
             Next i
         End If
         'Count all asc code --> and put into byte()
-        Txt_FX3U_CheckSum_RWord.Text = Mitsubishi_FX_checkSum(Txt_send_RWord.Text)
+        Txt_FX3U_CheckSum_RWord.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_RWord.Text)
 
         ' The checksum covers only the command text, not STX or ETX. A checksum longer than two
         ' characters would index past SendBuffB.
@@ -210,7 +210,7 @@ Partial Public Class Form_06_MitsubishiFX3U
             Next i
         End If
         'Count all asc code --> and put into byte()
-        Txt_FX3UReadM_CheckSum.Text = Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
+        Txt_FX3UReadM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
 
         For i = 1 To Len(Txt_FX3UReadM_CheckSum.Text)
             HexPDBB(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
@@ -305,6 +305,109 @@ Partial Public Class Form_06_MitsubishiFX3U
         sBackBrush.Dispose()
         sForeBrush.Dispose()
 
+    End Sub
+
+    Private Sub Form_06_MitsubishiFX3U_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Btn_refresh_comport_Click(sender, e)
+        Initial_RS232_Setup()
+        Btn_FX3UReadXX_ClearDgv_Click(sender, e)
+        Btn_FXReadYY_ClearDgv_Click(sender, e)
+        Btn_FXReadTT_ClearDgv_Click(sender, e)
+        Btn_FXReadMM_ClearDgv_Click(sender, e)
+        Btn_FXReadCC_ClearDgv_Click(sender, e)
+        Btn_FXReadSM_ClearDgv_Click(sender, e)
+        Btn_FXReadTEV_ClearDgv_Click(sender, e)
+        Btn_FXReadCEV_ClearDgv_Click(sender, e)
+        Btn_FXReadCCEV_ClearDgv_Click(sender, e)
+        Btn_FXReadSpecialD_ClearDgv_Click(sender, e)
+        Btn_FXReadDD_ClearDgv_Click(sender, e)
+        Btn_FXReadRWord_ClearDgv_Click(sender, e)
+    End Sub
+
+    ' The setting combos are hidden and disabled: the FX programming port runs 9600, 7, Even, One.
+    Private Sub Initial_RS232_Setup()
+        CmbCOM.Items.AddRange(SerialPort.GetPortNames())
+        If CmbCOM.Items.Count > 0 Then CmbCOM.SelectedIndex = 0
+        CmbBaud.Items.AddRange({"9600", "19200", "38400", "57600", "115200"})
+        CmbDataBit.Items.AddRange({"7", "8"})
+        CmbParity.Items.AddRange({"Even", "Mark", "None", "Odd", "Space"})
+        CmbStopBit.Items.AddRange({"None", "One", "OnePointFive", "Two"})
+        CmbBaud.SelectedIndex = 0 : CmbDataBit.SelectedIndex = 0 : CmbParity.SelectedIndex = 0 : CmbStopBit.SelectedIndex = 1
+    End Sub
+
+    Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
+        Try
+            RS232 = New SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem, [Enum].Parse(GetType(Parity), CmbParity.SelectedItem), CmbDataBit.SelectedItem, [Enum].Parse(GetType(StopBits), CmbStopBit.SelectedItem))
+            mReceiveByte = 0
+            RS232.Open()
+            If rbn_ASCII.Checked = True Then RS232.Encoding = New System.Text.ASCIIEncoding
+            If rbn_UTF8.Checked = True Then RS232.Encoding = New System.Text.UTF8Encoding
+            If rbn_UTF32.Checked = True Then RS232.Encoding = New System.Text.UTF32Encoding
+            If rbn_Unicode.Checked = True Then RS232.Encoding = New System.Text.UnicodeEncoding
+            If rbn_BigEndianUnicode.Checked = True Then RS232.Encoding = System.Text.Encoding.BigEndianUnicode
+            If rbn_Default.Checked = True Then RS232.Encoding = System.Text.Encoding.Default
+            BkWorker.WorkerSupportsCancellation = True
+            BkWorker.RunWorkerAsync()
+            Timer_PinDetectComportAllmode.Enabled = True
+            Timer_continue_send_allmode.Enabled = True
+            TabControl1.Visible = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    Private Sub BtnCloseComport_Click(sender As Object, e As EventArgs) Handles BtnCloseComport.Click
+        TabControl_FX_SelectedIndexChanged(sender, e)
+        Timer_PinDetectComportAllmode.Enabled = False
+        Timer_continue_send_allmode.Enabled = False
+        If BkWorker.IsBusy Then BkWorker.CancelAsync()
+        If RS232 IsNot Nothing Then RS232.Close()
+        TabControl1.Visible = False
+    End Sub
+
+    Private Sub Form_06_MitsubishiFX3U_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Call BtnCloseComport_Click(sender, e)
+        e.Cancel = True
+        Me.Hide()
+        Form_00_index.Show()
+    End Sub
+
+    Private Sub BtnSend_Text_Click(sender As Object, e As EventArgs) Handles BtnSend_Text.Click
+        Txt_checksum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(TxtSend_Text.Text)
+        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(Form_21_PanasonicPlc.HexBytes(TxtSend_Text_tail.Text)).Concat(RS232.Encoding.GetBytes(Txt_checksum.Text)).ToArray()
+        RS232.Write(SendBuff, 0, SendBuff.Length)
+    End Sub
+
+    Private Sub BtnSend_Hex_Click(sender As Object, e As EventArgs) Handles BtnSend_Hex.Click
+        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_HEX.Text)
+        RS232.Write(SendBuff, 0, SendBuff.Length)
+    End Sub
+
+    Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
+        Button_CRC_cal_allmode_Click(sender, e)
+        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(Label_crc_ok_allmode.Text)
+        RS232.Write(SendBuff, 0, SendBuff.Length)
+    End Sub
+
+    ' Calccrc16Sum returns the input with the CRC appended low byte first.
+    Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
+        Label_crc_ok_allmode.Text = Form_21_PanasonicPlc.Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
+        label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
+        Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
+        Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
+        Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
+        Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+    End Sub
+
+    Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
+        Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+    End Sub
+
+    Private Sub Timer_PinDetectComportAllmode_Tick(sender As Object, e As EventArgs) Handles Timer_PinDetectComportAllmode.Tick
+        DisplayPinState(SerialPinChange.CtsChanged)
+        DisplayPinState(SerialPinChange.DsrChanged)
+        DisplayPinState(SerialPinChange.CDChanged)
     End Sub
 
 End Class

@@ -374,7 +374,7 @@ Partial Public Class Form_07_FX3UENETADP
             DGV_CN200.CurrentCell = DGV_CN200(0, 1)
             'เลื่อน Lstoutput_CN200 ให้ แสดง ค่า ล่าสุด
             LstOutput_CN200.SelectedIndex = LstOutput_CN200.Items.Count - 1
-            DGV_CN200.Visible = False
+            DGV_CN200.Visible = True
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error CN200", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function

@@ -596,7 +596,7 @@ Partial Public Class Form_07_FX3UENETADP
             Dim st_Temp As String
             st_Temp = Hex(NumUD_Address_CN200.Value)
             st_Temp = st_Temp.PadLeft(8, "0")
-            Lbl_Address_CN.Text = st_Temp
+            Lbl_Address_CN200.Text = st_Temp
 
             TxCommand = "01FF000A434E" & st_Temp & "4000"
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())

@@ -192,4 +192,196 @@ Partial Public Class Form_07_FX3UENETADP
         text_brush.Dispose()
     End Sub
 
+    ' Every grid the replies write into is built here (the clear buttons are hidden).
+    Private Sub Form_07_FX3UENETADP_Load(sender As Object, e As EventArgs) Handles Me.Load
+        Btn_clear_DGV_D_Click(sender, e)
+        Btn_clear_DGV_D8000_Click(sender, e)
+        Btn_clear_DGV_R_Click(sender, e)
+        Btn_clear_DGV_TN_Click(sender, e)
+        Btn_clear_DGV_TS_Click(sender, e)
+        Btn_clear_DGV_CN_Click(sender, e)
+        Btn_clear_DGV_CN200_Click(sender, e)
+        Btn_clear_DGV_CS_Click(sender, e)
+        Btn_clear_DGV_X_Click(sender, e)
+        Btn_clear_DGV_Y_Click(sender, e)
+        Btn_clear_DGV_M_Click(sender, e)
+        Btn_clear_DGV_M8000_Click(sender, e)
+    End Sub
+
+    Private Sub Form_07_FX3UENETADP_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        e.Cancel = True
+        Me.Hide()
+        Form_00_index.Show()
+    End Sub
+
+    Private Sub Btn_Read_D_Click(sender As Object, e As EventArgs) Handles Btn_Read_D.Click
+        Try
+            Detect_connect()
+            If FX3UENETADP_Connect = False Then
+                Exit Sub
+            End If
+            RxResponse = ""
+            Dim buf(512) As Byte
+            Dim st_Temp As String
+            st_Temp = Hex(NumUD_Address_D.Value)
+            st_Temp = st_Temp.PadLeft(8, "0")
+            Lbl_Address_D.Text = st_Temp
+
+            TxCommand = "01FF000A4420" & st_Temp & "4000"
+            Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
+            Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Do Until Client.GetStream.DataAvailable
+                Application.DoEvents()
+            Loop
+            Client.GetStream.Read(buf, 0, buf.Length)
+            RxResponse = System.Text.Encoding.Default.GetString(buf)
+            TxtRxResponse_D.Text = RxResponse
+            Display_D_show(RxResponse)
+            Client.GetStream.Close()
+            Client.Close()
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ' Word batch write "03": one word, or two words with the low word first.
+    Private Sub Btn_Write_D_Click(sender As Object, e As EventArgs) Handles Btn_Write_D.Click
+        Try
+            Detect_connect()
+            If FX3UENETADP_Connect = False Then
+                Exit Sub
+            End If
+            Dim buf(256) As Byte
+            Dim st_Temp As String = Hex(NumUD_Address_Write_D.Value).PadLeft(8, "0"c)
+            If RdBtn_write_D_1word.Checked Then
+                lbl_write_D_value_1word.Text = (CShort(NumUD_value_D_1word.Value) And &HFFFF).ToString("X4")
+                TxCommand = "03FF000A4420" & st_Temp & "0100" & lbl_write_D_value_1word.Text
+            Else
+                Dim st_Value As String = CInt(NumUD_value_D_2word.Value).ToString("X8")
+                lbl_write_D_value_2word.Text = Mid(st_Value, 5, 4) & Mid(st_Value, 1, 4)
+                TxCommand = "03FF000A4420" & st_Temp & "0200" & lbl_write_D_value_2word.Text
+            End If
+            Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
+            Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Do Until Client.GetStream.DataAvailable
+                Application.DoEvents()
+            Loop
+            Client.GetStream.Read(buf, 0, buf.Length)
+            RxResponse = System.Text.Encoding.Default.GetString(buf)
+            TxtRxResponse_D.Text = RxResponse
+            LstOutput_D.Items.Add("Terminate Code=" & Mid(RxResponse, 3, 2))
+            Client.GetStream.Close()
+            Client.Close()
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ' Row 0 holds the column titles, as in the other clear buttons.
+    Private Sub Build_DGV(Dgv As DataGridView, Row_count As Integer, Titles() As String)
+        Dgv.Rows.Clear()
+        Dgv.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable
+        Dgv.ColumnCount = Titles.Length
+        Dgv.RowCount = Row_count
+        Dgv.RowHeadersWidth = 30
+        Dgv.ReadOnly = True
+        Dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        Dgv.TopLeftHeaderCell.Value = ""
+        Dgv.Columns(1).Frozen = True
+        Dgv.Rows(0).Frozen = True
+        For i = 0 To Titles.Length - 1
+            Dgv(i, 0).Value = Titles(i)
+            Dgv(i, 0).Style.BackColor = Color.Aqua
+            Dgv.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+        Next
+    End Sub
+
+    ' Labels rows 1..Count from the start address and blanks their value columns.
+    Private Sub Relabel_DGV(Dgv As DataGridView, Head As String, Start As Integer, Count As Integer)
+        For i = 1 To Count
+            Dgv(1, i).Value = Head & (Start + i - 1)
+            For j = 2 To Dgv.ColumnCount - 1
+                Dgv(j, i).Value = ""
+                Dgv(j, i).Style.BackColor = Color.Empty
+            Next
+        Next
+    End Sub
+
+    Private Sub Btn_clear_DGV_D8000_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_D8000.Click
+        Build_DGV(DGV_D8000, 514, {"", " D ", " Value "})
+        Relabel_DGV(DGV_D8000, "D ", 8000, 512)
+    End Sub
+
+    Private Sub Btn_clear_DGV_TN_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_TN.Click
+        Build_DGV(DGV_TN, 66, {"", " TN ", " Value ", " ON / OFF "})
+        NumUD_Address_TN_ValueChanged(sender, e)
+    End Sub
+
+    Private Sub Btn_clear_DGV_TS_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_TS.Click
+        Build_DGV(DGV_TS, 66, {"", " TS ", " ON / OFF "})
+        NumUD_Address_TS_ValueChanged(sender, e)
+    End Sub
+
+    Private Sub Btn_clear_DGV_CN_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_CN.Click
+        Build_DGV(DGV_CN, 34, {"", " CN ", " Value ", " ON / OFF "})
+        NumUD_Address_CN_ValueChanged(sender, e)
+    End Sub
+
+    Private Sub Btn_clear_DGV_CN200_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_CN200.Click
+        Build_DGV(DGV_CN200, 34, {"", " CN ", " Value ", " ON / OFF "})
+        Relabel_DGV(DGV_CN200, "CN ", NumUD_Address_CN200.Value, 32)
+    End Sub
+
+    Private Sub Btn_clear_DGV_CS_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_CS.Click
+        Build_DGV(DGV_CS, 34, {"", " CS ", " ON / OFF "})
+        NumUD_Address_CS_ValueChanged(sender, e)
+    End Sub
+
+    ' X rows are octal groups of eight, as in the Y grid: "X  07 ~  00", "X  17 ~  10", ...
+    Private Sub Btn_clear_DGV_X_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_X.Click
+        Build_DGV(DGV_X, 35, {"", "  X  ", " X  7", " X  6", " X  5", " X  4", " X  3", " X  2", " X  1", " X  0", ""})
+        For i = 0 To 31
+            DGV_X(1, i + 1).Value = "X " & Str(i \ 8 * 10 + i Mod 8) & "7 ~ " & Str(i \ 8 * 10 + i Mod 8) & "0"
+        Next
+    End Sub
+
+    Private Sub NumUD_Address_TN_ValueChanged(sender As Object, e As EventArgs) Handles NumUD_Address_TN.ValueChanged
+        Relabel_DGV(DGV_TN, "TN ", NumUD_Address_TN.Value, 64)
+    End Sub
+
+    Private Sub NumUD_Address_TS_ValueChanged(sender As Object, e As EventArgs) Handles NumUD_Address_TS.ValueChanged
+        Relabel_DGV(DGV_TS, "TS ", NumUD_Address_TS.Value, 64)
+    End Sub
+
+    Private Sub NumUD_Address_CN_ValueChanged(sender As Object, e As EventArgs) Handles NumUD_Address_CN.ValueChanged
+        Relabel_DGV(DGV_CN, "CN ", NumUD_Address_CN.Value, 32)
+    End Sub
+
+    ' Display_CS_show labels the CS rows "CN n" too.
+    Private Sub NumUD_Address_CS_ValueChanged(sender As Object, e As EventArgs) Handles NumUD_Address_CS.ValueChanged
+        Relabel_DGV(DGV_CS, "CN ", NumUD_Address_CS.Value, 32)
+    End Sub
+
+    Private Sub NumUD_Address_M_ValueChanged(sender As Object, e As EventArgs) Handles NumUD_Address_M.ValueChanged
+        Label_M_DGV(DGV_M, NumUD_Address_M.Value)
+    End Sub
+
+    ' Not joined to the box's ValueChanged: the designer sets its value before the grid exists.
+    Private Sub NumUD_Address_M8000_ValueChanged(sender As Object, e As EventArgs)
+        Label_M_DGV(DGV_M8000, NumUD_Address_M8000.Value)
+    End Sub
+
+    ' The read starts at the address rounded down to 16; row r holds M base+8r-1 ~ base+8r-8.
+    Private Sub Label_M_DGV(Dgv As DataGridView, Address As Decimal)
+        Dim Base As Integer = (Convert.ToInt32(Address) \ 16) * 16
+        Dgv(1, 0).Value = " M  "
+        For i = 0 To 9
+            If i >= 2 Then Dgv(i, 0).Value = " M  " & (Base + 9 - i)
+            Dgv(i, 0).Style.BackColor = Color.Aqua
+        Next
+        For i = 1 To 64
+            Dgv(1, i).Value = "M " & Str(Base + 8 * i - 1) & " ~ " & Str(Base + 8 * i - 8)
+        Next
+    End Sub
+
 End Class

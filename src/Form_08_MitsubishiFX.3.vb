@@ -75,7 +75,7 @@ Partial Public Class Form_08_MitsubishiFX
     ''' <summary>
     ''' 接收控制訊號
     ''' </summary>
-    Private Sub RS232_PinChanged(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialPinChangedEventArgs)
+    Private Sub RS232_PinChanged(ByVal sender As System.Object, ByVal e As System.IO.Ports.SerialPinChangedEventArgs) Handles RS232.PinChanged
         DisplayPinState(e.EventType)
     End Sub
 
@@ -265,7 +265,7 @@ Partial Public Class Form_08_MitsubishiFX
     End Sub
 
 
-    Private Sub Btn_FXReadDD_ClearDgv_Click(sender As Object, e As EventArgs)
+    Private Sub Btn_FXReadDD_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadDD_ClearDgv.Click
         Try
             Dgv_FXReadDD.Rows.Clear()
             Dgv_FXReadDD.Enabled = True

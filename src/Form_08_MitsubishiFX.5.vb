@@ -104,7 +104,7 @@ Partial Public Class Form_08_MitsubishiFX
 
                     ' The checksum is computed over the request text only; the STX and ETX bytes
                     ' are not part of its input. Its characters are placed after the ETX bytes.
-                    Txt_FX_CheckSum_XX.Text = Mitsubishi_FX_checkSum(Txt_send_XX.Text)
+                    Txt_FX_CheckSum_XX.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_XX.Text)
                     n = Len(Txt_FX_CheckSum_XX.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_XX.Text, l, 1)))
@@ -153,7 +153,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_YY.Text = Mitsubishi_FX_checkSum(Txt_send_YY.Text)
+                    Txt_FX_CheckSum_YY.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_YY.Text)
                     n = Len(Txt_FX_CheckSum_YY.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_YY.Text, l, 1)))
@@ -205,7 +205,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_MM.Text = Mitsubishi_FX_checkSum(Txt_send_MM.Text)
+                    Txt_FX_CheckSum_MM.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_MM.Text)
                     n = Len(Txt_FX_CheckSum_MM.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_MM.Text, l, 1)))
@@ -254,7 +254,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_TT.Text = Mitsubishi_FX_checkSum(Txt_send_TT.Text)
+                    Txt_FX_CheckSum_TT.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_TT.Text)
                     n = Len(Txt_FX_CheckSum_TT.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_TT.Text, l, 1)))
@@ -303,7 +303,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_CC.Text = Mitsubishi_FX_checkSum(Txt_send_CC.Text)
+                    Txt_FX_CheckSum_CC.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_CC.Text)
                     n = Len(Txt_FX_CheckSum_CC.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_CC.Text, l, 1)))
@@ -351,7 +351,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_SM.Text = Mitsubishi_FX_checkSum(Txt_send_SM.Text)
+                    Txt_FX_CheckSum_SM.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_SM.Text)
                     n = Len(Txt_FX_CheckSum_SM.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_SM.Text, l, 1)))
@@ -402,7 +402,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_DD.Text = Mitsubishi_FX_checkSum(Txt_send_DD.Text)
+                    Txt_FX_CheckSum_DD.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_DD.Text)
                     n = Len(Txt_FX_CheckSum_DD.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_DD.Text, l, 1)))
@@ -462,7 +462,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_TEV.Text = Mitsubishi_FX_checkSum(Txt_send_TEV.Text)
+                    Txt_FX_CheckSum_TEV.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_TEV.Text)
                     n = Len(Txt_FX_CheckSum_TEV.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_TEV.Text, l, 1)))
@@ -510,7 +510,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_CEV.Text = Mitsubishi_FX_checkSum(Txt_send_CEV.Text)
+                    Txt_FX_CheckSum_CEV.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_CEV.Text)
                     n = Len(Txt_FX_CheckSum_CEV.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_CEV.Text, l, 1)))
@@ -560,7 +560,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_CCEV.Text = Mitsubishi_FX_checkSum(Txt_send_CCEV.Text)
+                    Txt_FX_CheckSum_CCEV.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_CCEV.Text)
                     n = Len(Txt_FX_CheckSum_CCEV.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_CCEV.Text, l, 1)))
@@ -609,7 +609,7 @@ Partial Public Class Form_08_MitsubishiFX
                         Next
                     End If
 
-                    Txt_FX_CheckSum_SpecialD.Text = Mitsubishi_FX_checkSum(Txt_send_SpecialD.Text)
+                    Txt_FX_CheckSum_SpecialD.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_SpecialD.Text)
                     n = Len(Txt_FX_CheckSum_SpecialD.Text)
                     For l = 1 To n
                         List_CheckSum(l) = "&H" & Hex(Asc(Mid(Txt_FX_CheckSum_SpecialD.Text, l, 1)))

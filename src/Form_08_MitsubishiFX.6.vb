@@ -112,7 +112,7 @@ Partial Public Class Form_08_MitsubishiFX
                                 ' decoded reply. With it on, the timer keeps running and the next
                                 ' complete reply is decoded the same way.
                                 If CheckBox_FXReadXX_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
                         Case Else
@@ -170,7 +170,7 @@ Partial Public Class Form_08_MitsubishiFX
                                 Dgv_FXReadYY.Rows(1).HeaderCell.Value = Convert.ToString(ReadYBit_time)
 
                                 If CheckBox_FXReadYY_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -239,7 +239,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadTT_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -300,7 +300,7 @@ Partial Public Class Form_08_MitsubishiFX
                                 Dgv_FXReadMM.Rows(1).HeaderCell.Value = Convert.ToString(ReadMBit_time)
 
                                 If CheckBox_FXReadMM_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -359,7 +359,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadCC_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -420,7 +420,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadSM_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -492,7 +492,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadDD_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
                         Case Else
@@ -537,7 +537,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadTEV_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
 
                             End If
 
@@ -582,7 +582,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadCEV_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
                             End If
                         Case Else
                     End Select
@@ -627,7 +627,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadCCEV_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
                             End If
                         Case Else
                     End Select
@@ -670,7 +670,7 @@ Partial Public Class Form_08_MitsubishiFX
 
 
                                 If CheckBox_FXReadSpecialD_Active.Checked = False Then Timer_all_Receive.Enabled = False
-                                Call BtnClear_Click(sender, e)
+                                Call BtnClearReceive_Click(sender, e)
                             End If
                         Case Else
                     End Select

@@ -41,10 +41,6 @@ Partial Class Form_08_MitsubishiFX
     ''' </summary>
     Friend WithEvents RS232 As SerialPort
 
-    ''' <summary>
-    ''' The % suffix declares Integer, as it does for the two DataGridColumn_show fields below.
-    ''' </summary>
-    Dim mReceiveByte%
     Dim iii As Integer
     Dim iii_2 As Integer
     ''' <summary>
@@ -54,8 +50,6 @@ Partial Class Form_08_MitsubishiFX
     Dim continus_flag As Integer
     Dim continus_flag_allmode As Integer
 
-    Dim DataGridColumn_show%
-    Dim DataGridColumn_show_DD%
 
 
     ''' <summary>

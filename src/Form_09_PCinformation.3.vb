@@ -44,7 +44,7 @@ Partial Public Class Form_09_PCinformation
                     Dim partitionSize As Double = Convert.ToInt64(partition("Size")) / (1024 * 1024 * 1024)
                     txt_DiskInfo.AppendText($"  Partition Name:    {partitionName}, Size:    {partitionSize:F3} GB{Environment.NewLine}")
                 Next
-                txt_DiskInfo.AppendText("  SerialNumber:      " + Get_PscDrv_SNo(drivelist) & Environment.NewLine)
+                txt_DiskInfo.AppendText("  SerialNumber:      " + Form_00_index.Get_PscDrv_SNo(drivelist) & Environment.NewLine)
                 Total_partition += partitionCollection.Count
                 drivelist += 1
             Next
@@ -198,7 +198,7 @@ Partial Public Class Form_09_PCinformation
             Txt_Mother_Board.Text += "Mother_Board" & vbCrLf & vbCrLf
             Txt_Mother_Board.Text += "Motherboard maker :         " & Get_MB_maker() & Environment.NewLine
             Txt_Mother_Board.Text += "Motherboard model :         " & Get_MB_model() & Environment.NewLine
-            Txt_Mother_Board.Text += "Motherboard serial number : " & Get_MB_SNo() & Environment.NewLine
+            Txt_Mother_Board.Text += "Motherboard serial number : " & Form_00_index.Get_MB_SNo() & Environment.NewLine
 
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -207,6 +207,12 @@ Partial Public Class Form_09_PCinformation
     Private Sub Btn_MotherBoard_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MotherBoard.MouseDown
         Txt_Mother_Board.Clear()
     End Sub
+    Private Function Get_MB_maker() As String
+        Return GetObject("winmgmts:").InstancesOf("Win32_BaseBoard")("Win32_BaseBoard.Tag=""Base Board""").Manufacturer.ToString.Trim
+    End Function
+    Private Function Get_MB_model() As String
+        Return GetObject("winmgmts:").InstancesOf("Win32_BaseBoard")("Win32_BaseBoard.Tag=""Base Board""").Product.ToString.Trim
+    End Function
     Private Sub Btn_Cpu_Click(sender As Object, e As EventArgs) Handles Btn_Cpu.Click
         Try
 
@@ -376,6 +382,9 @@ Partial Public Class Form_09_PCinformation
         sizeInGB = sizeInGB / 1024 / 1024 / 1024
 
         Return sizeInGB.ToString("F3") & " GB"
+    End Function
+    Private Function Get_Total_memory() As String
+        Return FormatMemorySize(My.Computer.Info.TotalPhysicalMemory)
     End Function
 
     ''' <summary>

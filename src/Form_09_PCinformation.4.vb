@@ -346,4 +346,59 @@ Partial Public Class Form_09_PCinformation
 
     End Sub
 
+    Private Sub Form_09_PCinformation_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Timer_Detect.Enabled = True
+    End Sub
+    Private Sub Timer_Detect_Tick(sender As Object, e As EventArgs) Handles Timer_Detect.Tick, Btn_SystemSummary.Click
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
+    End Sub
+    Private Sub Form_09_PCinformation_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+        Timer_Detect.Enabled = False
+        BackgroundWorker1.CancelAsync()
+        e.Cancel = True
+        Me.Hide()
+        Form_00_index.Show()
+    End Sub
+    Private Sub Btn_GetIP_Click(sender As Object, e As EventArgs) Handles Btn_GetIP.Click
+        Txt_showIP.Text = Form_02_Binary_Main.GetIPaddress()
+        Dim ipCount As Integer = 1
+        Dim sb As New Text.StringBuilder
+        For Each ni As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces()
+            For Each ip As IPAddressInformation In ni.GetIPProperties().UnicastAddresses
+                sb.Append("IP #" & ipCount & ": " & ip.Address.ToString.ToUpper & vbCrLf)
+                ipCount += 1
+            Next
+        Next
+        Txt_ShowAllIP.Text = vbCrLf & "全部的IP:" & vbCrLf & sb.ToString.ToUpper
+        sb.Clear()
+        ipCount = 1
+        For Each ni As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces()
+            For Each ip As IPAddressInformation In ni.GetIPProperties().UnicastAddresses
+                If System.Net.IPAddress.IsLoopback(ip.Address) = False AndAlso
+                 ip.Address.AddressFamily <> System.Net.Sockets.AddressFamily.InterNetworkV6 Then
+                    sb.Append("IP #" & ipCount & ": " & ip.Address.ToString.ToUpper & vbCrLf)
+                    ipCount += 1
+                End If
+            Next
+        Next
+        Txt_ShowIPV4.Text = vbCrLf & "只列出ipv4及非Loopback的IP:" & vbCrLf & sb.ToString.ToUpper
+    End Sub
+    Private Sub Btn_GetIP_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_GetIP.MouseDown
+        Txt_showIP.Text = ""
+        Txt_ShowAllIP.Text = ""
+        Txt_ShowIPV4.Text = ""
+    End Sub
+    Private Sub Btn_Get_Computer_Click(sender As Object, e As EventArgs) Handles Btn_Get_Computer.Click
+        Get_CpuId()
+        Txt_windows_info.Text = "Computer Information" & vbCrLf & vbCrLf
+        Txt_windows_info.Text &= "Computer name: " & My.Computer.Name & vbCrLf
+        Txt_windows_info.Text &= "Operating system name: " & My.Computer.Info.OSFullName & vbCrLf
+        Txt_windows_info.Text &= "Operating system version: " & My.Computer.Info.OSVersion & vbCrLf
+        Txt_windows_info.Text &= "Operating system platform: " & My.Computer.Info.OSPlatform & vbCrLf
+        Txt_windows_info.Text &= "User name: " & Environment.UserName & vbCrLf
+        Txt_windows_info.Text &= CpuId & vbCrLf
+        Txt_windows_info.Text &= "Total memory: " & Get_Total_memory() & vbCrLf
+        Txt_windows_info.Text &= "Up time: " & TimeSpan.FromMilliseconds(My.Computer.Clock.TickCount).ToString("d\.hh\:mm\:ss") & vbCrLf
+    End Sub
+
 End Class

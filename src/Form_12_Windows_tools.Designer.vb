@@ -123,6 +123,7 @@ Partial Class Form_12_Windows_tools
         Me.TabPage2 = New System.Windows.Forms.TabPage()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Txt_CMD_send = New System.Windows.Forms.TextBox()
+        Me.Txt_CMD_receive = New System.Windows.Forms.TextBox()
         Me.Btn_only_CMD = New System.Windows.Forms.Button()
         Me.TabControl1.SuspendLayout()
         Me.TabPage_Windows_tool.SuspendLayout()
@@ -146,7 +147,7 @@ Partial Class Form_12_Windows_tools
         Me.TabControl1.Location = New System.Drawing.Point(0, 0)
         Me.TabControl1.Name = "TabControl1"
         Me.TabControl1.SelectedIndex = 0
-        Me.TabControl1.Size = New System.Drawing.Size(707, 536)
+        Me.TabControl1.Size = New System.Drawing.Size(707, 596)
         Me.TabControl1.TabIndex = 1
         '
         'TabPage_Windows_tool
@@ -203,11 +204,22 @@ Partial Class Form_12_Windows_tools
         Me.Gp_funtion.Controls.Add(Me.Label4)
         Me.Gp_funtion.Controls.Add(Me.Label3)
         Me.Gp_funtion.Controls.Add(Me.Label37)
+        Me.Gp_funtion.Controls.Add(Me.Txt_CMD_receive)
         Me.Gp_funtion.Location = New System.Drawing.Point(0, 0)
         Me.Gp_funtion.Name = "Gp_funtion"
-        Me.Gp_funtion.Size = New System.Drawing.Size(696, 501)
+        Me.Gp_funtion.Size = New System.Drawing.Size(696, 561)
         Me.Gp_funtion.TabIndex = 110
         Me.Gp_funtion.TabStop = False
+        '
+        'Txt_CMD_receive
+        '
+        Me.Txt_CMD_receive.Font = New System.Drawing.Font("Consolas", 10.0!)
+        Me.Txt_CMD_receive.Location = New System.Drawing.Point(6, 490)
+        Me.Txt_CMD_receive.Multiline = True
+        Me.Txt_CMD_receive.Name = "Txt_CMD_receive"
+        Me.Txt_CMD_receive.ReadOnly = True
+        Me.Txt_CMD_receive.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
+        Me.Txt_CMD_receive.Size = New System.Drawing.Size(684, 64)
         '
         'Btn_comexp
         '
@@ -1345,7 +1357,7 @@ Partial Class Form_12_Windows_tools
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 12.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Silver
-        Me.ClientSize = New System.Drawing.Size(714, 541)
+        Me.ClientSize = New System.Drawing.Size(714, 601)
         Me.Controls.Add(Me.TabControl1)
         Me.Name = "Form_12_Windows_tools"
         Me.Text = "Windows_tools"
@@ -1448,6 +1460,7 @@ Partial Class Form_12_Windows_tools
     Friend WithEvents TabPage2 As TabPage
     Friend WithEvents Label1 As Label
     Friend WithEvents Txt_CMD_send As TextBox
+    Friend WithEvents Txt_CMD_receive As TextBox
     Friend WithEvents Btn_only_CMD As Button
     Friend WithEvents TabPage1 As TabPage
     Friend WithEvents TabPage3 As TabPage

@@ -20,13 +20,14 @@ Public Class Form_12_Windows_tools
     ''' Spaces split arguments, and characters such as &amp; or | act as shell operators. Every tool
     ''' button on the form goes through here.
     ''' </summary>
-    Private Sub Btn_only_CMD_Click(sender As Object, e As EventArgs) Handles Btn_only_CMD.Click
+    Private Async Sub Btn_only_CMD_Click(sender As Object, e As EventArgs) Handles Btn_only_CMD.Click
         Try
             '建立一個 ProcessStartInfo 實例，並設定要執行的檔案名稱與參數
             Gp_funtion.Enabled = False
             Dim command As String = Me.Txt_CMD_send.Text
             Dim ps As New ProcessStartInfo("cmd.exe", "/c " & command)
             ps.RedirectStandardOutput = True ' 將命令輸出重定向到 Process 實例中
+            ps.RedirectStandardError = True
             ' Redirecting standard output is only allowed with UseShellExecute off. With it off,
             ' the program name is not resolved through file associations, so it is cmd.exe that
             ' finds names such as services.msc or appwiz.cpl.
@@ -40,9 +41,13 @@ Public Class Form_12_Windows_tools
             ' at once, not when the tool closes.
             proc.Start()
             Gp_funtion.Enabled = True
+            ' The output and the error (e.g. a command cmd cannot find) show in Txt_CMD_receive
+            ' once the command closes its output.
+            Dim output As Task(Of String) = proc.StandardOutput.ReadToEndAsync()
+            Dim errors As String = Await proc.StandardError.ReadToEndAsync()
+            Txt_CMD_receive.Text = command & " : " & Await output & errors
         Catch ex As Exception
-            ' Only failures to start cmd.exe itself land here. A command cmd cannot find fails
-            ' inside the hidden window and shows nothing.
+            ' Only failures to start cmd.exe itself land here.
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub

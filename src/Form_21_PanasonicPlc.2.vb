@@ -7,7 +7,7 @@ Imports System.Threading
 Partial Public Class Form_21_PanasonicPlc
     Inherits System.Windows.Forms.Form
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs)
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             Call Btn_refresh_comport_Click(sender, e)
         Catch ex As Exception
@@ -36,7 +36,7 @@ Partial Public Class Form_21_PanasonicPlc
     ''' Cancelling the close keeps this form instance alive to be shown again. The port is closed
     ''' first so it is free while the form is hidden.
     ''' </summary>
-    Private Sub FormComportAllmode_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FormComportAllmode_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Call BtnCloseComport_Click(sender, e)
         e.Cancel = True
         Me.Hide()
@@ -60,7 +60,7 @@ Partial Public Class Form_21_PanasonicPlc
     ''' on low byte first, then high byte. Input must have an even number of digits and at most 200
     ''' of them, because the byte arrays only reach index 100.
     ''' </summary>
-    Function Calccrc16Sum(inputargs As String) As String
+    Public Shared Function Calccrc16Sum(inputargs As String) As String
         Dim i As Integer
         Dim Y As Integer
         Dim W As Integer
@@ -123,7 +123,7 @@ Label1:
 
         ' Splits the 16-bit result into two bytes, handling bit 15 apart and putting it back as
         ' bit 7 of the high byte.
-        If XorArg > 32768 Then
+        If XorArg >= 32768 Then
             Q = 1
             XorArg = XorArg And 32767
         Else
@@ -168,7 +168,7 @@ Label1:
     ''' digits. For example, "00" gives 30h+30h+3 = 63h, so the result is "63". The text is limited
     ''' to 100 characters whose codes fit in a byte; otherwise CByte or the array index throws.
     ''' </summary>
-    Function Mitsubishi_FX_checkSum(inputargs As String) As String
+    Public Shared Function Mitsubishi_FX_checkSum(inputargs As String) As String
         Dim i As Integer
         Dim Y As Integer
         Dim C_Vlaue(100) As Byte
@@ -213,7 +213,7 @@ Label1:
     ''' LRC over hex pairs taken after the first character, which is dropped unread. For example,
     ''' ":010300000001" sums to 5, and 256-5 = 251 gives "FB".
     ''' </summary>
-    Function Calclrc16Sum(inputargs As String) As String
+    Public Shared Function Calclrc16Sum(inputargs As String) As String
         Dim i As Integer
         Dim Y As Integer
         Dim P As Integer
@@ -326,5 +326,252 @@ Label1:
 
     End Sub
 
+    ''' <summary>
+    ''' Turns hex pairs ("02 41" or "0241") into bytes.
+    ''' </summary>
+    Friend Shared Function HexBytes(text As String) As Byte()
+        text = text.Replace(" ", "")
+        Return Enumerable.Range(0, text.Length \ 2).Select(Function(k) Convert.ToByte(text.Substring(k * 2, 2), 16)).ToArray()
+    End Function
+
+    Private Sub Btn_refresh_comport_Click(sender As Object, e As EventArgs) Handles Btn_refresh_comport.Click
+        Txt_PcHaveComPort.Text = "Current ComPort" & vbCrLf
+        For Each sp As String In SerialPort.GetPortNames
+            Txt_PcHaveComPort.Text = Txt_PcHaveComPort.Text & sp & vbCrLf
+        Next
+    End Sub
+
+    Private Sub Btn_refresh_comport_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_refresh_comport.MouseDown
+        Txt_PcHaveComPort.Clear()
+    End Sub
+
+    ''' <summary>
+    ''' Parity and stop bit items stand in the index order RS232_Setup reads. The settings other
+    ''' than the port are fixed (their combos are disabled): 9600, 8, Odd, One.
+    ''' </summary>
+    Private Sub Initial_RS232_Setup()
+        CmbCOM.Items.AddRange(SerialPort.GetPortNames())
+        If CmbCOM.Items.Count > 0 Then CmbCOM.SelectedIndex = 0
+        CmbBaud.Items.AddRange(Split("2400 4800 9600 19200 38400 57600 115200"))
+        CmbDataBit.Items.AddRange(Split("7 8"))
+        CmbParity.Items.AddRange(Split("Even Mark None Odd Space"))
+        CmbStopBit.Items.AddRange(Split("None One OnePointFive Two"))
+        CmbBaud.SelectedItem = "9600" : CmbDataBit.SelectedItem = "8" : CmbParity.SelectedItem = "Odd" : CmbStopBit.SelectedItem = "One"
+    End Sub
+
+    Private Sub RS232_Other_Setup()
+        PicDTR.Image = If(RS232.DtrEnable, PicONN.Image, PicOFFF.Image)
+        PicRTS.Image = If(RS232.RtsEnable, PicONN.Image, PicOFFF.Image)
+        Timer_PinDetectComportAllmode.Enabled = True
+        Timer_continue_send_allmode.Enabled = True
+    End Sub
+
+    Private Sub BtnCloseComport_Click(sender As Object, e As EventArgs) Handles BtnCloseComport.Click
+        If RS232 Is Nothing Then Exit Sub
+        Timer_PinDetectComportAllmode.Enabled = False
+        Timer_continue_send_allmode.Enabled = False
+        BkWorker.CancelAsync()
+        RS232.Close()
+        TabControl_FX.Visible = False
+    End Sub
+
+    Private Sub BtnSend_Hex_Click(sender As Object, e As EventArgs) Handles BtnSend_Hex.Click
+        Dim data As Byte() = HexBytes(TxtSend_HEX.Text)
+        RS232.Write(data, 0, data.Length)
+    End Sub
+
+    ''' <summary>
+    ''' Head bytes, the text, tail bytes, then the two checksum characters of the text: STX
+    ''' "010F604" ETX "74".
+    ''' </summary>
+    Private Sub BtnSend_Text_Click(sender As Object, e As EventArgs) Handles BtnSend_Text.Click
+        Txt_checksum.Text = Mitsubishi_FX_checkSum(TxtSend_Text.Text)
+        Dim data As Byte() = HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(HexBytes(TxtSend_Text_tail.Text)).Concat(RS232.Encoding.GetBytes(Txt_checksum.Text)).ToArray()
+        RS232.Write(data, 0, data.Length)
+    End Sub
+
+    ''' <summary>
+    ''' The CRC goes low byte first: "010300000014" gives 45 C5. The visible (contrary) pair shows
+    ''' the bytes in sending order.
+    ''' </summary>
+    Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
+        Label_crc_ok_allmode.Text = Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
+        label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
+        Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
+        Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
+        Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
+        Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+    End Sub
+
+    Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
+        Button_CRC_cal_allmode_Click(sender, e)
+        Dim data As Byte() = HexBytes(Label_crc_ok_allmode.Text)
+        RS232.Write(data, 0, data.Length)
+    End Sub
+
+    Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
+        Label_num3_allmode.Text = Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+    End Sub
+
+    Private Sub Button_SendModbusAscii_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusAscii_allmode.Click
+        If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2, Len(TextBox_send_ModbusAscii_allmode.Text) - 1)) Mod 2 = 1 Then
+            CheckBox_continue_SendText_allmode.Checked = False
+            CheckBox_continue_SendHEX_allmode.Checked = False
+            CheckBox_continue_SendRTU_allmode.Checked = False
+            CheckBox_continue_SendAscii_allmode.Checked = False
+            MsgBox(" 輸入字串長度不正確, 請修改 ")
+            Exit Sub
+        End If
+        Button_LRC_cal_allmode_Click(sender, e)
+        RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+    End Sub
+
+    Private Sub Timer_continue_send_allmode_Tick(sender As Object, e As EventArgs) Handles Timer_continue_send_allmode.Tick
+        Timer_continue_send_allmode.Interval = NumericUpDown_continue_time_allmode.Value / 2
+        If continus_flag_allmode = 1 Then
+            continus_flag_allmode = 2
+            If CheckBox_continue_SendText_allmode.Checked Then
+                BtnSend_Text_Click(sender, e)
+                CheckBox_continue_SendText_allmode.BackColor = Color.Yellow
+            End If
+            If CheckBox_continue_SendHEX_allmode.Checked Then
+                BtnSend_Hex_Click(sender, e)
+                CheckBox_continue_SendHEX_allmode.BackColor = Color.Yellow
+            End If
+            If CheckBox_continue_SendRTU_allmode.Checked Then
+                Button_SendModbusRTU_allmode_Click(sender, e)
+                CheckBox_continue_SendRTU_allmode.BackColor = Color.Yellow
+            End If
+            If CheckBox_continue_SendAscii_allmode.Checked Then
+                Button_SendModbusAscii_allmode_Click(sender, e)
+                CheckBox_continue_SendAscii_allmode.BackColor = Color.Yellow
+            End If
+        Else
+            continus_flag_allmode = 1
+            CheckBox_continue_SendText_allmode.BackColor = Color.Empty
+            CheckBox_continue_SendHEX_allmode.BackColor = Color.Empty
+            CheckBox_continue_SendRTU_allmode.BackColor = Color.Empty
+            CheckBox_continue_SendAscii_allmode.BackColor = Color.Empty
+        End If
+    End Sub
+
+    Private Sub BtnDTR_Click(sender As Object, e As EventArgs) Handles BtnDTR.Click
+        RS232.DtrEnable = Not (RS232.DtrEnable)
+        PicDTR.Image = If(RS232.DtrEnable, PicONN.Image, PicOFFF.Image)
+    End Sub
+
+    Private Sub BtnRTS_Click(sender As Object, e As EventArgs) Handles BtnRTS.Click
+        RS232.RtsEnable = Not (RS232.RtsEnable)
+        PicRTS.Image = If(RS232.RtsEnable, PicONN.Image, PicOFFF.Image)
+    End Sub
+
+    Private Sub RS232_PinChanged(sender As Object, e As SerialPinChangedEventArgs) Handles RS232.PinChanged
+        Me.Invoke(New PinStateCallback(AddressOf DisplayPinState), e.EventType)
+    End Sub
+
+    ''' <summary>
+    ''' Ring has no holding state, so its lamp flips on each ring (Tag keeps the state).
+    ''' </summary>
+    Private Sub DisplayPinState(ByVal pinState As SerialPinChange)
+        Select Case pinState
+            Case SerialPinChange.CDChanged : PicDCD.Image = If(RS232.CDHolding, PicONN.Image, PicOFFF.Image)
+            Case SerialPinChange.CtsChanged : PicCTS.Image = If(RS232.CtsHolding, PicONN.Image, PicOFFF.Image)
+            Case SerialPinChange.DsrChanged : PicDSR.Image = If(RS232.DsrHolding, PicONN.Image, PicOFFF.Image)
+            Case SerialPinChange.Ring
+                PicRI.Tag = If(PicRI.Tag = 1, 0, 1)
+                PicRI.Image = If(PicRI.Tag = 1, PicONN.Image, PicOFFF.Image)
+        End Select
+    End Sub
+
+    Private Sub Timer_PinDetectComportAllmode_Tick(sender As Object, e As EventArgs) Handles Timer_PinDetectComportAllmode.Tick
+        DisplayPinState(SerialPinChange.CDChanged)
+        DisplayPinState(SerialPinChange.CtsChanged)
+        DisplayPinState(SerialPinChange.DsrChanged)
+    End Sub
+
+    Private Sub BkWorker_RunWorkerCompleted(sender As Object, e As RunWorkerCompletedEventArgs) Handles BkWorker.RunWorkerCompleted
+        If Not BkWorker.CancellationPending And RS232.IsOpen Then
+            BkWorker.RunWorkerAsync()
+        End If
+    End Sub
+
+    Private Sub BkWorker_DoWork(sender As Object, e As DoWorkEventArgs) Handles BkWorker.DoWork
+        If rbn_ASCII.Checked = False Then
+            If RS232.IsOpen Then
+                Try
+                    RS232.ReadTimeout = 1000
+                    Dim comData As String = RS232.ReadExisting
+                    If comData.Length = 0 Then Return
+                    DisplayText(comData)
+                    mReceiveByte += comData.Length
+                    DisplayText_2()
+                Catch ex As Exception
+                    MsgBox("讀取錯誤: " & ex.ToString, MsgBoxStyle.OkOnly + MsgBoxStyle.DefaultButton1, " 錯誤通知 ")
+                End Try
+                If BkWorker.CancellationPending Then
+                    e.Cancel = True
+                    Return
+                End If
+            End If
+        Else
+            UpdateFormDelegate2_allmode = New UpdateFormDelegate(AddressOf UpdateDisplay2)
+            Dim i As Integer = RS232.BytesToRead
+            ReDim comBuffer2(0 To i - 1)
+            RS232.Read(comBuffer2, 0, i)
+            iii_2 = i
+            Me.Invoke(UpdateFormDelegate2_allmode)
+        End If
+    End Sub
+
+    Private Sub UpdateDisplay2()
+        For ii As Integer = 0 To iii_2 - 1
+            mReceiveByte += 1
+            If (mReceiveByte > NumericUpDown_allmode_ClearReceive_Length.Value) Then
+                TxtReceiveHex.Text = ""
+                TxtReceive.Text = ""
+                mReceiveByte = 1
+            End If
+            TxtReceiveHex.Text &= Hex(comBuffer2(ii)).PadLeft(2, "0"c) & " "
+            If (comBuffer2(ii) <= 31 Or comBuffer2(ii) >= 128) Then
+                TxtReceive.Text &= "."
+            Else
+                TxtReceive.Text &= Chr(comBuffer2(ii))
+            End If
+            If (mReceiveByte Mod 10) = 0 Then
+                TxtReceiveHex.Text &= vbNewLine
+                TxtReceive.Text &= vbNewLine
+            End If
+        Next
+        Lbl_ReceiveByte.Text = mReceiveByte
+    End Sub
+
+    Private Sub DisplayText(ByVal comData As String)
+        If TxtReceive.InvokeRequired Then
+            Me.Invoke(New SetTextCallback(AddressOf DisplayText), comData)
+        Else
+            If (mReceiveByte >= (NumericUpDown_allmode_ClearReceive_Length.Value)) Then
+                TxtReceive.Text = ""
+                mReceiveByte = 0
+                TxtReceiveHex.Text = ""
+            End If
+            TxtReceive.Text &= comData
+        End If
+    End Sub
+
+    Private Sub DisplayText_2()
+        If Lbl_ReceiveByte.InvokeRequired Then
+            Me.Invoke(New UpdateFormDelegate(AddressOf DisplayText_2))
+        Else
+            Lbl_ReceiveByte.Text = mReceiveByte
+        End If
+    End Sub
+
+    Private Sub BtnClearReceive_Click(sender As Object, e As EventArgs) Handles BtnClearReceive.Click
+        TxtReceive.Text = ""
+        TxtReceiveHex.Text = ""
+        mReceiveByte = 0
+        Lbl_ReceiveByte.Text = mReceiveByte
+    End Sub
 
 End Class

@@ -168,7 +168,6 @@ Partial Public Class Form_31_English
         Timer_autoplay_115.Enabled = False
     End Sub
 
-    Const WM_APPCOMMAND As Long = 793
     ''' <summary>
     ''' Each call sends one WM_APPCOMMAND to this form's own window handle.
     ''' </summary>

@@ -3,6 +3,28 @@ Imports System.Speech.Synthesis
 Partial Public Class Form_31_English
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' Loads the sentence list from appendix\English_2728.csv, in the layout Btn_EnglishSaveCsv_Click
+    ''' writes: two header lines, then ",n,English,中文," for rows 1 onward.
+    ''' </summary>
+    Private Sub Show_English_2728()
+        Try
+            DGV_2728.Visible = False
+            For i = 0 To 2
+                DGV_2728.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
+            Next
+            Dim lines() As String = IO.File.ReadAllLines("appendix\English_2728.csv")
+            For i = 1 To Math.Min(lines.Length - 2, total_sentence)
+                Dim f() As String = lines(i + 1).Split(","c)
+                If f.Length < 4 Then Exit For
+                For j = 1 To 3 : DGV_2728.Item(j - 1, i).Value = f(j) : Next
+            Next
+            DGV_2728.Visible = True
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub Show_English_Everyday115()
         Try
             ' The grid is hidden while its cells are filled and is shown again only when every

@@ -76,6 +76,32 @@ Partial Public Class Form_68_Acupoint
         Show_Acupoint()
     End Sub
 
+    ''' <summary>
+    ''' Loads the acupoint list from appendix\Acupoint.csv, in the layout Btn_AcupointSaveCsv_Click
+    ''' writes: a header line, then ",Index,meridian,acupoint,alias,function,classical,modern,Wu Changxin,"
+    ''' for grid rows 1 onward. The arrays and the grid keep the same row order for Play_pic.
+    ''' </summary>
+    Private Sub Show_Acupoint()
+        Try
+            DGV_Acupoint.Columns(3).HeaderCell.Value = "Alias"
+            DGV_Acupoint.Columns(4).HeaderCell.Value = "Function"
+            DGV_Acupoint.Columns(5).HeaderCell.Value = "Classical"
+            DGV_Acupoint.Columns(6).HeaderCell.Value = "Modern"
+            DGV_Acupoint.Columns(7).HeaderCell.Value = "Wu Changxin"
+            Dim lines() As String = IO.File.ReadAllLines("appendix\Acupoint.csv")
+            For i = 1 To Math.Min(lines.Length - 1, total_sentence)
+                Dim f() As String = lines(i).Split(","c)
+                If f.Length < 9 Then Exit For
+                Index__(i) = f(1) : Meridian(i) = f(2) : Acupoint(i) = f(3) : Alias__(i) = f(4)
+                Funtion(i) = f(5) : classical(i) = f(6) : modern(i) = f(7) : Wu_Changxin(i) = f(8)
+                For j = 0 To 7 : DGV_Acupoint.Item(j, i).Value = f(j + 1) : Next
+            Next
+            DGV_Acupoint.Visible = True
+        Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(Me, ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
+        End Try
+    End Sub
+
     Private Sub btnSearch_Click(sender As Object, e As EventArgs) Handles btnSearch.Click
         Try
             Dim searchText As String = TxtSearch.Text.Trim()
@@ -120,13 +146,13 @@ Partial Public Class Form_68_Acupoint
             Next
 
             Dim j As Integer
-            ' Needs at least total_sentence + 1 grid rows and 13 columns, or the indexer throws
-            ' and the message box shows it.
+            ' Needs at least total_sentence + 1 grid rows, or the indexer throws and the message
+            ' box shows it.
             For j = 1 To total_sentence + 1
                 File_txt(j) = ""
                 File_txt(j) = DGV_Acupoint.Rows(j - 1).HeaderCell.Value & ","
                 ' Every line ends with a trailing comma.
-                For i = 0 To 12 : File_txt(j) = File_txt(j) & DGV_Acupoint.Item(i, j - 1).Value & "," : Next
+                For i = 0 To DGV_Acupoint.Columns.Count - 1 : File_txt(j) = File_txt(j) & DGV_Acupoint.Item(i, j - 1).Value & "," : Next
             Next
             Dim txt_all As String : txt_all = ""
             For Each lne As String In File_txt : txt_all = txt_all & lne & vbCrLf : Next

@@ -536,6 +536,7 @@ Partial Public Class Form_88_PanasonicTwoWay
             Timer_ShowCoil.Enabled = True
 
             CkBox_MdTcpFc02Active.Visible = True
+            TabControl_ModbusTCP.Visible = True
 
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Connect Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -598,8 +599,8 @@ Partial Public Class Form_88_PanasonicTwoWay
 
             Dim ReadReg() As Byte = ReadInputRegisters(id, Station, Add, Code, Num)
 
-            Txt_MdTcpFc04SendMSg.Text = Display_FC04(ReadReg).ToUpper
-            Write(ReadReg)
+            Txt_MdTcpFc04SendMSg.Text = Form_05_ModbusTcp01.Display_FC04(ReadReg).ToUpper
+            Write_FC15(ReadReg)
 
             ' Read does a single Receive, so the wait gives the device time to deliver the whole
             ' reply first.
@@ -619,7 +620,7 @@ Partial Public Class Form_88_PanasonicTwoWay
             'set array as 0 to 9+temp, so we could get received's 0 to 9+temp
             If Code = CType(Result(7), Integer) Then
                 Array.Copy(Result, 0, show_result, 0, (show_result.Length))
-                Txt_MdTcpFc04ReceiveMsg.Text = Display_FC04(show_result).ToUpper
+                Txt_MdTcpFc04ReceiveMsg.Text = Form_05_ModbusTcp01.Display_FC04(show_result).ToUpper
                 ' Drops the two hex characters of the extra trailing byte so the text ends with
                 ' the last data byte.
                 Txt_MdTcpFc04ReceiveMsg.Text = Txt_MdTcpFc04ReceiveMsg.Text.Substring(0, Txt_MdTcpFc04ReceiveMsg.Text.Length - 2)

@@ -15,7 +15,7 @@ Partial Public Class Form_88_PanasonicTwoWay
             Dim numOfPoints As UShort = CType(NmrUD_MdTcpFc02Qty.Text, UInt16)
             Dim outMsg As Byte() = ReadInputRegisters(slaveIP, slaveID, startAddress, functionCode, numOfPoints)
             Txt_MdTcpFc02SendMSg.Text = 顯示Display_FC02(outMsg)
-            Write(outMsg)
+            Write_FC15(outMsg)
             ' Gives the controller time to answer before the single Receive call, which
             ' returns only what has arrived by then. This blocks the UI thread for 150 ms on
             ' every read, timer reads included.
@@ -40,7 +40,7 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dim newBytes = New Byte(numOfBytes - 1) {}
                 Array.Copy(buffRecei, 9, newBytes, 0, newBytes.Length)
 
-                Dim b = ConvertByteArrayToBooleanArray(newBytes)
+                Dim b = Form_05_ModbusTcp01.ConvertByteArrayToBooleanArray(newBytes)
                 Txt_MdTcpFc02Result.Text = String.Empty
                 txtResult_FC02_CRLF.Text = String.Empty
                 ModbusTCP_FC02_Record_times_Currently += 1
@@ -235,17 +235,17 @@ Partial Public Class Form_88_PanasonicTwoWay
             Dim numOfPoints As UShort = 16
             numOfPoints = CType(NmrUD_MdTcpFc03Qty.Text, UInt16)
             Dim outMsg As Byte() = ReadHoldingRegisters(slaveIP, slaveID, startAddress, functionCode, numOfPoints)
-            Txt_MdTcpFc03SendMSg.Text = Display_FC03(outMsg)
-            Write(outMsg)
+            Txt_MdTcpFc03SendMSg.Text = Form_05_ModbusTcp01.Display_FC03(outMsg)
+            Write_FC15(outMsg)
             Thread.Sleep(150)
-            Dim buffRecei As Byte() = Read_FC03()
+            Dim buffRecei As Byte() = Read()
             Dim numOfBytes As Integer = buffRecei(8)
             Txt_MdTcpFc03ReceiveMsg.Text = ""
             If functionCode = buffRecei(7) Then
                 Dim newArray = New Byte(9 + numOfBytes) {}
                 Array.Copy(buffRecei, 0, newArray, 0, newArray.Length)
 
-                Dim value = Display_FC03(newArray)
+                Dim value = Form_05_ModbusTcp01.Display_FC03(newArray)
                 Txt_MdTcpFc03ReceiveMsg.Text = value
 
                 ModbusTCP_FC03_Record_times_Currently += 1
@@ -520,5 +520,187 @@ Partial Public Class Form_88_PanasonicTwoWay
                 CkBox_MdTcpFc04AutoSaveCsv.BackColor = Color.Silver
             End If
         End If
+    End Sub
+
+    Private Sub Btn_MdTcpFc01Read_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc01Read.Click
+        Try
+            Dim startAddress As UShort = CType(NmrUD_MdTcpFc01Address.Text, UInt16)
+            Dim numOfPoints As UShort = CType(NmrUD_MdTcpFc01Qty.Text, UInt16)
+            ' Same frame as an FC03 read with function code 1.
+            Dim outMsg As Byte() = ReadHoldingRegisters(1, 1, startAddress, 1, numOfPoints)
+            Txt_MdTcpFc01SendMSg.Text = 顯示Display_FC02(outMsg)
+            Write_FC15(outMsg)
+            Thread.Sleep(150)
+            buffRecei = Read_FC01()
+            Dim numOfBytes As Integer = buffRecei(8)
+            Txt_MdTcpFc01ReceiveMsg.Text = ""
+            ' Byte 7 echoes FC 1 and byte 8 counts one data byte per 8 coils, rounded up.
+            If buffRecei(7) = 1 AndAlso numOfBytes = (numOfPoints + 7) \ 8 Then
+                Dim newArray = New Byte(8 + numOfBytes) {}
+                Array.Copy(buffRecei, 0, newArray, 0, newArray.Length)
+                Txt_MdTcpFc01ReceiveMsg.Text = 顯示Display_FC02(newArray)
+                Dim newBytes = New Byte(numOfBytes - 1) {}
+                Array.Copy(buffRecei, 9, newBytes, 0, newBytes.Length)
+                Txt_MdTcpFc01Result.Text = String.Empty
+                Txt_MdTcpFc01ResultCrLf.Text = String.Empty
+                ModbusTCP_FC01_Record_times_Currently += 1
+                Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC01_Record_times_Currently
+                Dim FcDisplayRow As Integer = 1
+                If CkBox_MdTcpFc01Log.Checked Then
+                    If RdBtn_MdTcpFc01Up.Checked Then Dgv_MdTcpFc01.Rows.Insert(1, 1)
+                    If RdBtn_MdTcpFc01Down.Checked Then
+                        FcDisplayRow = ModbusTCP_FC01_Record_times_Currently
+                        Dgv_MdTcpFc01.Rows.Add()
+                    End If
+                End If
+                Dgv_MdTcpFc01.CurrentCell = Dgv_MdTcpFc01.Item(1, FcDisplayRow)
+                Dgv_MdTcpFc01.Rows(FcDisplayRow).HeaderCell.Value = Convert.ToString(ModbusTCP_FC01_Record_times_Currently)
+                Dgv_MdTcpFc01.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  "
+                Dim str_Sec_3 As String = My.Computer.Clock.TickCount
+                Dgv_MdTcpFc01.Item(1, FcDisplayRow).Value = "'" & Format(Now, "T") & "." & str_Sec_3.Substring(Len(str_Sec_3) - 3, 3)
+                ' Coil k after the start address goes to column k + 2, the padding bits of the
+                ' last byte included.
+                Dim columnIndex As Integer = 2
+                For Each c As Boolean In Form_05_ModbusTcp01.ConvertByteArrayToBooleanArray(newBytes)
+                    Txt_MdTcpFc01Result.Text += String.Format("{0} ", c)
+                    Txt_MdTcpFc01ResultCrLf.Text += String.Format("{0}", c) & vbCrLf
+                    Dgv_MdTcpFc01.Item(columnIndex, FcDisplayRow).Value = If(c, "ON", "OFF")
+                    columnIndex += 1
+                Next c
+            End If
+            If CkBox_MdTcpFc01Log.Checked AndAlso ModbusTCP_FC01_Record_times_Currently >= ModbusTCP_FC01_Record_times AndAlso CkBox_MdTcpFc01AutoSaveCsv.Checked Then
+                Btn_MdTcpFc01SaveCsv_Click(sender, e)
+                ModbusTCP_FC01_Record_times_Currently = 0
+                Btn_MdTcpFc01ClearDgv_Click(sender, e)
+            End If
+        Catch ex As Exception
+            ConnectError()
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Rebuilds a read grid as the FC02 and FC03 clears do: row 0 holds the addresses from column
+    ''' 2 on, columns 0 and 1 the date and time.
+    ''' </summary>
+    Private Sub ClearReadDgv(dgv As DataGridView, rowCount As Integer, columnCount As Integer, fc As String, title As String, address As Decimal)
+        dgv.Rows.Clear()
+        dgv.Enabled = True
+        dgv.ReadOnly = True
+        dgv.ClipboardCopyMode = DataGridViewClipboardCopyMode.Disable
+        dgv.RowCount = rowCount
+        dgv.ColumnCount = columnCount
+        dgv.RowHeadersWidth = 140
+        dgv.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+        dgv.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+        dgv.TopLeftHeaderCell.Value = " Modbus TCP"
+        dgv.Rows(0).HeaderCell.Value = fc
+        dgv.Rows(0).HeaderCell.Style.BackColor = Color.Aqua
+        dgv.Columns(1).Frozen = True
+        dgv.Rows(0).Frozen = True
+        For j = 0 To DataGridColumn_show - 3
+            If j >= 2 Then
+                dgv.Columns(j).HeaderText = title
+                dgv.Item(j, 0).Value = (address - 2) + j
+            End If
+            dgv.Columns(j).SortMode = DataGridViewColumnSortMode.NotSortable
+            dgv.Item(j, 0).Style.BackColor = Color.Aqua
+        Next j
+        dgv.Item(0, 0).Value = " Date  "
+        dgv.Item(1, 0).Value = " Time  "
+    End Sub
+    Private Sub Btn_MdTcpFc01ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc01ClearDgv.Click
+        ClearReadDgv(Dgv_MdTcpFc01, DataGridRow_show, 400, "FunCtion 01", " Coil ", NmrUD_MdTcpFc01Address.Value)
+        ModbusTCP_FC01_Record_times_Currently = 0
+        Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　"
+    End Sub
+    Private Sub Btn_MdTcpFc04ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc04ClearDgv.Click
+        ClearReadDgv(Dgv_MdTcpFc04, 7, DataGridColumn_show, "FunCtion 04", " Input ", NmrUD_MdTcpFc04Address.Value)
+        ModbusTCP_FC04_Record_times_Currently = 0
+        LaLbl_MdTcpFc04RecordTimesCurrently.Text = "目前次數:　"
+    End Sub
+
+    ''' <summary>
+    ''' Active and Log of one function share a handler, in the order of the FC03 pair: untick the
+    ''' other box, cap the count at Active_time or Log_time, rebuild the grid, start the timer.
+    ''' </summary>
+    Private Sub CkBox_MdTcpFc01ActiveLog_CheckedChanged(sender As Object, e As EventArgs) Handles CkBox_MdTcpFc01Active.CheckedChanged, CkBox_MdTcpFc01Log.CheckedChanged
+        Dim box As CheckBox = sender
+        Dim other As CheckBox = If(box Is CkBox_MdTcpFc01Log, CkBox_MdTcpFc01Active, CkBox_MdTcpFc01Log)
+        Timer_ModbusTCP_FC01.Interval = NmrUD_MdTcpFc01SamplingSec.Value * 1000
+        If box.Checked Then
+            box.BackColor = Color.Yellow
+            other.Checked = False
+            other.BackColor = Color.Silver
+            ModbusTCP_FC01_Record_times = Math.Min(CType(NmrUD_MdTcpFc01RecordTimes.Text, Integer), If(box Is CkBox_MdTcpFc01Log, Log_time, Active_time))
+            NmrUD_MdTcpFc01RecordTimes.Text = ModbusTCP_FC01_Record_times
+            Btn_MdTcpFc01ClearDgv_Click(sender, e)
+            Timer_ModbusTCP_FC01.Enabled = True
+        Else
+            Timer_ModbusTCP_FC01.Enabled = False
+            box.BackColor = Color.Silver
+        End If
+    End Sub
+    Private Sub CkBox_MdTcpFc04ActiveLog_CheckedChanged(sender As Object, e As EventArgs) Handles CkBox_MdTcpFc04Active.CheckedChanged, CkBox_MdTcpFc04Log.CheckedChanged
+        Dim box As CheckBox = sender
+        Dim other As CheckBox = If(box Is CkBox_MdTcpFc04Log, CkBox_MdTcpFc04Active, CkBox_MdTcpFc04Log)
+        Timer_ModbusTCP_FC04.Interval = NmrUD_MdTcpFc04SamplingSec.Value * 1000
+        If box.Checked Then
+            box.BackColor = Color.Yellow
+            other.Checked = False
+            other.BackColor = Color.Silver
+            ModbusTCP_FC04_Record_times = Math.Min(CType(NmrUD_MdTcpFc04RecordTimes.Text, Integer), If(box Is CkBox_MdTcpFc04Log, Log_time, Active_time))
+            NmrUD_MdTcpFc04RecordTimes.Text = ModbusTCP_FC04_Record_times
+            Btn_MdTcpFc04ClearDgv_Click(sender, e)
+            Timer_ModbusTCP_FC04.Enabled = True
+        Else
+            Timer_ModbusTCP_FC04.Enabled = False
+            box.BackColor = Color.Silver
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' On and Off write the coil at the typed address through the panel buttons' FC05 routine,
+    ''' which takes the 1-based button number.
+    ''' </summary>
+    Private Sub Btn_MdTcpFc05OnOff_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc05On.Click, Btn_MdTcpFc05Off.Click
+        Btn_MdTcpFc05OnOFF(NmrUD_MdTcpFc05Address.Value + 1, If(sender Is Btn_MdTcpFc05On, 255, 0))
+    End Sub
+    Private Sub Btn_MdTcpFc05OnOff_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc05On.MouseDown, Btn_MdTcpFc05Off.MouseDown
+        Txt_MdTcpFc05SendMsg.Text = ""
+        Txt_MdTcpFc05ReceiveMsg.Text = ""
+    End Sub
+
+    Private Sub Btn_MdTcpFc06Write_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc06Write.Click
+        Try
+            Dim value As Integer = NmrUD_MdTcpFc06SetValue.Value
+            ' A negative value goes out as its 16-bit two's complement, -1 as FF FF.
+            If value < 0 Then value += 65536
+            Dim frame = Form_05_ModbusTcp01.MdTcpWriteSingleRegister(1, 1, NmrUD_MdTcpFc06Address.Value, 6, value)
+            Txt_MdTcpFc06SendMsg.Text = Display_FC15_Write(frame)
+            Write_FC15(frame)
+            Thread.Sleep(150)
+            Txt_MdTcpFc06ReceiveMsg.Text = Display_FC15_Read(Read_FC15())
+        Catch ex As Exception
+            ConnectError()
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub Btn_MdTcpFc06Write_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc06Write.MouseDown
+        Txt_MdTcpFc06SendMsg.Text = ""
+        Txt_MdTcpFc06ReceiveMsg.Text = ""
+        Txt_MdTcpFc06Errors.Text = ""
+    End Sub
+
+    ''' <summary>
+    ''' Puts a space after each byte (two hex digits) of the send and receive texts.
+    ''' </summary>
+    Private Sub Display_FC04_show()
+        Txt_MdTcpFc04SendMSg.Text = System.Text.RegularExpressions.Regex.Replace(Txt_MdTcpFc04SendMSg.Text, "..", "$0 ")
+        Txt_MdTcpFc04ReceiveMsg.Text = System.Text.RegularExpressions.Regex.Replace(Txt_MdTcpFc04ReceiveMsg.Text, "..", "$0 ")
+    End Sub
+    Private Sub Display_FC03_show()
+        Txt_MdTcpFc03SendMSg.Text = System.Text.RegularExpressions.Regex.Replace(Txt_MdTcpFc03SendMSg.Text, "..", "$0 ")
+        Txt_MdTcpFc03ReceiveMsg.Text = System.Text.RegularExpressions.Regex.Replace(Txt_MdTcpFc03ReceiveMsg.Text, "..", "$0 ")
     End Sub
 End Class

@@ -386,17 +386,17 @@ Partial Public Class Form_88_PanasonicTwoWay
             End If
             MdTcp_Data2InputL = MdTcp_Data1InputH
             '-------------------------------------------------
-            Dim frame = MdTcpWriteSingleRegister(MdTcp_RAH, MdTcp_TIDh, MdTcp_RealData, MdTcp_FCh, MdTcp_Data2InputL)
-            Txt_MdTcpFc08SendMsg.Text = Display_FC08(frame)
-            Write_FC08(frame)
+            Dim frame = Form_05_ModbusTcp01.MdTcpWriteSingleRegister(MdTcp_RAH, MdTcp_TIDh, MdTcp_RealData, MdTcp_FCh, MdTcp_Data2InputL)
+            Txt_MdTcpFc08SendMsg.Text = Display_FC15_Write(frame)
+            Write_FC15(frame)
 
             Thread.Sleep(150)
-            Dim frame1 = Read_FC08()       '硬體通訊Read                                    '資料長度12 Byte 0~11
+            Dim frame1 = Read_FC15()       '硬體通訊Read                                    '資料長度12 Byte 0~11
             Dim frame2(11) As Byte                                               '宣告顯示長度的資料
             ' frame1 must hold at least 12 bytes, or Array.Copy throws and the catch reports a
             ' connection error.
             Array.Copy(frame1, 0, frame2, 0, frame2.Length)
-            Txt_MdTcpFc08ReceiveMsg.Text = Display_FC08(frame2) '顯示讀取frame2值
+            Txt_MdTcpFc08ReceiveMsg.Text = Display_FC15_Read(frame2) '顯示讀取frame2值
 
             '-------------------------------------------------
             If Txt_MdTcpFc08SendMsg.Text = Txt_MdTcpFc08ReceiveMsg.Text Then
@@ -469,20 +469,20 @@ Partial Public Class Form_88_PanasonicTwoWay
         Dim MdTcp_Data1InputH As Byte '宣告輸出Coil狀態
         MdTcp_Data1InputH = CoilState
         Try
-            Dim frame = WriteSingleCoil(MdTcp_TIDh, MdTcp_SID, MdTcp_RAH, MdTcp_FCh, MdTcp_Data1InputH)
-            Txt_MdTcpFc05SendMsg.Text = Display_FC05(frame)
-            Write_FC05(frame)
+            Dim frame = Form_05_ModbusTcp01.WriteSingleCoil(MdTcp_TIDh, MdTcp_SID, MdTcp_RAH, MdTcp_FCh, MdTcp_Data1InputH)
+            Txt_MdTcpFc05SendMsg.Text = Display_FC15_Write(frame)
+            Write_FC15(frame)
 
             ' The reply is read after a fixed 100 ms pause and is shown only when byte 7 holds
             ' function code 5.
             Thread.Sleep(100)
-            Dim frame1 = Read_FC05() '接收回傳資料
+            Dim frame1 = Read() '接收回傳資料
             If MdTcp_FCh = frame1(7) Then  '判斷回傳功能碼是否為5
 
                 Dim frame2(11) As Byte   '定义長度 12 bytes
                 '複製遮罩顯示，不然有些空白Byte
                 Array.Copy(frame1, 0, frame2, 0, frame2.Length)
-                Txt_MdTcpFc05ReceiveMsg.Text = Display_FC05(frame2)
+                Txt_MdTcpFc05ReceiveMsg.Text = Display_FC15_Read(frame2)
             End If
 
             '-------------------------------------------------

@@ -157,15 +157,15 @@ Partial Public Class Form_88_PanasonicTwoWay
     Private ModbusTCP_FC16_Record_times_Currently As Integer
 
     '活化log
-    Dim Active_time As Integer
-    Dim Log_time As Integer
+    Dim Active_time As Integer = 9999
+    Dim Log_time As Integer = 60
 
     ''' <summary>
     ''' ReadOnly fields can be assigned only in their declaration or in a constructor, and they
     ''' cannot change after the form is constructed.
     ''' </summary>
-    Private ReadOnly DataGridColumn_show As Integer
-    Private ReadOnly DataGridRow_show As Integer
+    Private ReadOnly DataGridColumn_show As Integer = 20
+    Private ReadOnly DataGridRow_show As Integer = 12
 
     ''' <summary>
     ''' UInt16 matches the 16-bit address field of a Modbus request, so this holds 0 to 65535.
@@ -173,11 +173,8 @@ Partial Public Class Form_88_PanasonicTwoWay
     Private AddressPublic As UInt16
 
     ' 定義一個布林陣列，用於保存 Coil 的狀態
-    Private Coil() As Boolean
+    Private Coil(400) As Boolean
 
-    ''' <summary>
-    ''' Like Coil, this array is Nothing until it is allocated.
-    ''' </summary>
-    Private Btn() As Button
+    Private Btn(400) As Button
 
 End Class

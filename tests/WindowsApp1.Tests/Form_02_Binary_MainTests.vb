@@ -1,0 +1,233 @@
+''' <summary>
+''' Form_02_Binary_Main against the stand-ins: /dev/ttyS96 terminal, /dev/ttyS97 Modbus RTU slave,
+''' /dev/ttyS85 HD-200M, /dev/ttyS86 ZhenZhan, 127.0.0.1:502 Modbus TCP server.
+''' </summary>
+Public Class Form_02_Binary_MainTests
+    Private Const HdRecord As String = "5D 70 58 4C 09 1E 00 0E 18 00 00 00 00 00 00 00 00 00 00 00 68 86 68 86 68 86 68 86 68 86 "
+    Private Const ZhenZhanRecord As String = "0069996, 0070043, 0070019, -000047, 0059992, 0060033, 0060012, -000041, 0000027, -000020, ."
+
+    Private Shared Function Open() As Form_02_Binary_Main
+        Dim f As New Form_02_Binary_Main()
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>Shows the tab pages that hold the button, as a user would, then clicks it.</summary>
+    Private Shared Sub Click(b As Button)
+        Dim c As Control = b
+        While c IsNot Nothing
+            If TypeOf c Is TabPage Then DirectCast(c.Parent, TabControl).SelectedTab = c
+            c = c.Parent
+        End While
+        b.PerformClick()
+    End Sub
+
+    Private Shared Sub OpenBinary(f As Form_02_Binary_Main, port As String)
+        f.ComboBox_com.SelectedItem = port
+        Click(f.Button_OpenComPort)
+        Assert.True(f.SerialPort1.IsOpen)
+    End Sub
+
+    ''' <summary>Closes the message boxes the form opens (e.g. "Connect ok") while the test pumps.</summary>
+    Private Shared Function CloseDialogs() As Timer
+        Dim t As New Timer With {.Interval = 200}
+        AddHandler t.Tick, Sub()
+                               For Each d As Form In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToArray()
+                                   d.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Return t
+    End Function
+
+    <Fact>
+    Public Sub BinaryTerminal_SendsAndReceives()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   OpenBinary(f, "/dev/ttyS96")
+                   f.TextBox_SendHex.Text = "41 42 43"
+                   Click(f.Btn_Send_Hex)
+                   Assert.True(Ui.PumpUntil(Function() f.logTextBox_Hex.Text.Contains("41 42 43"), 3000))
+                   Assert.True(CInt(f.Label_Binary_ReceiveByte.Text) >= 3)
+                   Click(f.Button_DTR)
+                   Assert.Same(If(f.SerialPort1.DtrEnable, f.PicONN.Image, f.PicOFFF.Image), f.Picture_DTR.Image)
+                   Click(f.Btn_Chinese)
+                   Assert.Equal("資料位元", f.Lbl_DataBit.Text)
+                   Click(f.Btn_ClearReceive)
+                   Assert.Equal("", f.logTextBox_Hex.Text)
+                   Click(f.Button_CloseComPort)
+                   Assert.False(f.SerialPort1.IsOpen)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AllModeTerminal_SendsAndReceives()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.CmbCOM.SelectedItem = "/dev/ttyS96"
+                   Click(f.BtnOpenComport)
+                   f.TxtSend_Text.Text = "hello"
+                   Click(f.BtnSend_Text)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Contains("hello"), 3000))
+                   Click(f.BtnCloseComport)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RtuTab_ReadsAndWrites()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.ComboBox_RTUcom.SelectedItem = "/dev/ttyS97"
+                   Click(f.Btn_OpenRtuCom)
+                   f.NmrUD_RtuFc06Address.Value = 3
+                   f.NmrUD_RtuFc06SetValue.Value = -2
+                   Click(f.Btn_RtuFc06Write)
+                   Assert.Equal(f.txtSendMsg_RtuFc06.Text.Trim(), f.txtReceiMsg_RtuFc06.Text.Trim())
+                   f.NmrUD_RtuFc03Address.Value = 3
+                   Click(f.Btn_RtuFc03Read)
+                   Assert.Equal(-2, CInt(f.Dgv_RtuFc03(2, 1).Value))
+                   f.NmrUD_RtuFc05Address.Value = 1
+                   Click(f.Btn_RtuFc05On)
+                   Assert.Equal("01 05 00 01 FF 00 DD FA", f.txtReceiMsg_RtuFc05.Text.Trim())
+                   f.NmrUD_RtuFc01Address.Value = 1
+                   Click(f.Btn_RtuFc01Read)
+                   Assert.Equal("ON  ", f.Dgv_RtuFc01(2, 1).Value)
+                   Click(f.Btn_CloseRtuCom)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub RtuLogPage_FillsGrid()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   OpenBinary(f, "/dev/ttyS97")
+                   f.Txt_RtuFc033Qty.Text = "0002"
+                   Click(f.Btn_RtuFc033Read)
+                   Assert.True(Ui.PumpUntil(Function() f.Dgv_RtuFc033(3, 1).Value IsNot Nothing, 3000))
+                   Assert.Equal("010300000002C40B", f.Label_crc_ok.Text)
+                   f.TextBox_ModbusToExcel_Record_times.Text = "2"
+                   f.CheckBox_ModbusRTU_Log.Checked = True
+                   Assert.True(Ui.PumpUntil(Function() Not f.CheckBox_ModbusRTU_Log.Checked, 8000))
+                   Assert.NotNull(f.Dgv_RtuFc033(2, 2).Value)
+                   Click(f.Button_CloseComPort)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TcpTab_ReadsWritesAndAutoSaves()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Dim closer = CloseDialogs()
+                   f.Txt_MdTcpIP.Text = "127.0.0.1"
+                   f.Txt_MdTcpSlavePort.Text = "1502"
+                   Click(f.Btn_ConnectMdTcpSlave)
+                   Assert.True(f.TabControl_ModbusTCP.Visible)
+                   f.NmrUD_MdTcpFc06Address.Value = 7
+                   f.NmrUD_MdTcpFc06SetValue.Value = -5
+                   Click(f.Btn_MdTcpFc06Write)
+                   f.NmrUD_MdTcpFc03Address.Value = 7
+                   Click(f.Btn_MdTcpFc03Read)
+                   Assert.Equal(-5, CInt(f.Dgv_MdTcpFc03(2, 1).Value))
+                   f.NmrUD_MdTcpFc05Address.Value = 4
+                   Click(f.Btn_MdTcpFc05On)
+                   Assert.Equal("00 05 00 00 00 06 01 05 00 04 FF 00", f.Txt_MdTcpFc05ReceiveMsg.Text.Trim())
+                   f.NmrUD_MdTcpFc01Address.Value = 4
+                   Click(f.Btn_MdTcpFc01Read)
+                   Assert.Equal("ON  ", f.Dgv_MdTcpFc01(2, 1).Value)
+                   f.NmrUD_MdTcpFc04RecordTimes.Value = 2
+                   f.CkBox_MdTcpFc04AutoSaveCsv.Checked = True
+                   f.CkBox_MdTcpFc04Log.Checked = True
+                   Assert.True(Ui.PumpUntil(Function() f.Txt_MdTcpFc04SaveFileName.Text.EndsWith("存檔完成"), 6000))
+                   Dim file = f.Txt_MdTcpFc04SaveFileName.Text.Split(" "c)(0)
+                   Assert.StartsWith("TCP_FC04_", file)
+                   Assert.Equal({&HEF, &HBB, &HBF}, IO.File.ReadAllBytes(file).Take(3).Select(Function(b) CInt(b)).ToArray())
+                   IO.File.Delete(file)
+                   f.CkBox_MdTcpFc04Log.Checked = False
+                   closer.Stop()
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NetTab_ShowsAddressesAndSystem()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Click(f.Btn_GetIP)
+                   Assert.Contains("127.0.0.1", f.Txt_ShowAllIP.Text)
+                   Click(f.Btn_GetMac)
+                   Assert.Contains("operating system name", f.Txt_ShowOs.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ComPortInformation_ListsPorts()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   Click(f.Button1)
+                   Assert.Contains("COM Port:", f.TextBox2.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HD200M_DecodesRecordsFromPort()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   OpenBinary(f, "/dev/ttyS85")
+                   f.CheckBox_HD_200M.Checked = True
+                   Assert.True(Ui.PumpUntil(Function() f.Label_ReceiveByte_HD_200M_ING.Text = " 完成 ", 5000))
+                   Assert.NotEqual("", f.Label_MAP_10.Text)
+                   f.CheckBox_HD_200M.Checked = False
+                   Click(f.Button_CloseComPort)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub HD200M_DecodesKnownRecord()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.CheckBox_HD_200M.Checked = True
+                   f.TextBox_HD_200M_TotalText_test01.Text = HdRecord & HdRecord
+                   Assert.True(Ui.PumpUntil(Function() f.Label_ReceiveByte_HD_200M_ING.Text = " 完成 ", 2000))
+                   Assert.Equal({"93", "120", "80", "72", "12  /  25", "14  :  30"}, {f.Label_MAP_10.Text, f.Label_SYS_10.Text, f.Label_DIA_10.Text, f.Label_PLS_10.Text, f.Label_Date_10.Text, f.Label_Time_10.Text})
+                   f.CheckBox_HD_200M.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ZhenZhan_DecodesRecordsFromPort()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   OpenBinary(f, "/dev/ttyS86")
+                   f.TextBox_input_time_ZhenZhan.Text = "2"
+                   f.CheckBox_zhenzhan_start_Read.Checked = True
+                   Assert.True(Ui.PumpUntil(Function() Not f.CheckBox_zhenzhan_start_Read.Checked, 8000))
+                   Assert.Equal(2, f.DataGridView_ZhenZhan.Rows.Cast(Of DataGridViewRow).Count(Function(r) r.Cells(2).Value IsNot Nothing))
+                   Click(f.Button_CloseComPort)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ZhenZhan_DecodesKnownRecord()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.CheckBox_zhenzhan_start_Read.Checked = True
+                   f.TextBox_LLLLL.Text = ZhenZhanRecord
+                   Assert.True(Ui.PumpUntil(Function() f.Label_ZhenZhan_Receive.Text <> "", 2000))
+                   Dim row = f.DataGridView_ZhenZhan.Rows(0)
+                   Assert.Equal({69996, 70043, 70019, -47, 59992, 60033, 60012, -41, 27, -20}, Enumerable.Range(2, 10).Select(Function(i) CInt(row.Cells(i).Value)).ToArray())
+                   f.CheckBox_zhenzhan_start_Read.Checked = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CrcAndLrc_OnKnownFrames()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.Text_send_modbusRTU.Text = "010300000014"
+                   Click(f.Button_CRC_cal)
+                   Assert.Equal({"45", "C5", "010300000014" & "45C5"}, {f.Label_CRC_16_L.Text, f.Label_CRC_16_H.Text, f.Label_crc_ok.Text})
+                   f.TextBox_send_ModbusAscii.Text = ":010300010001"
+                   Click(f.Button_LRC_cal)
+                   Assert.Equal("FA", f.Label_num3_show_LRC.Text)
+               End Sub)
+    End Sub
+End Class
