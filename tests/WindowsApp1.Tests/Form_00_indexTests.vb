@@ -32,10 +32,10 @@ Public Class Form_00_indexTests
                        "Btn_goodinfo:Form_stock_goodinfo", "Btn_Chart01:Form_Chart01", "Btn_ZhenZhanForm:Form_02_Binary_Main", "Btn_HD200MForm:Form_02_Binary_Main"}
                    For Each pair In map
                        Dim p = pair.Split(":"c)
-                       Dim b = CType(CallByName(f, p(0), CallType.Get), Button)
+                       Dim b = CType(f.Controls.Find(p(0), True)(0), Button)
                        b.Visible = True ' the buttons behind the allow-list are shown directly
                        b.PerformClick()
-                       Dim target = CType(CallByName(Global.WindowsApp1.My.MyProject.Forms, p(1), CallType.Get), Form)
+                       Dim target = Application.OpenForms.Cast(Of Form).First(Function(x) x.GetType.Name = p(1))
                        Assert.True(target.Visible, p(0))
                        If p(1) = "Form_09_PCinformation" Then target.Close() ' stops its detect timer before it fires
                    Next
