@@ -249,9 +249,8 @@ Partial Public Class Form_01_ComPortAllmode01
         If rbn_ASCII.Checked = False Then
             If RS232.IsOpen Then
                 Try
-                    RS232.ReadTimeout = 1000
+                    If RS232.BytesToRead = 0 Then Return
                     Dim comData As String = RS232.ReadExisting
-                    If comData.Length = 0 Then Return
                     DisplayText(comData)
                     mReceiveByte += comData.Length
                     DisplayText_2()

@@ -500,9 +500,8 @@ Label1:
         If rbn_ASCII.Checked = False Then
             If RS232.IsOpen Then
                 Try
-                    RS232.ReadTimeout = 1000
+                    If RS232.BytesToRead = 0 Then Return
                     Dim comData As String = RS232.ReadExisting
-                    If comData.Length = 0 Then Return
                     DisplayText(comData)
                     mReceiveByte += comData.Length
                     DisplayText_2()

@@ -78,8 +78,8 @@ Partial Public Class Form_68_Acupoint
 
     ''' <summary>
     ''' Loads the acupoint list from appendix\Acupoint.csv, in the layout Btn_AcupointSaveCsv_Click
-    ''' writes: a header line, then ",Index,meridian,acupoint,alias,function,classical,modern,Wu Changxin,"
-    ''' for grid rows 1 onward. The arrays and the grid keep the same row order for Play_pic.
+    ''' writes: a header line, the empty grid row 0, then ",Index,meridian,acupoint,alias,function,classical,
+    ''' modern,Wu Changxin," for grid rows 1 onward. The arrays and the grid keep the same row order for Play_pic.
     ''' </summary>
     Private Sub Show_Acupoint()
         Try
@@ -89,8 +89,8 @@ Partial Public Class Form_68_Acupoint
             DGV_Acupoint.Columns(6).HeaderCell.Value = "Modern"
             DGV_Acupoint.Columns(7).HeaderCell.Value = "Wu Changxin"
             Dim lines() As String = IO.File.ReadAllLines("appendix\Acupoint.csv")
-            For i = 1 To Math.Min(lines.Length - 1, total_sentence)
-                Dim f() As String = lines(i).Split(","c)
+            For i = 1 To Math.Min(lines.Length - 2, total_sentence)
+                Dim f() As String = lines(i + 1).Split(","c)
                 If f.Length < 9 Then Exit For
                 Index__(i) = f(1) : Meridian(i) = f(2) : Acupoint(i) = f(3) : Alias__(i) = f(4)
                 Funtion(i) = f(5) : classical(i) = f(6) : modern(i) = f(7) : Wu_Changxin(i) = f(8)

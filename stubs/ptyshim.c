@@ -42,3 +42,51 @@ int tcsetattr(int fd, int act, const struct termios *t)
     u.c_cflag &= ~(PARENB | PARODD | CMSPAR);
     return real(fd, act, &u);
 }
+
+/* Also stands in for MONO_IOMAP, which this Mono no longer honours: the forms open paths such as
+   "save\x.csv" and "appendix\y.png", so a backslash in a path given to these calls is read as '/'. */
+#include <stdio.h>
+#include <string.h>
+#include <dirent.h>
+#include <sys/stat.h>
+
+static const char *fix(const char *p, char *b)
+{
+    if (!p || !strchr(p, '\\')) return p;
+    strncpy(b, p, 4095);
+    b[4095] = 0;
+    for (char *c = b; *c; c++) if (*c == '\\') *c = '/';
+    return b;
+}
+
+#define PATHCALL(ret, name, decl, call) ret name decl { \
+    static ret (*real) decl; char b[4096]; \
+    if (!real) real = dlsym(RTLD_NEXT, #name); \
+    path = fix(path, b); return real call; }
+#define OPENCALL(name, decl, call) int name decl { \
+    static int (*real) decl; char b[4096]; va_list ap; va_start(ap, flags); \
+    int mode = va_arg(ap, int); va_end(ap); \
+    if (!real) real = dlsym(RTLD_NEXT, #name); \
+    path = fix(path, b); return real call; }
+
+OPENCALL(open, (const char *path, int flags, ...), (path, flags, mode))
+OPENCALL(open64, (const char *path, int flags, ...), (path, flags, mode))
+OPENCALL(openat, (int dir, const char *path, int flags, ...), (dir, path, flags, mode))
+OPENCALL(openat64, (int dir, const char *path, int flags, ...), (dir, path, flags, mode))
+PATHCALL(FILE *, fopen, (const char *path, const char *m), (path, m))
+PATHCALL(FILE *, fopen64, (const char *path, const char *m), (path, m))
+PATHCALL(int, stat, (const char *path, struct stat *s), (path, s))
+PATHCALL(int, lstat, (const char *path, struct stat *s), (path, s))
+PATHCALL(int, stat64, (const char *path, struct stat64 *s), (path, s))
+PATHCALL(int, lstat64, (const char *path, struct stat64 *s), (path, s))
+PATHCALL(int, __xstat, (int v, const char *path, struct stat *s), (v, path, s))
+PATHCALL(int, __lxstat, (int v, const char *path, struct stat *s), (v, path, s))
+PATHCALL(int, __xstat64, (int v, const char *path, struct stat64 *s), (v, path, s))
+PATHCALL(int, __lxstat64, (int v, const char *path, struct stat64 *s), (v, path, s))
+PATHCALL(int, access, (const char *path, int m), (path, m))
+PATHCALL(int, mkdir, (const char *path, mode_t m), (path, m))
+PATHCALL(int, rmdir, (const char *path), (path))
+PATHCALL(int, unlink, (const char *path), (path))
+PATHCALL(DIR *, opendir, (const char *path), (path))
+PATHCALL(char *, realpath, (const char *path, char *r), (path, r))
+PATHCALL(int, chmod, (const char *path, mode_t m), (path, m))

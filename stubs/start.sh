@@ -7,8 +7,7 @@
 #   --stubs-only  start the stand-ins alone and return once they listen
 #   --stop        stop the stand-ins started here
 #   --test        build and run the tests against the stand-ins, then stop them
-# stubs/ goes on the PATH for the cmd.exe stand-in. Mono's Image.FromFile ignores MONO_IOMAP, so the
-# images under appendix/ also get links named with the backslash paths the forms open.
+# stubs/ goes on the PATH for the cmd.exe stand-in; the shim also maps the forms' backslash paths.
 cd "$(dirname "$0")/.." || exit 1
 S=$PWD/stubs R=/tmp/stubs
 if [ -f $R/pids ]; then kill $(cat $R/pids) 2>/dev/null; sleep 0.5; fi
@@ -34,16 +33,13 @@ for p in 502 10000 2300; do
 done
 echo "stand-ins ready: /dev/ttyS80-86, 127.0.0.1:502, 10000, 2300"
 [ "$1" = --stubs-only ] && exit 0
-links() { (cd "$1" && find appendix -name '*.png' | while read -r f; do ln -sf "$PWD/$f" "${f//\//\\}"; done); }
 export PATH=$S:$PATH
 if [ "$1" = --test ]; then
   dotnet build tests/WindowsApp1.Tests -nologo -v q || { bash $S/start.sh --stop; exit 1; }
-  links tests/WindowsApp1.Tests/bin/Debug/net48
   LD_PRELOAD=$S/ptyshim.so MONO_IOMAP=all xvfb-run -a dotnet test tests/WindowsApp1.Tests --no-build
   rc=$?; bash $S/start.sh --stop; exit $rc
 fi
 dotnet build src/WindowsApp1.vbproj -nologo -v q || exit 1
-links src/bin/Debug/net48
 cd src/bin/Debug/net48 || exit 1
 export LD_PRELOAD=$S/ptyshim.so MONO_IOMAP=all
 if [ -n "$DISPLAY" ]; then exec mono WindowsApp1.exe; else exec xvfb-run -a mono WindowsApp1.exe; fi

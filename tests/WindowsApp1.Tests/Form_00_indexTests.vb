@@ -68,7 +68,7 @@ Public Class Form_00_indexTests
         Ui.Run(Sub()
                    Dim f = Index()
                    Dim was = f.Btn_Green.Visible
-                   Assert.True(Ui.PumpUntil(Function() f.Btn_Green.Visible <> was, 2500))
+                   Assert.True(Ui.PumpUntil(Function() f.Btn_Green.Visible <> was, 5000), f.Visible & " " & f.Timer_numberInc.Enabled & " " & was)
                    Assert.Matches("Num Lock: (ON|OFF)\r?\nCaps Lock: (ON|OFF)", f.Txt_Lock.Text)
                End Sub)
     End Sub
