@@ -148,10 +148,10 @@ Partial Public Class Form_05_ModbusTcp01
                     Dgv_MdTcpFc15(i, 1).Style.BackColor = Color.Empty
                 End If
             Next
-            ' The address comes from field 3 of the second line, the value just stored in cell (2,
-            ' 0). Text that is not numeric, or is outside the control's range, throws into the
-            ' Catch.
-            NmrUD_MdTcpFc15Address.Value = FC15(3)
+            ' The address comes from field 3 of the first line, the heading of the first coil
+            ' column ("Coil  40"); row 0 holds the titles. A value outside the control's range
+            ' throws into the Catch.
+            NmrUD_MdTcpFc15Address.Value = header(3).Split(" "c).Last()
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message,
                      "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -183,8 +183,8 @@ Partial Public Class Form_05_ModbusTcp01
                     Dgv_MdTcpFc16(i, 1).Style.BackColor = Color.Empty
                 End If
             Next
-            ' Takes the address from field 3 of the second line, as the FC15 loader does.
-            NmrUD_MdTcpFc16Address.Value = FC15(3)
+            ' Takes the address from the heading of the first register column, as the FC15 loader does.
+            NmrUD_MdTcpFc16Address.Value = header(3).Split(" "c).Last()
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message,
                      "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -51,12 +51,12 @@ Public Class Form_01_ComPortAllmode01Tests
                    Dim f = Opened()
                    f.TxtSend_HEX.Text = "41 42 0D"
                    f.Btn_Send_Hex.PerformClick()
-                   Assert.True(Ui.PumpUntil(Function() f.Lbl_ReceiveByte.Text = "3", 3000))
+                   Assert.True(Ui.PumpUntil(Function() f.Lbl_ReceiveByte.Text = "3", 3000), f.TxtReceiveHex.Text)
                    Assert.Equal("41 42 0D ", f.TxtReceiveHex.Text)
                    Assert.Equal("AB.", f.TxtReceive.Text)
                    f.NumericUpDown_allmode_ClearReceive_Length.Value = 4
                    f.Btn_Send_Hex.PerformClick()
-                   Assert.True(Ui.PumpUntil(Function() f.Lbl_ReceiveByte.Text = "2", 3000))
+                   Assert.True(Ui.PumpUntil(Function() f.Lbl_ReceiveByte.Text = "2", 3000), f.TxtReceiveHex.Text)
                    Assert.Equal("42 0D ", f.TxtReceiveHex.Text)
                    f.Btn_ClearReceive.PerformClick()
                    Assert.Equal("", f.TxtReceive.Text & f.TxtReceiveHex.Text)
@@ -84,7 +84,7 @@ Public Class Form_01_ComPortAllmode01Tests
                    Dim f = Opened()
                    f.Btn_SendModbusAscii_allmode.PerformClick()
                    Assert.Equal("FA", f.Label_num3_allmode.Text)
-                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Contains(":010300010001FA.."), 3000), f.TxtReceive.Text)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Replace(vbCrLf, "").Contains(":010300010001FA.."), 3000), f.TxtReceive.Text)
                    f.BtnCloseComport.PerformClick()
                End Sub)
     End Sub

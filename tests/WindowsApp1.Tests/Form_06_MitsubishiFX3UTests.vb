@@ -42,7 +42,7 @@ Public Class Form_06_MitsubishiFX3UTests
     End Sub
 
     <Fact>
-    Public Sub WriteDOneWordThenReadItBack()
+    Public Sub WriteDAndRThenReadThemBack()
         Ui.Run(Sub()
                    Dim f = Opened()
                    f.RdBtn_FX3USetD_1wordDec.Checked = True
@@ -50,12 +50,114 @@ Public Class Form_06_MitsubishiFX3UTests
                    f.NmrUD_FX3USetDValue1Word.Value = 300
                    Click(f.Btn_FX3USetD)
                    Assert.Equal("E1040C8022C01", f.Txt_send_DD.Text)
-                   Ui.Pump(500)
+                   f.RdBtn_FX3USetR_2wordDec.Checked = True
+                   f.NmrUD_FX3USetRAddress.Value = 2
+                   f.NmrUD_FX3USetRValue2Word.Value = -2
+                   Click(f.Btn_FX3U_Set_Rword)
+                   Assert.Equal("E16000404FEFFFFFF", f.Txt_send_RWord.Text)
                    f.NmrUD_FX3UReadD_Address.Value = 100
                    Read(f.Btn_FX3UReadD, f.Dgv_FX3UReadD)
-                   Assert.Equal("E00040C83C", f.Txt_send_DD.Text)
-                   Assert.Equal("300", f.Dgv_FX3UReadD(2, 1).Value)
+                   Assert.Equal("E0040C83C", f.Txt_send_DD.Text)
                    Assert.Equal("D  100", f.Dgv_FX3UReadD(1, 1).Value)
+                   Assert.Equal("300", f.Dgv_FX3UReadD(2, 1).Value)
+                   f.NmrUD_FX3U_Address_RWord.Value = 2
+                   Read(f.Btn_FX3U_Read_RWord, f.Dgv_FX3UReadRWord)
+                   Assert.Equal("R  2", f.Dgv_FX3UReadRWord(1, 1).Value)
+                   Assert.Equal(-2, f.Dgv_FX3UReadRWord(3, 1).Value)
                End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SetMOnAndOffThenReadM()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.NmrUD_FX3USetMAddress.Value = 100
+                   Click(f.Btn_FX3U_SetM_ON)
+                   Assert.Equal("E76440", f.Txt_FX3UReadM_send.Text)
+                   Assert.Equal("4D", f.Txt_FX3UReadM_CheckSum.Text)
+                   f.NmrUD_FX3UReadM_Address.Value = 96
+                   Assert.Equal(" M  4", f.Dgv_FX3UReadM(5, 0).Value)
+                   Read(f.Btn_FX3UReadM, f.Dgv_FX3UReadM)
+                   Assert.Equal("ON", f.Dgv_FX3UReadM(5, 1).Value)
+                   Click(f.Btn_FX3U_SetM_OFF)
+                   Read(f.Btn_FX3UReadM, f.Dgv_FX3UReadM)
+                   Assert.Equal("OFF", f.Dgv_FX3UReadM(5, 1).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReadsEveryOtherAreaIntoItsGrid()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   For Each r In {(f.Btn_FX3UReadX, f.Dgv_FX3UReadX, 9), (f.Btn_FX3UReadY, f.Dgv_FX3UReadY, 9), (f.Btn_FX3UReadSM, f.Dgv_FX3UReadSM, 9),
+                                  (f.Btn_FX3UReadTbit, f.Dgv_FX3UReadTbit, 2), (f.Btn_FX3UReadCbit, f.Dgv_FX3UReadCbit, 2)}
+                       Read(r.Item1, r.Item2)
+                       Assert.Contains(r.Item2(r.Item3, 1).Value, {"ON", "OFF"})
+                   Next
+                   For Each r In {(f.Btn_FX3UReadTEV, f.Dgv_FX3UReadTEV), (f.Btn_FX3UReadCEV, f.Dgv_FX3UReadCEV), (f.Btn_FX3UReadCCEV, f.Dgv_FX3UReadCCEV), (f.Btn_FX3UReadSD, f.Dgv_FX3UReadSD)}
+                       Read(r.Item1, r.Item2)
+                       Assert.IsType(Of Integer)(CInt(r.Item2(2, 1).Value))
+                   Next
+                   Assert.Equal("E008000FE", f.Txt_FX3UReadSD_send.Text)
+                   Assert.Equal("C  255", f.Dgv_FX3UReadCCEV(1, 56).Value)
+                   Assert.Equal("D  8511", f.Dgv_FX3UReadSD(1, 512).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ActiveBoxReadsAgainUntilUnticked()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   Click(f.Btn_FX3UReadD)
+                   f.NmrUD_FX3UReadD_SamplingSec.Value = 1
+                   f.CheckBox_FX3UReadD_Active.Checked = True
+                   Assert.True(Ui.PumpUntil(Function() Val(f.Dgv_FX3UReadD.Rows(0).HeaderCell.Value) >= 3, 5000))
+                   f.CheckBox_FX3UReadD_Active.Checked = False
+                   Assert.False(f.Timer_all_send.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TerminalSendsFramedTextAndHexAndShowsTheReply()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.GroupBox_All_mode.Visible = True
+                   f.TxtSend_Text.Text = "E00400004"
+                   Click(f.BtnSend_Text)
+                   Assert.Equal("D0", f.Txt_checksum.Text)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text.StartsWith("02 "), 2000))
+                   f.BtnClearReceive.PerformClick()
+                   f.TxtSend_HEX.Text = "05"
+                   Click(f.BtnSend_Hex)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text = "06 ", 2000))
+                   f.GroupBox_All_mode.Visible = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub CrcAndLrcCalculatorsAndPinLamps()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.GroupBox_All_mode.Visible = True
+                   f.Text_send_modbusRTU_allmode.Text = "010300000014"
+                   Click(f.Button_CRC_cal_allmode)
+                   Assert.Equal("45 C5 01030000001445C5", String.Join(" ", f.Label_CRC_16_H_contrary_allmode.Text, f.Label_CRC_16_L_contrary_allmode.Text, f.Label_crc_ok_allmode.Text))
+                   f.TextBox_send_ModbusAscii_allmode.Text = ":010300010001"
+                   Click(f.Button_LRC_cal_allmode)
+                   Assert.Equal(":010300010001FA", f.Label_LRC_ok_allmode.Text)
+                   For Each i In {1, 2}
+                       Click(f.BtnDTR)
+                       Assert.True(Ui.PumpUntil(Function() f.PicDSR.Image Is f.PicDTR.Image, 2000))
+                   Next
+                   f.GroupBox_All_mode.Visible = False
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub FxChecksumOnKnownFrames()
+        Assert.Equal("D0", Form_21_PanasonicPlc.Mitsubishi_FX_checkSum("E00400004"))
+        Assert.Equal("C0", Form_21_PanasonicPlc.Mitsubishi_FX_checkSum("E1040C8022C01"))
+        Assert.Equal("58", Form_21_PanasonicPlc.Mitsubishi_FX_checkSum("0100004"))
+        Assert.Equal("92", Form_21_PanasonicPlc.Mitsubishi_FX_checkSum("34120500"))
     End Sub
 End Class

@@ -91,8 +91,11 @@ Public Class Form_StringTests
                    s = Lines(f.Txt_SS_String)
                    Assert.Equal({"50.00", "50.15", "73.15"}, {s(0), s(15), s.Last})
                    Assert.Equal("100", f.Txt_input.Text)
+                   ' The 2256-line template: under Mono a shown multi-line box re-lays out on each append
+                   ' (minutes for this one), so its handler runs with another tab shown.
+                   f.TabControl1.SelectedIndex = 0
                    f.Txt_eng_String.Text = ""
-                   f.Btn_eng_String.PerformClick()
+                   GetType(Form_String).GetMethod("Btn_eng_String_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
                    s = Lines(f.Txt_eng_String)
                    Assert.Equal({"str_English(1601 ) = """"", "str_Chinese(1601 ) = """"", "str_Chinese(2728 ) = """""}, {s(0), s(1), s.Last})
                End Sub)
