@@ -15,10 +15,10 @@ Public Class Form_06_MitsubishiFX3UTests
     ''' <summary>Brings the button's tab page to the front and clicks it, as a user does.</summary>
     Private Shared Sub Click(b As Button)
         Dim p As Control = b
-        While Not TypeOf p Is TabPage
+        While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = p
             p = p.Parent
         End While
-        CType(p.Parent, TabControl).SelectedTab = p
         b.PerformClick()
     End Sub
 

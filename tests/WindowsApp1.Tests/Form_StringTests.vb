@@ -77,27 +77,26 @@ Public Class Form_StringTests
 
     <Fact>
     Public Sub TextGeneratorsWriteTheirLists()
+        ' A form never shown: under Mono a shown multi-line box re-lays out its whole text on each
+        ' append, which takes minutes for the 2256-line template; the handlers are called directly.
         Ui.Run(Sub()
-                   Dim f = Form(4)
-                   f.TextBox_Head.Text = "R"
-                   f.Button_String.PerformClick()
-                   Dim s = Lines(f.TextBox_string)
-                   Assert.Equal({"R0-1", "R63-4", "RG 1", "RG 127"}, {s(0), s(255), s(256), s.Last})
-                   f.Btn_Alarm_String.PerformClick()
-                   s = Lines(f.Txt_Alarm_String)
-                   Assert.Equal({"0", "15", "100", "1515"}, {s(0), s(15), s(16), s.Last})
-                   f.Txt_input.Text = "50"
-                   f.S1_01.PerformClick()
-                   s = Lines(f.Txt_SS_String)
-                   Assert.Equal({"50.00", "50.15", "73.15"}, {s(0), s(15), s.Last})
-                   Assert.Equal("100", f.Txt_input.Text)
-                   ' The 2256-line template: under Mono a shown multi-line box re-lays out on each append
-                   ' (minutes for this one), so its handler runs with another tab shown.
-                   f.TabControl1.SelectedIndex = 0
-                   f.Txt_eng_String.Text = ""
-                   GetType(Form_String).GetMethod("Btn_eng_String_Click", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
-                   s = Lines(f.Txt_eng_String)
-                   Assert.Equal({"str_English(1601 ) = """"", "str_Chinese(1601 ) = """"", "str_Chinese(2728 ) = """""}, {s(0), s(1), s.Last})
+                   Using f As New Form_String
+                       Dim click = Sub(name As String) GetType(Form_String).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {Nothing, EventArgs.Empty})
+                       f.TextBox_Head.Text = "R"
+                       click("Button_String_Click")
+                       Dim s = Lines(f.TextBox_string)
+                       Assert.Equal({"R0-1", "R63-4", "RG 1", "RG 127"}, {s(0), s(255), s(256), s.Last})
+                       click("Btn_Alarm_String_Click")
+                       s = Lines(f.Txt_Alarm_String)
+                       Assert.Equal({"0", "15", "100", "1515"}, {s(0), s(15), s(16), s.Last})
+                       click("S1_01_Click")
+                       s = Lines(f.Txt_SS_String)
+                       Assert.Equal({"50.00", "50.15", "73.15"}, {s(0), s(15), s.Last})
+                       Assert.Equal("100", f.Txt_input.Text)
+                       click("Btn_eng_String_Click")
+                       s = Lines(f.Txt_eng_String)
+                       Assert.Equal({"str_English(1601 ) = """"", "str_Chinese(1601 ) = """"", "str_Chinese(2728 ) = """""}, {s(0), s(1), s.Last})
+                   End Using
                End Sub)
     End Sub
 End Class
