@@ -577,6 +577,7 @@ Partial Public Class Form_02_Binary_Main
         Button_ReFreshComPort_Click(sender, e)
         Button_Clear_DataGridView_Modbus_Click(sender, e)
         Button_clearDataGrid_Click(sender, e)
+        BkWorker.WorkerSupportsCancellation = True
     End Sub
     ''' <summary>
     ''' The parity and stop bit items keep the index order the open code maps: Even, Mark, None,
@@ -643,7 +644,6 @@ Partial Public Class Form_02_Binary_Main
             If rbn_Unicode.Checked = True Then RS232.Encoding = New System.Text.UnicodeEncoding
             If rbn_BigEndianUnicode.Checked = True Then RS232.Encoding = System.Text.Encoding.BigEndianUnicode
             If rbn_Default.Checked = True Then RS232.Encoding = System.Text.Encoding.Default
-            BkWorker.WorkerSupportsCancellation = True
             BkWorker.RunWorkerAsync()
             Timer_PinDetectComportAllmode.Enabled = True
             Timer_continue_send_allmode.Enabled = True

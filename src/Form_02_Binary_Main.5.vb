@@ -161,7 +161,7 @@ Partial Public Class Form_02_Binary_Main
     ''' This is CRC-16 as used by Modbus RTU: start value FFFF, reflected polynomial A001, eight
     ''' shift steps per byte.
     ''' </summary>
-    Private Function CRC(data As Byte()) As Byte()
+    Friend Shared Function CRC(data As Byte()) As Byte()
         Dim CrcValue As UShort = &HFFFF
         Dim hi As Byte = &HF
         Dim lo As Byte = &HFF
@@ -272,7 +272,7 @@ Partial Public Class Form_02_Binary_Main
 
 
     ' This function Displays the Sent or Received values
-    Private Function DisplayValue(ByVal values As Byte()) As String
+    Friend Shared Function DisplayValue(ByVal values As Byte()) As String
 
         Dim formattedValue As StringBuilder = New StringBuilder()
         For Each value As Byte In values
@@ -284,7 +284,7 @@ Partial Public Class Form_02_Binary_Main
     End Function
 
     ''' This function Displays the Sent or Received values
-    Private Function DisplayReceiveValue(ByVal values As Byte()) As String
+    Friend Shared Function DisplayReceiveValue(ByVal values As Byte()) As String
 
         Dim formattedValue As StringBuilder = New StringBuilder()
         For Each value As Byte In values

@@ -1,15 +1,20 @@
 ''' <summary>
-''' Form_02_Binary_Main against the stand-ins: /dev/ttyS96 terminal, /dev/ttyS97 Modbus RTU slave,
+''' Form_02_Binary_Main against the stand-ins: /dev/ttyS80 terminal, /dev/ttyS81 Modbus RTU slave,
 ''' /dev/ttyS85 HD-200M, /dev/ttyS86 ZhenZhan, 127.0.0.1:502 Modbus TCP server.
 ''' </summary>
 Public Class Form_02_Binary_MainTests
     Private Const HdRecord As String = "5D 70 58 4C 09 1E 00 0E 18 00 00 00 00 00 00 00 00 00 00 00 68 86 68 86 68 86 68 86 68 86 "
     Private Const ZhenZhanRecord As String = "0069996, 0070043, 0070019, -000047, 0059992, 0060033, 0060012, -000041, 0000027, -000020, ."
 
+    Private Shared Last As Form_02_Binary_Main
+
+    ''' <summary>A new form; the previous test's form first closes its ports, so a failed test leaves none open.</summary>
     Private Shared Function Open() As Form_02_Binary_Main
-        Dim f As New Form_02_Binary_Main()
-        f.Show()
-        Return f
+        Global.Platform.SerialEventPump.Start() ' as the program's start does: raises DataReceived under Mono
+        If Last IsNot Nothing Then Click(Last.Button_CloseComPort) : Click(Last.BtnCloseComport)
+        Last = New Form_02_Binary_Main()
+        Last.Show()
+        Return Last
     End Function
 
     ''' <summary>Shows the tab pages that hold the button, as a user would, then clicks it.</summary>
@@ -28,27 +33,16 @@ Public Class Form_02_Binary_MainTests
         Assert.True(f.SerialPort1.IsOpen)
     End Sub
 
-    ''' <summary>Closes the message boxes the form opens (e.g. "Connect ok") while the test pumps.</summary>
-    Private Shared Function CloseDialogs() As Timer
-        Dim t As New Timer With {.Interval = 200}
-        AddHandler t.Tick, Sub()
-                               For Each d As Form In Application.OpenForms.OfType(Of Form)().Where(Function(x) x.Modal).ToArray()
-                                   d.Close()
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
     <Fact>
     Public Sub BinaryTerminal_SendsAndReceives()
         Ui.Run(Sub()
                    Dim f = Open()
-                   OpenBinary(f, "/dev/ttyS96")
+                   OpenBinary(f, "/dev/ttyS80")
                    f.TextBox_SendHex.Text = "41 42 43"
                    Click(f.Btn_Send_Hex)
                    Assert.True(Ui.PumpUntil(Function() f.logTextBox_Hex.Text.Contains("41 42 43"), 3000))
                    Assert.True(CInt(f.Label_Binary_ReceiveByte.Text) >= 3)
+                   f.GroupBox_Binary_9_pin.Visible = True ' hidden by the designer
                    Click(f.Button_DTR)
                    Assert.Same(If(f.SerialPort1.DtrEnable, f.PicONN.Image, f.PicOFFF.Image), f.Picture_DTR.Image)
                    Click(f.Btn_Chinese)
@@ -64,7 +58,7 @@ Public Class Form_02_Binary_MainTests
     Public Sub AllModeTerminal_SendsAndReceives()
         Ui.Run(Sub()
                    Dim f = Open()
-                   f.CmbCOM.SelectedItem = "/dev/ttyS96"
+                   f.CmbCOM.SelectedItem = "/dev/ttyS80"
                    Click(f.BtnOpenComport)
                    f.TxtSend_Text.Text = "hello"
                    Click(f.BtnSend_Text)
@@ -77,8 +71,10 @@ Public Class Form_02_Binary_MainTests
     Public Sub RtuTab_ReadsAndWrites()
         Ui.Run(Sub()
                    Dim f = Open()
-                   f.ComboBox_RTUcom.SelectedItem = "/dev/ttyS97"
+                   f.GroupBox_RTUcomSetup.Visible = True ' hidden by the designer, as the TCP settings
+                   f.ComboBox_RTUcom.SelectedItem = "/dev/ttyS81"
                    Click(f.Btn_OpenRtuCom)
+                   Try
                    f.NmrUD_RtuFc06Address.Value = 3
                    f.NmrUD_RtuFc06SetValue.Value = -2
                    Click(f.Btn_RtuFc06Write)
@@ -90,9 +86,12 @@ Public Class Form_02_Binary_MainTests
                    Click(f.Btn_RtuFc05On)
                    Assert.Equal("01 05 00 01 FF 00 DD FA", f.txtReceiMsg_RtuFc05.Text.Trim())
                    f.NmrUD_RtuFc01Address.Value = 1
+                   f.NmrUD_RtuFc01Qty.Value = 10 ' a reply shorter than 7 bytes is ignored
                    Click(f.Btn_RtuFc01Read)
                    Assert.Equal("ON  ", f.Dgv_RtuFc01(2, 1).Value)
+                   Finally
                    Click(f.Btn_CloseRtuCom)
+                   End Try
                End Sub)
     End Sub
 
@@ -100,7 +99,9 @@ Public Class Form_02_Binary_MainTests
     Public Sub RtuLogPage_FillsGrid()
         Ui.Run(Sub()
                    Dim f = Open()
-                   OpenBinary(f, "/dev/ttyS97")
+                   OpenBinary(f, "/dev/ttyS81")
+                   f.TabControl_Rtu.Visible = True ' shown by the RTU tab's own open, which this page does not use
+                   f.GroupBox_ModbusRTU_Grid.Visible = True ' hidden by the designer
                    f.Txt_RtuFc033Qty.Text = "0002"
                    Click(f.Btn_RtuFc033Read)
                    Assert.True(Ui.PumpUntil(Function() f.Dgv_RtuFc033(3, 1).Value IsNot Nothing, 3000))
@@ -117,9 +118,9 @@ Public Class Form_02_Binary_MainTests
     Public Sub TcpTab_ReadsWritesAndAutoSaves()
         Ui.Run(Sub()
                    Dim f = Open()
-                   Dim closer = CloseDialogs()
+                   f.GroupBox_ModbusTcp.Visible = True
                    f.Txt_MdTcpIP.Text = "127.0.0.1"
-                   f.Txt_MdTcpSlavePort.Text = "1502"
+                   f.Txt_MdTcpSlavePort.Text = "502"
                    Click(f.Btn_ConnectMdTcpSlave)
                    Assert.True(f.TabControl_ModbusTCP.Visible)
                    f.NmrUD_MdTcpFc06Address.Value = 7
@@ -143,7 +144,6 @@ Public Class Form_02_Binary_MainTests
                    Assert.Equal({&HEF, &HBB, &HBF}, IO.File.ReadAllBytes(file).Take(3).Select(Function(b) CInt(b)).ToArray())
                    IO.File.Delete(file)
                    f.CkBox_MdTcpFc04Log.Checked = False
-                   closer.Stop()
                End Sub)
     End Sub
 
