@@ -1,6 +1,6 @@
 ''' <summary>Form_01_ComPortAllmode01 (serial terminal) against the answering line /dev/ttyS80, which sends back what it gets.</summary>
 Public Class Form_01_ComPortAllmode01Tests
-    Private Const Port As String = "/dev/ttyS78"
+    Private Const Port As String = "/dev/ttyS80"
 
     ''' <summary>Shows a new form and opens the line with the chosen encoding, as a user does.</summary>
     Private Shared Function Opened(Optional f As Form_01_ComPortAllmode01 = Nothing) As Form_01_ComPortAllmode01
@@ -101,6 +101,7 @@ Public Class Form_01_ComPortAllmode01Tests
                    f.Btn_Clear_Monitor.PerformClick()
                    Assert.Equal("", f.Txt_sendlog.Text)
                    Assert.Equal("0", f.Lbl_RTU_rows.Text)
+                   f.TabControl1.SelectedTab = f.TabPage_ComportAllMode
                    f.BtnCloseComport.PerformClick()
                End Sub)
     End Sub

@@ -3,7 +3,7 @@
 ''' line /dev/ttyS80, which sends back what it gets. The send groups are hidden by design: Click shows them.
 ''' </summary>
 Public Class Form_21_PanasonicPlcTests
-    Private Const Port As String = "/dev/ttyS78"
+    Private Const Port As String = "/dev/ttyS80"
 
     Private Shared Function Opened() As Form_21_PanasonicPlc
         Dim f As New Form_21_PanasonicPlc()
@@ -36,7 +36,7 @@ Public Class Form_21_PanasonicPlcTests
                    f.Txt_PcHaveComPort.Clear()
                    Click(f.Btn_refresh_comport)
                    Assert.Contains(Port & vbCrLf, f.Txt_PcHaveComPort.Text)
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                    Assert.False(f.Timer_PinDetectComportAllmode.Enabled)
                    Assert.False(f.TabControl_FX.Visible)
                End Sub)
@@ -54,7 +54,7 @@ Public Class Form_21_PanasonicPlcTests
                    Click(f.BtnClearReceive)
                    Assert.Equal("0", f.Lbl_ReceiveByte.Text)
                    Assert.Equal("", f.TxtReceiveHex.Text)
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                End Sub)
     End Sub
 
@@ -65,7 +65,7 @@ Public Class Form_21_PanasonicPlcTests
                    Click(f.BtnSend_Text)
                    Assert.Equal("74", f.Txt_checksum.Text)
                    Expect(f, "02 30 31 30 46 36 30 34 03 37 34 ")
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                End Sub)
     End Sub
 
@@ -78,7 +78,7 @@ Public Class Form_21_PanasonicPlcTests
                    Click(f.BtnClearReceive)
                    Click(f.Button_SendModbusAscii_allmode)
                    Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Replace(vbCrLf, "") = ":010300010001FA..", 3000), f.TxtReceive.Text)
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                End Sub)
     End Sub
 
@@ -90,7 +90,7 @@ Public Class Form_21_PanasonicPlcTests
                    f.NumericUpDown_continue_time_allmode.Value = 100
                    f.CheckBox_continue_SendHEX_allmode.Checked = True
                    Expect(f, "55 55 55 ")
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                End Sub)
     End Sub
 
@@ -116,7 +116,7 @@ Public Class Form_21_PanasonicPlcTests
                    Assert.Same(If(dtrOn, f.PicOFFF.Image, f.PicONN.Image), f.PicDTR.Image)
                    ' The line loops DTR back to DSR and CD, RTS to CTS.
                    Assert.True(Ui.PumpUntil(Function() f.PicDSR.Image Is f.PicDTR.Image AndAlso f.PicDCD.Image Is f.PicDTR.Image AndAlso f.PicCTS.Image Is f.PicRTS.Image, 3000))
-                   f.BtnCloseComport.PerformClick()
+                   Click(f.BtnCloseComport)
                End Sub)
     End Sub
 
