@@ -1,7 +1,8 @@
 /* Stands in for a serial port's driver under Mono (LD_PRELOAD): a pty refuses the modem-line
    ioctls (TIOCMGET/TIOCMSET/TIOCMBIS/TIOCMBIC) and parity, so SerialPort.Open fails on it.
    Where the real call fails with ENOTTY/EINVAL, DTR/RTS are kept here and read back as on a
-   loopback plug (CTS follows RTS, DSR and CD follow DTR), and parity is dropped on the pty.
+   loopback plug (CTS follows RTS, DSR and CD follow DTR), and parity and 7 data bits are dropped
+   on the pty.
    Build: gcc -shared -fPIC -o ptyshim.so ptyshim.c -ldl */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -9,6 +10,9 @@
 #include <stdarg.h>
 #include <sys/ioctl.h>
 #include <termios.h>
+#include <poll.h>
+#include <fcntl.h>
+#include <unistd.h>
 
 static int lines[1024];
 
@@ -25,7 +29,7 @@ int ioctl(int fd, unsigned long req, ...)
     int *l = &lines[fd];
     switch (req) {
     case TIOCMGET: *arg = *l | (*l & TIOCM_RTS ? TIOCM_CTS : 0) | (*l & TIOCM_DTR ? TIOCM_DSR | TIOCM_CD : 0); return 0;
-    case TIOCMSET: *l = *arg; return 0;
+    case TIOCMSET: *l = *arg & (TIOCM_DTR | TIOCM_RTS); return 0;
     case TIOCMBIS: *l |= *arg; return 0;
     case TIOCMBIC: *l &= ~*arg; return 0;
     }
@@ -37,10 +41,27 @@ int tcsetattr(int fd, int act, const struct termios *t)
     static int (*real)(int, int, const struct termios *);
     if (!real) real = dlsym(RTLD_NEXT, "tcsetattr");
     int r = real(fd, act, t);
-    if (r == 0 || errno != EINVAL || !(t->c_cflag & PARENB)) return r;
+    if (r == 0 || errno != EINVAL) return r;
     struct termios u = *t;
     u.c_cflag &= ~(PARENB | PARODD | CMSPAR);
+    if (real(fd, act, &u) == 0) return 0;
+    u.c_cflag = (u.c_cflag & ~CSIZE) | CS8;
     return real(fd, act, &u);
+}
+
+/* Mono's SerialPort waits in poll() with no time limit for a zero-byte read, where Windows returns
+   at once; closing the port does not wake it, so a receive worker would stay busy for good. A wait
+   on one tty is cut into slices and ends with POLLNVAL once the descriptor has been closed. */
+int poll(struct pollfd *fds, nfds_t n, int timeout)
+{
+    static int (*real)(struct pollfd *, nfds_t, int);
+    if (!real) real = dlsym(RTLD_NEXT, "poll");
+    if (n != 1 || timeout >= 0 || !isatty(fds[0].fd)) return real(fds, n, timeout);
+    for (;;) {
+        int r = real(fds, n, 50);
+        if (r != 0) return r;
+        if (fcntl(fds[0].fd, F_GETFD) == -1) { fds[0].revents = POLLNVAL; return 1; }
+    }
 }
 
 /* Also stands in for MONO_IOMAP, which this Mono no longer honours: the forms open paths such as

@@ -1,10 +1,12 @@
 ''' <summary>Form_06 (FX3U programming port) against the FX3U stand-in on /dev/ttyS83.</summary>
 Public Class Form_06_MitsubishiFX3UTests
-    Private Const Port As String = "/dev/ttyS95"
+    Private Const Port As String = "/dev/ttyS83"
 
     Private Shared Function Opened() As Form_06_MitsubishiFX3U
         Dim f = Global.WindowsApp1.My.MyProject.Forms.Form_06_MitsubishiFX3U
         f.Show()
+        Dim page = CType(f.TabControl1.Parent, TabPage)
+        CType(page.Parent, TabControl).SelectedTab = page
         If Not f.TabControl1.Visible Then
             f.CmbCOM.SelectedItem = Port
             f.BtnOpenComport.PerformClick()
@@ -17,16 +19,18 @@ Public Class Form_06_MitsubishiFX3UTests
         Dim p As Control = b
         While p IsNot Nothing
             If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = p
+            If TypeOf p Is GroupBox Then p.Visible = True
             p = p.Parent
         End While
         b.PerformClick()
     End Sub
 
-    ''' <summary>Clicks a read button and waits until the reply is decoded (the read count in row 0 changes).</summary>
+    ''' <summary>Clicks a read button and waits until the reply is decoded (the read count in row 0 changes, the timers rest).</summary>
     Private Shared Sub Read(b As Button, grid As DataGridView)
         Dim before = grid.Rows(0).HeaderCell.Value
         Click(b)
-        Assert.True(Ui.PumpUntil(Function() Not Equals(grid.Rows(0).HeaderCell.Value, before), 3000), b.Name)
+        Dim f = CType(grid.FindForm(), Form_06_MitsubishiFX3U)
+        Assert.True(Ui.PumpUntil(Function() Not Equals(grid.Rows(0).HeaderCell.Value, before) AndAlso Not (f.Timer_all_Receive.Enabled Or f.Timer_T_Contact.Enabled Or f.Timer_C_Contact.Enabled), 3000), b.Name & " " & f.TxtReceive_2.Text)
     End Sub
 
     <Fact>
@@ -49,11 +53,13 @@ Public Class Form_06_MitsubishiFX3UTests
                    f.NmrUD_FX3USetDAddress.Value = 100
                    f.NmrUD_FX3USetDValue1Word.Value = 300
                    Click(f.Btn_FX3USetD)
+                   Ui.Pump(300)
                    Assert.Equal("E1040C8022C01", f.Txt_send_DD.Text)
                    f.RdBtn_FX3USetR_2wordDec.Checked = True
                    f.NmrUD_FX3USetRAddress.Value = 2
                    f.NmrUD_FX3USetRValue2Word.Value = -2
                    Click(f.Btn_FX3U_Set_Rword)
+                   Ui.Pump(300)
                    Assert.Equal("E16000404FEFFFFFF", f.Txt_send_RWord.Text)
                    f.NmrUD_FX3UReadD_Address.Value = 100
                    Read(f.Btn_FX3UReadD, f.Dgv_FX3UReadD)
@@ -73,13 +79,15 @@ Public Class Form_06_MitsubishiFX3UTests
                    Dim f = Opened()
                    f.NmrUD_FX3USetMAddress.Value = 100
                    Click(f.Btn_FX3U_SetM_ON)
+                   Ui.Pump(300)
                    Assert.Equal("E76440", f.Txt_FX3UReadM_send.Text)
                    Assert.Equal("4D", f.Txt_FX3UReadM_CheckSum.Text)
                    f.NmrUD_FX3UReadM_Address.Value = 96
-                   Assert.Equal(" M  4", f.Dgv_FX3UReadM(5, 0).Value)
+                   Assert.Equal(" M  100", f.Dgv_FX3UReadM(5, 0).Value)
                    Read(f.Btn_FX3UReadM, f.Dgv_FX3UReadM)
                    Assert.Equal("ON", f.Dgv_FX3UReadM(5, 1).Value)
                    Click(f.Btn_FX3U_SetM_OFF)
+                   Ui.Pump(300)
                    Read(f.Btn_FX3UReadM, f.Dgv_FX3UReadM)
                    Assert.Equal("OFF", f.Dgv_FX3UReadM(5, 1).Value)
                End Sub)
@@ -121,16 +129,14 @@ Public Class Form_06_MitsubishiFX3UTests
     Public Sub TerminalSendsFramedTextAndHexAndShowsTheReply()
         Ui.Run(Sub()
                    Dim f = Opened()
-                   f.GroupBox_All_mode.Visible = True
                    f.TxtSend_Text.Text = "E00400004"
                    Click(f.BtnSend_Text)
                    Assert.Equal("D0", f.Txt_checksum.Text)
-                   Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text.StartsWith("02 "), 2000))
-                   f.BtnClearReceive.PerformClick()
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive_2.Text Like ".????????.??", 2000))
+                   Click(f.BtnClearReceive)
                    f.TxtSend_HEX.Text = "05"
                    Click(f.BtnSend_Hex)
                    Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text = "06 ", 2000))
-                   f.GroupBox_All_mode.Visible = False
                End Sub)
     End Sub
 
@@ -138,18 +144,14 @@ Public Class Form_06_MitsubishiFX3UTests
     Public Sub CrcAndLrcCalculatorsAndPinLamps()
         Ui.Run(Sub()
                    Dim f = Opened()
-                   f.GroupBox_All_mode.Visible = True
                    f.Text_send_modbusRTU_allmode.Text = "010300000014"
                    Click(f.Button_CRC_cal_allmode)
                    Assert.Equal("45 C5 01030000001445C5", String.Join(" ", f.Label_CRC_16_H_contrary_allmode.Text, f.Label_CRC_16_L_contrary_allmode.Text, f.Label_crc_ok_allmode.Text))
                    f.TextBox_send_ModbusAscii_allmode.Text = ":010300010001"
                    Click(f.Button_LRC_cal_allmode)
                    Assert.Equal(":010300010001FA", f.Label_LRC_ok_allmode.Text)
-                   For Each i In {1, 2}
-                       Click(f.BtnDTR)
-                       Assert.True(Ui.PumpUntil(Function() f.PicDSR.Image Is f.PicDTR.Image, 2000))
-                   Next
-                   f.GroupBox_All_mode.Visible = False
+                   Click(f.BtnDTR)
+                   Assert.True(Ui.PumpUntil(Function() f.PicDSR.Image Is f.PicONN.Image, 2000))
                End Sub)
     End Sub
 

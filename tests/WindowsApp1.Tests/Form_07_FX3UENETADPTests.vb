@@ -1,0 +1,71 @@
+''' <summary>Form_07 (FX3U-ENET-ADP, MC protocol 1E ASCII) against the MC stand-in on 127.0.0.1:10000.</summary>
+Public Class Form_07_FX3UENETADPTests
+    Private Shared Function Shown() As Form_07_FX3UENETADP
+        Dim f = Global.WindowsApp1.My.MyProject.Forms.Form_07_FX3UENETADP
+        f.Show()
+        f.Txt_IP.Text = "127.0.0.1"
+        f.NumUD_PortNum.Value = 10000
+        Return f
+    End Function
+
+    ''' <summary>Brings the button's tab page to the front and clicks it, as a user does.</summary>
+    Private Shared Sub Click(b As Button)
+        Dim p As Control = b
+        While p IsNot Nothing
+            If TypeOf p Is TabPage Then CType(p.Parent, TabControl).SelectedTab = p
+            p = p.Parent
+        End While
+        b.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub WriteDOneAndTwoWordsThenReadThemBack()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   f.NumUD_Address_Write_D.Value = 100
+                   f.RdBtn_write_D_2word.Checked = True
+                   f.NumUD_value_D_2word.Value = 70000
+                   Click(f.Btn_Write_D)
+                   Assert.Equal("0011700001", Right(f.LstOutput_D.Items(0).ToString, 2) & f.lbl_write_D_value_2word.Text)
+                   f.NumUD_Address_D.Value = 100
+                   Click(f.Btn_Read_D)
+                   Assert.Equal("D  100", f.DGV_D_straight(1, 1).Value)
+                   Assert.Equal(70000, f.DGV_D_straight(3, 1).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub ReadsWordAndBitAreasIntoTheirGrids()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   For Each b In {f.Btn_Read_D8000, f.Btn_Read_R, f.Btn_Read_TN, f.Btn_Read_CN, f.Btn_Read_CN200, f.Btn_Read_X, f.Btn_Read_Y, f.Btn_Read_M8000}
+                       Click(b)
+                   Next
+                   Assert.IsType(Of Double)(f.DGV_D8000(2, 1).Value)
+                   Assert.Contains(f.DGV_TN(3, 1).Value, {"ON", "OFF"})
+                   Assert.Contains(f.DGV_CN200(3, 1).Value, {"ON", "OFF"})
+                   Assert.Contains(f.DGV_X(9, 1).Value, {"ON", "OFF"})
+                   Assert.Equal("00001F40", f.Lbl_Address_M8000.Text)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SetMOnAndOffReadBackAndAddressRelabels()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   f.NumUD_Address_Write_M.Value = 37
+                   Click(f.Btn_Write_M_ON)
+                   f.NumUD_Address_M.Value = 37
+                   Assert.Equal("M  39 ~  32", f.DGV_M(1, 1).Value)
+                   Click(f.Btn_Read_M)
+                   Assert.Equal("ON", f.DGV_M(4, 1).Value)
+                   Click(f.Btn_Write_M_OFF)
+                   Click(f.Btn_Read_M)
+                   Assert.Equal("OFF", f.DGV_M(4, 1).Value)
+                   f.NumUD_Address_TN.Value = 10
+                   Assert.Equal("TN 73", f.DGV_TN(1, 64).Value)
+                   f.NumUD_Address_CS.Value = 5
+                   Assert.Equal("CN 5", f.DGV_CS(1, 1).Value)
+               End Sub)
+    End Sub
+End Class
