@@ -37,12 +37,13 @@ export PATH=$S:$PATH
 if [ "$1" = --test ]; then
   dotnet build tests/WindowsApp1.Tests -nologo -v q || { bash $S/start.sh --stop; exit 1; }
   # Mono's test host may not exit while a form's port thread sits in native code: the results are
-  # read from the log once xunit has finished, then the host is stopped.
-  LD_PRELOAD=$S/ptyshim.so MONO_IOMAP=all xvfb-run -a dotnet test tests/WindowsApp1.Tests --no-build \
+  # read from the log once xunit has finished, then this run's process group (xvfb-run, its Xvfb,
+  # dotnet test and its test host) is stopped.
+  LD_PRELOAD=$S/ptyshim.so MONO_IOMAP=all setsid xvfb-run -a dotnet test tests/WindowsApp1.Tests --no-build \
     --logger "console;verbosity=normal" > $R/test.log 2>&1 &
   T=$!
   until grep -q "Finished: *WindowsApp1.Tests" $R/test.log || ! kill -0 $T 2> /dev/null; do sleep 2; done
-  sleep 5; kill $T 2> /dev/null; pkill -f testhost.net48; cat $R/test.log
+  sleep 5; kill -- -$T 2> /dev/null; cat $R/test.log
   p=$(grep -cE "^ +Passed " $R/test.log); f=$(grep -cE "^ +Failed " $R/test.log)
   echo "$p passed, $f failed"
   bash $S/start.sh --stop; [ "$f" = 0 ] && [ "$p" -gt 0 ]; exit $?

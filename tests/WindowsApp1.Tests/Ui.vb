@@ -4,11 +4,14 @@ Imports System.Threading
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' Runs test code on one UI thread that pumps messages, as the program's own start does, so that the
-''' forms' default instances (kept per thread by My.Forms), their Invoke calls and their timers work.
+''' Runs test code on one UI thread that pumps messages, so that the forms' default instances (kept per
+''' thread by My.Forms), their Invoke calls and their timers work. The thread runs each test's code from
+''' its own top-level loop, never from inside a form's handler: Mono does not raise a timer again while
+''' its Tick handler is on the stack, and some Tick handlers call Application.DoEvents.
 ''' </summary>
 Public Module Ui
     Private ReadOnly Ready As New ManualResetEvent(False)
+    Private ReadOnly Work As New Concurrent.BlockingCollection(Of Action)
     Private Host As Form
     Private Closer As Windows.Forms.Timer
 
@@ -24,7 +27,11 @@ Public Module Ui
                                 Closer = New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
                                 AddHandler Closer.Tick, AddressOf CloseMessageBoxes
                                 Ready.Set()
-                                Application.Run()
+                                Dim action As Action = Nothing
+                                While True
+                                    Application.DoEvents()
+                                    If Work.TryTake(action, 10) Then action()
+                                End While
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
@@ -50,13 +57,16 @@ Public Module Ui
             Start()
         End SyncLock
         Dim failure As Exception = Nothing
-        Host.Invoke(Sub()
-                        Try
-                            action()
-                        Catch ex As Exception
-                            failure = ex
-                        End Try
-                    End Sub)
+        Dim done As New ManualResetEvent(False)
+        Work.Add(Sub()
+                     Try
+                         action()
+                     Catch ex As Exception
+                         failure = ex
+                     End Try
+                     done.Set()
+                 End Sub)
+        done.WaitOne()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
