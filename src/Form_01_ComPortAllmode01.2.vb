@@ -112,13 +112,21 @@ Partial Public Class Form_01_ComPortAllmode01
     End Sub
 
     Private Sub Btn_Send_Hex_Click(sender As Object, e As EventArgs) Handles Btn_Send_Hex.Click
-        Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(TxtSend_HEX.Text)
-        RS232.Write(data, 0, data.Length)
+        Try
+            Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(TxtSend_HEX.Text)
+            RS232.Write(data, 0, data.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Btn_Send_Text_Click(sender As Object, e As EventArgs) Handles Btn_Send_Text.Click
-        Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(Form_21_PanasonicPlc.HexBytes(TxtSend_Text_tail.Text)).ToArray()
-        RS232.Write(data, 0, data.Length)
+        Try
+            Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(Form_21_PanasonicPlc.HexBytes(TxtSend_Text_tail.Text)).ToArray()
+            RS232.Write(data, 0, data.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ''' <summary>
@@ -126,12 +134,17 @@ Partial Public Class Form_01_ComPortAllmode01
     ''' the bytes in sending order.
     ''' </summary>
     Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
-        Label_crc_ok_allmode.Text = Form_21_PanasonicPlc.Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
-        label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
-        Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
-        Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
-        Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
-        Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+        Try
+            Label_crc_ok_allmode.Text = Form_21_PanasonicPlc.Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
+            label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
+            Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
+            Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
+            Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
+            Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_CRC_cal_allmode
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Button_CRC_cal_allmode_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_CRC_cal_allmode.MouseDown
@@ -144,12 +157,16 @@ Partial Public Class Form_01_ComPortAllmode01
     ''' NumericUpDown_clear_monitor rows.
     ''' </summary>
     Private Sub Btn_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusRTU_allmode.Click
-        Button_CRC_cal_allmode_Click(sender, e)
-        Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(Label_crc_ok_allmode.Text)
-        RS232.Write(data, 0, data.Length)
-        If Val(Lbl_RTU_rows.Text) >= NumericUpDown_clear_monitor.Value Then Btn_Clear_Monitor_Click(sender, e)
-        Txt_sendlog.AppendText(Now.ToString("HH:mm:ss.fff") & "   " & Label_crc_ok_allmode.Text & vbCrLf)
-        Lbl_RTU_rows.Text = Val(Lbl_RTU_rows.Text) + 1
+        Try
+            Button_CRC_cal_allmode_Click(sender, e)
+            Dim data As Byte() = Form_21_PanasonicPlc.HexBytes(Label_crc_ok_allmode.Text)
+            RS232.Write(data, 0, data.Length)
+            If Val(Lbl_RTU_rows.Text) >= NumericUpDown_clear_monitor.Value Then Btn_Clear_Monitor_Click(sender, e)
+            Txt_sendlog.AppendText(Now.ToString("HH:mm:ss.fff") & "   " & Label_crc_ok_allmode.Text & vbCrLf)
+            Lbl_RTU_rows.Text = Val(Lbl_RTU_rows.Text) + 1
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Btn_Clear_Monitor_Click(sender As Object, e As EventArgs) Handles Btn_Clear_Monitor.Click
@@ -159,21 +176,30 @@ Partial Public Class Form_01_ComPortAllmode01
     End Sub
 
     Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
-        Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
-        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+        Try
+            Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+            Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_LRC_cal_allmode
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Btn_SendModbusAscii_allmode_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusAscii_allmode.Click
-        If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2, Len(TextBox_send_ModbusAscii_allmode.Text) - 1)) Mod 2 = 1 Then
-            CheckBox_continue_SendText_allmode.Checked = False
-            CheckBox_continue_SendHEX_allmode.Checked = False
-            CheckBox_continue_SendRTU_allmode.Checked = False
-            CheckBox_continue_SendAscii_allmode.Checked = False
-            MsgBox(" 輸入字串長度不正確, 請修改 ")
-            Exit Sub
-        End If
-        Button_LRC_cal_allmode_Click(sender, e)
-        RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+        Try
+            If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2, Len(TextBox_send_ModbusAscii_allmode.Text) - 1)) Mod 2 = 1 Then
+                CheckBox_continue_SendText_allmode.Checked = False
+                CheckBox_continue_SendHEX_allmode.Checked = False
+                CheckBox_continue_SendRTU_allmode.Checked = False
+                CheckBox_continue_SendAscii_allmode.Checked = False
+                MsgBox(" 輸入字串長度不正確, 請修改 ")
+                Exit Sub
+            End If
+            Button_LRC_cal_allmode_Click(sender, e)
+            RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Timer_continue_send_allmode_Tick(sender As Object, e As EventArgs) Handles Timer_continue_send_allmode.Tick
@@ -206,13 +232,21 @@ Partial Public Class Form_01_ComPortAllmode01
     End Sub
 
     Private Sub BtnDTR_Click(sender As Object, e As EventArgs) Handles BtnDTR.Click
-        RS232.DtrEnable = Not RS232.DtrEnable
-        PicDTR.Image = If(RS232.DtrEnable, PicONN.Image, PicOFFF.Image)
+        Try
+            RS232.DtrEnable = Not RS232.DtrEnable
+            PicDTR.Image = If(RS232.DtrEnable, PicONN.Image, PicOFFF.Image)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub BtnRTS_Click(sender As Object, e As EventArgs) Handles BtnRTS.Click
-        RS232.RtsEnable = Not RS232.RtsEnable
-        PicRTS.Image = If(RS232.RtsEnable, PicONN.Image, PicOFFF.Image)
+        Try
+            RS232.RtsEnable = Not RS232.RtsEnable
+            PicRTS.Image = If(RS232.RtsEnable, PicONN.Image, PicOFFF.Image)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub RS232_PinChanged(sender As Object, e As System.IO.Ports.SerialPinChangedEventArgs) Handles RS232.PinChanged

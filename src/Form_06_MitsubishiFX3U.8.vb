@@ -373,35 +373,56 @@ Partial Public Class Form_06_MitsubishiFX3U
     End Sub
 
     Private Sub BtnSend_Text_Click(sender As Object, e As EventArgs) Handles BtnSend_Text.Click
-        Txt_checksum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(TxtSend_Text.Text)
-        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(Form_21_PanasonicPlc.HexBytes(TxtSend_Text_tail.Text)).Concat(RS232.Encoding.GetBytes(Txt_checksum.Text)).ToArray()
-        RS232.Write(SendBuff, 0, SendBuff.Length)
+        Try
+            Txt_checksum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(TxtSend_Text.Text)
+            Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(Form_21_PanasonicPlc.HexBytes(TxtSend_Text_tail.Text)).Concat(RS232.Encoding.GetBytes(Txt_checksum.Text)).ToArray()
+            RS232.Write(SendBuff, 0, SendBuff.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub BtnSend_Hex_Click(sender As Object, e As EventArgs) Handles BtnSend_Hex.Click
-        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_HEX.Text)
-        RS232.Write(SendBuff, 0, SendBuff.Length)
+        Try
+            Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(TxtSend_HEX.Text)
+            RS232.Write(SendBuff, 0, SendBuff.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
-        Button_CRC_cal_allmode_Click(sender, e)
-        Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(Label_crc_ok_allmode.Text)
-        RS232.Write(SendBuff, 0, SendBuff.Length)
+        Try
+            Button_CRC_cal_allmode_Click(sender, e)
+            Dim SendBuff() As Byte = Form_21_PanasonicPlc.HexBytes(Label_crc_ok_allmode.Text)
+            RS232.Write(SendBuff, 0, SendBuff.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     ' Calccrc16Sum returns the input with the CRC appended low byte first.
     Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
-        Label_crc_ok_allmode.Text = Form_21_PanasonicPlc.Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
-        label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
-        Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
-        Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
-        Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
-        Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+        Try
+            Label_crc_ok_allmode.Text = Form_21_PanasonicPlc.Calccrc16Sum(Text_send_modbusRTU_allmode.Text)
+            label_crc_16_byte_allmode.Text = Mid(Label_crc_ok_allmode.Text, Len(Label_crc_ok_allmode.Text) - 3)
+            Label_CRC_16_L_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 1, 2)
+            Label_CRC_16_H_allmode.Text = Mid(label_crc_16_byte_allmode.Text, 3, 2)
+            Label_CRC_16_H_contrary_allmode.Text = Label_CRC_16_L_allmode.Text
+            Label_CRC_16_L_contrary_allmode.Text = Label_CRC_16_H_allmode.Text
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_CRC_cal_allmode
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
-        Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
-        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+        Try
+            Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+            Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     Private Sub Timer_PinDetectComportAllmode_Tick(sender As Object, e As EventArgs) Handles Timer_PinDetectComportAllmode.Tick

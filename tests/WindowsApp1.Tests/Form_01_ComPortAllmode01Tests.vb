@@ -138,7 +138,12 @@ Public Class Form_01_ComPortAllmode01Tests
     <Fact>
     Public Sub TogglesDtrAndRtsAndShowsTheInputLines()
         Ui.Run(Sub()
-                   Dim f = Opened()
+                   Dim f As New Form_01_ComPortAllmode01()
+                   f.Show()
+                   Dim n = Ui.Messages.Count
+                   f.BtnDTR.PerformClick()
+                   Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
+                   Opened(f)
                    Dim dtrOn = f.PicDTR.Image Is f.PicONN.Image
                    f.BtnDTR.PerformClick()
                    f.BtnRTS.PerformClick()

@@ -137,6 +137,10 @@ Public Class Form_06_MitsubishiFX3UTests
                    f.TxtSend_HEX.Text = "05"
                    Click(f.BtnSend_Hex)
                    Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text = "06 ", 2000))
+                   f.TxtSend_HEX.Text = "ZZ"
+                   Dim n = Ui.Messages.Count
+                   Click(f.BtnSend_Hex)
+                   Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
                End Sub)
     End Sub
 
