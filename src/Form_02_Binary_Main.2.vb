@@ -669,24 +669,44 @@ Partial Public Class Form_02_Binary_Main
         DisplayPinState(SerialPinChange.DsrChanged)
     End Sub
     Private Sub BtnSend_Text_Click(sender As Object, e As EventArgs) Handles BtnSend_Text.Click
-        Dim frame As Byte() = HexToBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(HexToBytes(TxtSend_Text_tail.Text)).ToArray()
-        RS232.Write(frame, 0, frame.Length)
+        Try
+            Dim frame As Byte() = HexToBytes(TxtSend_Text_head.Text).Concat(RS232.Encoding.GetBytes(TxtSend_Text.Text)).Concat(HexToBytes(TxtSend_Text_tail.Text)).ToArray()
+            RS232.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub BtnSend_Hex_Click(sender As Object, e As EventArgs) Handles BtnSend_Hex.Click
-        Dim frame As Byte() = HexToBytes(TxtSend_HEX.Text)
-        RS232.Write(frame, 0, frame.Length)
+        Try
+            Dim frame As Byte() = HexToBytes(TxtSend_HEX.Text)
+            RS232.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
-        ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
+        Try
+            ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
-        Button_CRC_cal_allmode_Click(sender, e)
-        Dim frame As Byte() = HexToBytes(Label_crc_ok_allmode.Text)
-        RS232.Write(frame, 0, frame.Length)
+        Try
+            ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
+            Dim frame As Byte() = HexToBytes(Label_crc_ok_allmode.Text)
+            RS232.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_LRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal_allmode.Click
-        Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
-        Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+        Try
+            Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+            Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_SendModbusAscii_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusAscii_allmode.Click
         ' The first character is skipped as the frame start character, and the rest must be whole
@@ -699,8 +719,13 @@ Partial Public Class Form_02_Binary_Main
             MsgBox(" 輸入字串長度不正確, 請修改 ")
             Exit Sub
         End If
-        Button_LRC_cal_allmode_Click(sender, e)
-        RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+        Try
+            Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
+            Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+            RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
 
     '------------- Binary tab (SerialPort1)
@@ -785,15 +810,27 @@ Partial Public Class Form_02_Binary_Main
         Label_Binary_ReceiveByte.Text = SerialPort1_mReceiveByte
     End Sub
     Private Sub Btn_Send_Text_Click(sender As Object, e As EventArgs) Handles Btn_Send_Text.Click
-        Dim frame As Byte() = HexToBytes(TextBox_Headcode.Text).Concat(SerialPort1.Encoding.GetBytes(TextBox_SendText.Text)).Concat(HexToBytes(TextBox_Endcode.Text)).ToArray()
-        SerialPort1.Write(frame, 0, frame.Length)
+        Try
+            Dim frame As Byte() = HexToBytes(TextBox_Headcode.Text).Concat(SerialPort1.Encoding.GetBytes(TextBox_SendText.Text)).Concat(HexToBytes(TextBox_Endcode.Text)).ToArray()
+            SerialPort1.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Btn_Send_Hex_Click(sender As Object, e As EventArgs) Handles Btn_Send_Hex.Click
-        Dim frame As Byte() = HexToBytes(TextBox_SendHex.Text)
-        SerialPort1.Write(frame, 0, frame.Length)
+        Try
+            Dim frame As Byte() = HexToBytes(TextBox_SendHex.Text)
+            SerialPort1.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_CRC_cal_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal.Click
-        ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
+        Try
+            ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_CRC_cal_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_CRC_cal.MouseDown
         For Each lbl As Label In {Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok}
@@ -801,21 +838,34 @@ Partial Public Class Form_02_Binary_Main
         Next
     End Sub
     Private Sub Button_SendModbusRTU_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusRTU.Click
-        Button_CRC_cal_Click(sender, e)
-        Dim frame As Byte() = HexToBytes(Label_crc_ok.Text)
-        SerialPort1.Write(frame, 0, frame.Length)
+        Try
+            ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
+            Dim frame As Byte() = HexToBytes(Label_crc_ok.Text)
+            SerialPort1.Write(frame, 0, frame.Length)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_LRC_cal_Click(sender As Object, e As EventArgs) Handles Button_LRC_cal.Click
-        Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
-        Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
+        Try
+            Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
+            Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_LRC_cal_MouseDown(sender As Object, e As MouseEventArgs) Handles Button_LRC_cal.MouseDown
         Label_num3_show_LRC.Text = ""
         Label_LRC_ok.Text = ""
     End Sub
     Private Sub Btn_SendModbusAscii_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusAscii.Click
-        Button_LRC_cal_Click(sender, e)
-        SerialPort1.Write(Label_LRC_ok.Text & vbCrLf)
+        Try
+            Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
+            Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
+            SerialPort1.Write(Label_LRC_ok.Text & vbCrLf)
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Timer_continue_send_Binary_Tick(sender As Object, e As EventArgs) Handles Timer_continue_send_Binary.Tick
         ' Same half-period send / reset cycle as Timer_continue_send_allmode_Tick.
@@ -877,18 +927,24 @@ Partial Public Class Form_02_Binary_Main
     ''' the line end, shown as ".") from the received text into a grid row: date, time, 10 values.
     ''' </summary>
     Private Sub Timer_zhenzhan_Tick(sender As Object, e As EventArgs) Handles Timer_zhenzhan.Tick
-        Dim size As Integer = TextBox_input_size_length_ZhenZhan.Text
-        TextBox_LLLLL.Text = TextBox_LLLLL.Text.TrimStart("."c, " "c)
-        If Len(TextBox_LLLLL.Text) < size Then Exit Sub
-        Label_ZhenZhan_Receive.Text = Mid(TextBox_LLLLL.Text, 1, size)
-        TextBox_LLLLL.Text = Mid(TextBox_LLLLL.Text, size + 1)
-        Dim row As New List(Of Object) From {Format(Now, "d"), Format(Now, "T")}
-        For Each field As String In Label_ZhenZhan_Receive.Text.Split(","c).Take(10)
-            row.Add(CInt(field))
-        Next
-        DataGridView_ZhenZhan.Rows.Add(row.ToArray())
-        zhenzhantime += 1
-        If zhenzhantime >= Val(TextBox_input_time_ZhenZhan.Text) Then CheckBox_zhenzhan_start_Read.Checked = False
+        Try
+            Dim size As Integer = TextBox_input_size_length_ZhenZhan.Text
+            TextBox_LLLLL.Text = TextBox_LLLLL.Text.TrimStart("."c, " "c)
+            If Len(TextBox_LLLLL.Text) < size Then Exit Sub
+            Label_ZhenZhan_Receive.Text = Mid(TextBox_LLLLL.Text, 1, size)
+            TextBox_LLLLL.Text = Mid(TextBox_LLLLL.Text, size + 1)
+            Dim row As New List(Of Object) From {Format(Now, "d"), Format(Now, "T")}
+            For Each field As String In Label_ZhenZhan_Receive.Text.Split(","c).Take(10)
+                row.Add(CInt(field))
+            Next
+            DataGridView_ZhenZhan.Rows.Add(row.ToArray())
+            zhenzhantime += 1
+            If zhenzhantime >= Val(TextBox_input_time_ZhenZhan.Text) Then CheckBox_zhenzhan_start_Read.Checked = False
+        Catch ex As Exception
+            ' Unticking stops the timer, so a slip in the size box gives one message, not one per tick.
+            CheckBox_zhenzhan_start_Read.Checked = False
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Button_clearDataGrid_Click(sender As Object, e As EventArgs) Handles Button_clearDataGrid.Click
         DataGridView_ZhenZhan.Rows.Clear()

@@ -74,8 +74,8 @@ Partial Public Class Form_02_Binary_Main
             ' is blocked meanwhile, and a reply arriving later is not read by this click.
             System.Threading.Thread.Sleep(150)
 
-            ' Replies shorter than 7 bytes are ignored, and the grid keeps its earlier values.
-            If RtuSerialPort.BytesToRead >= 7 Then
+            ' Replies shorter than 6 bytes are ignored, and the grid keeps its earlier values.
+            If RtuSerialPort.BytesToRead >= 6 Then
                 '如果有資料傳回來，先全部讀回來，會有 Slave ID & Function Code & Byte Count & Register Value (2 Bytes) & Crc Value (2 Bytes)
                 '第一個循環先看全部有幾個 Byte，Byte 0 - Byte Count
                 receivedData = New Byte(RtuSerialPort.BytesToRead) {}
@@ -379,7 +379,7 @@ Partial Public Class Form_02_Binary_Main
             RtuSerialPort.Write(dataMessage, 0, dataMessage.Length)
             System.Threading.Thread.Sleep(150)  '@@ 如果抓不到值，可能是 Thread.Sleep(100) 時間太短
 
-            If RtuSerialPort.BytesToRead >= 7 Then
+            If RtuSerialPort.BytesToRead >= 6 Then
                 '如果有資料傳回來，先全部讀回來，會有 Slave ID & Function Code & Byte Count & Register Value (2 Bytes) & Crc Value (2 Bytes)
                 '第一個循環先看全部有幾個 Byte，Byte 0 - Byte Count
                 receivedData = New Byte(RtuSerialPort.BytesToRead) {}

@@ -57,7 +57,9 @@ Public Class Form_02_Binary_MainTests
     <Fact>
     Public Sub AllModeTerminal_SendsAndReceives()
         Ui.Run(Sub()
-                   Dim f = Open()
+                   Dim f = Open(), n = Ui.Messages.Count
+                   Click(f.BtnSend_Text) ' no port open yet: an error box, not an end of the program
+                   Assert.Equal(n + 1, Ui.Messages.Count)
                    f.CmbCOM.SelectedItem = "/dev/ttyS80"
                    Click(f.BtnOpenComport)
                    f.TxtSend_Text.Text = "hello"
@@ -86,9 +88,13 @@ Public Class Form_02_Binary_MainTests
                    Click(f.Btn_RtuFc05On)
                    Assert.Equal("01 05 00 01 FF 00 DD FA", f.txtReceiMsg_RtuFc05.Text.Trim())
                    f.NmrUD_RtuFc01Address.Value = 1
-                   f.NmrUD_RtuFc01Qty.Value = 10 ' a reply shorter than 7 bytes is ignored
+                   f.NmrUD_RtuFc01Qty.Value = 8 ' 1-8 points come back in a 6-byte reply
                    Click(f.Btn_RtuFc01Read)
                    Assert.Equal("ON  ", f.Dgv_RtuFc01(2, 1).Value)
+                   f.NmrUD_RtuFc02Address.Value = 1
+                   f.NmrUD_RtuFc02Qty.Value = 8
+                   Click(f.Btn_RtuFc02Read)
+                   Assert.Equal("ON  ", f.Dgv_RtuFc02(2, 1).Value)
                    Finally
                    Click(f.Btn_CloseRtuCom)
                    End Try
@@ -228,6 +234,12 @@ Public Class Form_02_Binary_MainTests
                    f.TextBox_send_ModbusAscii.Text = ":010300010001"
                    Click(f.Button_LRC_cal)
                    Assert.Equal("FA", f.Label_num3_show_LRC.Text)
+                   Dim n = Ui.Messages.Count
+                   f.Text_send_modbusRTU.Text = "01030G"
+                   Click(f.Button_CRC_cal)
+                   f.TextBox_send_ModbusAscii.Text = ":0103ZZ"
+                   Click(f.Button_LRC_cal)
+                   Assert.Equal(2, Ui.Messages.Skip(n).Count(Function(m) m.StartsWith("Error")))
                End Sub)
     End Sub
 End Class
