@@ -687,13 +687,14 @@ Partial Public Class Form_02_Binary_Main
     Private Sub Button_CRC_cal_allmode_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal_allmode.Click
         Try
             ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
-        Catch ex As Exception
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_CRC_cal_allmode
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     Private Sub Button_SendModbusRTU_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusRTU_allmode.Click
         Try
-            ShowCrc(Text_send_modbusRTU_allmode.Text, Label_CRC_16_L_allmode, Label_CRC_16_H_allmode, Label_CRC_16_H_contrary_allmode, Label_CRC_16_L_contrary_allmode, label_crc_16_byte_allmode, Label_crc_ok_allmode)
+            Button_CRC_cal_allmode_Click(sender, e)
             Dim frame As Byte() = HexToBytes(Label_crc_ok_allmode.Text)
             RS232.Write(frame, 0, frame.Length)
         Catch ex As Exception
@@ -704,7 +705,8 @@ Partial Public Class Form_02_Binary_Main
         Try
             Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
             Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
-        Catch ex As Exception
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_LRC_cal_allmode
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -720,8 +722,7 @@ Partial Public Class Form_02_Binary_Main
             Exit Sub
         End If
         Try
-            Label_num3_allmode.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii_allmode.Text)
-            Label_LRC_ok_allmode.Text = TextBox_send_ModbusAscii_allmode.Text & Label_num3_allmode.Text
+            Button_LRC_cal_allmode_Click(sender, e)
             RS232.Write(Label_LRC_ok_allmode.Text & vbCrLf)
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -828,7 +829,8 @@ Partial Public Class Form_02_Binary_Main
     Private Sub Button_CRC_cal_Click(sender As Object, e As EventArgs) Handles Button_CRC_cal.Click
         Try
             ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
-        Catch ex As Exception
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_CRC_cal
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -839,7 +841,7 @@ Partial Public Class Form_02_Binary_Main
     End Sub
     Private Sub Button_SendModbusRTU_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusRTU.Click
         Try
-            ShowCrc(Text_send_modbusRTU.Text, Label_CRC_16_L, Label_CRC_16_H, Label_CRC_16_H_contrary, Label_CRC_16_L_contrary, label_crc_16_byte, Label_crc_ok)
+            Button_CRC_cal_Click(sender, e)
             Dim frame As Byte() = HexToBytes(Label_crc_ok.Text)
             SerialPort1.Write(frame, 0, frame.Length)
         Catch ex As Exception
@@ -850,7 +852,8 @@ Partial Public Class Form_02_Binary_Main
         Try
             Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
             Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
-        Catch ex As Exception
+            ' The send button calls this too; the error then goes to its Catch, and nothing is sent.
+        Catch ex As Exception When sender Is Button_LRC_cal
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -860,8 +863,7 @@ Partial Public Class Form_02_Binary_Main
     End Sub
     Private Sub Btn_SendModbusAscii_Click(sender As Object, e As EventArgs) Handles Btn_SendModbusAscii.Click
         Try
-            Label_num3_show_LRC.Text = Form_21_PanasonicPlc.Calclrc16Sum(TextBox_send_ModbusAscii.Text)
-            Label_LRC_ok.Text = TextBox_send_ModbusAscii.Text & Label_num3_show_LRC.Text
+            Button_LRC_cal_Click(sender, e)
             SerialPort1.Write(Label_LRC_ok.Text & vbCrLf)
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
