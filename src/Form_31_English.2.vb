@@ -38,7 +38,7 @@ Partial Public Class Form_31_English
             DGV_2728.Enabled = True
             DGV_2728.ReadOnly = True
             DGV_2728.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-            DGV_2728.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+            DGV_2728.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
             DGV_2728.TopLeftHeaderCell.Value = "" '第一格
 
@@ -81,7 +81,7 @@ Partial Public Class Form_31_English
             DGV_English_Everyday115.Enabled = True
             DGV_English_Everyday115.ReadOnly = True
             DGV_English_Everyday115.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-            DGV_English_Everyday115.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+            DGV_English_Everyday115.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
             DGV_English_Everyday115.TopLeftHeaderCell.Value = "" '第一格
 
@@ -123,7 +123,7 @@ Partial Public Class Form_31_English
             DGV_Practise.Enabled = True
             DGV_Practise.ReadOnly = True
             DGV_Practise.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-            DGV_Practise.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+            DGV_Practise.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
             DGV_Practise.TopLeftHeaderCell.Value = "" '第一格
 

@@ -12,7 +12,7 @@ Partial Public Class Form_68_Acupoint
             DGV_Acupoint.Enabled = True
             DGV_Acupoint.ReadOnly = True
             DGV_Acupoint.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
-            DGV_Acupoint.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.AllCells
+            DGV_Acupoint.AutoSizeRowsMode = DataGridViewAutoSizeRowsMode.None
 
             DGV_Acupoint.TopLeftHeaderCell.Value = ""
             DGV_Acupoint.Rows(0).HeaderCell.Value = ""

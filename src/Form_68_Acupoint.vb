@@ -128,7 +128,7 @@ Partial Public Class Form_68_Acupoint
         Me.DGV_Acupoint.DefaultCellStyle = DataGridViewCellStyle17
         Me.DGV_Acupoint.Location = New System.Drawing.Point(4, 4)
         Me.DGV_Acupoint.Name = "DGV_Acupoint"
-        Me.DGV_Acupoint.RowTemplate.Height = 24
+        Me.DGV_Acupoint.RowTemplate.Height = 26
         Me.DGV_Acupoint.Size = New System.Drawing.Size(735, 261)
         Me.DGV_Acupoint.TabIndex = 2
         '
