@@ -350,7 +350,7 @@ Partial Public Class Form_09_PCinformation
         Timer_Detect.Enabled = True
     End Sub
     Private Sub Timer_Detect_Tick(sender As Object, e As EventArgs) Handles Timer_Detect.Tick, Btn_SystemSummary.Click
-        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
+        BackgroundWorker1_DoWork(sender, Nothing) ' on the UI thread: DoWork fills the form's controls
     End Sub
     Private Sub Form_09_PCinformation_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Timer_Detect.Enabled = False

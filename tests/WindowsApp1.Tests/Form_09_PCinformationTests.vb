@@ -81,8 +81,13 @@ Public Class Form_09_PCinformationTests
     <Fact>
     Public Sub SystemSummary()
         Ui.Run(Sub()
-                   Click("Btn_SystemSummary", "Txt_all")
+                   Global.WindowsApp1.My.MyProject.Forms.Form_09_PCinformation = Nothing ' not yet loaded, as at the program's start
+                   F = Global.WindowsApp1.My.MyProject.Forms.Form_09_PCinformation
+                   F.Show() ' as the start form opens it: Load arms the detect timer, whose tick builds the summary
                    Assert.True(Ui.PumpUntil(Function() F.Txt_all.Text.Contains("NTFS"), 30000), F.Txt_all.Text)
+                   F.Txt_all.Clear()
+                   Assert.Contains("NTFS", Click("Btn_SystemSummary", "Txt_all")) ' built again at once, on the UI thread
+                   F.Close()
                End Sub)
     End Sub
 End Class
