@@ -101,6 +101,7 @@ Partial Public Class Form_04_ModbusAscii01
         Lbl_MdAsciiFc06Function.Text = "Code"
         Lbl_MdAsciiFc06Address.Text = "Address"
         Lbl_MdAsciiFc06Value.Text = "Value"
+        Btn_MdAsciiFc06Write.Text = "Write"
 
         Lbl_MdAsciiFc15Station.Text = "Station"
         Lbl_MdAsciiFc15Function.Text = "Code"
@@ -113,6 +114,7 @@ Partial Public Class Form_04_ModbusAscii01
         Lbl_MdAsciiFc16Station.Text = "Station"
         Lbl_MdAsciiFc16Function.Text = "Code"
         Lbl_MdAsciiFc16Address.Text = "Address"
+        Lbl_MdAsciiFc16Qty.Text = "Qty"
         Btn_MdAsciiFc16Write.Text = "Write"
         Btn_MdAsciiFc16SaveCsv.Text = "Save to CSV"
         Btn_MdAsciiFc16ClearDgv.Text = "Clear Record"

@@ -404,7 +404,7 @@ Partial Public Class Form_07_FX3UENETADP
             Next i
 
             For j = 0 To 63 Step 1
-                DGV_R_straight(1, j + 1).Value = ("R " & Str(j + NumUD_Address_D.Value))
+                DGV_R_straight(1, j + 1).Value = ("R " & Str(j + NumUD_Address_R.Value))
             Next j
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error    Btn_clear_DGV_R_straight", MessageBoxButtons.OK, MessageBoxIcon.Error)    '顯示錯誤訊息

@@ -341,7 +341,7 @@ Partial Public Class Form_07_FX3UENETADP
     Private Sub Btn_clear_DGV_X_Click(sender As Object, e As EventArgs) Handles Btn_clear_DGV_X.Click
         Build_DGV(DGV_X, 35, {"", "  X  ", " X  7", " X  6", " X  5", " X  4", " X  3", " X  2", " X  1", " X  0", ""})
         For i = 0 To 31
-            DGV_X(1, i + 1).Value = "X " & Str(i \ 8 * 10 + i Mod 8) & "7 ~ " & Str(i \ 8 * 10 + i Mod 8) & "0"
+            DGV_X(1, i + 1).Value = "X " & Str((i \ 8) * 10 + i Mod 8) & "7 ~ " & Str((i \ 8) * 10 + i Mod 8) & "0"
         Next
     End Sub
 

@@ -565,6 +565,7 @@ Partial Public Class Form_88_PanasonicTwoWay
                     Txt_MdTcpFc01Result.Text += String.Format("{0} ", c)
                     Txt_MdTcpFc01ResultCrLf.Text += String.Format("{0}", c) & vbCrLf
                     Dgv_MdTcpFc01.Item(columnIndex, FcDisplayRow).Value = If(c, "ON", "OFF")
+                    Dgv_MdTcpFc01.Item(columnIndex, 0).Value = "  " & (startAddress + columnIndex - 2)
                     columnIndex += 1
                 Next c
             End If
@@ -664,7 +665,11 @@ Partial Public Class Form_88_PanasonicTwoWay
     ''' which takes the 1-based button number.
     ''' </summary>
     Private Sub Btn_MdTcpFc05OnOff_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc05On.Click, Btn_MdTcpFc05Off.Click
-        Btn_MdTcpFc05OnOFF(NmrUD_MdTcpFc05Address.Value + 1, If(sender Is Btn_MdTcpFc05On, 255, 0))
+        Try
+            Btn_MdTcpFc05OnOFF(NmrUD_MdTcpFc05Address.Value + 1, If(sender Is Btn_MdTcpFc05On, 255, 0))
+        Catch ex As Exception
+            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
     End Sub
     Private Sub Btn_MdTcpFc05OnOff_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_MdTcpFc05On.MouseDown, Btn_MdTcpFc05Off.MouseDown
         Txt_MdTcpFc05SendMsg.Text = ""

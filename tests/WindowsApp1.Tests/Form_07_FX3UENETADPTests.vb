@@ -45,6 +45,7 @@ Public Class Form_07_FX3UENETADPTests
                    Assert.Contains(f.DGV_TN(3, 1).Value, {"ON", "OFF"})
                    Assert.Contains(f.DGV_CN200(3, 1).Value, {"ON", "OFF"})
                    Assert.Contains(f.DGV_X(9, 1).Value, {"ON", "OFF"})
+                   Assert.Equal("X  107 ~  100", f.DGV_X(1, 9).Value)
                    Assert.Equal("00001F40", f.Lbl_Address_M8000.Text)
                End Sub)
     End Sub

@@ -51,6 +51,11 @@ Public Class Form_88_PanasonicTwoWayTests
             f.NmrUD_MdTcpFc01Qty.Value = 1
             f.Btn_MdTcpFc01Read.PerformClick()
             Assert.Equal("ON", f.Dgv_MdTcpFc01(2, 1).Value)
+            f.NmrUD_MdTcpFc01Address.Value = 200
+            f.NmrUD_MdTcpFc01Qty.Value = 8
+            f.Btn_MdTcpFc01Read.PerformClick()
+            Assert.Equal("  200", f.Dgv_MdTcpFc01(2, 0).Value)
+            Assert.Equal("  203", f.Dgv_MdTcpFc01(5, 0).Value)
             Press(f.Button5)
             Assert.Equal("00 01 00 00 00 06 01 05 00 04 00 00 ", f.Txt_MdTcpFc05ReceiveMsg.Text)
             Assert.Equal(Color.MediumSeaGreen, f.Button5.BackColor)
@@ -81,6 +86,9 @@ Public Class Form_88_PanasonicTwoWayTests
             Assert.Equal("00 01 00 00 00 06 01 05 00 07 FF 00 ", f.Txt_MdTcpFc05ReceiveMsg.Text)
             f.Btn_MdTcpFc05Off.PerformClick()
             Assert.Equal("00 01 00 00 00 06 01 05 00 07 00 00 ", f.Txt_MdTcpFc05ReceiveMsg.Text)
+            f.NmrUD_MdTcpFc05Address.Value = 65535
+            f.Btn_MdTcpFc05On.PerformClick()
+            Assert.StartsWith("Error: ", Ui.Messages.Last())
             Connected("TabPageTcpFc06")
             f.NmrUD_MdTcpFc06Address.Value = 20
             f.NmrUD_MdTcpFc06SetValue.Value = -2
