@@ -2,7 +2,8 @@
    ioctls (TIOCMGET/TIOCMSET/TIOCMBIS/TIOCMBIC) and parity, so SerialPort.Open fails on it.
    Where the real call fails with ENOTTY/EINVAL, DTR/RTS are kept here and read back as on a
    loopback plug (CTS follows RTS, DSR and CD follow DTR), and parity and 7 data bits are dropped
-   on the pty.
+   on the pty. With nothing waiting, a read of what is waiting returns nothing, as on Windows,
+   and a Close ends a waiting read (see poll below).
    Build: gcc -shared -fPIC -o ptyshim.so ptyshim.c -ldl */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -15,6 +16,7 @@
 #include <unistd.h>
 
 static int lines[1024];
+static __thread int idle = -1, quiet = -1; /* see poll() below */
 
 int ioctl(int fd, unsigned long req, ...)
 {
@@ -25,6 +27,7 @@ int ioctl(int fd, unsigned long req, ...)
     va_end(ap);
     if (!real) real = dlsym(RTLD_NEXT, "ioctl");
     int r = real(fd, req, arg);
+    if (req == FIONREAD && r == 0) idle = *arg == 0 && isatty(fd) ? fd : -1;
     if (r == 0 || (errno != ENOTTY && errno != EINVAL) || fd < 0 || fd >= 1024) return r;
     int *l = &lines[fd];
     switch (req) {
@@ -49,19 +52,51 @@ int tcsetattr(int fd, int act, const struct termios *t)
     return real(fd, act, &u);
 }
 
-/* Mono's SerialPort waits in poll() with no time limit for a zero-byte read, where Windows returns
-   at once; closing the port does not wake it, so a receive worker would stay busy for good. A wait
-   on one tty is cut into slices and ends with POLLNVAL once the descriptor has been closed. */
+/* Windows returns at once from a serial read of 0 bytes, and from ReadExisting with nothing waiting;
+   Mono first waits in poll() for data, up to the ReadTimeout (then TimeoutException) or for good.
+   Mono reads BytesToRead (ioctl FIONREAD) just before such a read, so when this thread's last
+   FIONREAD on a tty answered 0, the poll that follows on it ends as readable after at most 20 ms
+   (sooner when data comes) and the read returns 0 bytes; a read of 1 byte or more right after a
+   BytesToRead of 0 would too. The short wait keeps the forms' receive loops, which read what is
+   waiting over and over, from taking a whole core and from being mid-pass when the port closes.
+   Other waits on one tty keep their time limit but are cut into slices, as closing a descriptor
+   does not wake poll(); once it has been closed the wait ends as readable and the read returns
+   0 bytes, so a Close ends a waiting reader without an error. */
+#include <time.h>
+
 int poll(struct pollfd *fds, nfds_t n, int timeout)
 {
     static int (*real)(struct pollfd *, nfds_t, int);
     if (!real) real = dlsym(RTLD_NEXT, "poll");
-    if (n != 1 || timeout >= 0 || !isatty(fds[0].fd)) return real(fds, n, timeout);
-    for (;;) {
-        int r = real(fds, n, 50);
-        if (r != 0) return r;
-        if (fcntl(fds[0].fd, F_GETFD) == -1) { fds[0].revents = POLLNVAL; return 1; }
+    int was = idle;
+    idle = quiet = -1;
+    if (n == 1 && fds[0].fd == was && (isatty(was) || fcntl(was, F_GETFD) == -1)) {
+        if (timeout != 0) real(fds, n, timeout < 0 || timeout > 20 ? 20 : timeout);
+        quiet = was; fds[0].revents = POLLIN; return 1;
     }
+    if (n != 1 || timeout == 0 || !isatty(fds[0].fd)) return real(fds, n, timeout);
+    struct timespec t0, t;
+    clock_gettime(CLOCK_MONOTONIC, &t0);
+    for (;;) {
+        int slice = 50;
+        if (timeout > 0) {
+            clock_gettime(CLOCK_MONOTONIC, &t);
+            int left = timeout - (int)((t.tv_sec - t0.tv_sec) * 1000 + (t.tv_nsec - t0.tv_nsec) / 1000000);
+            if (left <= 0) return 0;
+            if (left < slice) slice = left;
+        }
+        int r = real(fds, n, slice);
+        if (r == 1 && fds[0].revents & POLLNVAL) { quiet = fds[0].fd; fds[0].revents = POLLIN; }
+        if (r != 0) return r;
+    }
+}
+
+ssize_t read(int fd, void *buf, size_t count)
+{
+    static ssize_t (*real)(int, void *, size_t);
+    if (!real) real = dlsym(RTLD_NEXT, "read");
+    if (fd >= 0 && fd == quiet) { quiet = -1; return 0; }
+    return real(fd, buf, count);
 }
 
 /* Also stands in for MONO_IOMAP, which this Mono no longer honours: the forms open paths such as
