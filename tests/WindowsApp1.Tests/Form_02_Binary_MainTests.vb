@@ -60,12 +60,16 @@ Public Class Form_02_Binary_MainTests
                    Dim f = Open(), n = Ui.Messages.Count
                    Click(f.BtnSend_Text) ' no port open yet: an error box, not an end of the program
                    Assert.Equal(n + 1, Ui.Messages.Count)
+                   f.rbn_UTF8.Checked = True
                    f.CmbCOM.SelectedItem = "/dev/ttyS80"
                    Click(f.BtnOpenComport)
-                   f.TxtSend_Text.Text = "hello"
+                   Ui.Pump(1500) ' an idle line, longer than the worker's ReadTimeout: no error box
+                   f.TxtSend_Text.Text = "溫度"
                    Click(f.BtnSend_Text)
-                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Contains("hello"), 3000))
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Contains("溫度"), 3000), f.TxtReceive.Text)
                    Click(f.BtnCloseComport)
+                   Ui.Pump(300)
+                   Assert.Equal(n + 1, Ui.Messages.Count)
                End Sub)
     End Sub
 

@@ -36,12 +36,18 @@ Public Class Form_06_MitsubishiFX3UTests
     <Fact>
     Public Sub OpenAndCloseThePort()
         Ui.Run(Sub()
+                   Dim n = Ui.Messages.Count
                    Dim f = Opened()
                    Assert.Equal("9600 7 Even One", String.Join(" ", f.CmbBaud.Text, f.CmbDataBit.Text, f.CmbParity.Text, f.CmbStopBit.Text))
                    Assert.True(f.TabControl1.Visible)
+                   Read(f.Btn_FX3UReadD, f.Dgv_FX3UReadD) ' then the receive worker waits on the idle line
                    f.BtnCloseComport.PerformClick()
                    Assert.False(f.TabControl1.Visible)
                    Ui.Pump(300)
+                   Read(Opened().Btn_FX3UReadD, f.Dgv_FX3UReadD) ' reopened, it reads again
+                   f.Close() ' closes the port too, and hides the form
+                   Ui.Pump(300)
+                   Assert.Empty(Ui.Messages.Skip(n)) ' each Close ended the waiting reader quietly
                End Sub)
     End Sub
 
