@@ -21,7 +21,7 @@ Public Class Form_00_index
     ''' </summary>
     Dim set_off As Boolean = 0
     Dim set_on As Boolean = 1
-    Private Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+    Private Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
     Const WM_APPCOMMAND As Long = 793
     Const APPCOMMAND_VOLUME_UP As Long = 10
     Const APPCOMMAND_VOLUME_DOWN As Long = 9
@@ -438,7 +438,7 @@ Public Class Form_00_index
         Return SysBaseBrd.InstancesOf(BaseBrdObj)(BaseBrdTag).SerialNumber.ToString.Trim
     End Function
     ''' <summary>
-    ''' Keeps only the first processor's ID, because Exit Sub returns on the first item.
+    ''' Keeps only the first processor's ID, because Exit For leaves the loop on the first item.
     ''' </summary>
     Private Sub Get_cpu()
         Dim moc As ManagementObjectCollection
@@ -448,10 +448,10 @@ Public Class Form_00_index
         moc = moSearch.Get
         For Each mo In moc
             CpuId = "CPU ID: " & mo.Item("ProcessorID")
-            Exit Sub
+            Exit For
         Next mo
         moSearch.Dispose()
-        mo.Dispose()
+        If mo IsNot Nothing Then mo.Dispose()
     End Sub
 
     '====================================================================
@@ -470,9 +470,9 @@ Public Class Form_00_index
                     End If
                 Next
             Next
-            Dim ipAddressList() As IPAddress = Dns.GetHostEntry(Dns.GetHostName()).AddressList
             Dim ip As String
             Try
+                Dim ipAddressList() As IPAddress = Dns.GetHostEntry(Dns.GetHostName()).AddressList
                 ' Shows only the first address DNS returns for the machine name. If resolution
                 ' fails, the fallback text is shown instead.
                 ip = Dns.GetHostByName(System.Environment.MachineName).AddressList(0).ToString
