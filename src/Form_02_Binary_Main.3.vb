@@ -29,7 +29,7 @@ Partial Public Class Form_02_Binary_Main
 			Txt_MdTcpFc04ReceiveMsg.Text = ""
 			' 檢查functioncode
 			If (FuncCode = buffRecei(7)) Then   '第8個byte為Function code
-				Dim buffData(9 + dataNo) As Byte    'TCP/IP讀取的資料命令數目=第8個byte，第9, 10個byte表示資料的byte個數，共+2，再加上0才表示開始。其中的第9,10是一般的Modbus RTU命令
+				Dim buffData(8 + dataNo) As Byte    'TCP/IP讀取的資料命令數目=第8個byte，第9, 10個byte表示資料的byte個數，共+2，再加上0才表示開始。其中的第9,10是一般的Modbus RTU命令
 				Array.Copy(buffRecei, 0, buffData, 0, buffData.Length)
 				Txt_MdTcpFc04ReceiveMsg.Text = Display(buffData)
 				ModbusTCP_FC04_Record_times_Currently += 1
@@ -111,7 +111,7 @@ Partial Public Class Form_02_Binary_Main
 							CType(startAddress \ 256, Byte), CType(startAddress Mod 256, Byte), CType(numberOfPoints \ 256, Byte), CType(numberOfPoints Mod 256, Byte)})
 	End Function
 	Private Sub DisConnect()
-		If Not (IsDBNull(mSocket)) Then mSocket.Close()
+		If mSocket IsNot Nothing Then mSocket.Close()
 	End Sub
 	Private Function Read() As Byte()
 		'讀取回數據作判斷用
@@ -289,7 +289,7 @@ Partial Public Class Form_02_Binary_Main
 		''--------------------------
 		ModbusTCP_FC04_Record_times_Currently = 0
 		LaLbl_MdTcpFc04RecordTimesCurrently.Text = "目前次數:　"
-		For i As Integer = 1 To DataGridColumn_show - 1
+		For i As Integer = 1 To DataGridColumn_show
 			Dgv_MdTcpFc04.Columns(i - 1).HeaderText = "     " & Str(i)
 			Dgv_MdTcpFc04.Columns(i - 1).SortMode = DataGridViewColumnSortMode.NotSortable
 			Dgv_MdTcpFc04(i - 1, 0).Style.BackColor = Color.Aqua
@@ -416,6 +416,7 @@ Partial Public Class Form_02_Binary_Main
 				'-----------------------
 				Dim rowTotal As Integer = 2
 				For Each w As Boolean In value_bollean
+					If rowTotal - 2 >= qty Then Exit For
 					Txt_MdTcpFc01Result.Text += String.Format("{0} ", w)
 					Txt_MdTcpFc01ResultCrLf.Text += String.Format("{0}", w) + vbCrLf
 					' The string "True" converts to Boolean True, so this just tests w.
@@ -493,7 +494,7 @@ Partial Public Class Form_02_Binary_Main
 		''--------------------------
 		ModbusTCP_FC01_Record_times_Currently = 0
 		Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　"
-		For i As Integer = 1 To DataGridColumn_show - 1
+		For i As Integer = 1 To DataGridColumn_show
 			Dgv_MdTcpFc01.Columns(i - 1).HeaderText = "     " & Str(i)
 			Dgv_MdTcpFc01.Columns(i - 1).SortMode = DataGridViewColumnSortMode.NotSortable
 			Dgv_MdTcpFc01(i - 1, 0).Style.BackColor = Color.Aqua
