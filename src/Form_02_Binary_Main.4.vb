@@ -316,6 +316,7 @@ Partial Public Class Form_02_Binary_Main
 
 				Dim CellX As Integer = 2
 				For Each data_Boolean As Boolean In bools
+					If CellX - 2 >= quantity Then Exit For
 
 					'Input , Show txtResult data
 					Txt_MdTcpFc02Result.Text += String.Format("{0} ", data_Boolean)
@@ -417,7 +418,7 @@ Partial Public Class Form_02_Binary_Main
 		ModbusTCP_FC02_Record_times_Currently = 0
 		Lbl_MdTcpFc02RecordTimesCurrently.Text = ("目前次數:" & "　")
 
-		For Index_x As Integer = 1 To (DataGridColumn_show - 1)
+		For Index_x As Integer = 1 To DataGridColumn_show
 			Dgv_MdTcpFc02.Columns(Index_x - 1).HeaderText = "     " + Str(Index_x)   '在row 0 為date time 。
 			Dgv_MdTcpFc02.Columns(Index_x - 1).SortMode = DataGridViewColumnSortMode.NotSortable
 			Dgv_MdTcpFc02(Index_x - 1, 0).Style.BackColor = Color.Aqua
@@ -455,7 +456,7 @@ Partial Public Class Form_02_Binary_Main
 		ModbusTCP_FC03_Record_times_Currently = 0
 		Lbl_MdTcpFc03RecordTimesCurrently.Text = ("目前次數:" & "　")
 
-		For Index_y As Integer = 1 To (DataGridColumn_show - 1)
+		For Index_y As Integer = 1 To DataGridColumn_show
 			Dgv_MdTcpFc03.Columns(Index_y - 1).HeaderText = "     " + Str(Index_y)   '在row 0 為date time 。
 			Dgv_MdTcpFc03.Columns(Index_y - 1).SortMode = DataGridViewColumnSortMode.NotSortable
 			Dgv_MdTcpFc03(Index_y - 1, 0).Style.BackColor = Color.Aqua
@@ -513,7 +514,7 @@ Partial Public Class Form_02_Binary_Main
 			Txt_MdTcpFc03ReceiveMsg.Text = ""
 			If functionCode = buff(7) Then
 
-				Dim frameLen As Integer = 9 + dataLen + 1
+				Dim frameLen As Integer = 9 + dataLen
 
 				Dim frame1 As Byte() = New Byte(frameLen - 1) {}
 
