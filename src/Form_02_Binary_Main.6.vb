@@ -59,6 +59,7 @@ Partial Public Class Form_02_Binary_Main
         'Dispose the SolidBrush instance
         sb.Dispose()
         sf.Dispose()
+        drawFont.Dispose()
     End Sub
 
     'Form 覆寫 Dispose 以清除元件清單。
