@@ -65,6 +65,7 @@ Partial Public Class Form_03_ModbusRtu01
             Dim numberOfPoints As UInt16 = CUShort(NmrUD_MdRtuFc01Qty.Text)
             Dim sendCmd = RtuReadInputStatus(station, 1, Address, numberOfPoints)
             Txt_RtuFc01SendMsg.Text = DisplayValue(sendCmd)
+            RtuSerialPort.DiscardInBuffer()
             RtuSerialPort.Write(sendCmd, 0, sendCmd.Length)
             Application.DoEvents()
             Thread.Sleep(150)
@@ -94,8 +95,9 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc01.CurrentCell = Dgv_MdRtuFc01(1, RowsNumber)
                 Dgv_MdRtuFc01.Rows(RowsNumber).HeaderCell.Value = Convert.ToString(RecordTimes)
                 Dgv_MdRtuFc01(0, RowsNumber).Value = Format(Now(), "d") & "  "
-                Dim vMil As String = My.Computer.Clock.TickCount.ToString()
-                Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(Now(), "T") & "." & vMil.Substring(Len(vMil) - 3, 3)
+                Dim rowTime As DateTime = Now()
+                Dim vMil As String = rowTime.ToString("fff")
+                Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil.Substring(Len(vMil) - 3, 3)
                 For datatimes As Integer = 0 To numberOfPoints - 1
                     Txt_MdRtuFc01Result1.Text += String.Format("{0}/ ", boolRevelue(datatimes))
                     Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Value = If(boolRevelue(datatimes), "ON", "OFF")
@@ -146,6 +148,7 @@ Partial Public Class Form_03_ModbusRtu01
             Dim sendCmd = RtuReadInputStatus(station, functionCode, Address, numberOfPoints)             '執行並接受測試指令
             Txt_RtuFc02SendMsg.Text = DisplayValue(sendCmd)
 
+            RtuSerialPort.DiscardInBuffer()
             RtuSerialPort.Write(sendCmd, 0, sendCmd.Length)        '向串口發送Send指令
             Application.DoEvents()
             ' The reply is checked once, after a fixed 150 ms wait, on the UI thread. If fewer
@@ -190,12 +193,12 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc02.Rows(RowsNumber).HeaderCell.Value = Convert.ToString(RecordTimes)
                 Dgv_MdRtuFc02(0, RowsNumber).Value = Format(Now(), "d") & "  "
                 Dim vMil As String
-                ' These digits come from the system uptime counter in milliseconds. They are not
-                ' taken from Now(), so they do not line up with the second shown before them.
-                vMil = My.Computer.Clock.TickCount.ToString()
+                ' The millisecond part is taken from the same moment as the shown time.
+                Dim rowTime As DateTime = Now()
+                vMil = rowTime.ToString("fff")
                 ' 只選取後三碼「毫秒」
                 vMil = vMil.Substring(Len(vMil) - 3, 3)
-                Dgv_MdRtuFc02(1, RowsNumber).Value = "'" & Format(Now(), "T") & "." & vMil
+                Dgv_MdRtuFc02(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil
                 Dim datatimes As Integer = 0
                 For Each wordValue As Boolean In boolRevelue       '將每個資料顯示
                     ' Only the first numberOfPoints values are shown. Bits arrive packed in whole
@@ -309,6 +312,7 @@ Partial Public Class Form_03_ModbusRtu01
             Dim sendCmd = RtuReadHoldingRegister(station, functionCode, Address, numberOfPoints)             '執行並接受測試指令
             Txt_RtuFc03SendMsg.Text = DisplayValue(sendCmd)
 
+            RtuSerialPort.DiscardInBuffer()
             RtuSerialPort.Write(sendCmd, 0, sendCmd.Length)        '向串口發送Send指令
             Application.DoEvents()
             Thread.Sleep(150)
@@ -348,10 +352,11 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc03.Rows(RowsNumber).HeaderCell.Value = Convert.ToString(RecordTimes)
                 Dgv_MdRtuFc03(0, RowsNumber).Value = Format(Now(), "d") & "  "
                 Dim vMil As String
-                vMil = My.Computer.Clock.TickCount.ToString()
+                Dim rowTime As DateTime = Now()
+                vMil = rowTime.ToString("fff")
                 ' 只選取後三碼「毫秒」
                 vMil = vMil.Substring(Len(vMil) - 3, 3)
-                Dgv_MdRtuFc03(1, RowsNumber).Value = " " & Format(Now(), "T") & "." & vMil
+                Dgv_MdRtuFc03(1, RowsNumber).Value = " " & Format(rowTime, "T") & "." & vMil
 
                 Dim datatimes As Integer = 0
                 For Each wordValue As UShort In WordRevelue       '將每個資料顯示
@@ -383,6 +388,9 @@ Partial Public Class Form_03_ModbusRtu01
                 ' gets the Int32 value, so row 6 here is 305419896. Convert.ToInt32 with base 16
                 ' reads 8 hex digits as two's complement, so values from 80000000 up come out
                 ' negative.
+                If CkBox_MdRtuFc03Log.Checked = False AndAlso numberOfPoints Mod 2 = 1 Then
+                    Dgv_MdRtuFc03(numberOfPoints + 2, 2).Value = ""
+                End If
                 For datatimes = 1 To numberOfPoints Step 2
                     If CkBox_MdRtuFc03Log.Checked = False Then
                         ' Column datatimes - 1 + 3 is the second register of the pair. Its hex

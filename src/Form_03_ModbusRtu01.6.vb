@@ -21,6 +21,7 @@ Partial Public Class Form_03_ModbusRtu01
             '=================================================================================================================
             valueArray = RtuReadHoldingRegister(rtuStation, FunctionCode, rtuStartAddress, rtuDataLength)
             Txt_RtuFc04SendMsg.Text = DisplayValue(valueArray)
+            RtuSerialPort.DiscardInBuffer()
             RtuSerialPort.Write(valueArray, 0, valueArray.Length)
             '=================================================================================================================
             Application.DoEvents()
@@ -78,12 +79,12 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc04.CurrentCell = Dgv_MdRtuFc04(1, DgvRowsNumeric)
                 Dgv_MdRtuFc04.Rows(DgvRowsNumeric).HeaderCell.Value = Convert.ToString(rtuDgvColumnNumeric)  '列標題文字設定
                 Dgv_MdRtuFc04(0, DgvRowsNumeric).Value = Format(Now(), "d") & "  "
-                Dim strMillisecond As String = My.Computer.Clock.TickCount
-                ' TickCount counts milliseconds since system start; its last three digits stand in
-                ' for the millisecond part, so 5234817 gives "817". The string needs at least 3
-                ' digits.
+                Dim rowTime As DateTime = Now()
+                Dim strMillisecond As String = rowTime.ToString("fff")
+                ' The millisecond part is taken from the same moment as the shown time, always as
+                ' 3 digits.
                 strMillisecond = strMillisecond.Substring(Len(strMillisecond) - 3, 3)
-                Dgv_MdRtuFc04(1, DgvRowsNumeric).Value = " " & Format(Now(), "T") & "." & strMillisecond '不改毫秒一直為零
+                Dgv_MdRtuFc04(1, DgvRowsNumeric).Value = " " & Format(rowTime, "T") & "." & strMillisecond
                 '-------------------------------------------------------------------------------
                 '==========================================================
                 '1~34 轉換資料
@@ -122,6 +123,9 @@ Partial Public Class Form_03_ModbusRtu01
                 ' Rows 3 to 6 pair each word with the next one, stepping by 2, so columns 2 and 3
                 ' form one pair.
                 Dim bz As Integer = rtuDataLength '資料長度
+                If CkBox_MdRtuFc04Log.Checked = False AndAlso bz Mod 2 = 1 Then
+                    Dgv_MdRtuFc04((bz + 2), 2).Value = ""
+                End If
                 WEx = 1
                 Do While WEx <= bz
                     ay = WEx - 1 '選行
@@ -489,9 +493,9 @@ Partial Public Class Form_03_ModbusRtu01
 
                 Dim value21 As Int16
                 ' value21 and value22 feed only the test boxes; the frame is built from Dec_low
-                ' and Dec_high. 32767 - x maps 32768 to -1 and 65535 to -32768.
+                ' and Dec_high. x - 65536 maps 32768 to -32768 and 65535 to -1.
                 If Txt_Dec_low.Text >= 32768 Then
-                    value21 = 32767 - Txt_Dec_low.Text
+                    value21 = Txt_Dec_low.Text - 65536
                     Txt_Dec_low_test.Text = value21
                 Else
                     value21 = Txt_Dec_low.Text
@@ -500,7 +504,8 @@ Partial Public Class Form_03_ModbusRtu01
 
                 Dim value22 As Int16
                 If Txt_Dec_high.Text >= 32768 Then
-                    value22 = 32767 - Txt_Dec_high.Text
+                    value22 = Txt_Dec_high.Text - 65536
+                    Txt_Dec_high_test.Text = value22
                 Else
                     value22 = Txt_Dec_high.Text
                     Txt_Dec_high_test.Text = value22
@@ -605,7 +610,8 @@ Partial Public Class Form_03_ModbusRtu01
             Dim FilePath As String
             ' The name follows the pattern yyyyMMdd_HHmmss, so two saves in the same second get
             ' the same name.
-            FilePath = Format(Now(), "yyyy") & Format(Now(), "MM") & Format(Now(), "dd") & "_" & Format(Now(), "HH") & Format(Now(), "mm") & Format(Now(), "ss") & ".csv"
+            Dim saveTime As DateTime = Now()
+            FilePath = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
             FilePath = "RTU_FC03_" & FilePath
             ' This is a relative path, resolved against the process's current directory.
             FilePath = "save\" & FilePath

@@ -63,7 +63,8 @@ Partial Public Class Form_03_ModbusRtu01
         Try
 
             '建立檔名
-            Dim SaveFileName = Format(Now, "yyyy") & Format(Now, "MM") & Format(Now, "dd") & "_" & Format(Now, "HH") & Format(Now, "mm") & Format(Now, "ss") & ".csv"
+            Dim saveTime As DateTime = Now
+            Dim SaveFileName = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
             ' The name becomes save\RTU_FC04_yyyyMMdd_HHmmss.csv, relative to the current
             ' directory. Two saves within the same second produce the same name.
             SaveFileName = "RTU_FC04_" & SaveFileName
@@ -128,7 +129,8 @@ Partial Public Class Form_03_ModbusRtu01
         Try
             '
             '建立檔名
-            Dim SaveFileName = Format(Now, "yyyy") & Format(Now, "MM") & Format(Now, "dd") & "_" & Format(Now, "HH") & Format(Now, "mm") & Format(Now, "ss") & ".csv"
+            Dim saveTime As DateTime = Now
+            Dim SaveFileName = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
             SaveFileName = "RTU_FC01_" & SaveFileName
             SaveFileName = "save\" & SaveFileName
             '
@@ -171,7 +173,8 @@ Partial Public Class Form_03_ModbusRtu01
         Try
             '
             '建立檔名
-            Dim SaveFileName = Format(Now, "yyyy") & Format(Now, "MM") & Format(Now, "dd") & "_" & Format(Now, "HH") & Format(Now, "mm") & Format(Now, "ss") & ".csv"
+            Dim saveTime As DateTime = Now
+            Dim SaveFileName = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
             SaveFileName = "RTU_FC02_" & SaveFileName
             SaveFileName = "save\" & SaveFileName
             '

@@ -141,7 +141,8 @@ Partial Public Class Form_03_ModbusRtu01
             ' The name has no folder, so the file lands in the current working directory. Two
             ' saves within the same second overwrite each other, since FileMode.Create replaces
             ' the file.
-            Dim Temp As String = Format(Now(), "yyyy") & Format(Now(), "MM") & Format(Now(), "dd") & "_" & Format(Now(), "HH") & Format(Now(), "mm") & Format(Now(), "ss") & ".csv"
+            Dim saveTime As DateTime = Now()
+            Dim Temp As String = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
             Temp = "RTU_FC16_" & Temp
             Txt_MdRtuFc16SaveFileName.Text = Temp
             Dim ary(ModbusRtu_FC16_Record_times_Currently + 3) As String
@@ -274,14 +275,14 @@ Partial Public Class Form_03_ModbusRtu01
             End If
 
             Dgv_MdRtuFc15(0, 1).Value = Format(Now(), "d") & "  "
-            Dim Timer_MS As String = My.Computer.Clock.TickCount
+            Dim rowTime As DateTime = Now()
+            Dim Timer_MS As String = rowTime.ToString("fff")
 
-            ' This keeps the last three digits of the tick count, not the milliseconds of Now; for
-            ' example, 123456789 gives "789". A tick count shorter than three characters makes
-            ' Substring throw, and the handler then shows the error.
+            ' The millisecond part is taken from the same moment as the shown time, always as 3
+            ' digits, so Substring keeps it whole.
             Timer_MS = Timer_MS.Substring(Len(Timer_MS) - 3, 3)
 
-            Dgv_MdRtuFc15(1, 1).Value = "'" & Format(Now(), "T") & "." & Timer_MS
+            Dgv_MdRtuFc15(1, 1).Value = "'" & Format(rowTime, "T") & "." & Timer_MS
 
             ' Columns past the written coils, up to 97, are reset so earlier values don't look
             ' current. Column 97 is the last one the clear routine fills.
@@ -390,7 +391,8 @@ Partial Public Class Form_03_ModbusRtu01
 
     Private Sub Btn_MdRtuFc15SaveCsv_Click(sender As Object, e As EventArgs) Handles Btn_MdRtuFc15SaveCsv.Click
         Try
-            Dim Temp As String = Format(Now(), "yyyy") & Format(Now(), "MM") & Format(Now(), "dd") & "_" & Format(Now(), "HH") & Format(Now(), "mm") & Format(Now(), "ss") & ".csv"
+            Dim saveTime As DateTime = Now()
+            Dim Temp As String = Format(saveTime, "yyyy") & Format(saveTime, "MM") & Format(saveTime, "dd") & "_" & Format(saveTime, "HH") & Format(saveTime, "mm") & Format(saveTime, "ss") & ".csv"
 
             Temp = "RTU_FC15_" & Temp
             Txt_MdRtuFc15SaveFileName.Text = Temp
