@@ -418,6 +418,7 @@ Partial Public Class Form_03_ModbusRtu01
         ' they are released here.
         sb.Dispose()
         tb.Dispose()
+        sf.Dispose()
     End Sub
 
 End Class
