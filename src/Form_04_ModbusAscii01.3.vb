@@ -45,6 +45,16 @@ Partial Public Class Form_04_ModbusAscii01
                 Txt_MdAsciiFc03ReceiveMsg2.Text = modbusFrameHex
                 ' convert hex to ascii 16 進位 轉成 Bytes 資料
                 Dim receivedData() As Byte = ConvertHexToBytes(modbusFrameHex)
+                If receivedData.Length < 4 OrElse receivedData(0) <> station OrElse receivedData(1) <> functionCode OrElse receivedData.Length <> receivedData(2) + 4 Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New InvalidDataException("Modbus ASCII reply frame does not match the request")
+                End If
+                Dim frameBody(receivedData.Length - 2) As Byte
+                Array.Copy(receivedData, frameBody, frameBody.Length)
+                If LRC(frameBody) <> receivedData(receivedData.Length - 1) Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New InvalidDataException("Modbus ASCII reply LRC does not match")
+                End If
                 ' Remove Modbus Layer
                 Dim Data(receivedData(2) - 1) As Byte ' Modbus Aascii 這個格式判斷正確資料長度後少了一個( Checksum資料), 所以-1
                 ' receivedData(2) is the byte count from the reply. VB array bounds are upper
@@ -94,14 +104,14 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc03.Rows(row).HeaderCell.Value = Convert.ToString(row_now)              ' 把資料量筆數顯示在 row header
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (Start
                 Dgv_MdAsciiFc03(0, row).Value = Format(Now, "d") & "  "                                          ' Cell(0,n) 增加兩個空白用來判斷 日期 排序正確
-                ' TickCount is milliseconds since system start. Its last three digits are appended
-                ' as a tiebreaker, not as the fraction of the shown second. Example: tick 58123456
-                ' at 14:05:32 gives "14:05:32.456". Substring needs at least three characters.
-                Dim tickCount As String = My.Computer.Clock.TickCount
-                tickCount = tickCount.Substring(Len(tickCount) - 3, 3)                          ' 要再加上TickCount 的末3位in Dgv_ AsciiFc03(1, row).Value ，排序才是正確的
+                ' The milliseconds of the same moment follow the seconds, so 14:05:32 and 456 ms
+                ' gives "14:05:32.456". They are always three digits, so all three are kept.
+                Dim timeNow As DateTime = Now
+                Dim tickCount As String = timeNow.ToString("fff")
+                tickCount = tickCount.Substring(Len(tickCount) - 3, 3)                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc03(1, row).Value ，排序才是正確的
                 ' Format "T" is the culture's long time pattern. The leading apostrophe is part of
                 ' the cell text and goes into the CSV as is.
-                Dgv_MdAsciiFc03(1, row).Value = "'" & Format(Now, "T") & "." & tickCount                ' Cell(1,n) 時間
+                Dgv_MdAsciiFc03(1, row).Value = "'" & Format(timeNow, "T") & "." & tickCount                ' Cell(1,n) 時間
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (End
                 Dim j As Integer = 0
                 For Each value In data16bits '                                                        ' data16bits() 數列裡面的資料依序 一個一個存入到  Dgv_MdAsciiFc03.Rows
@@ -607,6 +617,16 @@ Partial Public Class Form_04_ModbusAscii01
                 Dim modbusFrameHex As String = responseData.Substring(1, responseData.Length - 2)
                 ' convert hex to ascii 16 進位 轉成 Bytes 資料
                 Dim receivedData() As Byte = ConvertHexToBytes(modbusFrameHex)
+                If receivedData.Length < 4 OrElse receivedData(0) <> station OrElse receivedData(1) <> functionCode OrElse receivedData.Length <> receivedData(2) + 4 Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New InvalidDataException("Modbus ASCII reply frame does not match the request")
+                End If
+                Dim frameBody(receivedData.Length - 2) As Byte
+                Array.Copy(receivedData, frameBody, frameBody.Length)
+                If LRC(frameBody) <> receivedData(receivedData.Length - 1) Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New InvalidDataException("Modbus ASCII reply LRC does not match")
+                End If
                 ' Remove Modbus Layer
                 Dim Data(receivedData(2) - 1) As Byte ' Modbus Aascii 這個格式判斷正確資料長度後少了一個( Checksum資料), 所以-1
                 ' As in FC03, the byte count at index 2 sizes Data, and the copy skips the three
@@ -642,9 +662,10 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc04.Rows(row).HeaderCell.Value = Convert.ToString(row_now)              ' 把資料量筆數顯示在 row header
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (Start
                 Dgv_MdAsciiFc04(0, row).Value = Format(Now, "d") & "  "                                          ' Cell(0,n) 增加兩個空白用來判斷 日期 排序正確
-                Dim tickCount As String = My.Computer.Clock.TickCount
-                tickCount = tickCount.Substring(Len(tickCount) - 3, 3)                          ' 要再加上TickCount 的末3位in Dgv_ AsciiFc04(1, row).Value ，排序才是正確的
-                Dgv_MdAsciiFc04(1, row).Value = "'" & Format(Now, "T") & "." & tickCount                ' Cell(1,n) 時間
+                Dim timeNow As DateTime = Now
+                Dim tickCount As String = timeNow.ToString("fff")
+                tickCount = tickCount.Substring(Len(tickCount) - 3, 3)                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc04(1, row).Value ，排序才是正確的
+                Dgv_MdAsciiFc04(1, row).Value = "'" & Format(timeNow, "T") & "." & tickCount                ' Cell(1,n) 時間
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (End
                 Dim j As Integer = 0
                 For Each value In data16bits '                                                        ' data16bits() 數列裡面的資料依序 一個一個存入到  Dgv_MdAsciiFc04.Rows
