@@ -38,6 +38,16 @@ Partial Public Class Form_04_ModbusAscii01
 
                 '6.convert 'item' hex string to byte array.
                 Dim dataS() As Byte = ConvertHexToBytes(item)
+                If dataS.Length < 4 OrElse dataS(0) <> Station OrElse dataS(1) <> FunctionCode OrElse dataS.Length <> dataS(2) + 4 Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New IO.InvalidDataException("Modbus ASCII reply frame does not match the request")
+                End If
+                Dim frameBody(dataS.Length - 2) As Byte
+                Array.Copy(dataS, frameBody, frameBody.Length)
+                If LRC(frameBody) <> dataS(dataS.Length - 1) Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New IO.InvalidDataException("Modbus ASCII reply LRC does not match")
+                End If
 
 
                 '7.split 'MData' and 'ErrorCheck' of data.
@@ -86,12 +96,12 @@ Partial Public Class Form_04_ModbusAscii01
 
                 Dgv_MdAsciiFc02.Rows(T_value).HeaderCell.Value = System.Convert.ToString(T_R)
                 Dgv_MdAsciiFc02.Item(0, T_value).Value = Format$(Now, "d") & "  "
-                ' TickCount counts milliseconds since system start. Its last three digits act as a
-                ' millisecond suffix: 12345678 gives "678". They are not the wall clock's own
-                ' milliseconds.
-                Dim str_day_time As String = My.Computer.Clock.TickCount
+                ' The milliseconds of the same moment follow the seconds: 14:05:32 and 678 ms
+                ' gives "14:05:32.678".
+                Dim timeNow As DateTime = Now
+                Dim str_day_time As String = timeNow.ToString("fff")
                 str_day_time = str_day_time.Substring(Len(str_day_time) - 3, 3)
-                Dgv_MdAsciiFc02.Item(1, T_value).Value = "'" & Format$(Now, "T") & "." & str_day_time
+                Dgv_MdAsciiFc02.Item(1, T_value).Value = "'" & Format$(timeNow, "T") & "." & str_day_time
 
                 Dim valueCount As Integer = 0
 
@@ -410,9 +420,10 @@ Partial Public Class Form_04_ModbusAscii01
 
             Dgv_MdAsciiFc16.Item(0, 1).Value = Format$(Now, "d") & "  "
 
-            Dim str_day_time As String = My.Computer.Clock.TickCount
+            Dim timeNow As DateTime = Now
+            Dim str_day_time As String = timeNow.ToString("fff")
             str_day_time = str_day_time.Substring(Len(str_day_time) - 3, 3)
-            Dgv_MdAsciiFc16.Item(1, 1).Value = "'" + Format$(Now, "T") + "." + str_day_time
+            Dgv_MdAsciiFc16.Item(1, 1).Value = "'" + Format$(timeNow, "T") + "." + str_day_time
 
             For i = NumberOfPoint + 2 To 18
                 Dgv_MdAsciiFc16.Item(i, 1).Value = ""
