@@ -77,12 +77,13 @@ Partial Public Class Form_04_ModbusAscii01
             End If
 
             Dgv_MdAsciiFc15.Item(0, 1).Value = Format(Now, "d") & "  " '加空白鍵
-            Dim ClockTickCount As String = My.Computer.Clock.TickCount
-            ' Only the last three digits of the tick count are kept, so 123456789 gives "789".
+            Dim 現在時間 As DateTime = Now
+            Dim ClockTickCount As String = 現在時間.ToString("fff")
+            ' The milliseconds are always three digits, so all three are kept.
             ClockTickCount = ClockTickCount.Substring(Len(ClockTickCount) - 3, 3)
             ' The leading apostrophe is part of the cell text and is written into the saved CSV as
             ' well.
-            Dgv_MdAsciiFc15.Item(1, 1).Value = "'" & Format(Now, "T") & "." & ClockTickCount '加秒數
+            Dgv_MdAsciiFc15.Item(1, 1).Value = "'" & Format(現在時間, "T") & "." & ClockTickCount '加秒數
             ' This clears leftover cells from a previous, larger write, up to column 97, the last
             ' of the 96 coil columns.
             For 迴圈一 = 數量 + 2 To 97
@@ -148,8 +149,8 @@ Partial Public Class Form_04_ModbusAscii01
             For j = 1 To Dgv_MdAsciiFc15.Rows.Count - 1
                 Fc15Str(j) = ""
                 Fc15Str(j) = Dgv_MdAsciiFc15.Rows(j - 1).HeaderCell.Value & ","
-                ' Data lines stop one column short of the header line, which lists every column.
-                For i = 0 To Dgv_MdAsciiFc15.Columns.Count - 1 - 1
+                ' Data lines list every column, like the header line.
+                For i = 0 To Dgv_MdAsciiFc15.Columns.Count - 1
                     Fc15Str(j) = Fc15Str(j) & Dgv_MdAsciiFc15.Item(i, j - 1).Value & ","
                 Next
             Next
@@ -182,7 +183,7 @@ Partial Public Class Form_04_ModbusAscii01
             For j = 1 To Dgv_MdAsciiFc16.Rows.Count - 1
                 Fc16Str(j) = ""
                 Fc16Str(j) = Dgv_MdAsciiFc16.Rows(j - 1).HeaderCell.Value & ","
-                For i = 0 To Dgv_MdAsciiFc16.Columns.Count - 1 - 1
+                For i = 0 To Dgv_MdAsciiFc16.Columns.Count - 1
                     Fc16Str(j) = Fc16Str(j) & Dgv_MdAsciiFc16.Item(i, j - 1).Value & ","
                 Next
             Next
@@ -215,9 +216,9 @@ Partial Public Class Form_04_ModbusAscii01
             Dim i As Integer
 
             ' Each saved line ends with a comma, so the last split field is empty and is skipped
-            ' by stopping at Length - 2. The i + 1 offset skips the row header field in front of
-            ' each line.
-            For i = 0 To ReadValue.Length - 2 Step 1
+            ' by stopping at Length - 2 or at the last grid column, whichever comes first. The
+            ' i + 1 offset skips the row header field in front of each line.
+            For i = 0 To Math.Min(ReadValue.Length - 2, Dgv_MdAsciiFc15.Columns.Count - 1) Step 1
                 Dgv_MdAsciiFc15.Columns(i).HeaderText = HeaderText(i + 1)
                 Dgv_MdAsciiFc15.Item(i, 0).Value = StartAddress(i + 1)
                 Dgv_MdAsciiFc15.Item(i, 1).Value = ReadValue(i + 1)
@@ -263,7 +264,7 @@ Partial Public Class Form_04_ModbusAscii01
 
             Dim i As Integer
 
-            For i = 0 To ReadValue.Length - 2 Step 1
+            For i = 0 To Math.Min(ReadValue.Length - 2, Dgv_MdAsciiFc16.Columns.Count - 1) Step 1
                 Dgv_MdAsciiFc16.Columns(i).HeaderText = HeaderText(i + 1)
                 Dgv_MdAsciiFc16.Item(i, 0).Value = StartAddress(i + 1)
                 Dgv_MdAsciiFc16.Item(i, 1).Value = ReadValue(i + 1)
