@@ -180,6 +180,7 @@ Partial Public Class Form_04_ModbusAscii01
         ' The brushes are created on every paint, so they are released on every paint.
         FillBrush.Dispose()
         TextBrush.Dispose()
+        sf.Dispose()
 
     End Sub
 
