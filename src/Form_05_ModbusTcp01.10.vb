@@ -12,14 +12,15 @@ Partial Public Class Form_05_ModbusTcp01
         Try
             Dim fname As String
             Dim Temptext As String
-            ' Now is read once per part of the "_yyyyMMdd_HHmmss.csv" suffix, so the parts can
-            ' come from two different seconds if the clock ticks between calls.
-            fname = "_" + Format(Now, "yyyy") +
-                    Format(Now, "MM") +
-                    Format(Now, "dd") + "_" +
-                   Format(Now, "HH") +
-                   Format(Now, "mm") +
-                   Format(Now, "ss") + ".csv"
+            ' Now is read once for the whole "_yyyyMMdd_HHmmss.csv" suffix, so all parts come
+            ' from the same moment.
+            Dim SaveTime As Date = Now
+            fname = "_" + Format(SaveTime, "yyyy") +
+                    Format(SaveTime, "MM") +
+                    Format(SaveTime, "dd") + "_" +
+                   Format(SaveTime, "HH") +
+                   Format(SaveTime, "mm") +
+                   Format(SaveTime, "ss") + ".csv"
 
             'File name 
             fname = Txt_MdTcpFc01SaveFileNameInput.Text + fname
@@ -231,11 +232,10 @@ Partial Public Class Form_05_ModbusTcp01
                 Txt_MdTcpFc16ReceiveMsg.Text = Display_FC16_Read(RecvBufferS)
                 Dgv_MdTcpFc16.Item(0, 1).Value = Format(Now, "d") + "  "  '20230116
                 Dim D As String
-                D = My.Computer.Clock.TickCount
-                ' This keeps the last three digits of the millisecond tick count, e.g. 12345678
-                ' gives "678". They are not tied to the second shown by Now.
-                D = D.Substring(Len(D) - 3, 3)
-                Dgv_MdTcpFc16.Item(1, 1).Value = "'" + Format(Now, "T") + "." + D '20230515
+                Dim WriteTime As Date = Now
+                ' This keeps the milliseconds of the time shown, e.g. "678".
+                D = WriteTime.ToString("fff")
+                Dgv_MdTcpFc16.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + D '20230515
                 Dgv_MdTcpFc16.CurrentCell = Dgv_MdTcpFc16.Item(1, 1)
 
 
@@ -393,9 +393,9 @@ Partial Public Class Form_05_ModbusTcp01
 
         If (st.CanRead) Then
 
-            ' One Receive may return fewer bytes than asked. The returned count is not checked,
-            ' and positions not filled stay 0.
-            mSocket.Receive(RecvBuffer, RecvBuffer.Length, Net.Sockets.SocketFlags.None)
+            ' Receive is repeated until the whole reply given by the header length has arrived;
+            ' positions past the reply stay 0.
+            ReceiveModbusReply(RecvBuffer)
 
         End If
 
@@ -716,9 +716,9 @@ Partial Public Class Form_05_ModbusTcp01
             ' check.
             Dgv_MdTcpFc15.Item(0, 1).Value = Format(Now, "d") + "  "  '20230116
             Dim D As String
-            D = My.Computer.Clock.TickCount
-            D = D.Substring(Len(D) - 3, 3)
-            Dgv_MdTcpFc15.Item(1, 1).Value = "'" + Format(Now, "T") + "." + D '20230515
+            Dim WriteTime As Date = Now
+            D = WriteTime.ToString("fff")
+            Dgv_MdTcpFc15.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + D '20230515
             '-------------------------------
 
             For MCcount = Qty + 2 To 97 '20220706
@@ -748,13 +748,26 @@ Partial Public Class Form_05_ModbusTcp01
 
         If (st.CanRead) Then
 
-            mSocket.Receive(RecvBuffer, RecvBuffer.Length, Net.Sockets.SocketFlags.None)
+            ReceiveModbusReply(RecvBuffer)
 
         End If
 
         Return RecvBuffer
 
     End Function
+
+    Private Sub ReceiveModbusReply(ByVal buffer() As Byte)
+        Dim got As Integer = 0
+        Dim need As Integer = 6
+        Do While got < need
+            Dim n As Integer = mSocket.Receive(buffer, got, need - got, Net.Sockets.SocketFlags.None)
+            If n = 0 Then Exit Do
+            got += n
+            If need = 6 AndAlso got >= 6 Then
+                need = Math.Min(buffer.Length, 6 + CInt(buffer(4)) * 256 + CInt(buffer(5)))
+            End If
+        Loop
+    End Sub
 
     Private Function Write_FC15(ByVal frame() As Byte) As Integer
 
