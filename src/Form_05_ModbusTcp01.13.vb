@@ -262,6 +262,7 @@ Partial Public Class Form_05_ModbusTcp01
         Lbl_MdTcpFc16Station.Text = "Station"
         Lbl_MdTcpFc16Function.Text = "Code"
         Lbl_MdTcpFc16Address.Text = "Address"
+        Lbl_MdTcpFc16Qty.Text = "Qty"
         Btn_MdTcpFc16Write.Text = "Write"
         Btn_MdTcpFc16SaveCsv.Text = "Save to CSV"
         Btn_MdTcpFc16ClearDgv.Text = "Clear Record"
@@ -312,10 +313,10 @@ Partial Public Class Form_05_ModbusTcp01
             ' Cells are cleared only while connected. Lowering Qty while disconnected leaves old
             ' values in the grid.
             If ModbusTCP_Connect_flag = True Then
-                ' Blanks columns Qty+1 through 18 in rows 1 to 6. For example, Qty 10 clears
-                ' columns 11 to 18. A Qty of 18 or more runs the loop zero times. The count is
-                ' read from Text rather than Value, so non-numeric text throws inside the Try.
-                For i As Short = CShort(CUShort(Me.NmrUD_MdTcpFc03Qty.Text) + 1) To 18
+                ' Blanks columns Qty+2 through 18 in rows 1 to 6. For example, Qty 10 clears
+                ' columns 12 to 18. The count is read from Value, which is already current when
+                ' this event fires.
+                For i As Short = CShort(Me.NmrUD_MdTcpFc03Qty.Value + 2) To 18
                     Me.Dgv_MdTcpFc03.Item(i, 1).Value = ""
                     Me.Dgv_MdTcpFc03.Item(i, 2).Value = ""
                     Me.Dgv_MdTcpFc03.Item(i, 3).Value = ""
@@ -332,9 +333,8 @@ Partial Public Class Form_05_ModbusTcp01
     Private Sub NmrUD_MdTcpFc04Qty_ValueChanged(sender As Object, e As EventArgs) Handles NmrUD_MdTcpFc04Qty.ValueChanged
         Try
             If ModbusTCP_Connect_flag = True Then
-                ' Same rule as for function 03: Qty 10 clears columns 11 to 18 in rows 1 to 6, and
-                ' a Qty of 18 or more clears nothing.
-                For i As Short = CShort(CUShort(Me.NmrUD_MdTcpFc04Qty.Text) + 1) To 18
+                ' Same rule as for function 03: Qty 10 clears columns 12 to 18 in rows 1 to 6.
+                For i As Short = CShort(Me.NmrUD_MdTcpFc04Qty.Value + 2) To 18
                     Me.Dgv_MdTcpFc04.Item(i, 1).Value = ""
                     Me.Dgv_MdTcpFc04.Item(i, 2).Value = ""
                     Me.Dgv_MdTcpFc04.Item(i, 3).Value = ""
