@@ -95,6 +95,7 @@ Partial Public Class Form_05_ModbusTcp01
 
             IP = Txt_MdTcpIP.Text
             Port = Txt_MdTcpSlavePort.Text
+            If mSocket IsNot Nothing Then mSocket.Close()
             mSocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
             mSocket.ReceiveBufferSize = 256
             mSocket.SendBufferSize = 256
@@ -115,6 +116,7 @@ Partial Public Class Form_05_ModbusTcp01
             Else
                 Lbl_connection_status.Text = "not connected"
                 Lbl_connection_status.ForeColor = Color.Yellow
+                mSocket.Close()
                 Exit Sub
             End If
             TabControl1.Visible = True
@@ -151,6 +153,7 @@ Partial Public Class Form_05_ModbusTcp01
             CkBox_MdTcpFc04Log.Checked = False
             CkBox_MdTcpFc04Active.Checked = False
             Timer_ShowCoil.Enabled = False
+            If mSocket IsNot Nothing Then mSocket.Close()
 
         End Try
     End Sub
@@ -204,8 +207,8 @@ Partial Public Class Form_05_ModbusTcp01
             '=================================================================
             Write(frame) ' 寄地址 到 slave
             Application.DoEvents()
-            ' Only one Receive is made after this wait, so the whole reply must have arrived by
-            ' then. DoEvents lets the form repaint around the blocking sleep.
+            ' The reply is read after this wait. DoEvents lets the form repaint around the
+            ' blocking sleep.
             Thread.Sleep(wait_time_ms)  '  100 => 500 比較穩定 
             Application.DoEvents()
             '=================================================================
@@ -254,13 +257,12 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc04.Rows(rows_tim).HeaderCell.Value = Convert.ToString(intRend)
                 Dgv_MdTcpFc04(0, rows_tim).Value = Format(Now, "d") & "  "
                 Dim millisecons As String
-                ' This takes the last three digits of the millisecond tick counter and shows them
-                ' after the seconds.
-                millisecons = My.Computer.Clock.TickCount
-                millisecons = millisecons.Substring(Len(millisecons) - 3, 3)
+                Dim readTime As Date = Now
+                ' This takes the milliseconds of the time shown and puts them after the seconds.
+                millisecons = readTime.ToString("fff")
 
-                Dgv_MdTcpFc04(1, rows_tim).Value = "'" & Format(Now, "T") & "." & millisecons
-                Dgv_MdTcpFc04_straight(1, 0).Value = Format(Now, "T") & "." & millisecons
+                Dgv_MdTcpFc04(1, rows_tim).Value = "'" & Format(readTime, "T") & "." & millisecons
+                Dgv_MdTcpFc04_straight(1, 0).Value = Format(readTime, "T") & "." & millisecons
                 Txt_MdTcpFc04Result2.Text = ""
                 Txt_MdTcpFc04Result3.Text = ""
 
@@ -296,6 +298,10 @@ Partial Public Class Form_05_ModbusTcp01
                 If CkBox_MdTcpFc04Log.Checked = False Then
                     ' These derived rows and the hex row are filled only when logging is off,
                     ' matching the labels set in the clear routine.
+                    If numberOfData Mod 2 = 1 Then
+                        Dgv_MdTcpFc04(numberOfData + 2, 2).Value = ""
+                        Dgv_MdTcpFc04_straight(2, numberOfData + 2).Value = ""
+                    End If
                     For i = 1 To numberOfData Step 2
                         Dim intj As Integer
                         intj = i - 1
@@ -419,7 +425,7 @@ Partial Public Class Form_05_ModbusTcp01
         Dim buffReceive___001(255) As Byte
         socketStream = New NetworkStream(mSocket)
         If socketStream.CanRead Then
-            mSocket.Receive(buffReceive___001, buffReceive___001.Length, SocketFlags.None)
+            ReceiveModbusReply(buffReceive___001)
         End If
         Return buffReceive___001
     End Function
@@ -428,7 +434,7 @@ Partial Public Class Form_05_ModbusTcp01
         If socketStream_FC01.CanRead Then                                       ' verify if something was received
 
             ' This fills the class-level buffer, so every call returns the same array instance.
-            mSocket.Receive(buffReceive___001, buffReceive___001.Length, SocketFlags.None)                 ' we receive the data in a buffer
+            ReceiveModbusReply(buffReceive___001)                 ' we receive the data in a buffer
         End If
         Return buffReceive___001
     End Function
@@ -437,7 +443,7 @@ Partial Public Class Form_05_ModbusTcp01
         Dim buffReceive___001(255) As Byte
         socketStream = New NetworkStream(mSocket)
         If socketStream.CanRead Then
-            mSocket.Receive(buffReceive___001, buffReceive___001.Length, SocketFlags.None)
+            ReceiveModbusReply(buffReceive___001)
         End If
         Return buffReceive___001
     End Function
