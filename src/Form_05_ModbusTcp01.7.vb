@@ -70,14 +70,15 @@ Partial Public Class Form_05_ModbusTcp01
                 data = Txt_Dec_low.Text
                 data2 = Txt_Dec_high.Text
                 If CDbl(Txt_Dec_low.Text) >= 32768 Then
-                    data_Int16 = 32767 - CDbl(Txt_Dec_low.Text)
+                    data_Int16 = CDbl(Txt_Dec_low.Text) - 65536
                     Txt_Dec_low_test.Text = data_Int16
                 Else
                     data_Int16 = CType(Txt_Dec_low.Text, Int16)
                     Txt_Dec_low_test.Text = data_Int16
                 End If
                 If CDbl(Txt_Dec_high.Text) >= 32768 Then
-                    data2_Int16 = 32767 - CDbl(Txt_Dec_high.Text)
+                    data2_Int16 = CDbl(Txt_Dec_high.Text) - 65536
+                    Txt_Dec_high_test.Text = data2_Int16
                 Else
                     data2_Int16 = CType(Txt_Dec_high.Text, Int16)
                     Txt_Dec_high_test.Text = data2_Int16
@@ -159,13 +160,13 @@ Partial Public Class Form_05_ModbusTcp01
 
     Private Function Read_FC06() As Byte()
         Dim mStream As New Net.Sockets.NetworkStream(mSocket)
-        ' A single Receive may fill only part of the 12 bytes, and any byte it does not fill stays
+        ' The reply is read up to the length its header gives, and any byte it does not fill stays
         ' zero.
         Dim receiverBuff(11) As Byte  ' 12-1 byte
 
         If mStream.CanRead Then
 
-            Dim NumberOfByteRead As Integer = mSocket.Receive(receiverBuff, receiverBuff.Length, 0)
+            ReceiveModbusReply(receiverBuff)
 
         End If
 
@@ -198,7 +199,7 @@ Partial Public Class Form_05_ModbusTcp01
 
         If mStream.CanRead Then
 
-            Dim NumberOfByteRead As Integer = mSocket.Receive(receiverBuff, receiverBuff.Length, 0)
+            ReceiveModbusReply(receiverBuff)
 
         End If
 
@@ -361,7 +362,7 @@ Partial Public Class Form_05_ModbusTcp01
 
         If mStream.CanRead Then
 
-            Dim NumberOfByteRead As Integer = mSocket.Receive(receiverBuff, receiverBuff.Length, 0)
+            ReceiveModbusReply(receiverBuff)
 
         End If
 
@@ -497,17 +498,18 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc02.CurrentCell = Dgv_MdTcpFc02(1, myline02)
                 Dgv_MdTcpFc02.Rows(myline02).HeaderCell.Value = Convert.ToString(myline01)
 
-                Dgv_MdTcpFc02(0, myline02).Value = Format(Now, "d") & "  "
+                Dim logTime As DateTime = Now
+                Dgv_MdTcpFc02(0, myline02).Value = Format(logTime, "d") & "  "
 
                 ' .LocalTime 會有跳號問題需另想公式
-                data02 = My.Computer.Clock.TickCount
-                ' The last three digits of the millisecond tick counter serve as the fraction
-                ' part. They do not line up with the second taken from Now.
+                data02 = logTime.ToString("fff")
+                ' The three millisecond digits of the same timestamp serve as the fraction
+                ' part, so they line up with its second.
                 data02 = data02.Substring(Len(data02) - 3, 3)
 
-                Dgv_MdTcpFc02(1, myline02).Value = "'" & Format(Now, "T") & "." & data02
+                Dgv_MdTcpFc02(1, myline02).Value = "'" & Format(logTime, "T") & "." & data02
 
-                Dgv_MdTcpFc02_straight(1, 0).Value = Format(Now, "T") & "." & data02
+                Dgv_MdTcpFc02_straight(1, 0).Value = Format(logTime, "T") & "." & data02
                 '*************************************
                 Dim x3 As Integer = 2
                 ' Columns 0 and 1 hold date and time, so input k (from 0) goes to column k + 2 and
@@ -614,7 +616,7 @@ Partial Public Class Form_05_ModbusTcp01
 
         If mStream.CanRead Then
 
-            Dim NumberOfByteRead As Integer = mSocket.Receive(buffReceive___002, buffReceive___002.Length, 0)
+            ReceiveModbusReply(buffReceive___002)
         End If
 
         Return buffReceive___002
