@@ -212,10 +212,10 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc03.Rows(Dgv_MdTcpFc03_DownUp).HeaderCell.Value = Convert.ToString(Dgv_MdTcpFc03_show_currently)
 
                 Dgv_MdTcpFc03(0, Dgv_MdTcpFc03_DownUp).Value = Format(Now, "d") & "  "
-                Dim T2 As String = My.Computer.Clock.TickCount ' in MilliSeconds
-                T2 = T2.Substring(Len(T2) - 3, 3)
-                Dgv_MdTcpFc03(1, Dgv_MdTcpFc03_DownUp).Value = Format(Now, "T") & "." & T2
-                Dgv_MdTcpFc03_straight(1, 0).Value = Format(Now, "T") & "." & T2
+                Dim readTime As Date = Now
+                Dim T2 As String = readTime.ToString("fff") ' in MilliSeconds
+                Dgv_MdTcpFc03(1, Dgv_MdTcpFc03_DownUp).Value = Format(readTime, "T") & "." & T2
+                Dgv_MdTcpFc03_straight(1, 0).Value = Format(readTime, "T") & "." & T2
 
                 Txt_MdTcpFc03Result2.Text = ""
                 Txt_MdTcpFc03Result3.Text = ""
@@ -250,6 +250,10 @@ Partial Public Class Form_05_ModbusTcp01
 
                 If CkBox_MdTcpFc03Log.Checked = 0 Then
                     Dim jj As Integer
+                    If Quantity Mod 2 = 1 Then
+                        Dgv_MdTcpFc03(Quantity + 2, 2).Value = ""
+                        Dgv_MdTcpFc03_straight(2, Quantity + 2).Value = ""
+                    End If
                     For ii = 1 To Quantity Step 2
                         jj = ii - 1
                         Dgv_MdTcpFc03(jj + 2, 3).Value = Dgv_MdTcpFc03(jj + 3, 2).Value & Dgv_MdTcpFc03(jj + 2, 2).Value 'HEX 8 H-L
