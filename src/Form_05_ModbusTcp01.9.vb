@@ -57,7 +57,8 @@ Partial Public Class Form_05_ModbusTcp01
 
         Try
             ' Example: input "B1" gives save\B1_yyyyMMdd_HHmmss.csv.
-            Dim S_day As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".csv"
+            Dim SaveTime As Date = [DateAndTime].Now
+            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
             '將檔案存到應用程式所在位置 
             S_day = Txt_MdTcpFc03SaveFileNameInput.Text & S_day
             ' The relative folder is resolved against the current directory.
@@ -151,6 +152,7 @@ Partial Public Class Form_05_ModbusTcp01
     End Sub
 
     Private Sub Btn_MdTcpFc03SavePDF_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc03SavePDF.Click
+        Dim pdfStream As FileStream = Nothing
         Try
             ' The PDF is written only while polling is idle. The timer clears both boxes before
             ' calling this.
@@ -161,14 +163,16 @@ Partial Public Class Form_05_ModbusTcp01
                 Exit Sub
             End If
             ' Create the PDF file
-            Dim S_day As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".PDF"
+            Dim SaveTime As Date = [DateAndTime].Now
+            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".PDF"
             S_day = Txt_MdTcpFc03SaveFileNameInput.Text & S_day
             S_day = "save\" & S_day
             Dim pdfDoc As New Document(PageSize.A4, 20, 20, 30, 10)
             ' FileMode.Create overwrites an existing file. The name has one-second resolution, so
             ' two saves with the same input in the same second share one file. The save folder
             ' must already exist.
-            Dim pdfDocWriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, New FileStream(S_day, FileMode.Create))
+            pdfStream = New FileStream(S_day, FileMode.Create)
+            Dim pdfDocWriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, pdfStream)
 
             '設定字體大小與顏色
             Dim colfont6 As Font = New Font(iTextSharp.text.Font.HELVETICA, 6, 0, BaseColor.BLACK)
@@ -358,7 +362,7 @@ Partial Public Class Form_05_ModbusTcp01
             ' This runs only after pdfDoc.Close, because the file is complete only then. The
             ' finished report is read back and page numbers are stamped into a copy.
             Dim pdfData As Byte() = File.ReadAllBytes(S_day)
-            Dim font As iTextSharp.text.Font = iTextSharp.text.FontFactory.GetFont("Arial", 12, Me.Font.Italic, iTextSharp.text.BaseColor.BLACK)
+            Dim font As iTextSharp.text.Font = iTextSharp.text.FontFactory.GetFont("Arial", 12, iTextSharp.text.Font.ITALIC, iTextSharp.text.BaseColor.BLACK)
             Using mstream As New MemoryStream()
                 Dim pdfReader As PdfReader = New PdfReader(pdfData)
                 Using pdfStamper As PdfStamper = New PdfStamper(pdfReader, mstream)
@@ -378,6 +382,7 @@ Partial Public Class Form_05_ModbusTcp01
             File.WriteAllBytes("save\page_number_01.pdf", pdfData.ToArray())
 
         Catch ex As Exception
+            If pdfStream IsNot Nothing Then pdfStream.Dispose()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
@@ -409,7 +414,8 @@ Partial Public Class Form_05_ModbusTcp01
 
 
         Try
-            Dim S_day As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".csv"
+            Dim SaveTime As Date = [DateAndTime].Now
+            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
 
             S_day = Txt_MdTcpFc04SaveFileNameInput.Text & S_day
             S_day = "save\" & S_day
@@ -448,7 +454,8 @@ Partial Public Class Form_05_ModbusTcp01
 
 
         Try
-            Dim S_day As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".csv"
+            Dim SaveTime As Date = [DateAndTime].Now
+            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
 
             S_day = Txt_MdTcpFc02SaveFileNameInput.Text & S_day
             S_day = "save\" & S_day
