@@ -8,9 +8,9 @@ Partial Public Class Form_06_MitsubishiFX3U
 
     Private Sub Button_SendModbusAscii_allmode_Click(sender As Object, e As EventArgs) Handles Button_SendModbusAscii_allmode.Click
         ' The first character is skipped as the frame start character, and the rest must be whole
-        ' hex pairs. An odd count unchecks every repeat box, so later timer ticks send nothing
-        ' until one is checked again.
-        If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2, Len(TextBox_send_ModbusAscii_allmode.Text) - 1)) Mod 2 = 1 Then
+        ' hex pairs. An odd count, or an empty box, unchecks every repeat box, so later timer ticks
+        ' send nothing until one is checked again.
+        If Len(Mid(TextBox_send_ModbusAscii_allmode.Text, 2)) Mod 2 = 1 Or TextBox_send_ModbusAscii_allmode.Text = "" Then
             CheckBox_continue_SendText_allmode.Checked = False
             CheckBox_continue_SendHEX_allmode.Checked = False
             CheckBox_continue_SendRTU_allmode.Checked = False
@@ -205,7 +205,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                     DisplayText(comData)
 
                     ' This counts characters of the decoded string, not raw bytes.
-                    mReceiveByte += comData.Length
+                    Me.Invoke(New MethodInvoker(Sub() mReceiveByte += comData.Length))
                     DisplayText_2()
                 Catch ex As Exception
                     MsgBox("讀取錯誤: " & ex.ToString, MsgBoxStyle.OkOnly, " 錯誤通知 ")
@@ -223,8 +223,7 @@ Partial Public Class Form_06_MitsubishiFX3U
                 ' example, 5 waiting bytes give ReDim(4), which is indices 0 to 4.
                 ReDim comBuffer2(tempByte - 1)
                 'Recieve.Count = tempByte - 1はランダムに1文字目が文字化けした
-                RS232.Read(comBuffer2, 0, tempByte) ' ここが長いと0.xxx秒かかる
-                iii_2 = tempByte
+                iii_2 = RS232.Read(comBuffer2, 0, tempByte) ' ここが長いと0.xxx秒かかる
                 ' Invoke is synchronous. The worker waits here until UpdateDisplay2 has finished,
                 ' so comBuffer2 and iii_2 are not replaced while being shown.
                 Me.Invoke(UpdateFormDelegate2_allmode)
@@ -487,9 +486,9 @@ Partial Public Class Form_06_MitsubishiFX3U
 
             For i = 0 To 9
                 If i >= 2 Then
-                    ' With address 0, columns 2 to 9 are labelled 7 down to 0, so the highest bit
-                    ' is leftmost. The address shifts every label by the same amount.
-                    Dgv_FX3UReadY.Item(i, 0).Value = " Y  " & (7 - (NmrUD_FX3UReadY_Address.Value - 2 + i))
+                    ' Columns 2 to 9 are labelled 7 down to 0, so the highest bit is leftmost,
+                    ' whatever the address, like the row labels below.
+                    Dgv_FX3UReadY.Item(i, 0).Value = " Y  " & (7 - (i - 2))
 
                 End If
                 Dgv_FX3UReadY.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
@@ -586,7 +585,7 @@ Partial Public Class Form_06_MitsubishiFX3U
 
             For i = 0 To 9
                 If i >= 2 Then
-                    Dgv_FX3UReadX.Item(i, 0).Value = " X  " & (7 - (NmrUD_FX3UReadX_Address.Value - 2 + i))
+                    Dgv_FX3UReadX.Item(i, 0).Value = " X  " & (7 - (i - 2))
                 End If
                 Dgv_FX3UReadX.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
                 Dgv_FX3UReadX.Item(i, 0).Style.BackColor = Color.Aqua
