@@ -25,10 +25,9 @@ Partial Public Class Form_06_MitsubishiFX3U
 
             For i As Integer = 0 To 9
                 If i >= 2 Then
-                    ' Column j (2 to 9) is labelled with bit 8007 - (address - 2) - j. With
-                    ' address 0 the columns read M8007 down to M8000 from left to right, and each
-                    ' step of the address shifts every label by one.
-                    Dgv_FX3UReadSM(i, 0).Value = " M  " & (8007 - (NmrUD_FX3UReadSM_Address.Value - 2) - i)
+                    ' Column j (2 to 9) is labelled with bit 8007 - (j - 2). The columns read
+                    ' M8007 down to M8000 from left to right, whatever the address.
+                    Dgv_FX3UReadSM(i, 0).Value = " M  " & (8007 - (i - 2))
                 End If
 
                 ' Row 0 is an ordinary data row used as a header, so sorting would move it among
@@ -40,7 +39,7 @@ Partial Public Class Form_06_MitsubishiFX3U
             Dgv_FX3UReadSM(1, 0).Value = " M  "
             For i As Integer = 1 To 64
                 ' Row i spans bits 8000 + 8i - 1 down to 8000 + 8i - 8, so row 1 is "M 8007 ~
-                ' 8000" and row 64 is "M 8511 ~ 8504". These labels ignore the address, unlike the
+                ' 8000" and row 64 is "M 8511 ~ 8504". These labels ignore the address, like the
                 ' column headers above.
                 Dgv_FX3UReadSM(1, i).Value = "M " & Str(i * 8 - 1 + 8000) & " ~ " & Str(i * 8 - 8 + 8000)
             Next
