@@ -462,8 +462,8 @@ Partial Public Class Form_06_MitsubishiFX3U
                 Case "CCEV"
                     Timer_all_send.Interval = NmrUD_FX3UReadCCEV_SamplingSec.Value * 1000
                     ' Numbering in this area starts at 200, so 200 maps to offset 0 and gives
-                    ' &HC00. 201 gives &HC02. An entry below 200 gives an address below &HC00.
-                    Dim Address As Integer = (NmrUD_FX3UReadCCEV_Address.Value - 200) * 2 + &HC00
+                    ' &HC00. 201 gives &HC04. An entry below 200 gives an address below &HC00.
+                    Dim Address As Integer = (NmrUD_FX3UReadCCEV_Address.Value - 200) * 4 + &HC00
                     ' Each item here counts as four bytes. For example, 2 items gives 8, which is
                     ' printed as "08".
                     Dim ii_qty As Integer = NmrUD_FX3UReadCCEV_qty.Value * 2 * 2
@@ -604,9 +604,13 @@ Partial Public Class Form_06_MitsubishiFX3U
 
         Catch ex As Exception
             ' Every failure in building or writing the frame ends up here: bad hex, an STX or ETX
-            ' that is too long, a closed port, or an interval below 1. The send timer stays
-            ' enabled, so the next tick tries again.
+            ' that is too long, a closed port, or an interval below 1. The send timer is paused
+            ' while the message is shown. If it was polling, it runs again afterwards and the next
+            ' tick tries again; after a read button's single send it stays off.
+            Dim Send_Timer_Was_On As Boolean = Timer_all_send.Enabled
+            Timer_all_send.Enabled = False
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Timer_all_send.Enabled = Send_Timer_Was_On
         End Try
     End Sub
 
