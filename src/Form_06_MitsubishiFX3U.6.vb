@@ -362,9 +362,9 @@ Partial Public Class Form_06_MitsubishiFX3U
                         Dgv_FX3UReadD.Item(4, i).Value = MyString
                         Dgv_FX3UReadD.Item(2, i).Value = Txt_FX3UReadD_number.Text
                     Next
-                    ' Rows 1 to 30 are always paired, whatever qty is. Rows beyond qty keep the
+                    ' Only rows filled by this read, up to row 30, are paired. Rows beyond qty keep the
                     ' hex values from an earlier read.
-                    For i = 1 To 29 Step 2
+                    For i = 1 To Min(qty, 30) - 1 Step 2
                         ' Row i + 1 holds the high word and row i the low word. For example, row 1
                         ' "5678" and row 2 "1234" give "12345678", which is 305419896.
                         Dgv_FX3UReadD.Item(5, i).Value = Dgv_FX3UReadD.Item(4, i + 1).Value & Dgv_FX3UReadD.Item(4, i).Value
@@ -503,8 +503,8 @@ Partial Public Class Form_06_MitsubishiFX3U
                         Dgv_FX3UReadRWord.Item(2, i).Value = Txt_RWordnumber.Text
 
                     Next
-                    ' Same fixed pairing of rows 1 to 30 as DWord.
-                    For i = 1 To 29 Step 2
+                    ' Same pairing of rows filled by this read, up to row 30, as DWord.
+                    For i = 1 To Min(qty, 30) - 1 Step 2
                         Dgv_FX3UReadRWord.Item(5, i).Value = Dgv_FX3UReadRWord.Item(4, i + 1).Value & Dgv_FX3UReadRWord.Item(4, i).Value
                         Dgv_FX3UReadRWord.Item(3, i).Value = Convert.ToInt32(Dgv_FX3UReadRWord.Item(5, i).Value, 16)
 
