@@ -304,6 +304,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         '資源回收
         sBackBrush.Dispose()
         sForeBrush.Dispose()
+        sf.Dispose()
 
     End Sub
 
