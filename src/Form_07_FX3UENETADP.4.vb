@@ -116,6 +116,7 @@ Partial Public Class Form_07_FX3UENETADP
             DGV_Y.Visible = True
 
         Catch ex As Exception
+            DGV_Y.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)    '顯示錯誤訊息
         End Try
 
@@ -211,6 +212,7 @@ Partial Public Class Form_07_FX3UENETADP
                     Client.Connect(IpAddress, PortNum)
                 Catch ex As Exception
                     FX3UENETADP_Connect = False
+                    Client.Close()
                     MsgBox("連接伺服器失敗,回覆代碼:   " + ex.Message, , "連接錯誤")
                     ' Exit Try leaves only the inner block. The outer block has nothing after it,
                     ' so the Sub returns.
@@ -264,7 +266,7 @@ Partial Public Class Form_07_FX3UENETADP
 
             Dim i As Int32
 
-            For i = 0 To 63 Step 1
+            For i = 0 To 65 Step 1
                 DGV_D.Columns(i).DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
                 DGV_D.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
             Next i
@@ -441,10 +443,12 @@ Partial Public Class Form_07_FX3UENETADP
 
             '在消息來之前無限研究
 
+            Dim Request_Client As TcpClient = Client
             While Not Client.GetStream().DataAvailable
                 ' DoEvents keeps the form painting and handling input while this loop polls for
                 ' the reply.
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
 
             ' Always true once the loop above exits.
@@ -463,6 +467,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)    '顯示錯誤訊息
         End Try
     End Sub
@@ -520,8 +525,10 @@ Partial Public Class Form_07_FX3UENETADP
 
             '在消息來之前無限研究
 
+            Dim Request_Client As TcpClient = Client
             While Not Client.GetStream().DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
 
             If Client.GetStream().DataAvailable Then
@@ -534,6 +541,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)    '顯示錯誤訊息
         End Try
     End Sub
@@ -567,8 +575,10 @@ Partial Public Class Form_07_FX3UENETADP
 
             '在消息來之前無限研究
 
+            Dim Request_Client As TcpClient = Client
             While Not Client.GetStream().DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
 
             If Client.GetStream().DataAvailable Then
@@ -580,6 +590,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)    '顯示錯誤訊息
         End Try
     End Sub
