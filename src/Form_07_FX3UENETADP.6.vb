@@ -190,6 +190,7 @@ Partial Public Class Form_07_FX3UENETADP
         ' Dispose of the brushes.
         background_brush.Dispose()
         text_brush.Dispose()
+        string_format.Dispose()
     End Sub
 
     ' Every grid the replies write into is built here (the clear buttons are hidden).
@@ -230,8 +231,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A4420" & st_Temp & "4000"
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             Client.GetStream.Read(buf, 0, buf.Length)
             RxResponse = System.Text.Encoding.Default.GetString(buf)
@@ -240,6 +243,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream.Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -263,8 +267,10 @@ Partial Public Class Form_07_FX3UENETADP
             End If
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             Client.GetStream.Read(buf, 0, buf.Length)
             RxResponse = System.Text.Encoding.Default.GetString(buf)
@@ -273,6 +279,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream.Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
