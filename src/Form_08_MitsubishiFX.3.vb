@@ -302,12 +302,13 @@ Partial Public Class Form_08_MitsubishiFX
 
     Private Sub CheckBox_FXreadDD_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadDD_Active.CheckedChanged
         ' All grids share Timer_all_send and Receive_kind. The last box checked decides what is
-        ' read, and unchecking any box stops the timer for all of them.
+        ' read; unchecking a box hands polling to a box still checked, and the timer stops only
+        ' when none is left.
         If CheckBox_FXReadDD_Active.Checked = True Then
             Receive_kind = "DWord"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -352,7 +353,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "MBit"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -377,9 +378,10 @@ Partial Public Class Form_08_MitsubishiFX
             For ii As Integer = 0 To 9
                 If ii >= 2 Then
                     Dgv_FXReadYY.Columns(ii).HeaderText = Str(ii - 1)
-                    ' & binds looser than -, so the number is computed first. With address 0,
-                    ' columns 2 to 9 show Y 7 down to Y 0, highest bit first.
-                    Dgv_FXReadYY(ii, 0).Value = " Y  " & 7 - (NmrUD_FX_Address_YY.Value - 2 + ii)
+                    ' The address counts bytes of eight outputs, numbered in octal like the rows
+                    ' below. With address 0, columns 2 to 9 show Y 7 down to Y 0, highest bit
+                    ' first; with address 1, Y 17 down to Y 10.
+                    Dgv_FXReadYY(ii, 0).Value = " Y  " & Convert.ToString(CInt(NmrUD_FX_Address_YY.Value) * 8 + 7 - (ii - 2), 8)
                 End If
                 Dgv_FXReadYY.Columns(ii).SortMode = DataGridViewColumnSortMode.NotSortable 'False dopsort
                 Dgv_FXReadYY(ii, 0).Style.BackColor = Color.Aqua
@@ -415,7 +417,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "YBit"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -450,7 +452,7 @@ Partial Public Class Form_08_MitsubishiFX
             For ii As Integer = 0 To 9
                 If ii >= 2 Then
                     Dgv_FXReadXX.Columns(ii).HeaderText = Str(ii - 1)
-                    Dgv_FXReadXX(ii, 0).Value = " X  " & 7 - (NmrUD_FX_Address_XX.Value - 2 + ii)
+                    Dgv_FXReadXX(ii, 0).Value = " X  " & Convert.ToString(CInt(NmrUD_FX_Address_XX.Value) * 8 + 7 - (ii - 2), 8)
                 End If
                 Dgv_FXReadXX.Columns(ii).SortMode = DataGridViewColumnSortMode.NotSortable 'False dopsort
                 Dgv_FXReadXX(ii, 0).Style.BackColor = Color.Aqua
@@ -481,12 +483,10 @@ Partial Public Class Form_08_MitsubishiFX
 
     Private Sub Show_XX_DateTime()
         Dgv_FXReadXX(0, 0).Value = " Time  "
-        ' The three millisecond digits come from the tick counter, not from Now, so they do not
-        ' line up with the shown second. TickCount 123456789 gives ".789". Substring needs at
-        ' least three digits.
-        Dim stime As String = My.Computer.Clock.TickCount '取得系統執行時間 ticks in millsecond
-        stime = stime.Substring(Len(stime) - 3, 3)
-        Dgv_FXReadXX(0, 1).Value = "'" & Format(Now(), "T") & "." & stime
+        ' The three millisecond digits come from the same moment as the shown second.
+        Dim stampTime As DateTime = Now()
+        Dim stime As String = stampTime.ToString("fff")
+        Dgv_FXReadXX(0, 1).Value = "'" & Format(stampTime, "T") & "." & stime
         ' Making row 1 current scrolls the grid to it, so no manual scrolling is needed.
         Dgv_FXReadXX.CurrentCell = Dgv_FXReadXX(0, 1) '移動到插入的行 ; 使不用手動捲軸
     End Sub
@@ -496,7 +496,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "XBit"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -520,8 +520,9 @@ Partial Public Class Form_08_MitsubishiFX
             For ii As Integer = 0 To 9
                 If ii >= 2 Then
                     Dgv_FXReadSM.Columns(ii).HeaderText = Str(ii - 1)
-                    ' With address 0, columns 2 to 9 show M 8007 down to M 8000.
-                    Dgv_FXReadSM(ii, 0).Value = " M  " & 8007 - (NmrUD_FX_Address_SM.Value - 2 + ii)
+                    ' The address counts bytes of eight bits. With address 0, columns 2 to 9
+                    ' show M 8007 down to M 8000; with address 1, M 8015 down to M 8008.
+                    Dgv_FXReadSM(ii, 0).Value = " M  " & 8000 + NmrUD_FX_Address_SM.Value * 8 + 7 - (ii - 2)
                 End If
                 Dgv_FXReadSM.Columns(ii).SortMode = DataGridViewColumnSortMode.NotSortable 'False dopsort
                 Dgv_FXReadSM(ii, 0).Style.BackColor = Color.Aqua
