@@ -623,9 +623,14 @@ Partial Public Class Form_08_MitsubishiFX
             End Select
 
         Catch ex As Exception
-            ' Any failure while building or sending the frame ends here. The send timer stays
-            ' enabled, so the request is tried again on the next tick.
+            ' Any failure while building or sending the frame ends here. The send timer is
+            ' paused while the message is shown and then runs again only if it was running, so a
+            ' polled request is tried again on the next tick and a button's single read starts
+            ' no polling.
+            Dim sendTimerWasRunning As Boolean = Timer_all_send.Enabled
+            Timer_all_send.Enabled = False
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Timer_all_send.Enabled = sendTimerWasRunning
         End Try
     End Sub
 
