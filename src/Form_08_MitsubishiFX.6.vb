@@ -472,7 +472,7 @@ Partial Public Class Form_08_MitsubishiFX
                                     ' half and word i+1 the high half of a 32-bit value. With
                                     ' words "1234" and "0001", row 3 gets "00011234" and row 4
                                     ' gets 70196.
-                                    For i = 1 To NmrUD_FX_qty_DD.Value Step 2
+                                    For i = 1 To NmrUD_FX_qty_DD.Value - 1 Step 2
                                         TempNumString = Mid$(Txt_Receive_DD.Text, i * 4, 2) & Mid$(Txt_Receive_DD.Text, i * 4 - 2, 2)
 
                                         Tempnum = Convert.ToInt16(TempNumString, 16)
