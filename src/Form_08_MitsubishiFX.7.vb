@@ -76,12 +76,40 @@ Partial Public Class Form_08_MitsubishiFX
     Private Sub CheckBox_FXReadTEV_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadTEV_Active.CheckedChanged
         If CheckBox_FXReadTEV_Active.Checked Then
             Receive_kind = "TEV" '接收種類設成TEV
-            ' All four grids share this one timer and the single Receive_kind, so the most
+            ' All the grids share this one timer and the single Receive_kind, so the most
             ' recently checked box decides what every tick reads.
             Timer_all_send.Enabled = True '開啟timer
         Else
-            ' Unchecking any of the four boxes stops polling for all of them, even if another box
-            ' is still checked.
+            ' Unchecking a box hands polling to another box that is still checked, and stops the
+            ' timer only when none is left.
+            ResumeRemainingPolling()
+        End If
+    End Sub
+
+    Private Sub ResumeRemainingPolling()
+        If CheckBox_FXReadDD_Active.Checked Then
+            Receive_kind = "DWord"
+        ElseIf CheckBox_FXReadMM_Active.Checked Then
+            Receive_kind = "MBit"
+        ElseIf CheckBox_FXReadYY_Active.Checked Then
+            Receive_kind = "YBit"
+        ElseIf CheckBox_FXReadXX_Active.Checked Then
+            Receive_kind = "XBit"
+        ElseIf CheckBox_FXReadSM_Active.Checked Then
+            Receive_kind = "SMBit"
+        ElseIf CheckBox_FXReadTT_Active.Checked Then
+            Receive_kind = "TBit"
+        ElseIf CheckBox_FXReadCC_Active.Checked Then
+            Receive_kind = "CBit"
+        ElseIf CheckBox_FXReadTEV_Active.Checked Then
+            Receive_kind = "TEV"
+        ElseIf CheckBox_FXReadCEV_Active.Checked Then
+            Receive_kind = "CEV"
+        ElseIf CheckBox_FXReadCCEV_Active.Checked Then
+            Receive_kind = "CCEV"
+        ElseIf CheckBox_FXReadSpecialD_Active.Checked Then
+            Receive_kind = "SpecialD"
+        Else
             Timer_all_send.Enabled = False '關閉timer
         End If
     End Sub
@@ -142,7 +170,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "CEV" '接收種類設成CEV
             Timer_all_send.Enabled = True '開啟timer
         Else
-            Timer_all_send.Enabled = False '關閉timer
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -165,7 +193,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "CCEV" '接收種類設成CCEV
             Timer_all_send.Enabled = True '開啟timer
         Else
-            Timer_all_send.Enabled = False '關閉timer
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -297,7 +325,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "SpecialD" '接收種類設成SpecialD
             Timer_all_send.Enabled = True '開啟timer
         Else
-            Timer_all_send.Enabled = False '關閉timer
+            ResumeRemainingPolling()
         End If
     End Sub
 
@@ -338,6 +366,7 @@ Partial Public Class Form_08_MitsubishiFX
         e.Graphics.ResetTransform()
         backBrush.Dispose()
         foreBrush.Dispose()
+        stringF.Dispose()
     End Sub
 
     ' Timer_all_Receive_Tick decodes a reply only while this is 1.
