@@ -325,9 +325,13 @@ Partial Public Class Form_09_PCinformation
             tbxBatteryLifePercent.Text = (Val(tbxBatteryLifePercent.Text) * 100).ToString &
                 " %"
             '換算為剩餘時間
-            h = Val(tbxBatteryLifeRemaining.Text) \ 3600
-            m = (Val(tbxBatteryLifeRemaining.Text) Mod 3600) \ 60
-            tbxBatteryLifeRemaining.Text = CType(h, String) & "h " & m & "m"
+            If Battery.BatteryLifeRemaining = -1 Then
+                tbxBatteryLifeRemaining.Text = "Unknown"
+            Else
+                h = Val(tbxBatteryLifeRemaining.Text) \ 3600
+                m = (Val(tbxBatteryLifeRemaining.Text) Mod 3600) \ 60
+                tbxBatteryLifeRemaining.Text = CType(h, String) & "h " & m & "m"
+            End If
 
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
