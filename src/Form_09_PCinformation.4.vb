@@ -39,19 +39,19 @@ Partial Public Class Form_09_PCinformation
             Case "20" : Return "DDR"
             Case "21" : Return "DDR2"
             Case "22" : Return "DDR2 FB-DIMM"
-            Case "23" To "25" : Return "Reserved" ' 預留類型
-            Case "26" : Return "DDR3"
-            Case "27" : Return "FBD2"
-            Case "28" : Return "DDR4"          ' DDR4
-            Case "29" : Return "LPDDR"         ' LPDDR (Low Power DDR)
-            Case "30" : Return "LPDDR2"        ' LPDDR2
-            Case "31" : Return "LPDDR3"        ' LPDDR3
-            Case "32" : Return "LPDDR4"        ' LPDDR4
-            Case "33" : Return "Logical non-volatile device"
-            Case "34" : Return "HBM (High Bandwidth Memory)"        ' HBM (High Bandwidth Memory)
-            Case "35" : Return "HBM2"          ' HBM2
-            Case "36" : Return "DDR5"          ' DDR5
-            Case "37" : Return "LPDDR5"        ' LPDDR5
+            Case "23" : Return "Reserved" ' 預留類型
+            Case "24" : Return "DDR3"
+            Case "25" : Return "FBD2"
+            Case "26" : Return "DDR4"          ' DDR4
+            Case "27" : Return "LPDDR"         ' LPDDR (Low Power DDR)
+            Case "28" : Return "LPDDR2"        ' LPDDR2
+            Case "29" : Return "LPDDR3"        ' LPDDR3
+            Case "30" : Return "LPDDR4"        ' LPDDR4
+            Case "31" : Return "Logical non-volatile device"
+            Case "32" : Return "HBM (High Bandwidth Memory)"        ' HBM (High Bandwidth Memory)
+            Case "33" : Return "HBM2"          ' HBM2
+            Case "34" : Return "DDR5"          ' DDR5
+            Case "35" : Return "LPDDR5"        ' LPDDR5
             Case Else : Return "Unknown"
         End Select
     End Function
@@ -81,15 +81,15 @@ Partial Public Class Form_09_PCinformation
             Next
 
             ' 显示网卡信息
-            Txt_Network_card.Text &= "Network_card" & vbCrLf & vbCrLf
+            Txt_Network_card.Text = "Network_card" & vbCrLf & vbCrLf
             Txt_Network_card.Text &= networkCardInfo
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
-    ''' MouseDown fires before Click, so the box is empty by the time the Click handler appends to
-    ''' it.
+    ''' MouseDown fires before Click, so the box is empty while the Click handler gathers the
+    ''' adapters.
     ''' </summary>
     Private Sub Btn_Network_card_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Network_card.MouseDown
         Txt_Network_card.Clear()
@@ -168,11 +168,11 @@ Partial Public Class Form_09_PCinformation
         ' GetDrives returns every mounted drive of any type, not only fixed NTFS volumes.
         Dim drives() As DriveInfo = DriveInfo.GetDrives()
         Txt_NTFS.Text = "NTFS" & vbCrLf & vbCrLf
-        Txt_NTFS.Text &= "NTFS partitions:               " & drives.Length & Environment.NewLine
+        Txt_NTFS.Text &= "NTFS partitions:               " & drives.Count(Function(d) d.IsReady AndAlso d.DriveFormat = "NTFS") & Environment.NewLine
 
         For Each drive As DriveInfo In drives
-            TextBox1.AppendText("Drive " & drive.Name & Environment.NewLine)
-            TextBox1.AppendText("  Drive type: " & drive.DriveType.ToString() & Environment.NewLine)
+            Txt_NTFS.AppendText("Drive " & drive.Name & Environment.NewLine)
+            Txt_NTFS.AppendText("  Drive type: " & drive.DriveType.ToString() & Environment.NewLine)
             ' Reading the label, format or sizes of a drive that is not ready throws, for example
             ' on an empty optical drive, so those reads stay inside this check.
             If (drive.IsReady = True) Then
@@ -217,9 +217,9 @@ Partial Public Class Form_09_PCinformation
                     End If
 
                     Select Case Convert.ToInt32(value)
-                        Case 1
-                            Return "硬體加速GPU排程狀態    已啟用  "
                         Case 2
+                            Return "硬體加速GPU排程狀態    已啟用  "
+                        Case 1
                             Return "硬體加速GPU排程狀態 已停用 !!"
                         Case Else
                             Return "硬件加速GPU排程狀態未知"
@@ -289,6 +289,7 @@ Partial Public Class Form_09_PCinformation
 
         fillBrush.Dispose()
         textBrush.Dispose()
+        sFormat.Dispose()
     End Sub
 
     ''' <summary>
