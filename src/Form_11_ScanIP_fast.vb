@@ -121,6 +121,12 @@ Public Class Form_11_ScanIP_fast
             Label6.Text = "255"
             Label8.Text = "255"
 
+            ' The addresses are sorted before the finish line is added, so it stays last.
+            LstOutput_IP_ok.Sorted = True
+            LstOutput_IP_TimeOut.Sorted = True
+            LstOutput_IP_ok.Sorted = False
+            LstOutput_IP_TimeOut.Sorted = False
+
             LstOutput_IP_ok.Items.Insert(LstOutput_IP_ok.Items.Count, Format(Now, "T") & "_Finish ")
             LstOutput_IP_ok.SelectedIndex = LstOutput_IP_ok.Items.Count - 1
 
@@ -129,8 +135,6 @@ Public Class Form_11_ScanIP_fast
 
             Btn_Scan.Enabled = True
 
-            LstOutput_IP_ok.Sorted = True
-            LstOutput_IP_TimeOut.Sorted = True
             ' Lets the sorted lists repaint before the text boxes are built from their items.
             Application.DoEvents()
 
@@ -249,14 +253,24 @@ Public Class Form_11_ScanIP_fast
 
             System.Threading.Tasks.Parallel.For(0, ipAddress_test.Count,
             Sub(i, loopstate)
-                Dim pingSender As Ping = New Ping()
+                Dim pingResult As PingReply = Nothing
                 ' The worker thread waits here until all 256 pings have returned, so the worker
                 ' ends only when the whole subnet has been tried.
-                Dim pingResult As PingReply = pingSender.Send(ipAddress_test(i).ToString)
+                Try
+                    Using pingSender As Ping = New Ping()
+                        pingResult = pingSender.Send(ipAddress_test(i).ToString)
+                    End Using
+                Catch pingEx As Exception
+                    ' An address that cannot be pinged is listed as TimeOut.
+                End Try
+                If BackgroundWorker2.CancellationPending Then
+                    loopstate.Stop()
+                    Return
+                End If
                 ' ListBoxes may only be touched on the UI thread, so each result is queued there;
                 ' jjj is therefore only ever incremented on the UI thread, one step per address.
                 Me.BeginInvoke(Sub()
-                                   If pingResult.Status = IPStatus.Success Then
+                                   If pingResult IsNot Nothing AndAlso pingResult.Status = IPStatus.Success Then
                                        LstOutput_IP_ok.Items.Insert(LstOutput_IP_ok.Items.Count, ipAddress_test(i) & "  OK")
                                        LstOutput_IP_ok.SelectedIndex = LstOutput_IP_ok.Items.Count - 1
                                    Else
@@ -269,7 +283,9 @@ Public Class Form_11_ScanIP_fast
                                End Sub)
             End Sub)
         Catch ex As Exception
-            MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If Not BackgroundWorker2.CancellationPending Then
+                Me.BeginInvoke(Sub() MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error))
+            End If
         End Try
     End Sub
 
