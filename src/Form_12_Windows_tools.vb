@@ -46,6 +46,7 @@ Public Class Form_12_Windows_tools
             Dim output As Task(Of String) = proc.StandardOutput.ReadToEndAsync()
             Dim errors As String = Await proc.StandardError.ReadToEndAsync()
             Txt_CMD_receive.Text = command & " : " & Await output & errors
+            proc.Dispose()
         Catch ex As Exception
             ' Only failures to start cmd.exe itself land here.
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -356,6 +357,7 @@ Public Class Form_12_Windows_tools
         '釋放GDI+資源
         br.Dispose()
         tbrush.Dispose()
+        sf.Dispose()
     End Sub
 #End Region
 
