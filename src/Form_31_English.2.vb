@@ -235,7 +235,7 @@ Partial Public Class Form_31_English
             Dim ColArray() As String
             Dim i, j As Integer
             ' The grid is hidden while it fills so it does not repaint after each cell write. It
-            ' is made visible again only after the loop finishes.
+            ' is made visible again after the loop finishes or when loading fails.
             DGV_2728.Visible = False
 
             ' The text is split on carriage returns only, so with CRLF line endings every piece
@@ -260,6 +260,7 @@ Partial Public Class Form_31_English
             Next i
             DGV_2728.Visible = True
         Catch ex As Exception
+            DGV_2728.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
