@@ -25,7 +25,7 @@ Partial Public Class Form_31_English
     Private Const APPCOMMAND_VOLUME_MUTE As Long = &H8
     Dim position_x As Integer = 0
     Private Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (
-    ByVal hwnd As Long, ByVal wMsg As Long, ByVal wParam As Long, ByVal lParam As Long) As Long
+    ByVal hwnd As IntPtr, ByVal wMsg As Integer, ByVal wParam As IntPtr, ByVal lParam As IntPtr) As IntPtr
     Dim synthesizer As New SpeechSynthesizer()
 
     Public Sub New()
