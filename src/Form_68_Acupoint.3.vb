@@ -47,6 +47,7 @@ Partial Public Class Form_68_Acupoint
 
         Try
             PictureBox_meridians.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+            If PictureBox_meridians.Image IsNot Nothing Then PictureBox_meridians.Image.Dispose()
             Dim path1 As String = "appendix\Acupoint_pic\" & Meridian(indx) & ".png"
             PictureBox_meridians.Image = System.Drawing.Image.FromFile(path1)
         Catch ex As Exception
@@ -57,6 +58,7 @@ Partial Public Class Form_68_Acupoint
         Try
             ' Clears the old point picture and pumps messages twice so the box repaints empty
             ' before the next image loads. The 50 ms sleep blocks the UI thread.
+            If PictureBox_Acupoint.Image IsNot Nothing Then PictureBox_Acupoint.Image.Dispose()
             PictureBox_Acupoint.Image = Nothing : System.Windows.Forms.Application.DoEvents() : System.Windows.Forms.Application.DoEvents() : Thread.Sleep(50)
             PictureBox_Acupoint.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
             ' Pictures are looked up by name under a path relative to the working directory. A
@@ -98,6 +100,7 @@ Partial Public Class Form_68_Acupoint
             Next
             DGV_Acupoint.Visible = True
         Catch ex As Exception
+            DGV_Acupoint.Visible = True
             System.Windows.Forms.MessageBox.Show(Me, ex.Message, "Error", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
     End Sub
@@ -248,6 +251,8 @@ Partial Public Class Form_68_Acupoint
         br.Dispose()
 
         sb.Dispose()
+
+        sf.Dispose()
     End Sub
 
     Private Sub Form_68_Acupoint_Resize(sender As Object, e As EventArgs) Handles Me.Resize
