@@ -559,6 +559,10 @@ Partial Public Class Form_88_PanasonicTwoWay
         IP = Txt_MdTcpIP.Text
         Port = Txt_MdTcpSlavePort.Text
 
+        If mSocket IsNot Nothing Then
+            mSocket.Close()
+        End If
+
         mSocket = New Sockets.Socket(Sockets.AddressFamily.InterNetwork, Sockets.SocketType.Stream, Sockets.ProtocolType.Tcp)
 
         With mSocket
@@ -656,11 +660,10 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc04.Rows.Item(row_box).HeaderCell.Value = Convert.ToString(Row_Current)
 
                 Dgv_MdTcpFc04.Item(0, row_box).Value = Format(Now, "d") & "  "
-                time = My.Computer.Clock.TickCount
-                ' Takes the last three digits of the millisecond tick counter, e.g. 5012345 gives
-                ' "345". They come from the tick counter, not from Now.
-                time = time.Substring(Len(time) - 3, 3)
-                Dgv_MdTcpFc04.Item(1, row_box).Value = "'" & Format(Now, "T") & "." & time
+                Dim StampTime As DateTime = Now
+                ' The three digits are the milliseconds of the same moment as the time shown.
+                time = StampTime.ToString("fff")
+                Dgv_MdTcpFc04.Item(1, row_box).Value = "'" & Format(StampTime, "T") & "." & time
                 Dim receive_value_16 As String
                 Dim receive_value_10 As Integer
                 Txt_MdTcpFc04Result2.Text = ""
