@@ -64,11 +64,10 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc02.CurrentCell = Dgv_MdTcpFc02.Item(1, FcDisplayRow)
                 Dgv_MdTcpFc02.Rows(FcDisplayRow).HeaderCell.Value = Convert.ToString(DisplayRow)
                 Dgv_MdTcpFc02.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  " '日期格式
-                ' Keeps only the last three digits of the millisecond tick count, e.g.
-                ' 123456789 gives "789". This needs at least three digits.
-                Dim str_Sec_3 As String = My.Computer.Clock.TickCount '共10碼數字
-                str_Sec_3 = str_Sec_3.Substring(Len(str_Sec_3) - 3, 3)
-                Dgv_MdTcpFc02.Item(1, FcDisplayRow).Value = "'" & Format(Now, "T") & "." & str_Sec_3 '時間格式
+                ' The three digits are the milliseconds of the same moment as the time shown.
+                Dim StampTime As DateTime = Now
+                Dim str_Sec_3 As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc02.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & str_Sec_3 '時間格式
                 Dim columnIndex As Integer = 2
                 For Each c As Boolean In b
                     txtResult_FC02_CRLF.Text += String.Format("{0}", c) & vbCrLf
@@ -242,7 +241,7 @@ Partial Public Class Form_88_PanasonicTwoWay
             Dim numOfBytes As Integer = buffRecei(8)
             Txt_MdTcpFc03ReceiveMsg.Text = ""
             If functionCode = buffRecei(7) Then
-                Dim newArray = New Byte(9 + numOfBytes) {}
+                Dim newArray = New Byte(8 + numOfBytes) {}
                 Array.Copy(buffRecei, 0, newArray, 0, newArray.Length)
 
                 Dim value = Form_05_ModbusTcp01.Display_FC03(newArray)
@@ -265,9 +264,9 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc03.CurrentCell = Dgv_MdTcpFc03.Item(1, FcDisplayRow)
                 Dgv_MdTcpFc03.Rows(FcDisplayRow).HeaderCell.Value = Convert.ToString(DisplayRow)
                 Dgv_MdTcpFc03.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  " '日期格式
-                Dim str_Sec_3 As String = My.Computer.Clock.TickCount '共10碼數字
-                str_Sec_3 = str_Sec_3.Substring(Len(str_Sec_3) - 3, 3)
-                Dgv_MdTcpFc03.Item(1, FcDisplayRow).Value = "'" & Format(Now, "T") & "." & str_Sec_3 '時間格式
+                Dim StampTime As DateTime = Now
+                Dim str_Sec_3 As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc03.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & str_Sec_3 '時間格式
 
                 Txt_MdTcpFc03Result2.Text = ""
                 Txt_MdTcpFc03Result3.Text = ""
@@ -556,8 +555,8 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc01.CurrentCell = Dgv_MdTcpFc01.Item(1, FcDisplayRow)
                 Dgv_MdTcpFc01.Rows(FcDisplayRow).HeaderCell.Value = Convert.ToString(ModbusTCP_FC01_Record_times_Currently)
                 Dgv_MdTcpFc01.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  "
-                Dim str_Sec_3 As String = My.Computer.Clock.TickCount
-                Dgv_MdTcpFc01.Item(1, FcDisplayRow).Value = "'" & Format(Now, "T") & "." & str_Sec_3.Substring(Len(str_Sec_3) - 3, 3)
+                Dim StampTime As DateTime = Now
+                Dgv_MdTcpFc01.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & StampTime.ToString("fff")
                 ' Coil k after the start address goes to column k + 2, the padding bits of the
                 ' last byte included.
                 Dim columnIndex As Integer = 2

@@ -98,7 +98,7 @@ Public Class Form_88_PanasonicTwoWayTests
             f.NmrUD_MdTcpFc03Address.Value = 20
             f.NmrUD_MdTcpFc03Qty.Value = 1
             f.Btn_MdTcpFc03Read.PerformClick()
-            Assert.Equal("00 01 00 00 00 05 01 03 02 FF FE 00 ", f.Txt_MdTcpFc03ReceiveMsg.Text)
+            Assert.Equal("00 01 00 00 00 05 01 03 02 FF FE ", f.Txt_MdTcpFc03ReceiveMsg.Text)
             Assert.Equal("-2", f.Txt_MdTcpFc03Result3.Text.Trim())
         End Sub)
     End Sub
