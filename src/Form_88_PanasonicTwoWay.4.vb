@@ -355,11 +355,10 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Txt_MdTcpFc16ReceiveMsg.Text = Display_FC16_Read(REAL16)
 
                 Dgv_MdTcpFc16.Item(0, 1).Value = Format(Now, "d") & "  "
-                ' The last three digits of the millisecond tick counter serve as the fraction
-                ' after the seconds. They come from a different counter than Now.
-                Dim RT3 As String = My.Computer.Clock.TickCount
-                RT3 = RT3.Substring(Len(RT3) - 3, 3)
-                Dgv_MdTcpFc16.Item(1, 1).Value = "'" & Format(Now, "T") & "." & RT3
+                ' The milliseconds of the same moment serve as the fraction after the seconds.
+                Dim StampTime As DateTime = Now
+                Dim RT3 As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc16.Item(1, 1).Value = "'" & Format(StampTime, "T") & "." & RT3
                 Dgv_MdTcpFc16.CurrentCell = Dgv_MdTcpFc16.Item(1, 1)
             End If
 
@@ -527,12 +526,12 @@ Partial Public Class Form_88_PanasonicTwoWay
 
             Me.Lbl_MdTcpFc16RecordTimesCurrently.Text = "目前次數:　"
             ' The last two columns get no heading or values. From column 2 on, row 0 holds the
-            ' register address counted up from NmrUD_MdTcpFc15Address, and row 1 starts at 0, 1, 2
+            ' register address counted up from NmrUD_MdTcpFc16Address, and row 1 starts at 0, 1, 2
             ' and so on.
             For i = 0 To DataGridColumn_show - 3
                 If i >= 2 Then
                     Me.Dgv_MdTcpFc16.Columns(i).HeaderText = " Holding"
-                    Me.Dgv_MdTcpFc16.Item(i, 0).Value = (i - 2) + NmrUD_MdTcpFc15Address.Value
+                    Me.Dgv_MdTcpFc16.Item(i, 0).Value = (i - 2) + NmrUD_MdTcpFc16Address.Value
                     Me.Dgv_MdTcpFc16.Item(i, 1).Value = i - 2
                 End If
                 Me.Dgv_MdTcpFc16.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable   'SortMode 標題行
