@@ -22,13 +22,14 @@ Public Class Form_99_PELLATIX
     Private Sub GetStockPrice()
         Try
             Dim url As String = "https://tw.stock.yahoo.com/quote/2330.TW"
-            Dim client As New WebClient()
-            ' Blocks the UI thread until the whole page arrives; any download failure falls to the
-            ' catch.
-            Dim htmlSource As String = client.DownloadString(url)
+            Using client As New WebClient()
+                ' Blocks the UI thread until the whole page arrives; any download failure falls to the
+                ' catch.
+                Dim htmlSource As String = client.DownloadString(url)
 
-            ' 將股價數據存入TextBox1
-            TextBox1.Text = htmlSource
+                ' 將股價數據存入TextBox1
+                TextBox1.Text = htmlSource
+            End Using
         Catch ex As Exception
             ' 處理獲取數據時的錯誤
             TextBox1.Text = "無法取得股價資訊"
