@@ -304,6 +304,7 @@ Partial Public Class Form_31_English
 
         fillBrush.Dispose()
         textBrush.Dispose()
+        sf.Dispose()
 
     End Sub
 
