@@ -21,6 +21,7 @@ Partial Public Class Form_31_English
             Next
             DGV_2728.Visible = True
         Catch ex As Exception
+            DGV_2728.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
