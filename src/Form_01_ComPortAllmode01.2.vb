@@ -387,6 +387,7 @@ Partial Public Class Form_01_ComPortAllmode01
         e.Graphics.FillRectangle(sb, br)
         e.Graphics.DrawString(TabControl1.TabPages(e.Index).Text, e.Font, Brushes.Black, br, drawFont)
         sb.Dispose()
+        drawFont.Dispose()
     End Sub
 
     Private Sub Btn_Chinese_Click(sender As Object, e As EventArgs) Handles Btn_Chinese.Click
