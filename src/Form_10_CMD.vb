@@ -23,6 +23,7 @@ Public Class Form_10_CMD
             Dim output As Task(Of String) = proc.StandardOutput.ReadToEndAsync()
             Dim errors As String = Await proc.StandardError.ReadToEndAsync()
             Txt_CMD_receive.AppendText("> " & command & vbCrLf & Await output & errors & vbCrLf)
+            proc.Dispose()
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
