@@ -118,6 +118,14 @@ Public Class Form_31_EnglishTests
                    f.Btn_Readcsv_2728.PerformClick()
                    Assert.Equal("Good morning.", f.DGV_2728.Item(1, 1).Value)
                    Assert.Equal("1500", f.Lbl_Index.Text)
+                   ' A file holding only the two header lines shows the error and leaves the list visible.
+                   f.TabControl1.SelectedIndex = 1
+                   IO.File.WriteAllLines(IO.Path.Combine("save", "English.csv"), saved.Take(2))
+                   Dim before = Errors()
+                   f.Btn_Readcsv_2728.PerformClick()
+                   f.Btn_Export.PerformClick() ' writes the whole list back
+                   Assert.Equal(before + 1, Errors())
+                   Assert.True(f.DGV_2728.Visible)
                End Sub)
     End Sub
 
