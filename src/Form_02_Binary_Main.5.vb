@@ -349,8 +349,8 @@ Partial Public Class Form_02_Binary_Main
             Dgv_RtuFc01.Rows(i).HeaderCell.Value = Str(i)
         Next
 
-        ' Column i - 1 gets label i, so the last column keeps its default header.
-        For i As Integer = 1 To DataGridColumn_show - 1  '2017/9/11
+        ' Column i - 1 gets label i.
+        For i As Integer = 1 To DataGridColumn_show  '2017/9/11
             Dgv_RtuFc01.Columns(i - 1).HeaderText = "     " & Str(i)
             ' Sorting is switched off so clicking a header cannot reorder cells away from their
             ' fixed positions.
@@ -465,7 +465,7 @@ Partial Public Class Form_02_Binary_Main
             Dgv_RtuFc02.Rows(i).HeaderCell.Value = Str(i)
         Next
 
-        For i As Integer = 1 To DataGridColumn_show - 1   '2107/9/11
+        For i As Integer = 1 To DataGridColumn_show   '2107/9/11
             Dgv_RtuFc02.Columns(i - 1).HeaderText = "     " & Str(i)
             Dgv_RtuFc02.Columns(i - 1).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
@@ -575,7 +575,7 @@ Partial Public Class Form_02_Binary_Main
             Dgv_RtuFc03.Rows(i).HeaderCell.Value = Str(i)
         Next
 
-        For i As Integer = 1 To DataGridColumn_show - 1
+        For i As Integer = 1 To DataGridColumn_show
             Dgv_RtuFc03.Columns(i - 1).HeaderText = "     " & Str(i)
             Dgv_RtuFc03.Columns(i - 1).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
@@ -664,7 +664,7 @@ Partial Public Class Form_02_Binary_Main
             Dgv_RtuFc04.Rows(i).HeaderCell.Value = Str(i)
         Next
 
-        For i As Integer = 1 To DataGridColumn_show - 1
+        For i As Integer = 1 To DataGridColumn_show
             Dgv_RtuFc04.Columns(i - 1).HeaderText = "     " & Str(i)
             Dgv_RtuFc04.Columns(i - 1).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
