@@ -445,7 +445,7 @@ Partial Public Class Form_02_Binary_Main
         For i As Integer = 1 To 34  ' 列
             Dgv_RtuFc033.Rows(i).HeaderCell.Value = Str(i)
         Next
-        For j As Integer = 1 To 24  '行
+        For j As Integer = 1 To 25  '行
             Dgv_RtuFc033.Columns(j - 1).HeaderText = "     " & Str(j)
             Dgv_RtuFc033.Columns(j - 1).SortMode = DataGridViewColumnSortMode.NotSortable
         Next
