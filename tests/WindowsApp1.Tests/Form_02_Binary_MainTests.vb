@@ -139,12 +139,14 @@ Public Class Form_02_Binary_MainTests
                    f.NmrUD_MdTcpFc03Address.Value = 7
                    Click(f.Btn_MdTcpFc03Read)
                    Assert.Equal(-5, CInt(f.Dgv_MdTcpFc03(2, 1).Value))
+                   Assert.Equal("000300000005010302FFFB", f.Txt_MdTcpFc03ReceiveMsg.Text) ' the whole reply, no byte past it
                    f.NmrUD_MdTcpFc05Address.Value = 4
                    Click(f.Btn_MdTcpFc05On)
                    Assert.Equal("00 05 00 00 00 06 01 05 00 04 FF 00", f.Txt_MdTcpFc05ReceiveMsg.Text.Trim())
                    f.NmrUD_MdTcpFc01Address.Value = 4
                    Click(f.Btn_MdTcpFc01Read)
                    Assert.Equal("ON  ", f.Dgv_MdTcpFc01(2, 1).Value)
+                   Assert.Null(f.Dgv_MdTcpFc01(3, 1).Value) ' one coil asked for: the reply's 7 padding bits are no coils
                    f.NmrUD_MdTcpFc04RecordTimes.Value = 2
                    f.CkBox_MdTcpFc04AutoSaveCsv.Checked = True
                    f.CkBox_MdTcpFc04Log.Checked = True
