@@ -59,6 +59,16 @@ Public Class Form_03_ModbusRtu01Tests
             Click(f.Btn_MdRtuFc04Read)
             Assert.StartsWith("01 04 04 ", f.Txt_RtuFc04ReceiMsg.Text)
             Assert.IsType(Of Integer)(CInt(f.Dgv_MdRtuFc04(3, 1).Value))
+            f.NmrUD_MdRtuFc04Qty.Value = 1
+            Click(f.Btn_MdRtuFc04Read)
+            Assert.Equal(f.Dgv_MdRtuFc04(2, 2).Value, f.Dgv_MdRtuFc04(2, 3).Value)
+            Dim address = f.NmrUD_MdRtuFc04Address.Value
+            f.NmrUD_MdRtuFc04Address.Value = 65535
+            f.NmrUD_MdRtuFc04Qty.Value = 2
+            Click(f.Btn_MdRtuFc04Read)
+            f.NmrUD_MdRtuFc04Address.Value = address
+            Click(f.Btn_MdRtuFc04Read)
+            Assert.StartsWith("01 04 04 ", f.Txt_RtuFc04ReceiMsg.Text)
         End Sub)
     End Sub
 
