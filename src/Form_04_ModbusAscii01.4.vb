@@ -149,6 +149,16 @@ Partial Public Class Form_04_ModbusAscii01
                 ' ConvertHexToBytes.
                 Dim hexText As String = receiveMsg.Substring(1, receiveMsg.Length - 2)
                 Dim frame As Byte() = ConvertHexToBytes(hexText)
+                If frame.Length < 4 OrElse frame(0) <> station OrElse frame(1) <> functionCode OrElse frame.Length <> frame(2) + 4 Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New IO.InvalidDataException("Modbus ASCII reply frame does not match the request")
+                End If
+                Dim frameBody(frame.Length - 2) As Byte
+                Array.Copy(frame, frameBody, frameBody.Length)
+                If LRC(frameBody) <> frame(frame.Length - 1) Then
+                    AsciiSerialPort.DiscardInBuffer()
+                    Throw New IO.InvalidDataException("Modbus ASCII reply LRC does not match")
+                End If
                 ' In the decoded frame, byte 2 is the byte count, after station and function code,
                 ' and data starts at byte 3. A count of 2 gives data(1): two bytes, 16 coil bits.
                 Dim data(frame(2) - 1) As Byte
@@ -179,12 +189,12 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc01.CurrentCell = Dgv_MdAsciiFc01(1, rowIndex)
                 Dgv_MdAsciiFc01.Rows(rowIndex).HeaderCell.Value = Convert.ToString(recordCount)
                 Dgv_MdAsciiFc01(0, rowIndex).Value = Format(Now, "d") & "  "
-                Dim tick As String = CStr(My.Computer.Clock.TickCount)
-                ' Keeps the last three digits of TickCount as a millisecond suffix; these are not
-                ' the clock's own milliseconds. A TickCount under three digits would make
-                ' Substring throw.
+                Dim timeNow As DateTime = Now
+                Dim tick As String = timeNow.ToString("fff")
+                ' The milliseconds of the same moment follow the seconds; they are always three
+                ' digits, so all three are kept.
                 tick = tick.Substring(Len(tick) - 3, 3)
-                Dgv_MdAsciiFc01(1, rowIndex).Value = "'" & Format(Now, "T") & "." & tick
+                Dgv_MdAsciiFc01(1, rowIndex).Value = "'" & Format(timeNow, "T") & "." & tick
                 Dim bitIndex As Integer = 0
                 For Each bit As Boolean In bits
                     ' The last data byte is padded to 8 bits, so only the first quantity bits are
