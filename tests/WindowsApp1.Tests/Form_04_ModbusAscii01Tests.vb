@@ -127,11 +127,13 @@ Public Class Form_04_ModbusAscii01Tests
             f.NmrUD_MdAsciiFc15Qty.Value = 3
             f.Dgv_MdAsciiFc15(2, 1).Value = "ON"
             f.Dgv_MdAsciiFc15(4, 1).Value = "ON"
+            f.Dgv_MdAsciiFc15(97, 1).Value = "ON"
             Click(f.Btn_MdAsciiFc15SaveCsv)
             f.Dgv_MdAsciiFc15(4, 1).Value = "OFF"
             f.Txt_MdAsciiFc15ReadFile.Text = SavedPath(f.Txt_MdAsciiFc15SaveFileName)
             Click(f.Btn_MdAsciiFc15ReadFile)
             Assert.Equal("ON", f.Dgv_MdAsciiFc15(4, 1).Value)
+            Assert.Equal("ON", f.Dgv_MdAsciiFc15(97, 1).Value)
             Click(f.Btn_MdAsciiFc15Write)
             Assert.Equal(":010F000A00030105DD" & vbCrLf, f.Txt_MdAsciiFc15SendMsg.Text)
             f.NmrUD_MdAsciiFc01Address.Value = 10
