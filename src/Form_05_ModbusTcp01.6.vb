@@ -212,13 +212,12 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc01.Rows(Row_CurrentCell).HeaderCell.Value = Convert.ToString(Index)
                 Dgv_MdTcpFc01(0, Row_CurrentCell).Value = Format(Now(), "d") & "  "
 
-                ' TickCount counts milliseconds since system start. Its last three digits are that
-                ' count modulo 1000, not the millisecond of Now: 123456789 gives "789".
-                Dim tickcount2 As String = My.Computer.Clock.TickCount
-                tickcount2 = tickcount2.Substring(Len(tickcount2) - 3, 3)
+                ' The fraction after the seconds is the milliseconds of the same time.
+                Dim readTime As Date = Now()
+                Dim tickcount2 As String = readTime.ToString("fff")
 
-                Dgv_MdTcpFc01(1, Row_CurrentCell).Value = "'" & Format(Now(), "T") & "." & tickcount2 '取系統TickCount值，共有10位數，只取後3位.
-                Dgv_MdTcpFc01_straight(1, 0).Value = Format(Now(), "T") & "." & tickcount2
+                Dgv_MdTcpFc01(1, Row_CurrentCell).Value = "'" & Format(readTime, "T") & "." & tickcount2
+                Dgv_MdTcpFc01_straight(1, 0).Value = Format(readTime, "T") & "." & tickcount2
 
                 Dim filling_tmp = 2
                 ' filling_tmp starts at 2 because columns 0 and 1 hold the date and time. Bit k
