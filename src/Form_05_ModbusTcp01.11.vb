@@ -22,7 +22,8 @@ Partial Public Class Form_05_ModbusTcp01
             Dim DataArray As String()
             ' Builds the suffix "_yyyyMMdd_HHmmss.csv", so each save gets a new file within the
             ' same second's resolution. A name typed as "run1" becomes "run1_<date>_<time>.csv".
-            SaveName = "_" & Format(Now, "yyyy") & Format(Now, "MM") & Format(Now, "dd") & "_" & Format(Now, "HH") & Format(Now, "mm") & Format(Now, "ss") & ".csv"
+            Dim SaveTime As Date = Now
+            SaveName = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
             SaveName = Txt_MdTcpFc15SaveFileNameInput.Text & SaveName
             ' The path is relative to the current working directory. The "save" folder must
             ' already exist; if it does not, opening the file throws and the Catch shows the
@@ -80,7 +81,8 @@ Partial Public Class Form_05_ModbusTcp01
             Dim ab As Integer
             Dim FileName As String
             Dim DataArray As String()
-            SaveName = "_" & Format(Now, "yyyy") & Format(Now, "MM") & Format(Now, "dd") & "_" & Format(Now, "HH") & Format(Now, "mm") & Format(Now, "ss") & ".csv"
+            Dim SaveTime As Date = Now
+            SaveName = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
             SaveName = Txt_MdTcpFc16SaveFileNameInput.Text & SaveName
             SaveName = "save" & "\" & SaveName
 
