@@ -77,6 +77,28 @@ Public Class Form_05_ModbusTcp01Tests
     End Sub
 
     <Fact>
+    Public Sub Fc03OddQuantityLastPairTakesNoOldRegister()
+        Ui.Run(Sub()
+            Dim f = Connected("TabPageTcpFc06")
+            f.RdBtn_MdTcpFc06_1wordDec.Checked = True
+            f.NmrUD_MdTcpFc06Address.Value = 52
+            f.NmrUD_MdTcpFc06SetDecValue1word.Value = 7
+            f.Btn_MdTcpFc06Write.PerformClick()
+            f.NmrUD_MdTcpFc06Address.Value = 53
+            f.NmrUD_MdTcpFc06SetDecValue1word.Value = 1
+            f.Btn_MdTcpFc06Write.PerformClick()
+            f.TabControl1.SelectTab("TabPageTcpFc03")
+            f.NmrUD_MdTcpFc03Address.Value = 50
+            f.NmrUD_MdTcpFc03Qty.Value = 4
+            f.Btn_MdTcpFc03Read.PerformClick()
+            f.NmrUD_MdTcpFc03Qty.Value = 3
+            f.Btn_MdTcpFc03Read.PerformClick()
+            ' Register 52 is the last of three: its 2-word value must not pair it with 53 from the read before.
+            Assert.Equal(7, f.Dgv_MdTcpFc03_straight(4, 4).Value)
+        End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Fc02AndFc04ReadOnce()
         Ui.Run(Sub()
             Dim f = Connected("TabPageTcpFc02")
