@@ -85,6 +85,7 @@ Partial Public Class Form_07_FX3UENETADP
             Next i
             DGV_D.Visible = True
         Catch ex As Exception
+            DGV_D.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
@@ -142,6 +143,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_D8000.SelectedIndex = LstOutput_D8000.Items.Count - 1
             DGV_D8000.Visible = True
         Catch ex As Exception
+            DGV_D8000.Visible = True
             MessageBox.Show(Me, ex.Message, "Error D8000_001", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
@@ -193,6 +195,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_TN.SelectedIndex = LstOutput_TN.Items.Count - 1
             DGV_TN.Visible = True
         Catch ex As Exception
+            DGV_TN.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
@@ -320,6 +323,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_CN.SelectedIndex = LstOutput_CN.Items.Count - 1
             DGV_CN.Visible = True
         Catch ex As Exception
+            DGV_CN.Visible = True
             MessageBox.Show(Me, ex.Message, "Error    Display_CN_show ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
@@ -376,6 +380,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_CN200.SelectedIndex = LstOutput_CN200.Items.Count - 1
             DGV_CN200.Visible = True
         Catch ex As Exception
+            DGV_CN200.Visible = True
             MessageBox.Show(Me, ex.Message, "Error CN200", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Function
         End Try
@@ -490,8 +495,10 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Write(Buffer, 0, Buffer.Length)
             ' Spins until the first bytes arrive. DoEvents lets the form handle window messages on
             ' each pass.
+            Dim Request_Client As TcpClient = Client
             While Client.GetStream().DataAvailable = False
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
             If Client.GetStream().DataAvailable = True Then
                 ' Only one Read is made, so the parsers see only what arrived in that one call. 64
@@ -509,6 +516,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Close()
             Client.Close()
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 
