@@ -36,9 +36,10 @@ Partial Public Class Form_07_FX3UENETADP
             DGV_Y.Rows(0).Frozen = True
             For I = 0 To 9
                 If I >= 2 Then
-                    ' Header labels count down across the columns. With address 0, I = 2 gives 7 -
-                    ' (-2 + 2) = 7 and I = 9 gives 0, the same bit order the display loops write.
-                    DGV_Y(I, 0).Value = " Y  " & CStr(&H7 - ((NumUD_Address_Y.Value - &H2) + I))
+                    ' Header labels count down across the columns, whatever the address, like the
+                    ' row labels: I = 2 gives 7 and I = 9 gives 0, the same bit order the display
+                    ' loops write.
+                    DGV_Y(I, 0).Value = " Y  " & CStr(&H7 - (I - &H2))
                 End If
                 DGV_Y.Columns(I).SortMode = DataGridViewColumnSortMode.NotSortable    '!!!! "X" 0-7, "0" 10-17, "10" 20-27, "20" 30-37
                 DGV_Y(I, 0).Style.BackColor = Color.Aqua  'Backcolor Aqua
@@ -93,8 +94,10 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             ' Waits for the first bytes of the reply. DoEvents keeps the form responsive, so other
             ' buttons can run their handlers while this one waits.
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 ' One Read takes whatever has arrived, up to the 257 bytes of buf. GetString
@@ -111,6 +114,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.Close()
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -142,8 +146,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A5820" & st_Temp & st_option
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -155,6 +161,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.Close()
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -261,6 +268,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_X.SelectedIndex = LstOutput_X.Items.Count - 1
             DGV_X.Visible = True
         Catch ex As Exception
+            DGV_X.Visible = True
             MessageBox.Show(Me, ex.Message, "Error    Display_X_show ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
@@ -339,6 +347,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_M.SelectedIndex = LstOutput_M.Items.Count - 1
             DGV_M.Visible = True
         Catch ex As Exception
+            DGV_M.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
@@ -418,6 +427,7 @@ Partial Public Class Form_07_FX3UENETADP
             LstOutput_M8000.SelectedIndex = LstOutput_M8000.Items.Count - 1
             DGV_M8000.Visible = True
         Catch ex As Exception
+            DGV_M8000.Visible = True
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Function
@@ -441,8 +451,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A4420" & st_Temp & "4000"
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -454,6 +466,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.Close()
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -476,8 +489,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A544E" & st_Temp & st_option
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -495,6 +510,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Read_TN_ok = False
             End If
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -517,8 +533,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "00FF000A5453" & st_Temp & st_option
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -530,6 +548,7 @@ Partial Public Class Form_07_FX3UENETADP
             Client.Close()
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -560,8 +579,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A434E" & st_Temp & st_option
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -580,6 +601,7 @@ Partial Public Class Form_07_FX3UENETADP
             End If
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error    Btn_Read_CN_Click ", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -601,8 +623,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A434E" & st_Temp & "4000"
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -619,6 +643,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Read_CN200_ok = False
             End If
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
@@ -652,8 +677,10 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "00FF000A4353" & st_Temp & st_option
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
+            Dim Request_Client As Net.Sockets.TcpClient = Client
             Do Until Client.GetStream.DataAvailable
                 Application.DoEvents()
+                Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
                 Client.GetStream.Read(buf, 0, buf.Length)
@@ -666,6 +693,7 @@ Partial Public Class Form_07_FX3UENETADP
 
 
         Catch ex As Exception
+            If Client IsNot Nothing Then Client.Close()
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
