@@ -147,6 +147,9 @@ Public Class Form_06_MitsubishiFX3UTests
                    Dim n = Ui.Messages.Count
                    Click(f.BtnSend_Hex)
                    Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
+                   f.TextBox_send_ModbusAscii_allmode.Text = "" ' an empty Modbus ASCII box: a message, not an end of the program
+                   Click(f.Button_SendModbusAscii_allmode)
+                   Assert.Equal(n + 2, Ui.Messages.Count)
                End Sub)
     End Sub
 
