@@ -47,6 +47,12 @@ Public Class Form_07_FX3UENETADPTests
                    Assert.Contains(f.DGV_X(9, 1).Value, {"ON", "OFF"})
                    Assert.Equal("X  107 ~  100", f.DGV_X(1, 9).Value)
                    Assert.Equal("00001F40", f.Lbl_Address_M8000.Text)
+                   Dim before = Ui.Messages.Count
+                   f.Lbl_Address_CN.Text = ""
+                   f.BeginInvoke(New Action(Sub() Click(f.Btn_Read_CN))) ' clicked while the M8000 read waits for its reply
+                   Click(f.Btn_Read_M8000)
+                   Assert.True(Ui.PumpUntil(Function() f.Lbl_Address_CN.Text = "00000000", 3000))
+                   Assert.Equal(before, Ui.Messages.Count)
                End Sub)
     End Sub
 
