@@ -16,10 +16,10 @@ Partial Public Class Form_08_MitsubishiFX
         If CheckBox_FXReadSM_Active.Checked = True Then
             Receive_kind = "SMBit"
             ' All tables share one send timer and one Receive_kind. Checking another box switches
-            ' which kind is polled, and unchecking any box stops polling for all of them.
+            ' which kind is polled; unchecking a box hands polling to a box still checked.
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
     Private Sub Btn_FXReadTT_ClearDgv_Click(sender As Object, e As EventArgs) Handles Btn_FXReadTT_ClearDgv.Click
@@ -91,10 +91,11 @@ Partial Public Class Form_08_MitsubishiFX
             For i = 0 To 9
                 If i >= 2 Then
                     Dgv_FXReadCC.Columns(i).HeaderText = Str(i - 1)
-                    ' Labels run downward from left to right. With a spinner value of 0, columns 2
-                    ' to 9 read C 7 down to C 0. The spinner value is a Decimal, so the label is
-                    ' built from a Decimal result.
-                    Dgv_FXReadCC.Item(i, 0).Value = " C  " & (7 - ((NmrUD_FX_Address_CC.Value - 2) + i))
+                    ' Labels run downward from left to right. The spinner counts bytes of eight
+                    ' contacts: with 0, columns 2 to 9 read C 7 down to C 0, and with 1, C 15 down
+                    ' to C 8. The spinner value is a Decimal, so the label is built from a Decimal
+                    ' result.
+                    Dgv_FXReadCC.Item(i, 0).Value = " C  " & (NmrUD_FX_Address_CC.Value * 8 + 7 - (i - 2))
                 End If
                 Dgv_FXReadCC.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
                 Dgv_FXReadCC.Item(i, 0).Style.BackColor = Color.Aqua
@@ -135,7 +136,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "TBit"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
     Private Sub CheckBox_FXReadCC_Active_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_FXReadCC_Active.CheckedChanged
@@ -143,7 +144,7 @@ Partial Public Class Form_08_MitsubishiFX
             Receive_kind = "CBit"
             Timer_all_send.Enabled = True
         Else
-            Timer_all_send.Enabled = False
+            ResumeRemainingPolling()
         End If
     End Sub
 #End Region '讀取Cbit
@@ -183,21 +184,19 @@ Partial Public Class Form_08_MitsubishiFX
     Private Sub Show_YY_DateTime()
         Dim aftertickcout As String
         Dgv_FXReadYY.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        ' The suffix is the last three digits of the system tick count, not the milliseconds of
-        ' Now, so it can disagree with the seconds shown. Substring needs the tick count text to
-        ' be at least three characters long, or it throws.
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadYY.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        ' The suffix is the milliseconds of the same moment as the seconds shown.
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadYY.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         ' Making the time cell current scrolls it into view after each reading.
         Dgv_FXReadYY.CurrentCell = Dgv_FXReadYY.Item(0, 1)
     End Sub
     Private Sub Show_MM_DateTime()
         Dim aftertickcout As String
         Dgv_FXReadMM.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadMM.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadMM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadMM.CurrentCell = Dgv_FXReadMM.Item(0, 1)
     End Sub
     Private Sub Show_DD_DateTime()
@@ -208,78 +207,78 @@ Partial Public Class Form_08_MitsubishiFX
         Dgv_FXReadDD.Item(1, 3).Value = " HEX 2 word "
         Dgv_FXReadDD.Item(1, 4).Value = " DEC 2 word "
         Dgv_FXReadDD.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadDD.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadDD.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadDD.CurrentCell = Dgv_FXReadDD.Item(0, 1)
     End Sub
     Private Sub Show_TEV_DateTime()
         Dim aftertickcout As String
         Dim add3 As Integer
         Dgv_FXReadTEV.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_TEV.Value)
         ' Row 0 is the header row, so address n sits in row n + 1. The table must have more rows
         ' than the highest address the spinner allows.
-        Dgv_FXReadTEV.Item(0, add3 + 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dgv_FXReadTEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadTEV.CurrentCell = Dgv_FXReadTEV.Item(0, add3 + 1)
     End Sub
     Private Sub Show_CEV_DateTime()
         Dim aftertickcout As String
         Dim add3 As Integer
         Dgv_FXReadCEV.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_CEV.Value)
-        Dgv_FXReadCEV.Item(0, add3 + 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dgv_FXReadCEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadCEV.CurrentCell = Dgv_FXReadCEV.Item(0, add3 + 1)
     End Sub
     Private Sub Show_CCEV_DateTime()
         Dim aftertickcout As String
         Dim add3 As Integer
         Dgv_FXReadCCEV.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_CCEV.Value)
         ' Row 1 holds address 200, so the row is address minus 199. For example, address 235 is
         ' stamped in row 36.
-        Dgv_FXReadCCEV.Item(0, add3 - 200 + 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dgv_FXReadCCEV.Item(0, add3 - 200 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadCCEV.CurrentCell = Dgv_FXReadCCEV.Item(0, add3 - 200 + 1)
     End Sub
     Private Sub Show_SpecialD_DateTime()
         Dim aftertickcout As String
         Dim add3 As Integer
         Dgv_FXReadSpecialD.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
         ' Row 1 holds address 8000, so address 8012 is stamped in row 13.
         add3 = CInt(NmrUD_FX_Address_SpecialD.Value - 8000)
-        Dgv_FXReadSpecialD.Item(0, add3 + 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dgv_FXReadSpecialD.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadSpecialD.CurrentCell = Dgv_FXReadSpecialD.Item(0, add3 + 1)
     End Sub
     Private Sub Show_SM_DateTime()
         Dim aftertickcout As String
         Dgv_FXReadSM.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadSM.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadSM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadSM.CurrentCell = Dgv_FXReadSM.Item(0, 1)
     End Sub
     Private Sub Show_TT_DateTime()
         Dim aftertickcout As String
         Dgv_FXReadTT.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadTT.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadTT.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadTT.CurrentCell = Dgv_FXReadTT.Item(0, 1)
     End Sub
     Private Sub Show_CC_DateTime()
         Dim aftertickcout As String
         Dgv_FXReadCC.Item(0, 0).Value = " Time  "
-        aftertickcout = My.Computer.Clock.TickCount
-        aftertickcout = aftertickcout.Substring(Len(aftertickcout) - 3, 3)
-        Dgv_FXReadCC.Item(0, 1).Value = "'" & Format(Now(), "T") & "." & aftertickcout
+        Dim stampTime As DateTime = Now()
+        aftertickcout = stampTime.ToString("fff")
+        Dgv_FXReadCC.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
         Dgv_FXReadCC.CurrentCell = Dgv_FXReadCC.Item(0, 1)
     End Sub
 
