@@ -82,6 +82,10 @@ Public Class Form_08_MitsubishiFXTests
                    Click(f.Btn_FX_Read_MM)
                    f.CheckBox_FXReadMM_Active.Checked = True
                    Assert.True(Ui.PumpUntil(Function() Val(f.Dgv_FXReadMM.Rows(1).HeaderCell.Value) >= 3, 5000))
+                   f.CheckBox_FXReadTEV_Active.Checked = True
+                   f.CheckBox_FXReadTEV_Active.Checked = False
+                   Dim reads = Val(f.Dgv_FXReadMM.Rows(1).HeaderCell.Value)
+                   Assert.True(Ui.PumpUntil(Function() Val(f.Dgv_FXReadMM.Rows(1).HeaderCell.Value) > reads, 5000), "M polling goes on after another box is unchecked")
                    f.CheckBox_FXReadMM_Active.Checked = False
                    Assert.False(f.Timer_all_send.Enabled)
                    f.NmrUD_FX_Address_MM.Value = 100
