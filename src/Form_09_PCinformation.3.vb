@@ -166,10 +166,7 @@ Partial Public Class Form_09_PCinformation
                 Display_information += "VideoMemoryType ：" & queryObj("VideoMemoryType").ToString() & Environment.NewLine
                 Display_information += Environment.NewLine
             Next
-            ' This appends rather than assigns. Output does not pile up only because the MouseDown
-            ' handler clears this box before Click fires. A Click raised from the keyboard skips
-            ' MouseDown, so the earlier output stays.
-            Txt_graphics_card.Text += Display_information
+            Txt_graphics_card.Text = Display_information
 
             Dim ONOFF As String = GetHardwareAcceleratedGpuSchedulingStatus()
             TextBox10.Text = ONOFF
@@ -180,8 +177,7 @@ Partial Public Class Form_09_PCinformation
 
     End Sub
     Private Sub btn_graphics_card_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_graphics_card.MouseDown
-        ' Every graphics box is cleared before Click fires, since Click appends to
-        ' Txt_graphics_card.
+        ' Every graphics box is cleared before Click fires.
         Txt_graphics_card_1.Clear()
         Txt_graphics_card_2.Clear()
         Txt_graphics_card_3.Clear()
@@ -193,9 +189,7 @@ Partial Public Class Form_09_PCinformation
     End Sub
     Private Sub Btn_MotherBoard_Click(sender As Object, e As EventArgs) Handles Btn_MotherBoard.Click
         Try
-            ' This relies on the MouseDown clear in the same way as the graphics card box, because
-            ' this handler never resets the text itself.
-            Txt_Mother_Board.Text += "Mother_Board" & vbCrLf & vbCrLf
+            Txt_Mother_Board.Text = "Mother_Board" & vbCrLf & vbCrLf
             Txt_Mother_Board.Text += "Motherboard maker :         " & Get_MB_maker() & Environment.NewLine
             Txt_Mother_Board.Text += "Motherboard model :         " & Get_MB_model() & Environment.NewLine
             Txt_Mother_Board.Text += "Motherboard serial number : " & Form_00_index.Get_MB_SNo() & Environment.NewLine
