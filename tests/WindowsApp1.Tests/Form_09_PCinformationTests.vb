@@ -55,7 +55,12 @@ Public Class Form_09_PCinformationTests
 
     <Fact>
     Public Sub MemoryModulesAndTotal()
-        Ui.Run(Sub() Assert.Matches("Total_Capacity: \d+\.\d{3} GB", Click("Btn_Memory", "Txt_Memory")))
+        Ui.Run(Sub()
+                   Assert.Matches("Total_Capacity: \d+\.\d{3} GB", Click("Btn_Memory", "Txt_Memory"))
+                   ' a module's SMBIOSMemoryType 26 (this machine's stand-in lists none) is DDR4
+                   Dim memoryType = GetType(Form_09_PCinformation).GetMethod("GetMemoryType__", BindingFlags.NonPublic Or BindingFlags.Instance)
+                   Assert.Equal("DDR4", memoryType.Invoke(F, {"26"}))
+               End Sub)
     End Sub
 
     <Fact>

@@ -25,6 +25,11 @@ Public Class Form_11_ScanIP_fastTests
                    Assert.True(Ui.PumpUntil(Function() f.Lbl_PC_IP3.Text = "Finish", 60000))
                    Assert.Contains("127.0.0.1  OK", f.Txt_IP_ok.Text)
                    Assert.Contains("_Finish", f.Txt_IP_timeout.Text)
+                   f.Txt_Scan_IP.Text = "null." ' the prefix the form shows when its subnet lookup failed
+                   f.Btn_Scan.PerformClick()
+                   Assert.True(Ui.PumpUntil(Function() f.Lbl_PC_IP3.Text = "Finish", 60000))
+                   Assert.True(f.Btn_Scan.Enabled)
+                   Assert.Contains("null.255  TimeOut", f.Txt_IP_timeout.Text)
                End Sub)
     End Sub
 
