@@ -582,20 +582,20 @@ Partial Public Class Form_31_English
     Private Sub DGV_English_Everyday115_MouseUp(sender As Object, e As MouseEventArgs) Handles DGV_English_Everyday115.MouseUp
         Lbl_Index.Text = DGV_English_Everyday115.CurrentCellAddress.Y
         Current_count = Val(Lbl_Index.Text)
-        Play_music_English_Everyday115()
+        Play_voice_English_Everyday115()
     End Sub
 
     Private Sub DGV_English_Everyday115_KeyUp(sender As Object, e As KeyEventArgs) Handles DGV_English_Everyday115.KeyUp
         Lbl_Index.Text = DGV_English_Everyday115.CurrentCellAddress.Y
         Current_count = Val(Lbl_Index.Text)
         If e.KeyCode = Keys.Left Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Down Then
-            Play_music_English_Everyday115()
+            Play_voice_English_Everyday115()
         End If
 
         Lbl_key_num.Text = e.KeyCode
     End Sub
 
-    Private Sub Play_music_English_Everyday115()
+    Private Sub Play_voice_English_Everyday115()
         Try
             Dim Select_index As Integer = Val(DGV_English_Everyday115.CurrentCellAddress.Y)
             position_x = Val(DGV_English_Everyday115.CurrentCellAddress.X)
@@ -609,7 +609,7 @@ Partial Public Class Form_31_English
             Lbl_show_Chinese.Text = ""
         End Try
     End Sub
-    Private Sub Play_music_English_Practise()
+    Private Sub Play_voice_English_Practise()
         Try
             Dim 目前格子列 As Integer = Val(DGV_Practise.CurrentCellAddress.Y)
             position_x = Val(DGV_Practise.CurrentCellAddress.X)
@@ -630,7 +630,7 @@ Partial Public Class Form_31_English
         Lbl_Index.Text = DGV_Practise.CurrentCellAddress.Y
         Current_count = Val(Lbl_Index.Text)
         If e.KeyCode = Keys.Left Or e.KeyCode = Keys.Up Or e.KeyCode = Keys.Right Or e.KeyCode = Keys.Down Then
-            Play_music_English_Practise()
+            Play_voice_English_Practise()
         End If
         Lbl_key_num.Text = e.KeyCode
     End Sub
@@ -638,7 +638,7 @@ Partial Public Class Form_31_English
     Private Sub DGV_Practise_MouseUp(sender As Object, e As MouseEventArgs) Handles DGV_Practise.MouseUp
         Lbl_Index.Text = DGV_Practise.CurrentCellAddress.Y
         Current_count = Val(Lbl_Index.Text)
-        Play_music_English_Practise()
+        Play_voice_English_Practise()
     End Sub
     ''' <summary>
     ''' The column of the current cell picks what is spoken: 0 the row number, 1 the English and 2

@@ -44,7 +44,7 @@ Partial Public Class Form_31_English
                 Current_count = 1
             End If
             DGV_English_Everyday115.CurrentCell = DGV_English_Everyday115.Item(1, Current_count)
-            Play_music_English_Everyday115()
+            Play_voice_English_Everyday115()
         Catch ex As Exception
             Timer_autoplay_115.Enabled = False
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
