@@ -224,9 +224,9 @@ Partial Public Class Form_31_English
                         Lbl_Index.Text = DGV_2728.CurrentCellAddress.Y
                         position_x = DGV_2728.CurrentCellAddress.X
                         ' The row index goes through the label text and comes back as a number.
-                        Dim Temp As Integer = Val(Lbl_Index.Text)
-                        Lbl_show_English.Text = DGV_2728.Item(1, Temp).Value.ToString
-                        Lbl_show_Chinese.Text = DGV_2728.Item(2, Temp).Value.ToString
+                        Dim rowIndex As Integer = Val(Lbl_Index.Text)
+                        Lbl_show_English.Text = DGV_2728.Item(1, rowIndex).Value.ToString
+                        Lbl_show_Chinese.Text = DGV_2728.Item(2, rowIndex).Value.ToString
                         Play_voice()
                         msgBoxResult = MsgBox(" 是否繼續搜尋 " & vbLf & " ? ", vbYesNo, "搜尋")
                         Select Case msgBoxResult
@@ -258,11 +258,11 @@ Partial Public Class Form_31_English
     End Sub
 
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
-        Dim msgbat As Integer
-        msgbat = MsgBox("大家好" & vbLf & "請多多指教",
+        Dim answer As Integer
+        answer = MsgBox("大家好" & vbLf & "請多多指教",
                MsgBoxStyle.OkCancel Or MsgBoxStyle.Information Or MsgBoxStyle.DefaultButton1, "示範")
         ' The label shows the raw result code: 1 for OK and 2 for Cancel.
-        Lbl_show_Chinese.Text = msgbat
+        Lbl_show_Chinese.Text = answer
     End Sub
     Private Sub TabControl1_DrawItem(sender As Object, e As DrawItemEventArgs) Handles TabControl1.DrawItem
         Dim page As TabPage = TabControl1.TabPages(e.Index)
