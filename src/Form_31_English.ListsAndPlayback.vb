@@ -565,8 +565,8 @@ Partial Public Class Form_31_English
     End Sub
     Private Sub Play_voice_English_2728()
         Try
-            Dim Select_index As Integer = Val(DGV_2728.CurrentCellAddress.Y)
-            position_x = Val(DGV_2728.CurrentCellAddress.X)
+            Dim Select_index As Integer = DGV_2728.CurrentCellAddress.Y
+            position_x = DGV_2728.CurrentCellAddress.X
             Lbl_Index.Text = DGV_2728.CurrentCellAddress.Y
             Lbl_show_English.Text = DGV_2728.Item(1, Select_index).Value.ToString()
             Lbl_show_Chinese.Text = DGV_2728.Item(2, Select_index).Value.ToString()
@@ -597,8 +597,8 @@ Partial Public Class Form_31_English
 
     Private Sub Play_voice_English_Everyday115()
         Try
-            Dim Select_index As Integer = Val(DGV_English_Everyday115.CurrentCellAddress.Y)
-            position_x = Val(DGV_English_Everyday115.CurrentCellAddress.X)
+            Dim Select_index As Integer = DGV_English_Everyday115.CurrentCellAddress.Y
+            position_x = DGV_English_Everyday115.CurrentCellAddress.X
             Lbl_Index.Text = DGV_English_Everyday115.CurrentCellAddress.Y
             Lbl_show_English.Text = DGV_English_Everyday115.Item(1, Select_index).Value.ToString()
             Lbl_show_Chinese.Text = DGV_English_Everyday115.Item(2, Select_index).Value.ToString()
@@ -611,8 +611,8 @@ Partial Public Class Form_31_English
     End Sub
     Private Sub Play_voice_English_Practise()
         Try
-            Dim 目前格子列 As Integer = Val(DGV_Practise.CurrentCellAddress.Y)
-            position_x = Val(DGV_Practise.CurrentCellAddress.X)
+            Dim 目前格子列 As Integer = DGV_Practise.CurrentCellAddress.Y
+            position_x = DGV_Practise.CurrentCellAddress.X
             '顯示的資料 
             Lbl_Index.Text = DGV_Practise.CurrentCellAddress.Y
             Lbl_show_English.Text = DGV_Practise.Item(1, 目前格子列).Value.ToString()
