@@ -40,16 +40,16 @@ Partial Public Class Form_68_Acupoint
 
     Private Sub Form_68_Acupoint_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling the close keeps this form instance alive, so reopening it keeps the grid and
-        ' the current jj.
+        ' the current acupointId.
         e.Cancel = True
         Me.Hide()
         Form_00_index.Show()
     End Sub
 
     Private Sub Btn_Next_Click(sender As Object, e As EventArgs) Handles Btn_Next.Click
-        ' jj starts at 0, so the first click opens entry 1. Nothing limits how high it goes.
-        jj += 1
-        WebBrowser1.Navigate("https://www.kingnet.com.tw/tcm/acupoint_detail?acupointid=" + jj.ToString)
+        ' acupointId starts at 1, so the first click opens entry 2. Nothing limits how high it goes.
+        acupointId += 1
+        WebBrowser1.Navigate("https://www.kingnet.com.tw/tcm/acupoint_detail?acupointid=" + acupointId.ToString)
     End Sub
 
 End Class

@@ -91,7 +91,7 @@ Partial Public Class Form_68_Acupoint
             DGV_Acupoint.Columns(6).HeaderCell.Value = "Modern"
             DGV_Acupoint.Columns(7).HeaderCell.Value = "Wu Changxin"
             Dim lines() As String = IO.File.ReadAllLines("appendix\Acupoint.csv")
-            For i = 1 To Math.Min(lines.Length - 2, total_sentence)
+            For i = 1 To Math.Min(lines.Length - 2, total_acupoints)
                 Dim f() As String = lines(i + 1).Split(","c)
                 If f.Length < 9 Then Exit For
                 Index__(i) = f(1) : Meridian(i) = f(2) : Acupoint(i) = f(3) : Alias__(i) = f(4)
@@ -139,19 +139,19 @@ Partial Public Class Form_68_Acupoint
         Try
             Dim path As String : path = "Acupoint.csv"
             path = "save\" & path
-            ' Upper bound total_sentence + 2 gives a header line, total_sentence + 1 data lines
+            ' Upper bound total_acupoints + 2 gives a header line, total_acupoints + 1 data lines
             ' and a last entry left Nothing, which is written as an empty line. For example, 360
             ' gives 363 lines: header, 361 rows, blank.
-            Dim File_txt(total_sentence + 2) As String
+            Dim File_txt(total_acupoints + 2) As String
             File_txt(0) = DGV_Acupoint.TopLeftHeaderCell.Value & ","
             For i = 0 To DGV_Acupoint.Columns.Count - 1
                 File_txt(0) = File_txt(0) & DGV_Acupoint.Columns(i).HeaderText & ","
             Next
 
             Dim j As Integer
-            ' Needs at least total_sentence + 1 grid rows, or the indexer throws and the message
+            ' Needs at least total_acupoints + 1 grid rows, or the indexer throws and the message
             ' box shows it.
-            For j = 1 To total_sentence + 1
+            For j = 1 To total_acupoints + 1
                 File_txt(j) = ""
                 File_txt(j) = DGV_Acupoint.Rows(j - 1).HeaderCell.Value & ","
                 ' Every line ends with a trailing comma.

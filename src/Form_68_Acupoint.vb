@@ -2,12 +2,12 @@
 Partial Public Class Form_68_Acupoint
     Inherits System.Windows.Forms.Form
 
-    Dim jj As Integer = 1 'for control each acupoint
+    Dim acupointId As Integer = 1 'for control each acupoint
 
-    Dim total_sentence As Integer = 501
+    Dim total_acupoints As Integer = 501
     ''' <summary>
     ''' VB array bounds give the last index, not the count, so each of these arrays holds 502
-    ''' entries, 0 through 501, one more than total_sentence.
+    ''' entries, 0 through 501, one more than total_acupoints.
     ''' </summary>
     Dim Index__(501) As String
     Dim Meridian(501) As String
