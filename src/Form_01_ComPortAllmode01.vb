@@ -108,7 +108,7 @@ Partial Public Class Form_01_ComPortAllmode01
     ''' Integer fields without an initializer start at 0.
     ''' </summary>
     Dim iii As Integer
-    Dim iii_2 As Integer
+    Dim comBuffer2Count As Integer
     '================================================================================================================
     Dim send_flag As Boolean
     '================================================================================================================
