@@ -552,13 +552,13 @@ Label1:
             Dim i As Integer = RS232.BytesToRead
             ReDim comBuffer2(0 To i - 1)
             RS232.Read(comBuffer2, 0, i)
-            iii_2 = i
+            comBuffer2Count = i
             Me.Invoke(UpdateFormDelegate2_allmode)
         End If
     End Sub
 
     Private Sub UpdateDisplay2()
-        For ii As Integer = 0 To iii_2 - 1
+        For ii As Integer = 0 To comBuffer2Count - 1
             mReceiveByte += 1
             If (mReceiveByte > NumericUpDown_allmode_ClearReceive_Length.Value) Then
                 TxtReceiveHex.Text = ""

@@ -122,7 +122,7 @@ Partial Public Class Form_21_PanasonicPlc
     Private mReceiveByte As Integer
     Private iii As Integer
 
-    Private iii_2 As Integer
+    Private comBuffer2Count As Integer
     Private send_flag As Boolean
 
     Private continus_flag As Integer
