@@ -316,7 +316,7 @@ Public Class Form_00_index
         '=================================================================
     End Sub
 
-    Private Sub Btn_GoocleMap_Click(sender As Object, e As EventArgs) Handles Btn_GoogleMap.Click
+    Private Sub Btn_GoogleMap_Click(sender As Object, e As EventArgs) Handles Btn_GoogleMap.Click
         '=================================================================
         Form_GoogleMap01.Visible = set_on
         '=================================================================
