@@ -354,7 +354,7 @@ Partial Public Class Form_02_Binary_Main
             Exit Sub
         End If
     End Sub
-    Private Sub CheckBox_Modbus_start_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_ModbusRTU_Log.CheckedChanged
+    Private Sub CheckBox_ModbusRTU_Log_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_ModbusRTU_Log.CheckedChanged
         Text_send_modbusRTU.Text = Txt_RtuFc033Station.Text & Txt_RtuFc033Function.Text & Txt_RtuFc033Address.Text & Txt_RtuFc033Qty.Text
 
         logTextBox_Hex.Text = ""
@@ -490,7 +490,7 @@ Partial Public Class Form_02_Binary_Main
 
     End Sub
 
-    Private Sub Form01Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form_02_Binary_Main_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         Try
             Call Button_CloseComPort_Click(sender, e)
             If (Not (SerialPort1 Is Nothing)) AndAlso SerialPort1.IsOpen = True Then

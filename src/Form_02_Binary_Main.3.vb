@@ -35,46 +35,46 @@ Partial Public Class Form_02_Binary_Main
 				ModbusTCP_FC04_Record_times_Currently += 1
 				LaLbl_MdTcpFc04RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC04_Record_times_Currently
 				Dim total As Integer = Convert.ToInt32(ModbusTCP_FC04_Record_times_Currently)
-				' Outside Log mode colTotal stays 1, so each read overwrites row 1.
-				Dim colTotal As Integer = 1
+				' Outside Log mode sampleRow stays 1, so each read overwrites row 1.
+				Dim sampleRow As Integer = 1
 				If CkBox_MdTcpFc04Log.Checked Then
 					' Up mode inserts a new row at index 1, so the newest sample is on top and row
 					' 0 keeps the labels. Down mode writes to the row equal to the sample count.
 					If RdBtn_MdTcpFc04Up.Checked Then
-						colTotal = 1
+						sampleRow = 1
 						Dgv_MdTcpFc04.Rows.Insert(1, 1)             'Rows.Insert(要插入Row的位置index,一次要插入幾個Row)  
 					End If
 					If RdBtn_MdTcpFc04Down.Checked Then
-						colTotal = total
+						sampleRow = total
 						Dgv_MdTcpFc04.Rows.Add()
 					End If
 				End If
-				' The grid indexer is (column, row). colTotal picks the row, and rowTotal + 1
+				' The grid indexer is (column, row). sampleRow picks the row, and register + 1
 				' below picks the column, so register n lands in column n + 1, after Date and
 				' Time.
-				Dgv_MdTcpFc04.CurrentCell = Dgv_MdTcpFc04(1, colTotal)
-				Dgv_MdTcpFc04.Rows(colTotal).HeaderCell.Value = Convert.ToString(total)
-				Dgv_MdTcpFc04(0, colTotal).Value = Format(Now(), "d") + "  "
-				Dgv_MdTcpFc04(1, colTotal).Value = "'" & Format(Now(), "T")
+				Dgv_MdTcpFc04.CurrentCell = Dgv_MdTcpFc04(1, sampleRow)
+				Dgv_MdTcpFc04.Rows(sampleRow).HeaderCell.Value = Convert.ToString(total)
+				Dgv_MdTcpFc04(0, sampleRow).Value = Format(Now(), "d") + "  "
+				Dgv_MdTcpFc04(1, sampleRow).Value = "'" & Format(Now(), "T")
 				Txt_MdTcpFc04Result2.Text = ""
 				Txt_MdTcpFc04Result3.Text = ""
-				For rowTotal As Integer = 1 To qty     'startaddress為word的起始位置，所以相關的擷取起始位置要減1
+				For register As Integer = 1 To qty     'startaddress為word的起始位置，所以相關的擷取起始位置要減1
 					' Display gives two hex characters per byte with no spaces, and Mid counts
 					' from 1. The 9 header bytes fill characters 1-18, so register n starts at
 					' 4*(n-1)+19. Example: register 3 starts at character 27, which is reply bytes
 					' 13 and 14 counted from 0.
-					Dim rxBuffHex As String = Mid(Txt_MdTcpFc04ReceiveMsg.Text, 4 * (rowTotal - 1) + 19, 4)    '傳回的命令括住資料以外還有TCP命令(Master到Slave)+SLaveAddr+FunctionCode+TCB Data命令(6個byte)+1個byte的資料命令數目
+					Dim rxBuffHex As String = Mid(Txt_MdTcpFc04ReceiveMsg.Text, 4 * (register - 1) + 19, 4)    '傳回的命令括住資料以外還有TCP命令(Master到Slave)+SLaveAddr+FunctionCode+TCB Data命令(6個byte)+1個byte的資料命令數目
 					Txt_MdTcpFc04Result2.Text = Txt_MdTcpFc04Result2.Text + rxBuffHex + vbCrLf  'TCP傳回的資料(hex格式)
 					' ToInt16 reads the four hex digits as a signed 16-bit value, so "FFFF" shows
 					' as -1 and "8000" as -32768.
 					Dim intValue As Integer = Convert.ToInt16(rxBuffHex, 16)
 					Txt_MdTcpFc04Result3.Text = Txt_MdTcpFc04Result3.Text & intValue & vbCrLf
 
-					Dim rxBuff As String = Mid(Txt_MdTcpFc04ReceiveMsg.Text, 4 * (rowTotal - 1) + 19, 4)
-					Dgv_MdTcpFc04(rowTotal + 1, colTotal).Value = Convert.ToInt16(rxBuff, 16)
+					Dim rxBuff As String = Mid(Txt_MdTcpFc04ReceiveMsg.Text, 4 * (register - 1) + 19, 4)
+					Dgv_MdTcpFc04(register + 1, sampleRow).Value = Convert.ToInt16(rxBuff, 16)
 					' Row 0 labels each column with its register address. Start 100 gives word
 					' 100, 101, and so on.
-					Dgv_MdTcpFc04(rowTotal + 1, 0).Value = " word" + "  " & (startaddress + rowTotal - 1)
+					Dgv_MdTcpFc04(register + 1, 0).Value = " word" + "  " & (startaddress + register - 1)
 				Next
 			End If
 
@@ -397,40 +397,40 @@ Partial Public Class Form_02_Binary_Main
 
 				ModbusTCP_FC01_Record_times_Currently += 1
 				Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC01_Record_times_Currently
-				Dim total_FC04 As Integer = Convert.ToInt32(ModbusTCP_FC01_Record_times_Currently)
-				Dim colTotal_fc04 As Integer = 1
+				Dim total As Integer = Convert.ToInt32(ModbusTCP_FC01_Record_times_Currently)
+				Dim sampleRow As Integer = 1
 				If CkBox_MdTcpFc01Log.Checked Then
 					If RdBtn_MdTcpFc01Up.Checked Then
-						colTotal_fc04 = 1
+						sampleRow = 1
 						Dgv_MdTcpFc01.Rows.Insert(1, 1)             'Rows.Insert(要插入Row的位置index,一次要插入幾個Row)  
 					End If
 					If RdBtn_MdTcpFc01Down.Checked Then
-						colTotal_fc04 = total_FC04
+						sampleRow = total
 						Dgv_MdTcpFc01.Rows.Add()
 					End If
 				End If
-				Dgv_MdTcpFc01.CurrentCell = Dgv_MdTcpFc01(1, colTotal_fc04)
-				Dgv_MdTcpFc01.Rows(colTotal_fc04).HeaderCell.Value = Convert.ToString(total_FC04)
-				Dgv_MdTcpFc01(0, colTotal_fc04).Value = Format(Now(), "d") + "  "
-				Dgv_MdTcpFc01(1, colTotal_fc04).Value = "'" & Format(Now(), "T")
+				Dgv_MdTcpFc01.CurrentCell = Dgv_MdTcpFc01(1, sampleRow)
+				Dgv_MdTcpFc01.Rows(sampleRow).HeaderCell.Value = Convert.ToString(total)
+				Dgv_MdTcpFc01(0, sampleRow).Value = Format(Now(), "d") + "  "
+				Dgv_MdTcpFc01(1, sampleRow).Value = "'" & Format(Now(), "T")
 				'-----------------------
-				Dim rowTotal As Integer = 2
+				Dim coilColumn As Integer = 2
 				For Each w As Boolean In value_bollean
-					If rowTotal - 2 >= qty Then Exit For
+					If coilColumn - 2 >= qty Then Exit For
 					Txt_MdTcpFc01Result.Text += String.Format("{0} ", w)
 					Txt_MdTcpFc01ResultCrLf.Text += String.Format("{0}", w) + vbCrLf
 					' The string "True" converts to Boolean True, so this just tests w.
 					If w = ("True") Then
-						Dgv_MdTcpFc01(rowTotal, colTotal_fc04).Value = ("ON" + "  ")
-						Dgv_MdTcpFc01(rowTotal, colTotal_fc04).Style.BackColor = Color.Yellow
+						Dgv_MdTcpFc01(coilColumn, sampleRow).Value = ("ON" + "  ")
+						Dgv_MdTcpFc01(coilColumn, sampleRow).Style.BackColor = Color.Yellow
 					Else
-						Dgv_MdTcpFc01(rowTotal, colTotal_fc04).Value = ("OFF" + "  ")
-						Dgv_MdTcpFc01(rowTotal, colTotal_fc04).Style.BackColor = Color.Silver
+						Dgv_MdTcpFc01(coilColumn, sampleRow).Value = ("OFF" + "  ")
+						Dgv_MdTcpFc01(coilColumn, sampleRow).Style.BackColor = Color.Silver
 					End If
 					' Coils start at column 2, so column 2 is bit startaddress. Start 8 gives bit
 					' 8, 9, and so on.
-					Dgv_MdTcpFc01(rowTotal, 0).Value = (" bit" + " " & (startaddress + rowTotal - 2))
-					rowTotal += 1
+					Dgv_MdTcpFc01(coilColumn, 0).Value = (" bit" + " " & (startaddress + coilColumn - 2))
+					coilColumn += 1
 				Next
 
 			End If

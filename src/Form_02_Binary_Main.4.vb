@@ -733,21 +733,21 @@ Partial Public Class Form_02_Binary_Main
 	End Sub
 	Private Sub SaveDgvCsv(dgv As DataGridView, prefix As String, fileNameBox As TextBox, recordTimesCurrently As Integer)
 		Try
-			Dim timestamp = prefix & Format(Now, "yyyyMMdd_HHmmss") & ".csv"
-			fileNameBox.Text = timestamp
-			Dim Timer_Array(recordTimesCurrently + DataGridRow_show) As String
-			Timer_Array(0) = dgv.TopLeftHeaderCell.Value & ","
+			Dim fileName = prefix & Format(Now, "yyyyMMdd_HHmmss") & ".csv"
+			fileNameBox.Text = fileName
+			Dim lines(recordTimesCurrently + DataGridRow_show) As String
+			lines(0) = dgv.TopLeftHeaderCell.Value & ","
 			For i = 0 To dgv.Columns.Count - 1
-				Timer_Array(0) = Timer_Array(0) & dgv.Columns(i).HeaderText & ","
+				lines(0) = lines(0) & dgv.Columns(i).HeaderText & ","
 			Next
 			For j = 1 To dgv.Rows.Count - 1
-				Timer_Array(j) = dgv.Rows(j - 1).HeaderCell.Value & ","
+				lines(j) = dgv.Rows(j - 1).HeaderCell.Value & ","
 				For i = 0 To dgv.Columns.Count - 1 - 1
-					Timer_Array(j) = Timer_Array(j) & dgv.Item(i, j - 1).Value & ","
+					lines(j) = lines(j) & dgv.Item(i, j - 1).Value & ","
 				Next
 			Next
-			Form_05_ModbusTcp01.SaveUtf8WithBom(timestamp, String.Join(vbCrLf, Timer_Array) & vbCrLf)
-			fileNameBox.Text = timestamp & "     存檔完成"
+			Form_05_ModbusTcp01.SaveUtf8WithBom(fileName, String.Join(vbCrLf, lines) & vbCrLf)
+			fileNameBox.Text = fileName & "     存檔完成"
 		Catch ex As Exception
 			MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 		End Try

@@ -13,17 +13,17 @@ Partial Public Class Form_02_Binary_Main
     Private Sub TabControl1_DrawItem(ByVal sender As Object, ByVal e As System.Windows.Forms.DrawItemEventArgs) Handles TabControl1.DrawItem
         Dim tp As System.Windows.Forms.TabPage = TabControl1.TabPages(e.Index)
         Dim br As Rectangle = TabControl1.GetTabRect(e.Index)
-        Dim sb As New SolidBrush(Color.LightGray)
-        Dim sf As New SolidBrush(Color.Black)
+        Dim tabBrush As New SolidBrush(Color.LightGray)
+        Dim textBrush As New SolidBrush(Color.Black)
 
-        Dim drawFont As New StringFormat()
-        drawFont.Alignment = StringAlignment.Center
-        drawFont.LineAlignment = StringAlignment.Center
+        Dim textFormat As New StringFormat()
+        textFormat.Alignment = StringAlignment.Center
+        textFormat.LineAlignment = StringAlignment.Center
 
         'Fill selected tab page with yellow brush and inflate the Rectangle instance
         If (e.State And DrawItemState.Selected) <> 0 Then
-            sb.Color = Color.Yellow
-            sf.Color = Color.Black
+            tabBrush.Color = Color.Yellow
+            textBrush.Color = Color.Black
             ' Grows 2 pixels on every side: a 60x20 tab at (10,2) becomes 64x24 at (8,0).
             br.Inflate(2, 2)
         End If
@@ -50,16 +50,16 @@ Partial Public Class Form_02_Binary_Main
             br = New Rectangle((br.Height \ 2) * (-1), (br.Width \ 2) * (-1), br.Height, br.Width)
         End If
         'Draw tab page rectangle and tab page text
-        e.Graphics.FillRectangle(sb, br)
-        e.Graphics.DrawString(tp.Text, e.Font, sf, br, drawFont)
+        e.Graphics.FillRectangle(tabBrush, br)
+        e.Graphics.DrawString(tp.Text, e.Font, textBrush, br, textFormat)
 
         'Reset transform if changed above
         e.Graphics.ResetTransform()
 
         'Dispose the SolidBrush instance
-        sb.Dispose()
-        sf.Dispose()
-        drawFont.Dispose()
+        tabBrush.Dispose()
+        textBrush.Dispose()
+        textFormat.Dispose()
     End Sub
 
     'Form 覆寫 Dispose 以清除元件清單。
