@@ -167,15 +167,15 @@ Partial Public Class Form_02_Binary_Main
             ReDim comBuffer2(0 To i - 1)
             RS232.Read(comBuffer2, 0, i)
 
-            iii_2 = i
+            comBuffer2Count = i
             ' Invoke blocks until UpdateDisplay2 has finished, so the next worker pass cannot
-            ' replace comBuffer2 and iii_2 while the UI thread is still reading them.
+            ' replace comBuffer2 and comBuffer2Count while the UI thread is still reading them.
             Me.Invoke(UpdateFormDelegate2_allmode)
         End If
     End Sub
     Private Sub UpdateDisplay2()
         Dim ii As Integer
-        For ii = 0 To iii_2 - 1
+        For ii = 0 To comBuffer2Count - 1
             mReceiveByte += 1
             ' The count restarts at 1 because the current byte is still shown after the clear.
             ' Line breaks come every 10 counted bytes, so rows stay aligned after a clear.
@@ -763,10 +763,10 @@ Partial Public Class Form_02_Binary_Main
     End Sub
     Private Sub SerialPort1_DataReceived(sender As Object, e As SerialDataReceivedEventArgs) Handles SerialPort1.DataReceived
         UpdateFormDelegate1 = New UpdateFormDelegate(AddressOf UpdateDisplay)
-        iii = SerialPort1.BytesToRead
-        ReDim comBuffer(0 To iii - 1)
-        SerialPort1.Read(comBuffer, 0, iii)
-        ' Invoke waits until UpdateDisplay is done, so comBuffer and iii are not replaced meanwhile.
+        comBufferCount = SerialPort1.BytesToRead
+        ReDim comBuffer(0 To comBufferCount - 1)
+        SerialPort1.Read(comBuffer, 0, comBufferCount)
+        ' Invoke waits until UpdateDisplay is done, so comBuffer and comBufferCount are not replaced meanwhile.
         Me.Invoke(UpdateFormDelegate1)
     End Sub
     ''' <summary>
@@ -775,7 +775,7 @@ Partial Public Class Form_02_Binary_Main
     ''' log pages.
     ''' </summary>
     Private Sub UpdateDisplay()
-        For ii As Integer = 0 To iii - 1
+        For ii As Integer = 0 To comBufferCount - 1
             SerialPort1_mReceiveByte += 1
             If SerialPort1_mReceiveByte > NumericUpDown_Receive_Length.Value Then
                 logTextBox_Hex.Text = ""

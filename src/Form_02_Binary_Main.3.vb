@@ -172,7 +172,7 @@ Partial Public Class Form_02_Binary_Main
 		Next
 		Return total
 	End Function
-	Private Function ReacCoilStatus(id As UInt16, slaveAddress As Byte, startAddress As UInt16, functionCode As Byte, numberOfPoints As UInt16) As Byte()
+	Private Function ReadCoilStatus(id As UInt16, slaveAddress As Byte, startAddress As UInt16, functionCode As Byte, numberOfPoints As UInt16) As Byte()
 
 		Return (New Byte() {CType(id \ 256, Byte), CType(id Mod 256, Byte), 0, 0, 0, 6, slaveAddress, functionCode,
 							CType(startAddress \ 256, Byte), CType(startAddress Mod 256, Byte), CType(numberOfPoints \ 256, Byte), CType(numberOfPoints Mod 256, Byte)})
@@ -390,7 +390,7 @@ Partial Public Class Form_02_Binary_Main
 				'-----------------
 				Dim buffData2(dataNo - 1) As Byte    '資料起始值為由0開始，判斷連續的起始值的Array.Copy(buffRecei, buffData2, buffData2.Length),但資料起始值與數量的總和是還包含起始值0，不是收到的資料數目,如起始值1,但資料的數目為 0起 + 資料 431 =4321個，而非431個，所以要將0加起來(430+1=431)。
 				Array.Copy(buffRecei, 9, buffData2, 0, buffData2.Length)  '資料第9個後的byte即為資料內容，從0開始到431，所以要將0加起來(431-1+1=431)
-				Dim value_bollean As Boolean() = ConvertByteArrayToBooleanArray(buffData2)
+				Dim coils As Boolean() = ConvertByteArrayToBooleanArray(buffData2)
 				Txt_MdTcpFc01Result.Text = String.Empty
 				Txt_MdTcpFc01ResultCrLf.Text = String.Empty
 
@@ -415,7 +415,7 @@ Partial Public Class Form_02_Binary_Main
 				Dgv_MdTcpFc01(1, sampleRow).Value = "'" & Format(Now(), "T")
 				'-----------------------
 				Dim coilColumn As Integer = 2
-				For Each w As Boolean In value_bollean
+				For Each w As Boolean In coils
 					If coilColumn - 2 >= qty Then Exit For
 					Txt_MdTcpFc01Result.Text += String.Format("{0} ", w)
 					Txt_MdTcpFc01ResultCrLf.Text += String.Format("{0}", w) + vbCrLf

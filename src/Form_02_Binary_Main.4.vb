@@ -363,18 +363,18 @@ Partial Public Class Form_02_Binary_Main
 
 	Private Function Display_FC02(ByVal data As Byte()) As String
 		Dim result As String = String.Empty
-		Dim STRING_A As String
+		Dim hexText As String
 
 		For Each x As Byte In data
 			' The byte is first written as a decimal string, and Hex turns that string back into a
 			' number, giving unpadded hex. For example, 10 becomes "A" and is shown as " 0A".
-			STRING_A = Hex([String].Format("{0:00}", x))
-			If Len(STRING_A) <= 1 Then
-				STRING_A = " " + "0" + STRING_A
+			hexText = Hex([String].Format("{0:00}", x))
+			If Len(hexText) <= 1 Then
+				hexText = " " + "0" + hexText
 			Else
-				STRING_A = " " + STRING_A
+				hexText = " " + hexText
 			End If
-			result += STRING_A
+			result += hexText
 		Next
 		Return result
 	End Function

@@ -66,7 +66,7 @@ Partial Public Class Form_02_Binary_Main
         Try
 
             Dim receivedData As Byte()
-            Dim dataMessage As Byte() = RtuReacCoilStatus(station, functionCode, Address, numberOfPoints)
+            Dim dataMessage As Byte() = RtuReadCoilStatus(station, functionCode, Address, numberOfPoints)
             txtSendMsg_RtuFc01.Text = DisplayValue(dataMessage)
             ' Write throws if the port is not open, and that is shown by the Catch below.
             RtuSerialPort.Write(dataMessage, 0, dataMessage.Length)
@@ -91,7 +91,7 @@ Partial Public Class Form_02_Binary_Main
                 Array.Copy(receivedData, 3, BitContentConvert, 0, BitContentConvert.Length)
                 ' BitArray puts bit 0 of each byte first, so entry n is the n-th point counted
                 ' from the start address, as Modbus packs coils and inputs.
-                Dim SigleBitContent As Boolean() = RTUConvertByteArrayToBooleanArray(BitContentConvert)
+                Dim bits As Boolean() = RTUConvertByteArrayToBooleanArray(BitContentConvert)
 
                 Me.txtResult_RtuFc01.Text = String.Empty
 
@@ -100,7 +100,7 @@ Partial Public Class Form_02_Binary_Main
                 Dgv_RtuFc01(1, 1).Value = "'" & Format(Now, "T")
 
                 Dim IndexLoopCount As Integer = 0
-                For Each Bit As Boolean In SigleBitContent
+                For Each Bit As Boolean In bits
                     ' Only the requested count is shown, so padding bits in the last data byte and
                     ' the spare array entry are skipped.
                     If IndexLoopCount < numberOfPoints Then
@@ -138,7 +138,7 @@ Partial Public Class Form_02_Binary_Main
     ''' high then low, then two CRC bytes. For example, station 1, code 3, address 0, quantity 10
     ''' gives 01 03 00 00 00 0A and the CRC.
     ''' </summary>
-    Private Function RtuReacCoilStatus(ByVal station As Byte, ByVal functionCode As Byte, ByVal Address As UShort, ByVal numberOfPoints As UShort) As Byte()
+    Private Function RtuReadCoilStatus(ByVal station As Byte, ByVal functionCode As Byte, ByVal Address As UShort, ByVal numberOfPoints As UShort) As Byte()
         Dim dataMessage As Byte() = New Byte(7) {}
         dataMessage(0) = station
         dataMessage(1) = functionCode
@@ -291,14 +291,14 @@ Partial Public Class Form_02_Binary_Main
             formattedValue.AppendFormat("{0:X2} ", value) '大寫 X2 format specifier ensures, always two characters E.g., when i = 0; Ensures to display it as "00" rather than "0"; A would be displayed as "0A
         Next
 
-        Dim TmpVlue As String = formattedValue.ToString()
+        Dim hexText As String = formattedValue.ToString()
         ' Each byte takes three characters, "XX ", so cutting three drops the text of the extra
         ' last element of the receive buffer. For example, 6 bytes received gives 21 characters,
         ' cut to the 18 that show them. An empty array would give a length of -3, which Mid
         ' rejects.
-        TmpVlue = Mid(TmpVlue, 1, Len(TmpVlue) - 3)
+        hexText = Mid(hexText, 1, Len(hexText) - 3)
 
-        Return TmpVlue
+        Return hexText
 
     End Function
 
@@ -389,7 +389,7 @@ Partial Public Class Form_02_Binary_Main
                 'Extract 每 Byte 的 Bit
                 Dim BitContentConvert As Byte() = New Byte(receivedData.Length - 7) {}
                 Array.Copy(receivedData, 3, BitContentConvert, 0, BitContentConvert.Length)
-                Dim SigleBitContent As Boolean() = RTUConvertByteArrayToBooleanArray(BitContentConvert)
+                Dim bits As Boolean() = RTUConvertByteArrayToBooleanArray(BitContentConvert)
 
                 Me.txtResult_RtuFc02.Text = String.Empty      '清空 TextBox2 Content
 
@@ -398,7 +398,7 @@ Partial Public Class Form_02_Binary_Main
 
                 '###定義開關狀態的顯示效果，顥色、文字顯示
                 Dim IndexLoopCount As Integer = 0
-                For Each Bit As Boolean In SigleBitContent
+                For Each Bit As Boolean In bits
                     If IndexLoopCount < numberOfPoints Then   '2017/9//11 若 TextBox3(Quantity) = 5，於顯示結果的迴圈內應只讀五個數進來顯示
 
                         Me.txtResult_RtuFc02.Text += String.Format("{0}/ ", Bit)
@@ -497,7 +497,7 @@ Partial Public Class Form_02_Binary_Main
                 'Extract 每 Byte 的 Bit
                 Dim WordContentConvert As Byte() = New Byte(receivedData.Length - 7) {}
                 Array.Copy(receivedData, 3, WordContentConvert, 0, WordContentConvert.Length)
-                Dim SigleWordContent As UShort() = DataType.Word.ToArray(WordContentConvert)
+                Dim words As UShort() = DataType.Word.ToArray(WordContentConvert)
 
                 Me.txtResult_RtuFc03.Text = String.Empty      '清空 TextBox2 Content
 
@@ -509,7 +509,7 @@ Partial Public Class Form_02_Binary_Main
                 Dim IndexLoopCount As Integer = 0
 
                 '2017/9/11 新增 DataGridView Word 顯示
-                For Each Word As UShort In SigleWordContent
+                For Each Word As UShort In words
                     If IndexLoopCount < numberOfPoints Then
                         Me.txtResult_RtuFc03.Text += String.Format("{0}/ ", Word)
                         ' Values above 32767 are shown as signed 16-bit numbers. For example,
@@ -609,7 +609,7 @@ Partial Public Class Form_02_Binary_Main
                 'Extract 每 Byte 的 Bit
                 Dim WordContentConvert As Byte() = New Byte(receivedData.Length - 7) {}
                 Array.Copy(receivedData, 3, WordContentConvert, 0, WordContentConvert.Length)
-                Dim SigleWordContent As UShort() = DataType.Word.ToArray(WordContentConvert)
+                Dim words As UShort() = DataType.Word.ToArray(WordContentConvert)
 
                 Me.txtResult_RtuFc04.Text = String.Empty      '清空 TextBox2 Content
 
@@ -621,7 +621,7 @@ Partial Public Class Form_02_Binary_Main
                 Dim IndexLoopCount As Integer = 0
 
                 '2017/9/11 新增 DataGridView Word 顯示
-                For Each Word As UShort In SigleWordContent
+                For Each Word As UShort In words
                     If IndexLoopCount < numberOfPoints Then
                         Me.txtResult_RtuFc04.Text += String.Format("{0}/ ", Word)
                         If Word > 32767 Then '大於 16 bit

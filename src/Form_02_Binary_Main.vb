@@ -115,8 +115,8 @@ Partial Public Class Form_02_Binary_Main
     ''' </summary>
     Private SerialPort1_mReceiveByte_HD_200M As Integer
     Private zhenzhantime As Integer
-    Private iii As Integer
-    Private iii_2 As Integer
+    Private comBufferCount As Integer
+    Private comBuffer2Count As Integer
     ''' <summary>
     ''' Starts False. It changes only where code assigns it.
     ''' </summary>
