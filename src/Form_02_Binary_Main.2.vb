@@ -550,8 +550,8 @@ Partial Public Class Form_02_Binary_Main
         Port = Txt_MdTcpSlavePort.Text
 
         mSocket = New Socket(AddressFamily.InterNetwork, SocketType.Stream, ProtocolType.Tcp)
-        mSocket.ReceiveBufferSize = 256
-        mSocket.SendBufferSize = 256
+        mSocket.ReceiveBufferSize = READ_BUFFER_SIZE
+        mSocket.SendBufferSize = WRITE_BUFFER_SIZE
         ' IPAddress.Parse accepts only a literal IPv4 address, not a host name. The port text is
         ' converted to a number implicitly. Connect blocks until the slave accepts or the attempt
         ' fails.

@@ -34,7 +34,7 @@ Partial Public Class Form_02_Binary_Main
 				Txt_MdTcpFc04ReceiveMsg.Text = Display(buffData)
 				ModbusTCP_FC04_Record_times_Currently += 1
 				LaLbl_MdTcpFc04RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC04_Record_times_Currently
-				Dim total As Integer = Convert.ToInt32(ModbusTCP_FC04_Record_times_Currently)
+				Dim total As Integer = ModbusTCP_FC04_Record_times_Currently
 				' Outside Log mode sampleRow stays 1, so each read overwrites row 1.
 				Dim sampleRow As Integer = 1
 				If CkBox_MdTcpFc04Log.Checked Then
@@ -70,8 +70,7 @@ Partial Public Class Form_02_Binary_Main
 					Dim intValue As Integer = Convert.ToInt16(rxBuffHex, 16)
 					Txt_MdTcpFc04Result3.Text = Txt_MdTcpFc04Result3.Text & intValue & vbCrLf
 
-					Dim rxBuff As String = Mid(Txt_MdTcpFc04ReceiveMsg.Text, 4 * (register - 1) + 19, 4)
-					Dgv_MdTcpFc04(register + 1, sampleRow).Value = Convert.ToInt16(rxBuff, 16)
+					Dgv_MdTcpFc04(register + 1, sampleRow).Value = Convert.ToInt16(rxBuffHex, 16)
 					' Row 0 labels each column with its register address. Start 100 gives word
 					' 100, 101, and so on.
 					Dgv_MdTcpFc04(register + 1, 0).Value = " word" + "  " & (startaddress + register - 1)
@@ -116,7 +115,7 @@ Partial Public Class Form_02_Binary_Main
 	Private Function Read() As Byte()
 		'讀取回數據作判斷用
 		Dim stream As NetworkStream = New NetworkStream(mSocket)
-		Dim buffRecei(255) As Byte
+		Dim buffRecei(READ_BUFFER_SIZE - 1) As Byte
 		' One Receive of up to 256 bytes is taken as the whole reply. Unfilled bytes stay zero
 		' because the buffer is new on each call.
 		If stream.CanRead Then
@@ -137,7 +136,7 @@ Partial Public Class Form_02_Binary_Main
 	Private Function Read_FC03() As Byte()
 		'讀取回數據作判斷用
 		Dim stream As NetworkStream = New NetworkStream(mSocket)
-		Dim buffRecei(255) As Byte
+		Dim buffRecei(READ_BUFFER_SIZE - 1) As Byte
 		If stream.CanRead Then
 			mSocket.Receive(buffRecei, buffRecei.Length, SocketFlags.None)
 		End If
@@ -397,7 +396,7 @@ Partial Public Class Form_02_Binary_Main
 
 				ModbusTCP_FC01_Record_times_Currently += 1
 				Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC01_Record_times_Currently
-				Dim total As Integer = Convert.ToInt32(ModbusTCP_FC01_Record_times_Currently)
+				Dim total As Integer = ModbusTCP_FC01_Record_times_Currently
 				Dim sampleRow As Integer = 1
 				If CkBox_MdTcpFc01Log.Checked Then
 					If RdBtn_MdTcpFc01Up.Checked Then

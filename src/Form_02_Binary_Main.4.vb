@@ -197,8 +197,6 @@ Partial Public Class Form_02_Binary_Main
 		End Try
 	End Sub
 	Private Function WriteSingleCoil(ByVal id As UShort, ByVal slaveAddress As Byte, ByVal startAddress As UShort, ByVal functionCode As Byte, ByVal data As UShort) As Byte()
-		Dim frameLen As Integer = 6
-		frameLen += 6
 		' Bytes 0 to 5 are the MBAP header: transaction id high and low, protocol id 0, and a
 		' length of 6 for unit id, function code, two address bytes and two value bytes. Byte 11
 		' is always 0, so ON goes out as FF 00 and OFF as 00 00. data must stay within 0..255 or
@@ -209,7 +207,7 @@ Partial Public Class Form_02_Binary_Main
 	Private Function Read_FC05() As Byte()
 		Dim netStream As New NetworkStream(mSocket)
 		' The buffer is larger than the 12-byte reply, but only the first 12 bytes are shown.
-		Dim expData As Byte() = New Byte(255) {}
+		Dim expData As Byte() = New Byte(READ_BUFFER_SIZE - 1) {}
 		If netStream.CanRead Then
 			mSocket.Receive(expData, expData.Length, SocketFlags.None)
 			Return expData
@@ -288,7 +286,7 @@ Partial Public Class Form_02_Binary_Main
 				Lbl_MdTcpFc02RecordTimesCurrently.Text = ("目前次數:" & "　") & ModbusTCP_FC02_Record_times_Currently
 
 				'--At DataGridView show Result.
-				Dim DataGridX As Integer = Convert.ToInt32(ModbusTCP_FC02_Record_times_Currently)
+				Dim DataGridX As Integer = ModbusTCP_FC02_Record_times_Currently
 				Dim DataGridY As Integer = 1   '1==row 1 , insert 
 
 				If CkBox_MdTcpFc02Log.Checked = True Then
@@ -527,7 +525,7 @@ Partial Public Class Form_02_Binary_Main
 
 
 				'--At DataGridView show Result.
-				Dim DataGridX As Integer = Convert.ToInt32(ModbusTCP_FC03_Record_times_Currently)
+				Dim DataGridX As Integer = ModbusTCP_FC03_Record_times_Currently
 				Dim DataGridY As Integer = 1   '1==row 1 , insert 
 
 				If CkBox_MdTcpFc03Log.Checked = True Then
@@ -567,9 +565,7 @@ Partial Public Class Form_02_Binary_Main
 
 					Txt_MdTcpFc03Result3.Text &= int_X & vbCrLf
 
-					Dim str_Value As String = Mid(Txt_MdTcpFc03ReceiveMsg.Text, ((CellX - 1) * 4) + 19, 4)
-
-					Dgv_MdTcpFc03.Item(CellX + 1, DataGridY).Value = Convert.ToInt16(str_Value, 16)
+					Dgv_MdTcpFc03.Item(CellX + 1, DataGridY).Value = Convert.ToInt16(str_X, 16)
 					' Register n sits in column n + 1, after the date and time columns, and is
 					' labelled with address startAddress + n - 1.
 					Dgv_MdTcpFc03.Item(CellX + 1, 0).Value = " word  " & (startAddress + CellX - 1)
