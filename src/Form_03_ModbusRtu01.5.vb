@@ -76,7 +76,7 @@ Partial Public Class Form_03_ModbusRtu01
                 Txt_RtuFc01ReceiMsg.Text = DisplayReceiveValue(readValueBytes)
                 Dim realValueArray(readValueBytes.Length - 7) As Byte
                 Array.Copy(readValueBytes, 3, realValueArray, 0, realValueArray.Length)
-                Dim boolRevelue() As Boolean = RTUConvertByteArrayToBooleanArray(realValueArray)
+                Dim bitValues() As Boolean = RTUConvertByteArrayToBooleanArray(realValueArray)
                 Txt_MdRtuFc01Result1.Text = String.Empty
                 ModbusRtu_FC01_Record_times_Currently += 1
                 Lbl_MdRtuFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC01_Record_times_Currently
@@ -99,9 +99,9 @@ Partial Public Class Form_03_ModbusRtu01
                 Dim vMil As String = rowTime.ToString("fff")
                 Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil.Substring(Len(vMil) - 3, 3)
                 For datatimes As Integer = 0 To numberOfPoints - 1
-                    Txt_MdRtuFc01Result1.Text += String.Format("{0}/ ", boolRevelue(datatimes))
-                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Value = If(boolRevelue(datatimes), "ON", "OFF")
-                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Style.BackColor = If(boolRevelue(datatimes), Color.Yellow, Color.Silver)
+                    Txt_MdRtuFc01Result1.Text += String.Format("{0}/ ", bitValues(datatimes))
+                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Value = If(bitValues(datatimes), "ON", "OFF")
+                    Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Style.BackColor = If(bitValues(datatimes), Color.Yellow, Color.Silver)
                     Dgv_MdRtuFc01(datatimes + 2, 0).Value = (Address + datatimes)
                 Next
                 For datatimes As Integer = numberOfPoints + 2 To 18 Step 1
@@ -166,7 +166,7 @@ Partial Public Class Form_03_ModbusRtu01
                 ' index 3.
                 Dim realValueArray(readValueBytes.Length - 7) As Byte  '建立資料緩衝陣列
                 Array.Copy(readValueBytes, 3, realValueArray, 0, realValueArray.Length)   '將回應指令中的資料複製到資料緩衝陣列
-                Dim boolRevelue() As Boolean = RTUConvertByteArrayToBooleanArray(realValueArray)  '將資料緩衝陣列轉換布林陣列資料
+                Dim bitValues() As Boolean = RTUConvertByteArrayToBooleanArray(realValueArray)  '將資料緩衝陣列轉換布林陣列資料
                 Txt_MdRtuFc02Result1.Text = String.Empty
                 ModbusRtu_FC02_Record_times_Currently += 1
                 Lbl_MdRtuFc02RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC02_Record_times_Currently
@@ -200,13 +200,13 @@ Partial Public Class Form_03_ModbusRtu01
                 vMil = vMil.Substring(Len(vMil) - 3, 3)
                 Dgv_MdRtuFc02(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil
                 Dim datatimes As Integer = 0
-                For Each wordValue As Boolean In boolRevelue       '將每個資料顯示
+                For Each bitValue As Boolean In bitValues       '將每個資料顯示
                     ' Only the first numberOfPoints values are shown. Bits arrive packed in whole
                     ' bytes, 10 inputs taking 2 bytes, so any values past the requested count are
                     ' ignored.
                     If datatimes < numberOfPoints Then
-                        Txt_MdRtuFc02Result1.Text += String.Format("{0}/ ", wordValue)
-                        If (wordValue = CBool("True")) Then
+                        Txt_MdRtuFc02Result1.Text += String.Format("{0}/ ", bitValue)
+                        If (bitValue = CBool("True")) Then
                             Dgv_MdRtuFc02(datatimes + 2, RowsNumber).Value = "ON"
                             Dgv_MdRtuFc02(datatimes + 2, RowsNumber).Style.BackColor = Color.Yellow
                         Else
@@ -216,7 +216,7 @@ Partial Public Class Form_03_ModbusRtu01
                         Dgv_MdRtuFc02(datatimes + 2, 0).Value = (Address + datatimes)
                         datatimes += 1
                     End If
-                Next wordValue
+                Next bitValue
                 ' Columns past the requested count, up to column 18, are blanked so values from an
                 ' earlier read with more points do not remain in this row.
                 For datatimes = numberOfPoints + 2 To 18 Step 1
@@ -328,7 +328,7 @@ Partial Public Class Form_03_ModbusRtu01
                 ' index 3.
                 Dim realValueArray(readValueBytes.Length - 7) As Byte  '建立資料緩衝陣列
                 Array.Copy(readValueBytes, 3, realValueArray, 0, realValueArray.Length)   '將回應指令中的資料複製到資料緩衝陣列
-                Dim WordRevelue() As UShort = DataType.Word.ToArray(realValueArray)  '將資料緩衝陣列轉換Word陣列資料
+                Dim wordValues() As UShort = DataType.Word.ToArray(realValueArray)  '將資料緩衝陣列轉換Word陣列資料
                 Txt_MdRtuFc03Result1.Text = String.Empty
                 ModbusRtu_FC03_Record_times_Currently += 1
                 Lbl_MdRtuFc03RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC03_Record_times_Currently
@@ -359,7 +359,7 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc03(1, RowsNumber).Value = " " & Format(rowTime, "T") & "." & vMil
 
                 Dim datatimes As Integer = 0
-                For Each wordValue As UShort In WordRevelue       '將每個資料顯示
+                For Each wordValue As UShort In wordValues       '將每個資料顯示
                     If datatimes < numberOfPoints Then
 
                         Txt_MdRtuFc03Result1.Text += String.Format("{0}/ ", wordValue)

@@ -58,8 +58,8 @@ Partial Public Class Form_03_ModbusRtu01
 
                 '=================================================================================================================
                 Dgv_MdRtuFc04.Visible = False
-                Dim rtuDgvColumnNumeric As Integer
-                rtuDgvColumnNumeric = Convert.ToInt32(ModbusRtu_FC04_Record_times_Currently)
+                Dim recordNumber As Integer
+                recordNumber = Convert.ToInt32(ModbusRtu_FC04_Record_times_Currently)
                 Dim DgvRowsNumeric As Integer = 1
                 If CkBox_MdRtuFc04Log.Checked Then
                     If RdBtn_MdRtuFc04Up.Checked Then
@@ -71,13 +71,13 @@ Partial Public Class Form_03_ModbusRtu01
                     If RdBtn_MdRtuFc04Down.Checked Then
                         ' Down mode writes reading n to row n. The appended row keeps that index
                         ' in range, since the grid starts with 7 rows.
-                        DgvRowsNumeric = rtuDgvColumnNumeric
+                        DgvRowsNumeric = recordNumber
                         Dgv_MdRtuFc04.Rows.Add()
                     End If
                 End If
                 ' Moving the current cell scrolls the grid to the row just written.
                 Dgv_MdRtuFc04.CurrentCell = Dgv_MdRtuFc04(1, DgvRowsNumeric)
-                Dgv_MdRtuFc04.Rows(DgvRowsNumeric).HeaderCell.Value = Convert.ToString(rtuDgvColumnNumeric)  '列標題文字設定
+                Dgv_MdRtuFc04.Rows(DgvRowsNumeric).HeaderCell.Value = Convert.ToString(recordNumber)  '列標題文字設定
                 Dgv_MdRtuFc04(0, DgvRowsNumeric).Value = Format(Now(), "d") & "  "
                 Dim rowTime As DateTime = Now()
                 Dim strMillisecond As String = rowTime.ToString("fff")
@@ -491,24 +491,24 @@ Partial Public Class Form_03_ModbusRtu01
                 Dec_low = Txt_Dec_low.Text
                 Dec_high = Txt_Dec_high.Text
 
-                Dim value21 As Int16
-                ' value21 and value22 feed only the test boxes; the frame is built from Dec_low
+                Dim signedLow As Int16
+                ' signedLow and signedHigh feed only the test boxes; the frame is built from Dec_low
                 ' and Dec_high. x - 65536 maps 32768 to -32768 and 65535 to -1.
                 If Txt_Dec_low.Text >= 32768 Then
-                    value21 = Txt_Dec_low.Text - 65536
-                    Txt_Dec_low_test.Text = value21
+                    signedLow = Txt_Dec_low.Text - 65536
+                    Txt_Dec_low_test.Text = signedLow
                 Else
-                    value21 = Txt_Dec_low.Text
-                    Txt_Dec_low_test.Text = value21
+                    signedLow = Txt_Dec_low.Text
+                    Txt_Dec_low_test.Text = signedLow
                 End If
 
-                Dim value22 As Int16
+                Dim signedHigh As Int16
                 If Txt_Dec_high.Text >= 32768 Then
-                    value22 = Txt_Dec_high.Text - 65536
-                    Txt_Dec_high_test.Text = value22
+                    signedHigh = Txt_Dec_high.Text - 65536
+                    Txt_Dec_high_test.Text = signedHigh
                 Else
-                    value22 = Txt_Dec_high.Text
-                    Txt_Dec_high_test.Text = value22
+                    signedHigh = Txt_Dec_high.Text
+                    Txt_Dec_high_test.Text = signedHigh
                 End If
 
                 '=================================================================================================================
@@ -642,8 +642,8 @@ Partial Public Class Form_03_ModbusRtu01
             '-------------------------------------------------------------------------------
             '-------------------------------------------------------------------------------------------------------------------
             Dim strlog As String = ""
-            For Each CpuLoad As String In OutPutText
-                strlog += CpuLoad & vbNewLine
+            For Each csvLine As String In OutPutText
+                strlog += csvLine & vbNewLine
             Next
             SaveUtf8WithBom(FilePath, strlog)
 

@@ -544,11 +544,11 @@ Partial Public Class Form_03_ModbusRtu01
 
             Dgv_MdRtuFc16(0, 1).Value = Format(Now, "d") & "  "
             Dim rowTime As DateTime = Now
-            Dim Tickt As String = rowTime.ToString("fff")
+            Dim strMillisecond As String = rowTime.ToString("fff")
             ' The millisecond part is taken from the same moment as the shown time, always as 3
             ' digits, so Substring keeps it whole.
-            Tickt = Tickt.Substring(Len(Tickt) - 3, 3)
-            Dgv_MdRtuFc16(1, 1).Value = "'" & Format(rowTime, "T") & "." & Tickt
+            strMillisecond = strMillisecond.Substring(Len(strMillisecond) - 3, 3)
+            Dgv_MdRtuFc16(1, 1).Value = "'" & Format(rowTime, "T") & "." & strMillisecond
             '
             For c = (Length + 2) To 18
                 ' This clears columns past the written count up to column 18, so values left by a

@@ -276,13 +276,13 @@ Partial Public Class Form_03_ModbusRtu01
 
             Dgv_MdRtuFc15(0, 1).Value = Format(Now(), "d") & "  "
             Dim rowTime As DateTime = Now()
-            Dim Timer_MS As String = rowTime.ToString("fff")
+            Dim strMillisecond As String = rowTime.ToString("fff")
 
             ' The millisecond part is taken from the same moment as the shown time, always as 3
             ' digits, so Substring keeps it whole.
-            Timer_MS = Timer_MS.Substring(Len(Timer_MS) - 3, 3)
+            strMillisecond = strMillisecond.Substring(Len(strMillisecond) - 3, 3)
 
-            Dgv_MdRtuFc15(1, 1).Value = "'" & Format(rowTime, "T") & "." & Timer_MS
+            Dgv_MdRtuFc15(1, 1).Value = "'" & Format(rowTime, "T") & "." & strMillisecond
 
             ' Columns past the written coils, up to 97, are reset so earlier values don't look
             ' current. Column 97 is the last one the clear routine fills.
@@ -448,15 +448,15 @@ Partial Public Class Form_03_ModbusRtu01
             Dim station As Byte = CByte(NmrUD_MdRtuFc08Station.Text)
             Dim functionCode As Byte = CByte(8)
             Dim Address As UInt16 = CUShort(NmrUD_MdRtuFc08Address.Text)
-            Dim valuestring As Integer = CInt(NmrUD_MdRtuFc08SetValue.Text)
+            Dim registerValue As Integer = CInt(NmrUD_MdRtuFc08SetValue.Text)
 
             ' A negative entry becomes its 16-bit two's complement, so -1 becomes 65535 (FFFF).
             ' Anything outside -65536 to 65535 makes the UInt16 conversion throw.
-            If (valuestring < 0) Then
-                valuestring += &H10000
+            If (registerValue < 0) Then
+                registerValue += &H10000
             End If
 
-            Dim value As UInt16 = CType(valuestring, UInt16)
+            Dim value As UInt16 = CType(registerValue, UInt16)
             Dim msg_ As Byte() = RtuWriteHoldingRegister(station, functionCode, Address, value) '写入一个寄存器，发送的帧
             Txt_RtuFc08SendMsg.Text = DisplayValue(msg_)
             Me.RtuSerialPort.Write(msg_, 0, msg_.Length) '发送帧
@@ -575,7 +575,7 @@ Partial Public Class Form_03_ModbusRtu01
     End Sub
 
 
-    Private Sub TabControl_Rtu_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
+    Private Sub TabControl1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl1.SelectedIndexChanged
         ConnectError()
     End Sub
 
