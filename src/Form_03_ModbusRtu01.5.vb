@@ -171,7 +171,7 @@ Partial Public Class Form_03_ModbusRtu01
                 ModbusRtu_FC02_Record_times_Currently += 1
                 Lbl_MdRtuFc02RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC02_Record_times_Currently
 
-                Dim RecordTimes As Integer = Convert.ToInt32(ModbusRtu_FC02_Record_times_Currently)
+                Dim RecordTimes As Integer = ModbusRtu_FC02_Record_times_Currently
                 Dim RowsNumber As Integer = 1
                 Dgv_MdRtuFc02.Visible = False
 
@@ -334,7 +334,7 @@ Partial Public Class Form_03_ModbusRtu01
                 Lbl_MdRtuFc03RecordTimesCurrently.Text = "目前次數:　" & ModbusRtu_FC03_Record_times_Currently
 
 
-                Dim RecordTimes As Integer = Convert.ToInt32(ModbusRtu_FC03_Record_times_Currently)
+                Dim RecordTimes As Integer = ModbusRtu_FC03_Record_times_Currently
                 Dim RowsNumber As Integer = 1
                 Dgv_MdRtuFc03.Visible = False
 

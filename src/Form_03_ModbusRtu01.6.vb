@@ -59,7 +59,7 @@ Partial Public Class Form_03_ModbusRtu01
                 '=================================================================================================================
                 Dgv_MdRtuFc04.Visible = False
                 Dim recordNumber As Integer
-                recordNumber = Convert.ToInt32(ModbusRtu_FC04_Record_times_Currently)
+                recordNumber = ModbusRtu_FC04_Record_times_Currently
                 Dim DgvRowsNumeric As Integer = 1
                 If CkBox_MdRtuFc04Log.Checked Then
                     If RdBtn_MdRtuFc04Up.Checked Then
@@ -522,7 +522,6 @@ Partial Public Class Form_03_ModbusRtu01
                 Dim RtuFunctionCode As Byte = &H10
                 Dim multiStartAddress As UShort = Convert.ToUInt16(Me.NmrUD_MdRtuFc06Address.Value) 'writeaddress
                 Dim multiAddrQty As Integer = 2 '寄存器數量
-                Dim multiAddrBuff(multiAddrQty - 1) As Integer
                 Dim multiAddrBuff16(multiAddrQty - 1) As UShort
                 ' The low word goes to the start address and the high word to the next one: 70000
                 ' writes 4464, then 1.

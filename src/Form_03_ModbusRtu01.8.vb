@@ -253,12 +253,7 @@ Partial Public Class Form_03_ModbusRtu01
                     Row_ += 1
                 End If
             Next
-            Dim Length As Integer = CInt(NmrUD_MdRtuFc15Qty.Value)
-            Dim value_sub(Coils_Bit_Length) As Byte
-
-
-            Array.Copy(value, 0, value_sub, 0, value.Length)
-            Dim msg_ As Byte() = RtuForceMultiplecoils(station, functionCode, Address, CUShort(Length), value_sub)
+            Dim msg_ As Byte() = RtuForceMultiplecoils(station, functionCode, Address, CUShort(Qty), value)
             '''多线圈，发送数据需要将线圈值由整园转为byte数组
             Txt_RtuFc15SendMsg.Text = DisplayValue(msg_)
             Me.RtuSerialPort.Write(msg_, 0, msg_.Length) '发送帧
