@@ -190,11 +190,11 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc01.Rows(rowIndex).HeaderCell.Value = Convert.ToString(recordCount)
                 Dgv_MdAsciiFc01(0, rowIndex).Value = Format(Now, "d") & "  "
                 Dim timeNow As DateTime = Now
-                Dim tick As String = timeNow.ToString("fff")
+                Dim milliseconds As String = timeNow.ToString("fff")
                 ' The milliseconds of the same moment follow the seconds; they are always three
                 ' digits, so all three are kept.
-                tick = tick.Substring(Len(tick) - 3, 3)
-                Dgv_MdAsciiFc01(1, rowIndex).Value = "'" & Format(timeNow, "T") & "." & tick
+                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
+                Dgv_MdAsciiFc01(1, rowIndex).Value = "'" & Format(timeNow, "T") & "." & milliseconds
                 Dim bitIndex As Integer = 0
                 For Each bit As Boolean In bits
                     ' The last data byte is padded to 8 bits, so only the first quantity bits are

@@ -99,9 +99,9 @@ Partial Public Class Form_04_ModbusAscii01
                 ' The milliseconds of the same moment follow the seconds: 14:05:32 and 678 ms
                 ' gives "14:05:32.678".
                 Dim timeNow As DateTime = Now
-                Dim str_day_time As String = timeNow.ToString("fff")
-                str_day_time = str_day_time.Substring(Len(str_day_time) - 3, 3)
-                Dgv_MdAsciiFc02.Item(1, T_value).Value = "'" & Format$(timeNow, "T") & "." & str_day_time
+                Dim milliseconds As String = timeNow.ToString("fff")
+                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
+                Dgv_MdAsciiFc02.Item(1, T_value).Value = "'" & Format$(timeNow, "T") & "." & milliseconds
 
                 Dim valueCount As Integer = 0
 
@@ -421,9 +421,9 @@ Partial Public Class Form_04_ModbusAscii01
             Dgv_MdAsciiFc16.Item(0, 1).Value = Format$(Now, "d") & "  "
 
             Dim timeNow As DateTime = Now
-            Dim str_day_time As String = timeNow.ToString("fff")
-            str_day_time = str_day_time.Substring(Len(str_day_time) - 3, 3)
-            Dgv_MdAsciiFc16.Item(1, 1).Value = "'" + Format$(timeNow, "T") + "." + str_day_time
+            Dim milliseconds As String = timeNow.ToString("fff")
+            milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
+            Dgv_MdAsciiFc16.Item(1, 1).Value = "'" + Format$(timeNow, "T") + "." + milliseconds
 
             For i = NumberOfPoint + 2 To 18
                 Dgv_MdAsciiFc16.Item(i, 1).Value = ""

@@ -78,12 +78,12 @@ Partial Public Class Form_04_ModbusAscii01
 
             Dgv_MdAsciiFc15.Item(0, 1).Value = Format(Now, "d") & "  " '加空白鍵
             Dim 現在時間 As DateTime = Now
-            Dim ClockTickCount As String = 現在時間.ToString("fff")
+            Dim milliseconds As String = 現在時間.ToString("fff")
             ' The milliseconds are always three digits, so all three are kept.
-            ClockTickCount = ClockTickCount.Substring(Len(ClockTickCount) - 3, 3)
+            milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
             ' The leading apostrophe is part of the cell text and is written into the saved CSV as
             ' well.
-            Dgv_MdAsciiFc15.Item(1, 1).Value = "'" & Format(現在時間, "T") & "." & ClockTickCount '加秒數
+            Dgv_MdAsciiFc15.Item(1, 1).Value = "'" & Format(現在時間, "T") & "." & milliseconds '加秒數
             ' This clears leftover cells from a previous, larger write, up to column 97, the last
             ' of the 96 coil columns.
             For 迴圈一 = 數量 + 2 To 97
