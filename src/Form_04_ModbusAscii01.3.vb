@@ -229,15 +229,15 @@ Partial Public Class Form_04_ModbusAscii01
         Dim station As Byte = CByte(NmrUD_MdAsciiFc06Station.Text)
         Dim functionCode As Byte = 6
         Dim Address As UShort = CUShort(NmrUD_MdAsciiFc06Address.Text)
-        Dim NumberOfpoint As UInt16
+        Dim registerValue As UInt16
         Dim signedValue As Integer = CInt(NmrUD_MdAsciiFc06Value.Text)
         ' Negative entries are sent as 16-bit two's complement, so -1 becomes 65535 and is sent as
         ' FFFF.
         If signedValue < 0 Then signedValue += 65536 ' convert to unsigned value
-        NumberOfpoint = CUShort(signedValue)
+        registerValue = CUShort(signedValue)
 
         Try
-            Dim message As String = AsciiWriteSingleRegister(station, functionCode, Address, NumberOfpoint)
+            Dim message As String = AsciiWriteSingleRegister(station, functionCode, Address, registerValue)
 
             message = message.ToUpper
             Txt_MdAsciiFc06SendMsg.Text = message
@@ -284,14 +284,14 @@ Partial Public Class Form_04_ModbusAscii01
         Dim wrapperFrame As String = ":" & modbusFrame & lrcValue.ToString("X2") & Trailer   '  3A : ... LRC(2 chars)  + Trailer
         Return wrapperFrame
     End Function
-    Private Function AsciiWriteSingleRegister(ByVal station As Byte, ByVal functionCode As Byte, ByVal Address As UShort, ByVal NumberOfPoint As UShort) As String
+    Private Function AsciiWriteSingleRegister(ByVal station As Byte, ByVal functionCode As Byte, ByVal Address As UShort, ByVal registerValue As UShort) As String
         '   Function code=FC 06, write single register，組合 Ascii 資料
         Dim modbusFrame As String        ' 一組指令
 
         modbusFrame = String.Format("{0:X2}", station)            '-----------------------------  station  2 Bytes String 16 進位
         modbusFrame &= String.Format("{0:x2}", functionCode)      '-----------------------------  FC01-FC06   2 Bytes String 16 進位
         modbusFrame &= String.Format("{0:x4}", Address)       ' FC01- FC06   Mode_bus 起始住址 ；Starting Address =設定地址
-        modbusFrame &= String.Format("{0:x4}", NumberOfPoint)     ' 4 Bytes String 16 進位     
+        modbusFrame &= String.Format("{0:x4}", registerValue)     ' 4 Bytes String 16 進位     
         '------------------------------------------------------------------------------------------------------
 
         Dim messageBytes() As Byte = ConvertHexToBytes(modbusFrame)
