@@ -73,35 +73,35 @@ Partial Public Class Form_04_ModbusAscii01
                     "目前次數:　" & CStr(ModbusAscii_FC02_Record_times_Currently)
 
                 Dgv_MdAsciiFc02.Visible = False
-                Dim T_R As Integer = System.Convert.ToInt32(ModbusAscii_FC02_Record_times_Currently)
-                Dim T_value As Integer = 1
+                Dim recordCount As Integer = System.Convert.ToInt32(ModbusAscii_FC02_Record_times_Currently)
+                Dim rowIndex As Integer = 1
 
                 ' In log mode, Up inserts at row 1 so the newest reading always sits just below
                 ' the frozen address row. Down appends, so reading n lands in row n. Without
                 ' logging, row 1 is overwritten each time.
                 If CkBox_MdAsciiFc02Log.Checked = True Then
                     If RdBtn_MdAsciiFc02Up.Checked = True Then
-                        T_value = 1
+                        rowIndex = 1
                         Dgv_MdAsciiFc02.Rows.Insert(1, 1)
                     End If
                     If RdBtn_MdAsciiFc02Down.Checked = True Then
-                        T_value = T_R
+                        rowIndex = recordCount
                         Dgv_MdAsciiFc02.Rows.Add()
 
                     End If
                 End If
 
                 ' Moving the current cell scrolls the grid to the row just written.
-                Dgv_MdAsciiFc02.CurrentCell = Dgv_MdAsciiFc02.Item(1, T_value)
+                Dgv_MdAsciiFc02.CurrentCell = Dgv_MdAsciiFc02.Item(1, rowIndex)
 
-                Dgv_MdAsciiFc02.Rows(T_value).HeaderCell.Value = System.Convert.ToString(T_R)
-                Dgv_MdAsciiFc02.Item(0, T_value).Value = Format$(Now, "d") & "  "
+                Dgv_MdAsciiFc02.Rows(rowIndex).HeaderCell.Value = System.Convert.ToString(recordCount)
+                Dgv_MdAsciiFc02.Item(0, rowIndex).Value = Format$(Now, "d") & "  "
                 ' The milliseconds of the same moment follow the seconds: 14:05:32 and 678 ms
                 ' gives "14:05:32.678".
                 Dim timeNow As DateTime = Now
                 Dim milliseconds As String = timeNow.ToString("fff")
                 milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
-                Dgv_MdAsciiFc02.Item(1, T_value).Value = "'" & Format$(timeNow, "T") & "." & milliseconds
+                Dgv_MdAsciiFc02.Item(1, rowIndex).Value = "'" & Format$(timeNow, "T") & "." & milliseconds
 
                 Dim valueCount As Integer = 0
 
@@ -111,11 +111,11 @@ Partial Public Class Form_04_ModbusAscii01
                     If valueCount < NumberOfPoint Then
                         Txt_MdAsciiFc02ResultMsg.Text += $"{V}/ "
                         If V = False Then
-                            Dgv_MdAsciiFc02.Item(valueCount + 2, T_value).Value = "OFF"
-                            Dgv_MdAsciiFc02.Item(valueCount + 2, T_value).Style.BackColor = Color.Silver
+                            Dgv_MdAsciiFc02.Item(valueCount + 2, rowIndex).Value = "OFF"
+                            Dgv_MdAsciiFc02.Item(valueCount + 2, rowIndex).Style.BackColor = Color.Silver
                         Else
-                            Dgv_MdAsciiFc02.Item(valueCount + 2, T_value).Value = "ON"
-                            Dgv_MdAsciiFc02.Item(valueCount + 2, T_value).Style.BackColor = Color.Yellow
+                            Dgv_MdAsciiFc02.Item(valueCount + 2, rowIndex).Value = "ON"
+                            Dgv_MdAsciiFc02.Item(valueCount + 2, rowIndex).Style.BackColor = Color.Yellow
                         End If
                         Dgv_MdAsciiFc02.Item(valueCount + 2, 0).Value = Address + valueCount
                         valueCount += 1
@@ -126,8 +126,8 @@ Partial Public Class Form_04_ModbusAscii01
                 ' left by an earlier, larger read do not linger. When NumberOfPoint + 2 exceeds
                 ' 18, nothing is cleared.
                 For i = NumberOfPoint + 2 To 18
-                    Dgv_MdAsciiFc02.Item(i, T_value).Value = ""
-                    Dgv_MdAsciiFc02.Item(i, T_value).Style.BackColor = Color.Empty
+                    Dgv_MdAsciiFc02.Item(i, rowIndex).Value = ""
+                    Dgv_MdAsciiFc02.Item(i, rowIndex).Style.BackColor = Color.Empty
                 Next
 
             End If
@@ -173,11 +173,11 @@ Partial Public Class Form_04_ModbusAscii01
                 Next
             Next
 
-            Dim Address_value As String = ""
+            Dim content As String = ""
             For Each V As String In Values_csv
-                Address_value = Address_value & V & vbNewLine
+                content = content & V & vbNewLine
             Next
-            SaveUtf8WithBom(TextFileName, Address_value)
+            SaveUtf8WithBom(TextFileName, content)
             Txt_MdAsciiFc02SaveFileName.Text = TextFileName & "  存檔完成"
 
         Catch ex As Exception
