@@ -80,7 +80,7 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc03.Visible = False                                                      ' Disable Dgv
                 ' row_now is the reading number, and row is the grid row written. Row 0 is the
                 ' address row, so data starts at row 1.
-                Dim row_now As Integer = Convert.ToInt32(ModbusAscii_FC03_Record_times_Currently)        ' 目前現在的資料量
+                Dim row_now As Integer = ModbusAscii_FC03_Record_times_Currently        ' 目前現在的資料量
                 Dim row As Integer = 1                                                               ' 先將預設最低版(第1行) row = 1
                 ' With Log off (Active mode) no row is added, and row 1 is overwritten on every
                 ' reading.
@@ -646,7 +646,7 @@ Partial Public Class Form_04_ModbusAscii01
                 '-----------  dgv_ModbusAscii_FC04 & save csv (START)------------------------------------------------------------------------------------------------
                 ' insert 到第一行
                 Dgv_MdAsciiFc04.Visible = False                                                      ' Disable Dgv
-                Dim row_now As Integer = Convert.ToInt32(ModbusAscii_FC04_Record_times_Currently)        ' 目前現在的資料量
+                Dim row_now As Integer = ModbusAscii_FC04_Record_times_Currently        ' 目前現在的資料量
                 Dim row As Integer = 1                                                               ' 先將預設最低版(第1行) row = 1
                 If CkBox_MdAsciiFc04Log.Checked = True Then
                     If RdBtn_MdAsciiFc04Up.Checked = True Then

@@ -170,7 +170,7 @@ Partial Public Class Form_04_ModbusAscii01
                 Txt_MdAsciiFc01ResultMsg.Text = String.Empty
                 ModbusAscii_FC01_Record_times_Currently += 1
                 Lbl_MdAsciiFc01RecordTimesCurrently.Text = "目前次數:　" & CStr(ModbusAscii_FC01_Record_times_Currently)
-                Dim recordCount As Integer = Convert.ToInt32(ModbusAscii_FC01_Record_times_Currently)
+                Dim recordCount As Integer = ModbusAscii_FC01_Record_times_Currently
                 Dim rowIndex As Integer = 1
                 Dgv_MdAsciiFc01.Visible = False
                 ' In Log mode, Up inserts each reading just under header row 0, newest first. Down

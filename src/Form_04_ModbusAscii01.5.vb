@@ -73,7 +73,7 @@ Partial Public Class Form_04_ModbusAscii01
                     "目前次數:　" & CStr(ModbusAscii_FC02_Record_times_Currently)
 
                 Dgv_MdAsciiFc02.Visible = False
-                Dim recordCount As Integer = System.Convert.ToInt32(ModbusAscii_FC02_Record_times_Currently)
+                Dim recordCount As Integer = ModbusAscii_FC02_Record_times_Currently
                 Dim rowIndex As Integer = 1
 
                 ' In log mode, Up inserts at row 1 so the newest reading always sits just below
@@ -484,7 +484,7 @@ Partial Public Class Form_04_ModbusAscii01
         ' 0.
         Dim countBytes As UShort = CUShort(NumberOfPoint \ 8)
         If (NumberOfPoint Mod 8) >= 1 Then
-            countBytes += CType(1, UShort)
+            countBytes += 1
         End If
 
         ' Station number

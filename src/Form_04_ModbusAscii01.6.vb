@@ -241,10 +241,9 @@ Partial Public Class Form_04_ModbusAscii01
         End Try
     End Sub
     Public Function Reader(ByVal path As String) As String
-        Dim fileName As String = path
         ' StreamReader detects the UTF-8 BOM that SaveUtf8WithBom writes, so the BOM does not end
         ' up in the first header field.
-        Dim textFile As StreamReader = New StreamReader(fileName)
+        Dim textFile As StreamReader = New StreamReader(path)
         Dim theText As String = textFile.ReadToEnd
         textFile.Close()
         Return theText
