@@ -231,11 +231,11 @@ Partial Public Class Form_05_ModbusTcp01
                 'Modbus Tcp
                 Txt_MdTcpFc16ReceiveMsg.Text = Display_FC16_Read(RecvBufferS)
                 Dgv_MdTcpFc16.Item(0, 1).Value = Format(Now, "d") + "  "  '20230116
-                Dim D As String
+                Dim milliseconds As String
                 Dim WriteTime As Date = Now
                 ' This keeps the milliseconds of the time shown, e.g. "678".
-                D = WriteTime.ToString("fff")
-                Dgv_MdTcpFc16.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + D '20230515
+                milliseconds = WriteTime.ToString("fff")
+                Dgv_MdTcpFc16.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + milliseconds '20230515
                 Dgv_MdTcpFc16.CurrentCell = Dgv_MdTcpFc16.Item(1, 1)
 
 
@@ -715,10 +715,10 @@ Partial Public Class Form_05_ModbusTcp01
             ' Unlike FC16, date and time are written even when the reply fails the function-code
             ' check.
             Dgv_MdTcpFc15.Item(0, 1).Value = Format(Now, "d") + "  "  '20230116
-            Dim D As String
+            Dim milliseconds As String
             Dim WriteTime As Date = Now
-            D = WriteTime.ToString("fff")
-            Dgv_MdTcpFc15.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + D '20230515
+            milliseconds = WriteTime.ToString("fff")
+            Dgv_MdTcpFc15.Item(1, 1).Value = "'" + Format(WriteTime, "T") + "." + milliseconds '20230515
             '-------------------------------
 
             For MCcount = Qty + 2 To 97 '20220706

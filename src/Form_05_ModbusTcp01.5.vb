@@ -256,13 +256,13 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc04.CurrentCell = Dgv_MdTcpFc04(1, rows_tim)
                 Dgv_MdTcpFc04.Rows(rows_tim).HeaderCell.Value = Convert.ToString(intRend)
                 Dgv_MdTcpFc04(0, rows_tim).Value = Format(Now, "d") & "  "
-                Dim millisecons As String
+                Dim milliseconds As String
                 Dim readTime As Date = Now
                 ' This takes the milliseconds of the time shown and puts them after the seconds.
-                millisecons = readTime.ToString("fff")
+                milliseconds = readTime.ToString("fff")
 
-                Dgv_MdTcpFc04(1, rows_tim).Value = "'" & Format(readTime, "T") & "." & millisecons
-                Dgv_MdTcpFc04_straight(1, 0).Value = Format(readTime, "T") & "." & millisecons
+                Dgv_MdTcpFc04(1, rows_tim).Value = "'" & Format(readTime, "T") & "." & milliseconds
+                Dgv_MdTcpFc04_straight(1, 0).Value = Format(readTime, "T") & "." & milliseconds
                 Txt_MdTcpFc04Result2.Text = ""
                 Txt_MdTcpFc04Result3.Text = ""
 

@@ -214,10 +214,10 @@ Partial Public Class Form_05_ModbusTcp01
 
                 ' The fraction after the seconds is the milliseconds of the same time.
                 Dim readTime As Date = Now()
-                Dim tickcount2 As String = readTime.ToString("fff")
+                Dim milliseconds As String = readTime.ToString("fff")
 
-                Dgv_MdTcpFc01(1, Row_CurrentCell).Value = "'" & Format(readTime, "T") & "." & tickcount2
-                Dgv_MdTcpFc01_straight(1, 0).Value = Format(readTime, "T") & "." & tickcount2
+                Dgv_MdTcpFc01(1, Row_CurrentCell).Value = "'" & Format(readTime, "T") & "." & milliseconds
+                Dgv_MdTcpFc01_straight(1, 0).Value = Format(readTime, "T") & "." & milliseconds
 
                 Dim filling_tmp = 2
                 ' filling_tmp starts at 2 because columns 0 and 1 hold the date and time. Bit k

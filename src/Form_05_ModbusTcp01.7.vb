@@ -469,7 +469,7 @@ Partial Public Class Form_05_ModbusTcp01
 
                 Dim myline01 As Integer = CType(ModbusTCP_FC02_Record_times_Currently, System.Int32)
                 Dim myline02 As Integer = 1
-                Dim data02 As String
+                Dim milliseconds As String
 
                 Dgv_MdTcpFc02.Visible = False
                 Dgv_MdTcpFc02_straight.Visible = False
@@ -502,14 +502,13 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc02(0, myline02).Value = Format(logTime, "d") & "  "
 
                 ' .LocalTime 會有跳號問題需另想公式
-                data02 = logTime.ToString("fff")
+                milliseconds = logTime.ToString("fff")
                 ' The three millisecond digits of the same timestamp serve as the fraction
                 ' part, so they line up with its second.
-                data02 = data02.Substring(Len(data02) - 3, 3)
 
-                Dgv_MdTcpFc02(1, myline02).Value = "'" & Format(logTime, "T") & "." & data02
+                Dgv_MdTcpFc02(1, myline02).Value = "'" & Format(logTime, "T") & "." & milliseconds
 
-                Dgv_MdTcpFc02_straight(1, 0).Value = Format(logTime, "T") & "." & data02
+                Dgv_MdTcpFc02_straight(1, 0).Value = Format(logTime, "T") & "." & milliseconds
                 '*************************************
                 Dim x3 As Integer = 2
                 ' Columns 0 and 1 hold date and time, so input k (from 0) goes to column k + 2 and

@@ -213,9 +213,9 @@ Partial Public Class Form_05_ModbusTcp01
 
                 Dgv_MdTcpFc03(0, Dgv_MdTcpFc03_DownUp).Value = Format(Now, "d") & "  "
                 Dim readTime As Date = Now
-                Dim T2 As String = readTime.ToString("fff") ' in MilliSeconds
-                Dgv_MdTcpFc03(1, Dgv_MdTcpFc03_DownUp).Value = Format(readTime, "T") & "." & T2
-                Dgv_MdTcpFc03_straight(1, 0).Value = Format(readTime, "T") & "." & T2
+                Dim milliseconds As String = readTime.ToString("fff") ' in MilliSeconds
+                Dgv_MdTcpFc03(1, Dgv_MdTcpFc03_DownUp).Value = Format(readTime, "T") & "." & milliseconds
+                Dgv_MdTcpFc03_straight(1, 0).Value = Format(readTime, "T") & "." & milliseconds
 
                 Txt_MdTcpFc03Result2.Text = ""
                 Txt_MdTcpFc03Result3.Text = ""
