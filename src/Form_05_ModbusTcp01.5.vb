@@ -411,23 +411,23 @@ Partial Public Class Form_05_ModbusTcp01
 
     Private Function Read() As Byte()
         Dim socketStream As NetworkStream
-        Dim buffReceive___001(255) As Byte
+        Dim replyBuffer(255) As Byte
         ' The stream is only used for CanRead. Receive blocks until data arrives or the socket
         ' closes, and unused buffer bytes stay 0.
         socketStream = New NetworkStream(mSocket)
         If socketStream.CanRead Then
-            mSocket.Receive(buffReceive___001, buffReceive___001.Length, SocketFlags.None)
+            mSocket.Receive(replyBuffer, replyBuffer.Length, SocketFlags.None)
         End If
-        Return buffReceive___001
+        Return replyBuffer
     End Function
     Private Function Read_FC04() As Byte()
         Dim socketStream As NetworkStream
-        Dim buffReceive___001(255) As Byte
+        Dim replyBuffer(255) As Byte
         socketStream = New NetworkStream(mSocket)
         If socketStream.CanRead Then
-            ReceiveModbusReply(buffReceive___001)
+            ReceiveModbusReply(replyBuffer)
         End If
-        Return buffReceive___001
+        Return replyBuffer
     End Function
     Private Function Read_FC01() As Byte()
         Dim socketStream_FC01 As NetworkStream = New NetworkStream(mSocket)
@@ -440,12 +440,12 @@ Partial Public Class Form_05_ModbusTcp01
     End Function
     Private Function Read_FC03() As Byte()
         Dim socketStream As NetworkStream
-        Dim buffReceive___001(255) As Byte
+        Dim replyBuffer(255) As Byte
         socketStream = New NetworkStream(mSocket)
         If socketStream.CanRead Then
-            ReceiveModbusReply(buffReceive___001)
+            ReceiveModbusReply(replyBuffer)
         End If
-        Return buffReceive___001
+        Return replyBuffer
     End Function
     Private Function Write(frame As Byte()) As Integer
         ' This returns the number of bytes handed to the socket.
