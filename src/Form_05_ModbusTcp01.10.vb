@@ -11,7 +11,7 @@ Partial Public Class Form_05_ModbusTcp01
 
         Try
             Dim fname As String
-            Dim Temptext As String
+            Dim csvText As String
             ' Now is read once for the whole "_yyyyMMdd_HHmmss.csv" suffix, so all parts come
             ' from the same moment.
             Dim SaveTime As Date = Now
@@ -48,11 +48,11 @@ Partial Public Class Form_05_ModbusTcp01
                 Next
             Next
 
-            Temptext = ""
+            csvText = ""
             For Each row In CsvLines
-                Temptext = Temptext & row & vbNewLine
+                csvText = csvText & row & vbNewLine
             Next
-            SaveUtf8WithBom(fname, Temptext) '以utf-8 的BOM CSV 格式寫入檔案，解決window 10的中文亂碼問題。
+            SaveUtf8WithBom(fname, csvText) '以utf-8 的BOM CSV 格式寫入檔案，解決window 10的中文亂碼問題。
 
             Txt_MdTcpFc01SaveFileName.Text = fname + "     存檔完成"
         Catch ex As Exception

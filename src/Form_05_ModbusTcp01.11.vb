@@ -18,7 +18,7 @@ Partial Public Class Form_05_ModbusTcp01
 
             Dim SaveName As String
             Dim ab As Integer
-            Dim FileName As String
+            Dim csvText As String
             Dim DataArray As String()
             ' Builds the suffix "_yyyyMMdd_HHmmss.csv", so each save gets a new file within the
             ' same second's resolution. A name typed as "run1" becomes "run1_<date>_<time>.csv".
@@ -55,13 +55,13 @@ Partial Public Class Form_05_ModbusTcp01
                 Next
             Next
 
-            FileName = ""
+            csvText = ""
             For Each a As String In DataArray
-                FileName = FileName & a & vbCrLf
+                csvText = csvText & a & vbCrLf
             Next
             ' The whole text is built in memory first, so nothing is written if any cell read
             ' throws.
-            SaveUtf8WithBom(SaveName, FileName)
+            SaveUtf8WithBom(SaveName, csvText)
             Txt_MdTcpFc15SaveFileName.Text = SaveName & "     存檔完成"
 
         Catch ex As Exception
@@ -79,7 +79,7 @@ Partial Public Class Form_05_ModbusTcp01
 
             Dim SaveName As String
             Dim ab As Integer
-            Dim FileName As String
+            Dim csvText As String
             Dim DataArray As String()
             Dim SaveTime As Date = Now
             SaveName = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
@@ -103,11 +103,11 @@ Partial Public Class Form_05_ModbusTcp01
                 Next
             Next
 
-            FileName = ""
+            csvText = ""
             For Each a As String In DataArray
-                FileName = FileName & a & vbCrLf
+                csvText = csvText & a & vbCrLf
             Next
-            SaveUtf8WithBom(SaveName, FileName)
+            SaveUtf8WithBom(SaveName, csvText)
             Txt_MdTcpFc16SaveFileName.Text = SaveName & "     存檔完成"
 
         Catch ex As Exception
@@ -122,13 +122,13 @@ Partial Public Class Form_05_ModbusTcp01
     ''' </summary>
     Private Sub Btn_MdTcpFc15ReadFile_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc15ReadFile.Click
         Try
-            Dim FileName As String = Reader(Txt_MdTcpFc15ReadFile.Text)
+            Dim fileText As String = Reader(Txt_MdTcpFc15ReadFile.Text)
             ' A String passed to Split(Char()) converts to its first character, so lines split on
             ' the carriage return only. Each later line keeps a leading line feed, but that falls
             ' in field 0, the row header, which is skipped.
-            Dim DataArray = FileName.Split(vbCrLf)
+            Dim DataArray = fileText.Split(vbCrLf)
             Dim header = DataArray(0).Split(",")
-            Dim FC15 = DataArray(1).Split(",")
+            Dim titles = DataArray(1).Split(",")
             Dim Value = DataArray(2).Split(",")
 
             Dgv_MdTcpFc15.DataSource = Nothing
@@ -139,7 +139,7 @@ Partial Public Class Form_05_ModbusTcp01
                 ' header has one more field than Value, so header(i + 1) exists for every i the
                 ' loop reaches.
                 Dgv_MdTcpFc15.Columns(i).HeaderText = header(i + 1)
-                Dgv_MdTcpFc15(i, 0).Value = FC15(i + 1)
+                Dgv_MdTcpFc15(i, 0).Value = titles(i + 1)
                 Dgv_MdTcpFc15(i, 1).Value = Value(i + 1)
 
                 ' Only an exact "ON" is highlighted. Every other value resets the cell to the
@@ -165,10 +165,10 @@ Partial Public Class Form_05_ModbusTcp01
     ''' </summary>
     Private Sub Btn_MdTcpFc16ReadFile_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc16ReadFile.Click
         Try
-            Dim FileName As String = Reader(Txt_MdTcpFc16ReadFile.Text)
-            Dim DataArray = FileName.Split(vbCrLf)
+            Dim fileText As String = Reader(Txt_MdTcpFc16ReadFile.Text)
+            Dim DataArray = fileText.Split(vbCrLf)
             Dim header = DataArray(0).Split(",")
-            Dim FC15 = DataArray(1).Split(",")
+            Dim titles = DataArray(1).Split(",")
             Dim Value = DataArray(2).Split(",")
 
             Dgv_MdTcpFc16.DataSource = Nothing
@@ -176,7 +176,7 @@ Partial Public Class Form_05_ModbusTcp01
             ' trailing field lands in the last column.
             For i = 0 To Value.Length - 2
                 Dgv_MdTcpFc16.Columns(i).HeaderText = header(i + 1)
-                Dgv_MdTcpFc16(i, 0).Value = FC15(i + 1)
+                Dgv_MdTcpFc16(i, 0).Value = titles(i + 1)
                 Dgv_MdTcpFc16(i, 1).Value = Value(i + 1)
 
                 If Value(i + 1) = "ON" Then

@@ -58,42 +58,42 @@ Partial Public Class Form_05_ModbusTcp01
         Try
             ' Example: input "B1" gives save\B1_yyyyMMdd_HHmmss.csv.
             Dim SaveTime As Date = [DateAndTime].Now
-            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
+            Dim savePath As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
             '將檔案存到應用程式所在位置 
-            S_day = Txt_MdTcpFc03SaveFileNameInput.Text & S_day
+            savePath = Txt_MdTcpFc03SaveFileNameInput.Text & savePath
             ' The relative folder is resolved against the current directory.
-            S_day = "save\" & S_day
+            savePath = "save\" & savePath
             ' VB array bounds are inclusive, so there are Rows.Count + 1 slots: slot 0 for the
             ' header line and slots 1 to Rows.Count for grid rows.
-            Dim df(Dgv_MdTcpFc03.Rows.Count) As String
-            df(0) = Dgv_MdTcpFc03.TopLeftHeaderCell.Value & ","
+            Dim csvLines(Dgv_MdTcpFc03.Rows.Count) As String
+            csvLines(0) = Dgv_MdTcpFc03.TopLeftHeaderCell.Value & ","
             For i As Integer = 0 To Dgv_MdTcpFc03.Columns.Count - 1
-                df(0) = df(0) & Dgv_MdTcpFc03.Columns(i).HeaderText & ","
+                csvLines(0) = csvLines(0) & Dgv_MdTcpFc03.Columns(i).HeaderText & ","
             Next
 
             For row As Integer = 1 To Dgv_MdTcpFc03.Rows.Count
-                df(row) = ""
+                csvLines(row) = ""
                 ' & turns a Nothing header value into an empty string, so rows without a header
                 ' start with a comma.
-                df(row) = Dgv_MdTcpFc03.Rows(row - 1).HeaderCell.Value & ","
+                csvLines(row) = Dgv_MdTcpFc03.Rows(row - 1).HeaderCell.Value & ","
                 ' Data rows stop before the last column, so each data line has one field fewer
                 ' than the header line. Every field, the last included, ends with a comma.
                 For col As Integer = 0 To (Dgv_MdTcpFc03.Columns.Count - 1 - 1)
                     ' Convert.ToString gives an empty string for Nothing, so empty cells stay
                     ' empty fields.
-                    df(row) = Convert.ToString(df(row)) & Convert.ToString(Dgv_MdTcpFc03(col, row - 1).Value) & ","
+                    csvLines(row) = Convert.ToString(csvLines(row)) & Convert.ToString(Dgv_MdTcpFc03(col, row - 1).Value) & ","
                 Next
             Next
 
-            Dim columns = ""
+            Dim csvText = ""
             ' Every line, the last one too, is followed by CRLF.
-            For Each line As String In df
-                columns += line & vbCrLf
+            For Each line As String In csvLines
+                csvText += line & vbCrLf
             Next
 
-            SaveUtf8WithBom(S_day, columns)
+            SaveUtf8WithBom(savePath, csvText)
 
-            Txt_MdTcpFc03SaveFileName.Text = S_day & "     存檔完成"
+            Txt_MdTcpFc03SaveFileName.Text = savePath & "     存檔完成"
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -133,17 +133,17 @@ Partial Public Class Form_05_ModbusTcp01
                 Next
             Next
 
-            Dim S_day As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".PDF"
-            S_day = Txt_MdTcpFc03SaveFileNameInput.Text & S_day
+            Dim savePath As String = "_" & Format([DateAndTime].Now, "yyyy") & Format([DateAndTime].Now, "MM") & Format([DateAndTime].Now, "dd") & "_" & Format([DateAndTime].Now, "HH") & Format([DateAndTime].Now, "mm") & Format([DateAndTime].Now, "ss") & ".PDF"
+            savePath = Txt_MdTcpFc03SaveFileNameInput.Text & savePath
 
-            Using stream = New FileStream(S_day, FileMode.Create)
+            Using stream = New FileStream(savePath, FileMode.Create)
                 Dim PdfDoc = New Document(PageSize.A2, 30.0F, 30.0F, 30.0F, 0.0F)
                 PdfWriter.GetInstance(PdfDoc, stream)
                 PdfDoc.Open()
                 PdfDoc.Add(PdfTable)
                 PdfDoc.Close()
                 stream.Close()
-                Txt_MdTcpFc03SaveFileName.Text = S_day & "     存檔完成"
+                Txt_MdTcpFc03SaveFileName.Text = savePath & "     存檔完成"
             End Using
 
         Catch ex As Exception
@@ -164,14 +164,14 @@ Partial Public Class Form_05_ModbusTcp01
             End If
             ' Create the PDF file
             Dim SaveTime As Date = [DateAndTime].Now
-            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".PDF"
-            S_day = Txt_MdTcpFc03SaveFileNameInput.Text & S_day
-            S_day = "save\" & S_day
+            Dim savePath As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".PDF"
+            savePath = Txt_MdTcpFc03SaveFileNameInput.Text & savePath
+            savePath = "save\" & savePath
             Dim pdfDoc As New Document(PageSize.A4, 20, 20, 30, 10)
             ' FileMode.Create overwrites an existing file. The name has one-second resolution, so
             ' two saves with the same input in the same second share one file. The save folder
             ' must already exist.
-            pdfStream = New FileStream(S_day, FileMode.Create)
+            pdfStream = New FileStream(savePath, FileMode.Create)
             Dim pdfDocWriter As PdfWriter = PdfWriter.GetInstance(pdfDoc, pdfStream)
 
             '設定字體大小與顏色
@@ -355,13 +355,13 @@ Partial Public Class Form_05_ModbusTcp01
             pdfDoc.Add(phrase)
             pdfDoc.Close()
 
-            Txt_MdTcpFc03SaveFileName.Text = S_day & "     存檔完成"
+            Txt_MdTcpFc03SaveFileName.Text = savePath & "     存檔完成"
             Txt_MdTcpFc03SaveFileName.BackColor = Color.LightGray
 
 
             ' This runs only after pdfDoc.Close, because the file is complete only then. The
             ' finished report is read back and page numbers are stamped into a copy.
-            Dim pdfData As Byte() = File.ReadAllBytes(S_day)
+            Dim pdfData As Byte() = File.ReadAllBytes(savePath)
             Dim font As iTextSharp.text.Font = iTextSharp.text.FontFactory.GetFont("Arial", 12, iTextSharp.text.Font.ITALIC, iTextSharp.text.BaseColor.BLACK)
             Using mstream As New MemoryStream()
                 Dim pdfReader As PdfReader = New PdfReader(pdfData)
@@ -415,34 +415,34 @@ Partial Public Class Form_05_ModbusTcp01
 
         Try
             Dim SaveTime As Date = [DateAndTime].Now
-            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
+            Dim savePath As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
 
-            S_day = Txt_MdTcpFc04SaveFileNameInput.Text & S_day
-            S_day = "save\" & S_day
-            Dim df(Dgv_MdTcpFc04.Rows.Count) As String
-            df(0) = Dgv_MdTcpFc04.TopLeftHeaderCell.Value & ","
+            savePath = Txt_MdTcpFc04SaveFileNameInput.Text & savePath
+            savePath = "save\" & savePath
+            Dim csvLines(Dgv_MdTcpFc04.Rows.Count) As String
+            csvLines(0) = Dgv_MdTcpFc04.TopLeftHeaderCell.Value & ","
             For i As Integer = 0 To Dgv_MdTcpFc04.Columns.Count - 1
-                df(0) = df(0) & Dgv_MdTcpFc04.Columns(i).HeaderText & ","
+                csvLines(0) = csvLines(0) & Dgv_MdTcpFc04.Columns(i).HeaderText & ","
             Next
 
             For row As Integer = 1 To Dgv_MdTcpFc04.Rows.Count
-                df(row) = ""
-                df(row) = Dgv_MdTcpFc04.Rows(row - 1).HeaderCell.Value & ","
+                csvLines(row) = ""
+                csvLines(row) = Dgv_MdTcpFc04.Rows(row - 1).HeaderCell.Value & ","
                 ' Like the FC03 export, this stops before the last column; & turns Nothing cells
                 ' into empty fields.
                 For col As Integer = 0 To (Dgv_MdTcpFc04.Columns.Count - 1 - 1)
-                    df(row) = df(row) & Dgv_MdTcpFc04(col, row - 1).Value & ","
+                    csvLines(row) = csvLines(row) & Dgv_MdTcpFc04(col, row - 1).Value & ","
                 Next
             Next
 
-            Dim columns = ""
-            For Each line As String In df
-                columns += line & vbCrLf
+            Dim csvText = ""
+            For Each line As String In csvLines
+                csvText += line & vbCrLf
             Next
 
-            SaveUtf8WithBom(S_day, columns)
+            SaveUtf8WithBom(savePath, csvText)
 
-            Txt_MdTcpFc04SaveFileName.Text = S_day & "     存檔完成"
+            Txt_MdTcpFc04SaveFileName.Text = savePath & "     存檔完成"
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
@@ -455,36 +455,36 @@ Partial Public Class Form_05_ModbusTcp01
 
         Try
             Dim SaveTime As Date = [DateAndTime].Now
-            Dim S_day As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
+            Dim savePath As String = "_" & Format(SaveTime, "yyyy") & Format(SaveTime, "MM") & Format(SaveTime, "dd") & "_" & Format(SaveTime, "HH") & Format(SaveTime, "mm") & Format(SaveTime, "ss") & ".csv"
 
-            S_day = Txt_MdTcpFc02SaveFileNameInput.Text & S_day
-            S_day = "save\" & S_day
+            savePath = Txt_MdTcpFc02SaveFileNameInput.Text & savePath
+            savePath = "save\" & savePath
             ' The array is sized from the record counter, not the grid. If it has fewer slots than
             ' the rows written, indexing throws and the error box is shown. Unfilled slots stay
             ' Nothing and come out as empty lines.
-            Dim df(ModbusTCP_FC02_Record_times_Currently + DataGridRow_show) As String
-            df(0) = Dgv_MdTcpFc02.TopLeftHeaderCell.Value & ","
+            Dim csvLines(ModbusTCP_FC02_Record_times_Currently + DataGridRow_show) As String
+            csvLines(0) = Dgv_MdTcpFc02.TopLeftHeaderCell.Value & ","
             For i As Integer = 0 To Dgv_MdTcpFc02.Columns.Count - 1
-                df(0) = df(0) & Dgv_MdTcpFc02.Columns(i).HeaderText & ","
+                csvLines(0) = csvLines(0) & Dgv_MdTcpFc02.Columns(i).HeaderText & ","
             Next
 
             ' Only rows 0 to Rows.Count - 2 are written; the last grid row is left out.
             For row As Integer = 1 To Dgv_MdTcpFc02.Rows.Count - 1
-                df(row) = ""
-                df(row) = Dgv_MdTcpFc02.Rows(row - 1).HeaderCell.Value & ","
+                csvLines(row) = ""
+                csvLines(row) = Dgv_MdTcpFc02.Rows(row - 1).HeaderCell.Value & ","
                 For col As Integer = 0 To (Dgv_MdTcpFc02.Columns.Count - 1 - 1)
-                    df(row) = df(row) & Dgv_MdTcpFc02(col, row - 1).Value & ","
+                    csvLines(row) = csvLines(row) & Dgv_MdTcpFc02(col, row - 1).Value & ","
                 Next
             Next
 
-            Dim columns = ""
-            For Each line As String In df
-                columns += line & vbCrLf
+            Dim csvText = ""
+            For Each line As String In csvLines
+                csvText += line & vbCrLf
             Next
 
-            SaveUtf8WithBom(S_day, columns)
+            SaveUtf8WithBom(savePath, csvText)
 
-            Txt_MdTcpFc02SaveFileName.Text = S_day & "     存檔完成"
+            Txt_MdTcpFc02SaveFileName.Text = savePath & "     存檔完成"
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
