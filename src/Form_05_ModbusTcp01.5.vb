@@ -58,7 +58,7 @@ Partial Public Class Form_05_ModbusTcp01
     ''' This second handler runs on the same close event and drops the connection while the form is
     ''' hidden.
     ''' </summary>
-    Private Sub Form1_FormClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FormModbusTcp01_DisconnectOnClosing(sender As System.Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Try
             If ModbusTCP_Connect_flag = True Then
                 DisConnect()
