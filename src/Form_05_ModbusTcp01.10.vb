@@ -280,7 +280,7 @@ Partial Public Class Form_05_ModbusTcp01
             Frame(4) = 0
             ' The high length byte is fixed at 0, so this one byte carries the whole length and
             ' must stay at most 255.
-            Frame(5) = CType(Data_Byte_length_Frame, Byte)
+            Frame(5) = Data_Byte_length_Frame
 
             'BYTE 0 - 1:  transaction ID, 
             'BYTE 2 - 3:  protocol ID, 00 00 for modbus tcp   
@@ -348,7 +348,7 @@ Partial Public Class Form_05_ModbusTcp01
 
             'LENGTH : Byte Lengths begin at next byte to  end of frame 
             Frame(4) = 0
-            Frame(5) = CType(Data_Byte_length_Frame, Byte)
+            Frame(5) = Data_Byte_length_Frame
 
             'BYTE 0 - 1:  transaction ID, 
             'BYTE 2 - 3:  protocol ID, 00 00 for modbus tcp   

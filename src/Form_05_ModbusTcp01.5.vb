@@ -235,7 +235,7 @@ Partial Public Class Form_05_ModbusTcp01
                 LaLbl_MdTcpFc04RecordTimesCurrently.Text = "目前次數:　" & CStr(ModbusTCP_FC04_Record_times_Currently)
                 Dgv_MdTcpFc04.Visible = False
                 Dgv_MdTcpFc04_straight.Visible = False
-                Dim intRend As Integer = Convert.ToInt32(ModbusTCP_FC04_Record_times_Currently)
+                Dim intRend As Integer = ModbusTCP_FC04_Record_times_Currently
                 Dim rows_tim As Integer = 1
                 If CkBox_MdTcpFc04Log.Checked = True Then
                     '=================================================================

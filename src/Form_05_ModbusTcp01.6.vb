@@ -186,7 +186,7 @@ Partial Public Class Form_05_ModbusTcp01
                 ModbusTCP_FC01_Record_times_Currently += 1
                 '記錄目前錄製到第幾筆
                 Lbl_MdTcpFc01RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC01_Record_times_Currently
-                Dim Index As Integer = Convert.ToInt32(ModbusTCP_FC01_Record_times_Currently)
+                Dim Index As Integer = ModbusTCP_FC01_Record_times_Currently
                 Dim Row_CurrentCell As Integer = 1
                 ' Both grids stay hidden while cells are filled. The block below shows the log
                 ' grid in log mode and the straight grid otherwise.

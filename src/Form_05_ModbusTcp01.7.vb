@@ -146,8 +146,8 @@ Partial Public Class Form_05_ModbusTcp01
         ' value bytes, which makes 6.
         frame(5) = 6                              ' 9-16bit 到裝置後面的資料長度數字 最大值= 255 
         '封包資料  FC Data
-        frame(6) = CType(station, Byte)           ' 從站號     
-        frame(7) = CType(functionCode, Byte)      ' 傳送功能碼= 6: Write 1 word 
+        frame(6) = station           ' 從站號     
+        frame(7) = functionCode      ' 傳送功能碼= 6: Write 1 word 
         frame(8) = CType(Address \ 256, Byte)     ' 寄存器起始元件位址 最大值= 65535
         frame(9) = CType(Address Mod 256, Byte)   '
         ' BitConverter gives the low byte first on Windows, so the bytes are swapped to put the
@@ -344,11 +344,11 @@ Partial Public Class Form_05_ModbusTcp01
         frame(4) = 0                              ' 1-8bit 到裝置後面的資料長度數字，最大值= 255
         frame(5) = 6                              ' 9-16bit 到裝置後面的資料長度數字 最大值= 255 
         '封包資料  FC Data
-        frame(6) = CType(Station, Byte)           ' 6 從站號
-        frame(7) = CType(functionCode, Byte)      ' 7 傳送功能碼= 05: Write 單一 Coil
+        frame(6) = Station           ' 6 從站號
+        frame(7) = functionCode      ' 7 傳送功能碼= 05: Write 單一 Coil
         frame(8) = CType(Address \ 256, Byte)     ' 8 寄存器起始元件位址 最大值= 65535
         frame(9) = CType(Address Mod 256, Byte)   ' 9
-        frame(10) = CType(data, Byte)             ' 10 ON/Off data
+        frame(10) = data             ' 10 ON/Off data
 
         frame(11) = &H0                 ' 11 
 
@@ -467,7 +467,7 @@ Partial Public Class Form_05_ModbusTcp01
                 ModbusTCP_FC02_Record_times_Currently += 1
                 Lbl_MdTcpFc02RecordTimesCurrently.Text = "目前次數:　" & ModbusTCP_FC02_Record_times_Currently
 
-                Dim myline01 As Integer = CType(ModbusTCP_FC02_Record_times_Currently, System.Int32)
+                Dim myline01 As Integer = ModbusTCP_FC02_Record_times_Currently
                 Dim myline02 As Integer = 1
                 Dim milliseconds As String
 

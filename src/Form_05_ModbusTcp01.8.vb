@@ -195,7 +195,7 @@ Partial Public Class Form_05_ModbusTcp01
                 Dgv_MdTcpFc03.Visible = 0
                 Dgv_MdTcpFc03_straight.Visible = 0
 
-                Dim Dgv_MdTcpFc03_show_currently As Integer = Convert.ToInt32(ModbusTCP_FC03_Record_times_Currently)
+                Dim Dgv_MdTcpFc03_show_currently As Integer = ModbusTCP_FC03_Record_times_Currently
                 Dim Dgv_MdTcpFc03_DownUp As Integer = 1
                 If CkBox_MdTcpFc03Log.Checked Then
                     If RdBtn_MdTcpFc03Up.Checked Then
