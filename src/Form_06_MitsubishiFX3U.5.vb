@@ -23,14 +23,14 @@ Partial Public Class Form_06_MitsubishiFX3U
 
             Dim i As Integer
             Dim j As Integer
-            Dim ii, iii, iv As Integer
+            Dim STX_Count, Send_Length, ETX_Count As Integer
             ' These scratch arrays are indexed from 1 up to the byte count. STX and ETX can
             ' therefore hold at most two bytes each (index 2), and the checksum text at most
             ' twelve characters. A longer value throws, and the Catch below reports it.
-            Dim kind_str(2) As String
-            Dim meg_str(10) As String
-            Dim end_str(2) As String
-            Dim checksum(12) As String
+            Dim STX_Hex(2) As String
+            Dim Send_Hex(10) As String
+            Dim ETX_Hex(2) As String
+            Dim CheckSum_Hex(12) As String
             Dim Buffer(20) As Byte
 
 
@@ -54,35 +54,35 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Txt_FX3UReadX_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
                     ' The STX box holds hex pairs, two characters per byte. For example, "02" is
                     ' one byte.
-                    ii = Len(Txt_FX3UReadX_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadX_send.Text)
-                    iv = Len(Txt_FX3UReadX_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadX_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadX_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadX_ETX.Text) / 2
 
                     ' The layout is STX bytes, then request characters, then ETX bytes, then
-                    ' checksum characters. The upper bound ii+iii+iv+1 gives ii+iii+iv+2 elements,
-                    ' so two slots follow the ETX for the checksum.
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ' checksum characters. The upper bound is the three counts' sum + 1, which gives
+                    ' sum + 2 elements, so two slots follow the ETX for the checksum.
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
                             ' Each pair is prefixed with "&H" so that CByte reads it as hex. A
                             ' pair that is not valid hex throws an exception.
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadX_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadX_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
+                    For i = 1 To Send_Length
                         ' Unlike STX and ETX, the request is sent as text, one character per byte.
                         ' "E008CA001" goes out as 45 30 30 38 43 41 30 30 31.
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadX_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadX_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadX_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadX_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
@@ -91,11 +91,11 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Txt_FX3UReadX_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadX_send.Text)
                     ' Only the request text was passed to the checksum, not the STX or ETX bytes.
                     ' Its characters are sent as text, like the request.
-                    Dim jjj = Len(Txt_FX3UReadX_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadX_CheckSum.Text, i, 1)))
-                        ' The checksum starts right after the ETX, at offset ii+iii+iv.
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadX_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadX_CheckSum.Text, i, 1)))
+                        ' The checksum starts right after the ETX, at offset STX_Count+Send_Length+ETX_Count.
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -111,38 +111,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim ii_Address As Integer = NmrUD_FX3UReadY_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadY_qty.Value
                     Txt_FX3UReadY_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadY_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadY_send.Text)
-                    iv = Len(Txt_FX3UReadY_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadY_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadY_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadY_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadY_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadY_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadY_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadY_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadY_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadY_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadY_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadY_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadY_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadY_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadY_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadY_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -156,38 +156,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim Address As Integer = Convert.ToInt64(NmrUD_FX3UReadM_Address.Value) \ 8 + 34816
                     Dim ii_qty As Integer = NmrUD_FX3UReadM_qty.Value
                     Txt_FX3UReadM_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadM_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadM_send.Text)
-                    iv = Len(Txt_FX3UReadM_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadM_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadM_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadM_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadM_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadM_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadM_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadM_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadM_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadM_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -199,38 +199,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim ii_Address As Integer = NmrUD_FX3UReadTbit_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadTbit_qty.Value
                     Txt_FX3UReadTbit_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadTbit_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadTbit_send.Text)
-                    iv = Len(Txt_FX3UReadTbit_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadTbit_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadTbit_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadTbit_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadTbit_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadTbit_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadTbit_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadTbit_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadTbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadTbit_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadTbit_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -242,38 +242,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim ii_Address As Integer = NmrUD_FX3UReadCbit_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadCbit_qty.Value
                     Txt_FX3UReadCbit_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadCbit_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadCbit_send.Text)
-                    iv = Len(Txt_FX3UReadCbit_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadCbit_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadCbit_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadCbit_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadCbit_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadCbit_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadCbit_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadCbit_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadCbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadCbit_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadCbit_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -285,38 +285,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim ii_Address As Integer = NmrUD_FX3UReadSM_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadSM_qty.Value
                     Txt_FX3UReadSM_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadSM_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadSM_send.Text)
-                    iv = Len(Txt_FX3UReadSM_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadSM_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadSM_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadSM_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadSM_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadSM_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSM_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSM_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadSM_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadSM_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadSM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadSM_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadSM_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSM_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadSM_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSM_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -332,38 +332,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     ' words gives 6, which is printed as "06".
                     Dim ii_qty As Integer = NmrUD_FX3UReadD_qty.Value * 2
                     Txt_send_DD.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadD_STX.Text) / 2
-                    iii = Len(Txt_send_DD.Text)
-                    iv = Len(Txt_FX3UReadD_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadD_STX.Text) / 2
+                    Send_Length = Len(Txt_send_DD.Text)
+                    ETX_Count = Len(Txt_FX3UReadD_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadD_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadD_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_send_DD.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_send_DD.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadD_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadD_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_DD.Text)
-                    Dim jjj = Len(Txt_FX3UReadD_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadD_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadD_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadD_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -376,38 +376,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim Address As Integer = NmrUD_FX3UReadTEV_Address.Value * 2 + &H1000
                     Dim ii_qty As Integer = NmrUD_FX3UReadTEV_qty.Value * 2
                     Txt_FX3UReadTEV_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadTEV_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadTEV_send.Text)
-                    iv = Len(Txt_FX3UReadTEV_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadTEV_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadTEV_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadTEV_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadTEV_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadTEV_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTEV_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTEV_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadTEV_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadTEV_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadTEV_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTEV_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadTEV_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTEV_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadTEV_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTEV_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -421,38 +421,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim Address As Integer = NmrUD_FX_Address_CEV.Value * 2 + &HA00
                     Dim ii_qty As Integer = NmrUD_FX3UReadCEV_qty.Value * 2
                     Txt_FX3UReadCEV_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX_STX_CEV.Text) / 2
-                    iii = Len(Txt_FX3UReadCEV_send.Text)
-                    iv = Len(Txt_FX3UReadCEV_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX_STX_CEV.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadCEV_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadCEV_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX_STX_CEV.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX_STX_CEV.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCEV_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCEV_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadCEV_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadCEV_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadCEV_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCEV_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadCEV_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCEV_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadCEV_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCEV_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -468,38 +468,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     ' printed as "08".
                     Dim ii_qty As Integer = NmrUD_FX3UReadCCEV_qty.Value * 2 * 2
                     Txt_FX3UReadCCEV_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadCCEV_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadCCEV_send.Text)
-                    iv = Len(Txt_FX3UReadCCEV_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadCCEV_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadCCEV_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadCCEV_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadCCEV_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadCCEV_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCCEV_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCCEV_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadCCEV_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadCCEV_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadCCEV_Checksum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCCEV_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadCCEV_Checksum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCCEV_Checksum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadCCEV_Checksum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCCEV_Checksum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -512,38 +512,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim Address As Integer = (NmrUD_FX3UReadSD_Address.Value - 8000) * 2 + &H8000
                     Dim ii_qty As Integer = NmrUD_FX3UReadSD_qty.Value * 2
                     Txt_FX3UReadSD_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3UReadSD_STX.Text) / 2
-                    iii = Len(Txt_FX3UReadSD_send.Text)
-                    iv = Len(Txt_FX3UReadSD_ETX.Text) / 2
+                    STX_Count = Len(Txt_FX3UReadSD_STX.Text) / 2
+                    Send_Length = Len(Txt_FX3UReadSD_send.Text)
+                    ETX_Count = Len(Txt_FX3UReadSD_ETX.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3UReadSD_STX.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3UReadSD_STX.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSD_send.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSD_send.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3UReadSD_ETX.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadSD_ETX.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3UReadSD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadSD_send.Text)
-                    Dim jjj = Len(Txt_FX3UReadSD_CheckSum.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSD_CheckSum.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3UReadSD_CheckSum.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadSD_CheckSum.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 
@@ -558,38 +558,38 @@ Partial Public Class Form_06_MitsubishiFX3U
                     Dim Address As Integer = NmrUD_FX3U_Address_RWord.Value * 2 + &H60000
                     Dim ii_qty As Integer = NmrUD_FX3U_qty_RWord.Value * 2
                     Txt_send_RWord.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
-                    ii = Len(Txt_FX3U_STX_RWord.Text) / 2
-                    iii = Len(Txt_send_RWord.Text)
-                    iv = Len(Txt_FX3U_ETX_RWord.Text) / 2
+                    STX_Count = Len(Txt_FX3U_STX_RWord.Text) / 2
+                    Send_Length = Len(Txt_send_RWord.Text)
+                    ETX_Count = Len(Txt_FX3U_ETX_RWord.Text) / 2
 
-                    ReDim Buffer(ii + iii + iv + 1)
-                    If ii >= 1 Then
-                        For i = 1 To ii
+                    ReDim Buffer(STX_Count + Send_Length + ETX_Count + 1)
+                    If STX_Count >= 1 Then
+                        For i = 1 To STX_Count
                             j = i * 2 - 1
-                            kind_str(i) = "&H" + Mid(Txt_FX3U_STX_RWord.Text, j, 2)
-                            Buffer(i - 1) = CByte(kind_str(i))
+                            STX_Hex(i) = "&H" + Mid(Txt_FX3U_STX_RWord.Text, j, 2)
+                            Buffer(i - 1) = CByte(STX_Hex(i))
                         Next
                     End If
-                    For i = 1 To iii
-                        meg_str(i) = "&H" + Hex(Asc(Mid(Txt_send_RWord.Text, i, 1)))
-                        Buffer(i - 1 + ii) = CByte(meg_str(i))
+                    For i = 1 To Send_Length
+                        Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_send_RWord.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count) = CByte(Send_Hex(i))
                     Next
 
-                    If iv >= 1 Then
-                        For i = 1 To iv
+                    If ETX_Count >= 1 Then
+                        For i = 1 To ETX_Count
                             j = i * 2 - 1
-                            end_str(i) = "&H" + Mid(Txt_FX3U_ETX_RWord.Text, j, 2)
-                            Buffer(i - 1 + ii + iii) = CByte(end_str(i))
+                            ETX_Hex(i) = "&H" + Mid(Txt_FX3U_ETX_RWord.Text, j, 2)
+                            Buffer(i - 1 + STX_Count + Send_Length) = CByte(ETX_Hex(i))
 
                         Next
                     End If
 
                     'checksum
                     Txt_FX3U_CheckSum_RWord.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_RWord.Text)
-                    Dim jjj = Len(Txt_FX3U_CheckSum_RWord.Text)
-                    For i = 1 To jjj
-                        checksum(i) = "&H" + Hex(Asc(Mid(Txt_FX3U_CheckSum_RWord.Text, i, 1)))
-                        Buffer(i - 1 + ii + iii + iv) = CByte(checksum(i))
+                    Dim CheckSum_Length = Len(Txt_FX3U_CheckSum_RWord.Text)
+                    For i = 1 To CheckSum_Length
+                        CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3U_CheckSum_RWord.Text, i, 1)))
+                        Buffer(i - 1 + STX_Count + Send_Length + ETX_Count) = CByte(CheckSum_Hex(i))
                     Next
 
 

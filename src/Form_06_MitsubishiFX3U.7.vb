@@ -290,7 +290,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         TxtReceive_2.Text = ""
         mReceiveByte = 0
 
-        Dim StartP, StopP, Hstart, HstartStop, HstartStopCheckSum As Integer
+        Dim StartP, Pair_Start, STX_Count, Send_Length, ETX_Count As Integer
         ' STX_Hex and ETX_Hex take indices 1 and 2 only, so the STX and ETX boxes may hold at most
         ' two bytes (four hex digits) each.
         Dim STX_Hex(2) As String
@@ -307,30 +307,30 @@ Partial Public Class Form_06_MitsubishiFX3U
         ' X5 and X2 pad to fixed widths, so the command is 9 characters while the quantity stays
         ' at 255 or below. Send_Hex has room for 10.
         Txt_FX3UReadTbit_send.Text = "E0" + String.Format("{0:X5}", StartAddress) + String.Format("{0:X2}", AddressQty)
-        Hstart = Len(Txt_FX3UReadTbit_STX.Text) / 2
-        HstartStop = Len(Txt_FX3UReadTbit_send.Text)
-        HstartStopCheckSum = Len(Txt_FX3UReadTbit_ETX.Text) / 2
+        STX_Count = Len(Txt_FX3UReadTbit_STX.Text) / 2
+        Send_Length = Len(Txt_FX3UReadTbit_send.Text)
+        ETX_Count = Len(Txt_FX3UReadTbit_ETX.Text) / 2
         ' For a 9-character command with one STX and one ETX byte this gives 13 bytes.
-        Dim SendArray(Hstart + HstartStop + HstartStopCheckSum - 1 + 2) As Byte
-        If Hstart >= 1 Then
+        Dim SendArray(STX_Count + Send_Length + ETX_Count - 1 + 2) As Byte
+        If STX_Count >= 1 Then
             ' Each pair of hex digits becomes one byte, and the "&H" string converts implicitly to
             ' Byte.
-            For StartP = 1 To Hstart
-                StopP = ((StartP * 2) - 1)
-                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadTbit_STX.Text, StopP, 2)
+            For StartP = 1 To STX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadTbit_STX.Text, Pair_Start, 2)
                 SendArray(StartP - 1) = STX_Hex(StartP)
             Next
         End If
-        For StartP = 1 To HstartStop
+        For StartP = 1 To Send_Length
             ' Command characters are sent as their ASCII codes, not parsed as hex.
             Send_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_send.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart) = Send_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count) = Send_Hex(StartP)
         Next
-        If HstartStopCheckSum >= 1 Then
-            For StartP = 1 To HstartStopCheckSum
-                StopP = ((StartP * 2) - 1)
-                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadTbit_ETX.Text, StopP, 2)
-                SendArray(StartP - 1 + Hstart + HstartStop) = ETX_Hex(StartP)
+        If ETX_Count >= 1 Then
+            For StartP = 1 To ETX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadTbit_ETX.Text, Pair_Start, 2)
+                SendArray(StartP - 1 + STX_Count + Send_Length) = ETX_Hex(StartP)
             Next
         End If
         ' The checksum covers the command text only, not STX or ETX, and goes out after ETX as
@@ -338,7 +338,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         Txt_FX3UReadTbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadTbit_send.Text)
         For StartP = 1 To Len(Txt_FX3UReadTbit_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadTbit_CheckSum.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count + Send_Length + ETX_Count) = CheckSum_Hex(StartP)
         Next
         RS232.Write(SendArray, 0, SendArray.Length)
         Timer_all_Receive.Enabled = True
@@ -350,7 +350,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         TxtReceive.Text = ""
         TxtReceive_2.Text = ""
         mReceiveByte = 0
-        Dim StartP, StopP, Hstart, HstartStop, HstartStopCheckSum As Integer
+        Dim StartP, Pair_Start, STX_Count, Send_Length, ETX_Count As Integer
         Dim STX_Hex(2) As String
         Dim Send_Hex(10) As String
         Dim ETX_Hex(2) As String
@@ -364,32 +364,32 @@ Partial Public Class Form_06_MitsubishiFX3U
         StartAddress_Input = Convert.ToInt32(NmrUD_FX3UReadCbit_Address.Value)
         AddressQty = Convert.ToInt32(NmrUD_FX3UReadCbit_qty.Value)
         Txt_FX3UReadCbit_send.Text = "E0" + String.Format("{0:X5}", StartAddress) + String.Format("{0:X2}", AddressQty)
-        Hstart = Len(Txt_FX3UReadCbit_STX.Text) / 2
-        HstartStop = Len(Txt_FX3UReadCbit_send.Text)
-        HstartStopCheckSum = Len(Txt_FX3UReadCbit_ETX.Text) / 2
-        Dim SendArray(Hstart + HstartStop + HstartStopCheckSum - 1 + 2) As Byte
-        If Hstart >= 1 Then
-            For StartP = 1 To Hstart
-                StopP = ((StartP * 2) - 1)
-                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadCbit_STX.Text, StopP, 2)
+        STX_Count = Len(Txt_FX3UReadCbit_STX.Text) / 2
+        Send_Length = Len(Txt_FX3UReadCbit_send.Text)
+        ETX_Count = Len(Txt_FX3UReadCbit_ETX.Text) / 2
+        Dim SendArray(STX_Count + Send_Length + ETX_Count - 1 + 2) As Byte
+        If STX_Count >= 1 Then
+            For StartP = 1 To STX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadCbit_STX.Text, Pair_Start, 2)
                 SendArray(StartP - 1) = STX_Hex(StartP)
             Next
         End If
-        For StartP = 1 To HstartStop
+        For StartP = 1 To Send_Length
             Send_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_send.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart) = Send_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count) = Send_Hex(StartP)
         Next
-        If HstartStopCheckSum >= 1 Then
-            For StartP = 1 To HstartStopCheckSum
-                StopP = ((StartP * 2) - 1)
-                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadCbit_ETX.Text, StopP, 2)
-                SendArray(StartP - 1 + Hstart + HstartStop) = ETX_Hex(StartP)
+        If ETX_Count >= 1 Then
+            For StartP = 1 To ETX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadCbit_ETX.Text, Pair_Start, 2)
+                SendArray(StartP - 1 + STX_Count + Send_Length) = ETX_Hex(StartP)
             Next
         End If
         Txt_FX3UReadCbit_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadCbit_send.Text)
         For StartP = 1 To Len(Txt_FX3UReadCbit_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadCbit_CheckSum.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count + Send_Length + ETX_Count) = CheckSum_Hex(StartP)
         Next
         RS232.Write(SendArray, 0, SendArray.Length)
         Timer_all_Receive.Enabled = True
@@ -405,7 +405,7 @@ Partial Public Class Form_06_MitsubishiFX3U
         TxtReceive.Text = ""
         TxtReceive_2.Text = ""
         mReceiveByte = 0
-        Dim StartP, StopP, Hstart, HstartStop, HstartStopCheckSum As Integer
+        Dim StartP, Pair_Start, STX_Count, Send_Length, ETX_Count As Integer
         Dim STX_Hex(10) As String
         Dim Send_Hex(20) As String
         Dim ETX_Hex(10) As String
@@ -440,35 +440,36 @@ Partial Public Class Form_06_MitsubishiFX3U
             value_str2 = Mid(value_str1, 7, 2) + Mid(value_str1, 5, 2) + Mid(value_str1, 3, 2) + Mid(value_str1, 1, 2)
             Txt_send_DD.Text = "E1" + String.Format("{0:X5}", StartAddress) + String.Format("{0:X2}", len_Byte) + value_str2
         End If
-        Hstart = Len(Txt_FX3UReadD_STX.Text) / 2
-        HstartStop = Len(Txt_send_DD.Text)
-        HstartStopCheckSum = Len(Txt_FX3UReadD_ETX.Text) / 2
+        STX_Count = Len(Txt_FX3UReadD_STX.Text) / 2
+        Send_Length = Len(Txt_send_DD.Text)
+        ETX_Count = Len(Txt_FX3UReadD_ETX.Text) / 2
         ' The array holds the STX bytes, the command characters, the ETX bytes and exactly two
-        ' checksum characters: bound H+S+E-1+2 gives H+S+E+2 elements. With one STX byte, a
-        ' 13-character command and one ETX byte the frame is 17 bytes.
-        Dim SendArray(Hstart + HstartStop + HstartStopCheckSum - 1 + 2) As Byte
-        If Hstart >= 1 Then
-            For StartP = 1 To Hstart
-                StopP = ((StartP * 2) - 1)
-                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadD_STX.Text, StopP, 2)
+        ' checksum characters: the bound is the three counts' sum - 1 + 2, which gives sum + 2
+        ' elements. With one STX byte, a 13-character command and one ETX byte the frame is 17
+        ' bytes.
+        Dim SendArray(STX_Count + Send_Length + ETX_Count - 1 + 2) As Byte
+        If STX_Count >= 1 Then
+            For StartP = 1 To STX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                STX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadD_STX.Text, Pair_Start, 2)
                 SendArray(StartP - 1) = STX_Hex(StartP)
             Next
         End If
-        For StartP = 1 To HstartStop
+        For StartP = 1 To Send_Length
             Send_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_send_DD.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart) = Send_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count) = Send_Hex(StartP)
         Next
-        If HstartStopCheckSum >= 1 Then
-            For StartP = 1 To HstartStopCheckSum
-                StopP = ((StartP * 2) - 1)
-                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadD_ETX.Text, StopP, 2)
-                SendArray(StartP - 1 + Hstart + HstartStop) = ETX_Hex(StartP)
+        If ETX_Count >= 1 Then
+            For StartP = 1 To ETX_Count
+                Pair_Start = ((StartP * 2) - 1)
+                ETX_Hex(StartP) = "&H" + Mid(Txt_FX3UReadD_ETX.Text, Pair_Start, 2)
+                SendArray(StartP - 1 + STX_Count + Send_Length) = ETX_Hex(StartP)
             Next
         End If
         Txt_FX3UReadD_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_send_DD.Text)
         For StartP = 1 To Len(Txt_FX3UReadD_CheckSum.Text)
             CheckSum_Hex(StartP) = "&H" + Hex(Asc(Mid(Txt_FX3UReadD_CheckSum.Text, StartP, 1)))
-            SendArray(StartP - 1 + Hstart + HstartStop + HstartStopCheckSum) = CheckSum_Hex(StartP)
+            SendArray(StartP - 1 + STX_Count + Send_Length + ETX_Count) = CheckSum_Hex(StartP)
         Next
         RS232.Write(SendArray, 0, SendArray.Length)
         ' Set before the receive timer starts, so that timer sees DWord_Write when the reply comes

@@ -26,11 +26,11 @@ Partial Public Class Form_06_MitsubishiFX3U
 
 
         'FX3U_寫入一筆或多筆資料-------------------
-        Dim DollerB, LengthB, fromB, toB, i, j, k As Integer
-        Dim aTempB(5) As String
-        Dim HexTempB(20) As String
-        Dim HexCheckSumB(5) As String
-        Dim HexPDBB(5) As String 'CheckSum
+        Dim Pair_Start, STX_Count, Send_Length, ETX_Count, i, j, k As Integer
+        Dim STX_Hex(5) As String
+        Dim Send_Hex(20) As String
+        Dim ETX_Hex(5) As String
+        Dim CheckSum_Hex(5) As String 'CheckSum
         Dim SendBuffB() As Byte
         'Count all asc code --> and put into byte()
         Dim D_Address, Read_Length As Integer
@@ -75,35 +75,35 @@ Partial Public Class Form_06_MitsubishiFX3U
 
 
         ' The STX and ETX boxes hold hex text, two digits per byte.
-        LengthB = Len(Txt_FX3U_STX_RWord.Text) / 2
-        fromB = Len(Txt_send_RWord.Text)
-        toB = Len(Txt_FX3U_ETX_RWord.Text) / 2
+        STX_Count = Len(Txt_FX3U_STX_RWord.Text) / 2
+        Send_Length = Len(Txt_send_RWord.Text)
+        ETX_Count = Len(Txt_FX3U_ETX_RWord.Text) / 2
         ' Frame layout is STX bytes, then the command text, then ETX bytes, then the checksum
-        ' characters. ReDim takes an upper bound, so the length is LengthB + fromB + toB + 2,
-        ' which leaves exactly two slots for the checksum text.
-        ReDim SendBuffB(LengthB + toB + fromB - 1 + 2)
-        If LengthB >= 1 Then
-            ' aTempB and HexCheckSumB stop at index 5, so STX and ETX may hold at most 5 bytes
-            ' each. HexTempB stops at 20, so the command is limited to 20 characters; an E1 frame
+        ' characters. ReDim takes an upper bound, so the length is STX_Count + Send_Length +
+        ' ETX_Count + 2, which leaves exactly two slots for the checksum text.
+        ReDim SendBuffB(STX_Count + ETX_Count + Send_Length - 1 + 2)
+        If STX_Count >= 1 Then
+            ' STX_Hex and ETX_Hex stop at index 5, so STX and ETX may hold at most 5 bytes
+            ' each. Send_Hex stops at 20, so the command is limited to 20 characters; an E1 frame
             ' is 13 or 17.
-            For i = 1 To LengthB
-                DollerB = i * 2 - 1
-                aTempB(i) = "&H" + Mid(Txt_FX3U_STX_RWord.Text, DollerB, 2)
+            For i = 1 To STX_Count
+                Pair_Start = i * 2 - 1
+                STX_Hex(i) = "&H" + Mid(Txt_FX3U_STX_RWord.Text, Pair_Start, 2)
                 ' Assigning the "&Hxx" string to a Byte uses VB's string-to-number conversion, so
                 ' "&H02" stores 2.
-                SendBuffB(i - 1) = aTempB(i)
+                SendBuffB(i - 1) = STX_Hex(i)
             Next i
         End If
-        For i = 1 To fromB
+        For i = 1 To Send_Length
             ' Command characters go out as their ASCII codes, so "E1" is sent as &H45, &H31.
-            HexTempB(i) = "&H" + Hex(Asc(Mid(Txt_send_RWord.Text, i, 1)))
-            SendBuffB(i + LengthB - 1) = HexTempB(i)
+            Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_send_RWord.Text, i, 1)))
+            SendBuffB(i + STX_Count - 1) = Send_Hex(i)
         Next i
-        If toB >= 1 Then
-            For i = 1 To toB
-                DollerB = i * 2 - 1
-                HexCheckSumB(i) = "&H" + Mid(Txt_FX3U_ETX_RWord.Text, DollerB, 2)
-                SendBuffB(i + LengthB + fromB - 1) = HexCheckSumB(i)
+        If ETX_Count >= 1 Then
+            For i = 1 To ETX_Count
+                Pair_Start = i * 2 - 1
+                ETX_Hex(i) = "&H" + Mid(Txt_FX3U_ETX_RWord.Text, Pair_Start, 2)
+                SendBuffB(i + STX_Count + Send_Length - 1) = ETX_Hex(i)
             Next i
         End If
         'Count all asc code --> and put into byte()
@@ -112,8 +112,8 @@ Partial Public Class Form_06_MitsubishiFX3U
         ' The checksum covers only the command text, not STX or ETX. A checksum longer than two
         ' characters would index past SendBuffB.
         For i = 1 To Len(Txt_FX3U_CheckSum_RWord.Text)
-            HexPDBB(i) = "&H" + Hex(Asc(Mid(Txt_FX3U_CheckSum_RWord.Text, i, 1)))
-            SendBuffB(i + LengthB + fromB - 1 + toB) = HexPDBB(i)
+            CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3U_CheckSum_RWord.Text, i, 1)))
+            SendBuffB(i + STX_Count + Send_Length - 1 + ETX_Count) = CheckSum_Hex(i)
         Next i
 
         ' The receive timer starts only after the whole frame has been written.
@@ -159,11 +159,11 @@ Partial Public Class Form_06_MitsubishiFX3U
         TxtReceive_2.Text = ""
         mReceiveByte = 0
 
-        Dim DollerB, LengthB, fromB, toB, i, j, k As Integer
-        Dim aTempB(5) As String
-        Dim HexTempB(20) As String
-        Dim HexCheckSumB(5) As String
-        Dim HexPDBB(5) As String 'CheckSum
+        Dim Pair_Start, STX_Count, Send_Length, ETX_Count, i, j, k As Integer
+        Dim STX_Hex(5) As String
+        Dim Send_Hex(20) As String
+        Dim ETX_Hex(5) As String
+        Dim CheckSum_Hex(5) As String 'CheckSum
         Dim SendBuffB() As Byte
         'Count all asc code --> and put into byte()
         Dim temp As Integer
@@ -185,36 +185,36 @@ Partial Public Class Form_06_MitsubishiFX3U
             Txt_FX3UReadM_send.Text = "E8" + temp_Hex
         End If
 
-        LengthB = Len(Txt_FX3UReadM_STX.Text) / 2
-        fromB = Len(Txt_FX3UReadM_send.Text)
-        toB = Len(Txt_FX3UReadM_ETX.Text) / 2
+        STX_Count = Len(Txt_FX3UReadM_STX.Text) / 2
+        Send_Length = Len(Txt_FX3UReadM_send.Text)
+        ETX_Count = Len(Txt_FX3UReadM_ETX.Text) / 2
         ' This uses the same frame layout and size rule as the register write, with a 6-character
         ' command.
-        ReDim SendBuffB(LengthB + toB + fromB - 1 + 2)
-        If LengthB >= 1 Then
-            For i = 1 To LengthB
-                DollerB = i * 2 - 1
-                aTempB(i) = "&H" + Mid(Txt_FX3UReadM_STX.Text, DollerB, 2)
-                SendBuffB(i - 1) = aTempB(i)
+        ReDim SendBuffB(STX_Count + ETX_Count + Send_Length - 1 + 2)
+        If STX_Count >= 1 Then
+            For i = 1 To STX_Count
+                Pair_Start = i * 2 - 1
+                STX_Hex(i) = "&H" + Mid(Txt_FX3UReadM_STX.Text, Pair_Start, 2)
+                SendBuffB(i - 1) = STX_Hex(i)
             Next i
         End If
-        For i = 1 To fromB
-            HexTempB(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_send.Text, i, 1)))
-            SendBuffB(i + LengthB - 1) = HexTempB(i)
+        For i = 1 To Send_Length
+            Send_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_send.Text, i, 1)))
+            SendBuffB(i + STX_Count - 1) = Send_Hex(i)
         Next i
-        If toB >= 1 Then
-            For i = 1 To toB
-                DollerB = i * 2 - 1
-                HexCheckSumB(i) = "&H" + Mid(Txt_FX3UReadM_ETX.Text, DollerB, 2)
-                SendBuffB(i + LengthB + fromB - 1) = HexCheckSumB(i)
+        If ETX_Count >= 1 Then
+            For i = 1 To ETX_Count
+                Pair_Start = i * 2 - 1
+                ETX_Hex(i) = "&H" + Mid(Txt_FX3UReadM_ETX.Text, Pair_Start, 2)
+                SendBuffB(i + STX_Count + Send_Length - 1) = ETX_Hex(i)
             Next i
         End If
         'Count all asc code --> and put into byte()
         Txt_FX3UReadM_CheckSum.Text = Form_21_PanasonicPlc.Mitsubishi_FX_checkSum(Txt_FX3UReadM_send.Text)
 
         For i = 1 To Len(Txt_FX3UReadM_CheckSum.Text)
-            HexPDBB(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
-            SendBuffB(i + LengthB + fromB - 1 + toB) = HexPDBB(i)
+            CheckSum_Hex(i) = "&H" + Hex(Asc(Mid(Txt_FX3UReadM_CheckSum.Text, i, 1)))
+            SendBuffB(i + STX_Count + Send_Length - 1 + ETX_Count) = CheckSum_Hex(i)
         Next i
 
         RS232.Write(SendBuffB, 0, SendBuffB.Length)
