@@ -45,7 +45,6 @@ Partial Public Class Form_06_MitsubishiFX3U
                     ' The bit areas X, Y, T, C and SM add the entered number to a fixed base with
                     ' no scaling. For example, X address 0 gives &H8CA0.
                     Dim Address As Integer = NmrUD_FX3UReadX_Address.Value + &H8CA0
-                    Dim ii_Address As Integer = NmrUD_FX3UReadX_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadX_qty.Value
                     ' The request is "E0", then the address as five hex digits, then the count as
                     ' two hex digits. Example: address &H8CA0 with count 1 gives "E008CA001",
@@ -108,7 +107,6 @@ Partial Public Class Form_06_MitsubishiFX3U
                 Case "YBit"
                     Timer_all_send.Interval = NmrUD_FX3UReadY_SamplingSec.Value * 1000
                     Dim Address As Integer = NmrUD_FX3UReadY_Address.Value + &H8BC0
-                    Dim ii_Address As Integer = NmrUD_FX3UReadY_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadY_qty.Value
                     Txt_FX3UReadY_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
                     STX_Count = Len(Txt_FX3UReadY_STX.Text) / 2
@@ -196,7 +194,6 @@ Partial Public Class Form_06_MitsubishiFX3U
                 Case "T Coil"
                     Timer_all_send.Interval = NmrUD_FX3UReadTbit_SamplingSec.Value * 1000
                     Dim Address As Integer = NmrUD_FX3UReadTbit_Address.Value + &H9300
-                    Dim ii_Address As Integer = NmrUD_FX3UReadTbit_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadTbit_qty.Value
                     Txt_FX3UReadTbit_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
                     STX_Count = Len(Txt_FX3UReadTbit_STX.Text) / 2
@@ -239,7 +236,6 @@ Partial Public Class Form_06_MitsubishiFX3U
                 Case "C Coil"
                     Timer_all_send.Interval = NmrUD_FX3UReadCbit_SamplingSec.Value * 1000
                     Dim Address As Integer = NmrUD_FX3UReadCbit_Address.Value + &H92E0
-                    Dim ii_Address As Integer = NmrUD_FX3UReadCbit_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadCbit_qty.Value
                     Txt_FX3UReadCbit_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
                     STX_Count = Len(Txt_FX3UReadCbit_STX.Text) / 2
@@ -282,7 +278,6 @@ Partial Public Class Form_06_MitsubishiFX3U
                 Case "SMBit"
                     Timer_all_send.Interval = NmrUD_FX3UReadSM_SamplingSec.Value * 1000
                     Dim Address As Integer = NmrUD_FX3UReadSM_Address.Value + &H8C00
-                    Dim ii_Address As Integer = NmrUD_FX3UReadSM_Address.Value
                     Dim ii_qty As Integer = NmrUD_FX3UReadSM_qty.Value
                     Txt_FX3UReadSM_send.Text = "E0" + String.Format("{0:X5}", Address) + String.Format("{0:X2}", ii_qty)
                     STX_Count = Len(Txt_FX3UReadSM_STX.Text) / 2

@@ -298,11 +298,9 @@ Partial Public Class Form_06_MitsubishiFX3U
         Dim ETX_Hex(2) As String
         Dim CheckSum_Hex(2) As String
         Dim StartAddress As Integer
-        Dim StartAddress_Input As Integer
         Dim AddressQty As Integer
         'bit read/write
         StartAddress = Convert.ToInt32(NmrUD_FX3UReadTbit_Address.Value + 35936)
-        StartAddress_Input = Convert.ToInt32(NmrUD_FX3UReadTbit_Address.Value)
         AddressQty = Convert.ToInt32(NmrUD_FX3UReadTbit_qty.Value)
         ' X5 and X2 pad to fixed widths, so the command is 9 characters while the quantity stays
         ' at 255 or below. Send_Hex has room for 10.
@@ -356,12 +354,10 @@ Partial Public Class Form_06_MitsubishiFX3U
         Dim ETX_Hex(2) As String
         Dim CheckSum_Hex(2) As String
         Dim StartAddress As Integer
-        Dim StartAddress_Input As Integer
         Dim AddressQty As Integer
 
         'bit read/write
         StartAddress = Convert.ToInt32(NmrUD_FX3UReadCbit_Address.Value + 35904)
-        StartAddress_Input = Convert.ToInt32(NmrUD_FX3UReadCbit_Address.Value)
         AddressQty = Convert.ToInt32(NmrUD_FX3UReadCbit_qty.Value)
         Txt_FX3UReadCbit_send.Text = "E0" + String.Format("{0:X5}", StartAddress) + String.Format("{0:X2}", AddressQty)
         STX_Count = Len(Txt_FX3UReadCbit_STX.Text) / 2
