@@ -556,7 +556,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Exit Try
             End If
             RxResponse = ""
-            Dim m_address, m8000_address As String
+            Dim m8000_address As String
             Dim Rx_Buffer(512) As Byte
 
             '----M 機能要在 16的倍數--------

@@ -106,7 +106,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_Y.Text = RxResponse
-                Dim st_output As String = Display_Y_show(RxResponse)
+                Display_Y_show(RxResponse)
             End If
             ' The connection is closed after every request, so each read starts again with
             ' Detect_connect.
@@ -155,7 +155,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_X.Text = RxResponse
-                Dim st_output As String = Display_X_show(RxResponse)
+                Display_X_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -172,7 +172,6 @@ Partial Public Class Form_07_FX3UENETADP
     ''' </summary>
     Private Function Display_X_show(RxResponse As String) As String
         Try
-            Dim st_Test As String
             Dim I, II As Integer
             Dim st_output As String
             Dim st0 As String
@@ -277,7 +276,6 @@ Partial Public Class Form_07_FX3UENETADP
     ''' </summary>
     Private Function Display_M_show(RxResponse As String) As String
         Try
-            Dim st_Test As String
             Dim I, J As Integer
             Dim st_output As String
             Dim st0 As String
@@ -357,7 +355,6 @@ Partial Public Class Form_07_FX3UENETADP
     ''' </summary>
     Private Function Display_M8000_show(RxResponse As String) As String
         Try
-            Dim st_Test As String
             Dim I, II As Integer
             Dim st_output As String
             Dim st0 As String
@@ -460,7 +457,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_D8000.Text = RxResponse
-                Dim st_output As String = Display_D8000_show(RxResponse)
+                Display_D8000_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -498,7 +495,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_TN.Text = RxResponse
-                Dim st_output As String = Display_TN_show(RxResponse)
+                Display_TN_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -542,7 +539,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_TS.Text = RxResponse
-                Dim st_output As String = Display_TS_show(RxResponse)
+                Display_TS_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -588,7 +585,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CN.Text = RxResponse
-                Dim st_output As String = Display_CN_show(RxResponse)
+                Display_CN_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -632,7 +629,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CN200.Text = RxResponse
-                Dim st_output As String = Display_CN200_show(RxResponse)
+                Display_CN200_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
@@ -686,7 +683,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client.GetStream.Read(buf, 0, buf.Length)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CS.Text = RxResponse
-                Dim st_output As String = Display_CS_show(RxResponse)
+                Display_CS_show(RxResponse)
             End If
             Client.GetStream.Close()
             Client.Close()
