@@ -499,19 +499,19 @@ Partial Public Class Form_06_MitsubishiFX3U
             Dgv_FX3UReadY.Item(1, 0).Value = "  Y   "
 
 
-            Dim temp_int As Integer
-            Dim ggggg As Integer
-            temp_int = 1
+            Dim Row As Integer
+            Dim Units As Integer
+            Row = 1
 
 
             ' FX X and Y addresses are octal, so each row covers eight bits and the digits 8 and 9
-            ' are skipped. gg + ggggg runs 0 to 7, 10 to 17, 20 to 27 and 30 to 37, which makes 32
-            ' rows. Str adds a leading space, so row 1 reads "Y  07 ~  00" and row 9 reads "Y  107
-            ' ~  100".
-            For gg = 0 To 30 Step 10
-                For ggggg = 0 To 7
-                    Dgv_FX3UReadY.Item(1, temp_int).Value = "Y " & Str(gg + ggggg) & "7" & " ~ " & Str(gg + ggggg) & "0"
-                    temp_int = temp_int + 1
+            ' are skipped. Tens + Units runs 0 to 7, 10 to 17, 20 to 27 and 30 to 37, which makes
+            ' 32 rows. Str adds a leading space, so row 1 reads "Y  07 ~  00" and row 9 reads "Y
+            ' 107 ~  100".
+            For Tens = 0 To 30 Step 10
+                For Units = 0 To 7
+                    Dgv_FX3UReadY.Item(1, Row).Value = "Y " & Str(Tens + Units) & "7" & " ~ " & Str(Tens + Units) & "0"
+                    Row = Row + 1
                 Next
             Next
 
@@ -595,15 +595,15 @@ Partial Public Class Form_06_MitsubishiFX3U
             Dgv_FX3UReadX.Item(1, 0).Value = "  X  "
 
 
-            Dim temp_int As Integer
-            Dim ggggg As Integer
-            temp_int = 1
+            Dim Row As Integer
+            Dim Units As Integer
+            Row = 1
 
-            For gg = 0 To 30 Step 10
+            For Tens = 0 To 30 Step 10
                 ' Same octal row labels as the Y grid, 32 rows of eight bits.
-                For ggggg = 0 To 7
-                    Dgv_FX3UReadX.Item(1, temp_int).Value = "X " & Str(gg + ggggg) & "7" & " ~ " & Str(gg + ggggg) & "0"
-                    temp_int = temp_int + 1
+                For Units = 0 To 7
+                    Dgv_FX3UReadX.Item(1, Row).Value = "X " & Str(Tens + Units) & "7" & " ~ " & Str(Tens + Units) & "0"
+                    Row = Row + 1
                 Next
             Next
 

@@ -203,27 +203,27 @@ Partial Public Class Form_06_MitsubishiFX3U
 
     Private Sub NmrUD_FX_Address_MM_ValueChanged(sender As Object, e As EventArgs) Handles NmrUD_FX3UReadM_Address.ValueChanged
         Dim ii As Integer
-        Dim Select_Y_num As Integer
+        Dim Start_Byte As Integer
         ' Integer division rounds the address down to a whole byte, so 21 gives 2 and the view
         ' starts at M16.
-        Select_Y_num = CInt(Convert.ToInt64(NmrUD_FX3UReadM_Address.Value) \ 8)
+        Start_Byte = CInt(Convert.ToInt64(NmrUD_FX3UReadM_Address.Value) \ 8)
 
         Dgv_FX3UReadM(1, 0).Value = "    M    "
         For i As Integer = 0 To 9
             If i >= 2 Then
                 ' & binds looser than + and -, so the whole sum is appended. For address 21 the
                 ' base is 16, and columns 2 to 9 read M23 down to M16.
-                Dgv_FX3UReadM(i, 0).Value = " M  " & (Select_Y_num * 8) + 7 - i + 2
+                Dgv_FX3UReadM(i, 0).Value = " M  " & (Start_Byte * 8) + 7 - i + 2
             End If
             Dgv_FX3UReadM.Columns(i).SortMode = DataGridViewColumnSortMode.NotSortable
             Dgv_FX3UReadM(i, 0).Style.BackColor = Color.Aqua
         Next
 
-        Select_Y_num = CInt(Convert.ToInt64(NmrUD_FX3UReadM_Address.Value) \ 8)
+        Start_Byte = CInt(Convert.ToInt64(NmrUD_FX3UReadM_Address.Value) \ 8)
         For i As Integer = 1 To 64
             ' Row i covers byte base + i. For address 21, row 1 reads "M 23 ~ 16" and row 64 reads
             ' "M 527 ~ 520". Str puts a leading space before non-negative numbers.
-            ii = (Select_Y_num + i) * 8
+            ii = (Start_Byte + i) * 8
             Dgv_FX3UReadM(1, i).Value = "M " & Str(ii - 1) & " ~ " & Str(ii - 8)
         Next
     End Sub

@@ -33,15 +33,15 @@ Partial Public Class Form_06_MitsubishiFX3U
         Dim CheckSum_Hex(5) As String 'CheckSum
         Dim SendBuffB() As Byte
         'Count all asc code --> and put into byte()
-        Dim D_Address, Read_Length As Integer
-        Dim D_Address_Hex_1, D_Address_Hex_2, input_Num As String
+        Dim R_Address, Byte_Count As Integer
+        Dim Value_Hex, input_Num As String
 
 
         If RdBtn_FX3USetR_1wordDec.Checked = True Then
             '位址計算
-            D_Address = NmrUD_FX3USetRAddress.Value * 2 + 393216
+            R_Address = NmrUD_FX3USetRAddress.Value * 2 + 393216
             ' Byte count of the data: 2 for one word, 4 for two words.
-            Read_Length = 2
+            Byte_Count = 2
 
             '數值內容計算
             Dim Data_Focus_1 As Int16 = NmrUD_FX3USetRValue1Word.Value
@@ -49,9 +49,9 @@ Partial Public Class Form_06_MitsubishiFX3U
             input_Num = String.Format("{0:X4}", Data_Focus_1)
             '將16進制數字使用反序
 
-            D_Address_Hex_2 = Mid(input_Num, 3, 2) + Mid(input_Num, 1, 2)
+            Value_Hex = Mid(input_Num, 3, 2) + Mid(input_Num, 1, 2)
             '將16進制數字變成字串
-            Txt_send_RWord.Text = "E1" + String.Format("{0:X5}", D_Address) + String.Format("{0:X2}", Read_Length) + D_Address_Hex_2
+            Txt_send_RWord.Text = "E1" + String.Format("{0:X5}", R_Address) + String.Format("{0:X2}", Byte_Count) + Value_Hex
         End If
 
         If RdBtn_FX3USetR_2wordDec.Checked = True Then
@@ -59,18 +59,18 @@ Partial Public Class Form_06_MitsubishiFX3U
             If NmrUD_FX3USetRAddress.Value >= 32767 Then
                 NmrUD_FX3USetRAddress.Value = 32766
             End If
-            D_Address = NmrUD_FX3USetRAddress.Value * 2 + 393216
-            Read_Length = 4
+            R_Address = NmrUD_FX3USetRAddress.Value * 2 + 393216
+            Byte_Count = 4
             '實際是16進制
             '數值內容計算
             Dim Data_Focus_2 As Int32 = NmrUD_FX3USetRValue2Word.Value
             input_Num = String.Format("{0:X8}", Data_Focus_2)
             '將16進制數字使用反序
 
-            D_Address_Hex_2 = Mid(input_Num, 7, 2) + Mid(input_Num, 5, 2) + Mid(input_Num, 3, 2) + Mid(input_Num, 1, 2)
+            Value_Hex = Mid(input_Num, 7, 2) + Mid(input_Num, 5, 2) + Mid(input_Num, 3, 2) + Mid(input_Num, 1, 2)
             '將16進制數字變成字串
 
-            Txt_send_RWord.Text = "E1" + String.Format("{0:X5}", D_Address) + String.Format("{0:X2}", Read_Length) + D_Address_Hex_2
+            Txt_send_RWord.Text = "E1" + String.Format("{0:X5}", R_Address) + String.Format("{0:X2}", Byte_Count) + Value_Hex
         End If
 
 
