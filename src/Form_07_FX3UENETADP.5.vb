@@ -230,8 +230,8 @@ Partial Public Class Form_07_FX3UENETADP
                 ' Padding to 16 characters makes position 1 bit 15 and position 16 bit 0 for every
                 ' value.
                 strResultBin = strResultBin.PadLeft(16, "0")
-                ' Writes bits in buttons
-                Dim btnNumber As Integer
+                ' Writes the bits into the grid cells
+                Dim col As Integer
                 ' this loop writes only 8 of 16 bits each time. (upper 8 bits)
                 II = I * 2 - 1
                 ' Odd row I*2-1 gets the low byte. II2 = 1 takes string position 16 (bit 0) into
@@ -239,13 +239,13 @@ Partial Public Class Form_07_FX3UENETADP
                 ' header, which labels column 2 as 7 and column 9 as 0.
                 For II2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 16 - II2 + 1, 1)
-                    btnNumber = 11 - (II2 + 1)
+                    col = 11 - (II2 + 1)
                     If strBit = "1" Then
-                        DGV_X(btnNumber, II).Value = "ON"
-                        DGV_X(btnNumber, II).Style.BackColor = Color.Yellow
+                        DGV_X(col, II).Value = "ON"
+                        DGV_X(col, II).Style.BackColor = Color.Yellow
                     Else
-                        DGV_X(btnNumber, II).Value = "OFF"
-                        DGV_X(btnNumber, II).Style.BackColor = Color.Silver
+                        DGV_X(col, II).Value = "OFF"
+                        DGV_X(col, II).Style.BackColor = Color.Silver
                     End If
                 Next
                 ' this loop writes only 8 of 16 bits each time.(lower 8 bits)
@@ -254,13 +254,13 @@ Partial Public Class Form_07_FX3UENETADP
                 ' and II2 = 8 takes position 1 (bit 15) into column 2.
                 For II2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 8 - II2 + 1, 1)
-                    btnNumber = 11 - (II2 + 1)
+                    col = 11 - (II2 + 1)
                     If strBit = "1" Then
-                        DGV_X(btnNumber, II).Value = "ON"
-                        DGV_X(btnNumber, II).Style.BackColor = Color.Yellow
+                        DGV_X(col, II).Value = "ON"
+                        DGV_X(col, II).Style.BackColor = Color.Yellow
                     Else
-                        DGV_X(btnNumber, II).Value = "OFF"
-                        DGV_X(btnNumber, II).Style.BackColor = Color.Silver
+                        DGV_X(col, II).Value = "OFF"
+                        DGV_X(col, II).Style.BackColor = Color.Silver
                     End If
                 Next
                 Next
@@ -313,32 +313,32 @@ Partial Public Class Form_07_FX3UENETADP
                 ' byte (short) conversion
                 Dim strResultBin As String = Convert.ToString(CShort(Val("&H" & strResultHex)), 2)
                 strResultBin = strResultBin.PadLeft(16, "0")
-                ' Writes bits in buttons
-                Dim btnNumber As Integer
+                ' Writes the bits into the grid cells
+                Dim col As Integer
                 ' this loop writes only 8 of 16 bits each time. (upper 8 bits)
                 J = I * 2 - 1
                 For J2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 16 - J2 + 1, 1)
-                    btnNumber = 11 - (J2 + 1)
+                    col = 11 - (J2 + 1)
                     If strBit = "1" Then
-                        DGV_M(btnNumber, J).Value = "ON"
-                        DGV_M(btnNumber, J).Style.BackColor = Color.Yellow
+                        DGV_M(col, J).Value = "ON"
+                        DGV_M(col, J).Style.BackColor = Color.Yellow
                     Else
-                        DGV_M(btnNumber, J).Value = "OFF"
-                        DGV_M(btnNumber, J).Style.BackColor = Color.Silver
+                        DGV_M(col, J).Value = "OFF"
+                        DGV_M(col, J).Style.BackColor = Color.Silver
                     End If
                 Next
                 ' this loop writes only 8 of 16 bits each time.(lower 8 bits)
                 J = I * 2
                 For J2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 8 - J2 + 1, 1)
-                    btnNumber = 11 - (J2 + 1)
+                    col = 11 - (J2 + 1)
                     If strBit = "1" Then
-                        DGV_M(btnNumber, J).Value = "ON"
-                        DGV_M(btnNumber, J).Style.BackColor = Color.Yellow
+                        DGV_M(col, J).Value = "ON"
+                        DGV_M(col, J).Style.BackColor = Color.Yellow
                     Else
-                        DGV_M(btnNumber, J).Value = "OFF"
-                        DGV_M(btnNumber, J).Style.BackColor = Color.Silver
+                        DGV_M(col, J).Value = "OFF"
+                        DGV_M(col, J).Style.BackColor = Color.Silver
                     End If
                 Next
             Next
@@ -392,32 +392,32 @@ Partial Public Class Form_07_FX3UENETADP
                 ' Converte para byte (short)
                 Dim strResultBin As String = Convert.ToString(CShort(Val("&H" & strResultHex)), 2)
                 strResultBin = strResultBin.PadLeft(16, "0")
-                ' Escreve os bits nos botões
-                Dim btnNumber As Integer
+                ' Writes the bits into the grid cells
+                Dim col As Integer
                 ' this loop writes only 8 of 16 bits each time. (upper 8 bits)
                 II = I * 2 - 1
                 For II2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 16 - II2 + 1, 1)
-                    btnNumber = 11 - (II2 + 1)
+                    col = 11 - (II2 + 1)
                     If strBit = "1" Then
-                        DGV_M8000(btnNumber, II).Value = "ON"
-                        DGV_M8000(btnNumber, II).Style.BackColor = Color.Yellow
+                        DGV_M8000(col, II).Value = "ON"
+                        DGV_M8000(col, II).Style.BackColor = Color.Yellow
                     Else
-                        DGV_M8000(btnNumber, II).Value = "OFF"
-                        DGV_M8000(btnNumber, II).Style.BackColor = Color.Silver
+                        DGV_M8000(col, II).Value = "OFF"
+                        DGV_M8000(col, II).Style.BackColor = Color.Silver
                     End If
                 Next
                 ' this loop writes only 8 of 16 bits each time.(lower 8 bits)
                 II = I * 2
                 For II2 = 1 To 8
                     Dim strBit As String = Mid(strResultBin, 8 - II2 + 1, 1)
-                    btnNumber = 11 - (II2 + 1)
+                    col = 11 - (II2 + 1)
                     If strBit = "1" Then
-                        DGV_M8000(btnNumber, II).Value = "ON"
-                        DGV_M8000(btnNumber, II).Style.BackColor = Color.Yellow
+                        DGV_M8000(col, II).Value = "ON"
+                        DGV_M8000(col, II).Style.BackColor = Color.Yellow
                     Else
-                        DGV_M8000(btnNumber, II).Value = "OFF"
-                        DGV_M8000(btnNumber, II).Style.BackColor = Color.Silver
+                        DGV_M8000(col, II).Value = "OFF"
+                        DGV_M8000(col, II).Style.BackColor = Color.Silver
                     End If
                 Next
             Next
