@@ -182,25 +182,25 @@ Partial Public Class Form_08_MitsubishiFX
 
 #Region "顯示日時"
     Private Sub Show_YY_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dgv_FXReadYY.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
         ' The suffix is the milliseconds of the same moment as the seconds shown.
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadYY.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadYY.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         ' Making the time cell current scrolls it into view after each reading.
         Dgv_FXReadYY.CurrentCell = Dgv_FXReadYY.Item(0, 1)
     End Sub
     Private Sub Show_MM_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dgv_FXReadMM.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadMM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadMM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadMM.CurrentCell = Dgv_FXReadMM.Item(0, 1)
     End Sub
     Private Sub Show_DD_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         ' Rows 1 to 4 of column 1 name the four formats a register value is shown in.
         Dgv_FXReadDD.Item(1, 1).Value = " HEX 1 word "
         Dgv_FXReadDD.Item(1, 2).Value = " DEC 1 word "
@@ -208,77 +208,77 @@ Partial Public Class Form_08_MitsubishiFX
         Dgv_FXReadDD.Item(1, 4).Value = " DEC 2 word "
         Dgv_FXReadDD.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadDD.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadDD.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadDD.CurrentCell = Dgv_FXReadDD.Item(0, 1)
     End Sub
     Private Sub Show_TEV_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dim add3 As Integer
         Dgv_FXReadTEV.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
+        milliseconds = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_TEV.Value)
         ' Row 0 is the header row, so address n sits in row n + 1. The table must have more rows
         ' than the highest address the spinner allows.
-        Dgv_FXReadTEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        Dgv_FXReadTEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadTEV.CurrentCell = Dgv_FXReadTEV.Item(0, add3 + 1)
     End Sub
     Private Sub Show_CEV_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dim add3 As Integer
         Dgv_FXReadCEV.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
+        milliseconds = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_CEV.Value)
-        Dgv_FXReadCEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        Dgv_FXReadCEV.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadCEV.CurrentCell = Dgv_FXReadCEV.Item(0, add3 + 1)
     End Sub
     Private Sub Show_CCEV_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dim add3 As Integer
         Dgv_FXReadCCEV.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
+        milliseconds = stampTime.ToString("fff")
         add3 = CInt(NmrUD_FX_Address_CCEV.Value)
         ' Row 1 holds address 200, so the row is address minus 199. For example, address 235 is
         ' stamped in row 36.
-        Dgv_FXReadCCEV.Item(0, add3 - 200 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        Dgv_FXReadCCEV.Item(0, add3 - 200 + 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadCCEV.CurrentCell = Dgv_FXReadCCEV.Item(0, add3 - 200 + 1)
     End Sub
     Private Sub Show_SpecialD_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dim add3 As Integer
         Dgv_FXReadSpecialD.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
+        milliseconds = stampTime.ToString("fff")
         ' Row 1 holds address 8000, so address 8012 is stamped in row 13.
         add3 = CInt(NmrUD_FX_Address_SpecialD.Value - 8000)
-        Dgv_FXReadSpecialD.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        Dgv_FXReadSpecialD.Item(0, add3 + 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadSpecialD.CurrentCell = Dgv_FXReadSpecialD.Item(0, add3 + 1)
     End Sub
     Private Sub Show_SM_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dgv_FXReadSM.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadSM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadSM.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadSM.CurrentCell = Dgv_FXReadSM.Item(0, 1)
     End Sub
     Private Sub Show_TT_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dgv_FXReadTT.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadTT.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadTT.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadTT.CurrentCell = Dgv_FXReadTT.Item(0, 1)
     End Sub
     Private Sub Show_CC_DateTime()
-        Dim aftertickcout As String
+        Dim milliseconds As String
         Dgv_FXReadCC.Item(0, 0).Value = " Time  "
         Dim stampTime As DateTime = Now()
-        aftertickcout = stampTime.ToString("fff")
-        Dgv_FXReadCC.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & aftertickcout
+        milliseconds = stampTime.ToString("fff")
+        Dgv_FXReadCC.Item(0, 1).Value = "'" & Format(stampTime, "T") & "." & milliseconds
         Dgv_FXReadCC.CurrentCell = Dgv_FXReadCC.Item(0, 1)
     End Sub
 
