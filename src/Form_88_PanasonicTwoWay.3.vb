@@ -66,8 +66,8 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc02.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  " '日期格式
                 ' The three digits are the milliseconds of the same moment as the time shown.
                 Dim StampTime As DateTime = Now
-                Dim str_Sec_3 As String = StampTime.ToString("fff")
-                Dgv_MdTcpFc02.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & str_Sec_3 '時間格式
+                Dim Milliseconds As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc02.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & Milliseconds '時間格式
                 Dim columnIndex As Integer = 2
                 For Each c As Boolean In b
                     txtResult_FC02_CRLF.Text += String.Format("{0}", c) & vbCrLf
@@ -265,8 +265,8 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc03.Rows(FcDisplayRow).HeaderCell.Value = Convert.ToString(DisplayRow)
                 Dgv_MdTcpFc03.Item(0, FcDisplayRow).Value = Format(Now, "d") & "  " '日期格式
                 Dim StampTime As DateTime = Now
-                Dim str_Sec_3 As String = StampTime.ToString("fff")
-                Dgv_MdTcpFc03.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & str_Sec_3 '時間格式
+                Dim Milliseconds As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc03.Item(1, FcDisplayRow).Value = "'" & Format(StampTime, "T") & "." & Milliseconds '時間格式
 
                 Txt_MdTcpFc03Result2.Text = ""
                 Txt_MdTcpFc03Result3.Text = ""

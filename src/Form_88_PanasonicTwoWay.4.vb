@@ -357,8 +357,8 @@ Partial Public Class Form_88_PanasonicTwoWay
                 Dgv_MdTcpFc16.Item(0, 1).Value = Format(Now, "d") & "  "
                 ' The milliseconds of the same moment serve as the fraction after the seconds.
                 Dim StampTime As DateTime = Now
-                Dim RT3 As String = StampTime.ToString("fff")
-                Dgv_MdTcpFc16.Item(1, 1).Value = "'" & Format(StampTime, "T") & "." & RT3
+                Dim Milliseconds As String = StampTime.ToString("fff")
+                Dgv_MdTcpFc16.Item(1, 1).Value = "'" & Format(StampTime, "T") & "." & Milliseconds
                 Dgv_MdTcpFc16.CurrentCell = Dgv_MdTcpFc16.Item(1, 1)
             End If
 

@@ -172,11 +172,10 @@ Partial Public Class Form_88_PanasonicTwoWay
             End If
             Dgv_MdTcpFc15(0, 1).Value = Format(Now, "d") + "  "                   '顯示date
             Dim StampTime As DateTime = Now
-            Dim TickCount = StampTime.Millisecond.ToString("000")                   '顯示時間顯示到小數點3位
+            Dim Milliseconds = StampTime.Millisecond.ToString("000")                   '顯示時間顯示到小數點3位
             ' These three digits are the milliseconds of the same clock reading, added after the
             ' seconds.
-            TickCount = TickCount.Substring(Len(TickCount) - 3, 3)
-            Dgv_MdTcpFc15(1, 1).Value = "'" + Format(StampTime, "T") + "." + TickCount '顯示時間顯示到小數點3位
+            Dgv_MdTcpFc15(1, 1).Value = "'" + Format(StampTime, "T") + "." + Milliseconds '顯示時間顯示到小數點3位
             '-------------------------------------------------
             For i = (MdTcp_Quan + 2) To 97
                 Dgv_MdTcpFc15(i, 1).Value = ""
