@@ -6,14 +6,14 @@ Partial Public Class Form_88_PanasonicTwoWay
 
     Private Sub Btn_MdTcpFc02Read_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc02Read.Click
         Try
-            Dim slaveIP As UShort = 1
+            Dim transactionId As UShort = 1
             Dim slaveID As Byte = 1
             Dim functionCode As Byte = 2
             ' Empty or out-of-range text throws, and the Catch below reports it the same way
             ' as a socket error.
             Dim startAddress As UShort = CType(NmrUD_MdTcpFc02Address.Text, UInt16)
             Dim numOfPoints As UShort = CType(NmrUD_MdTcpFc02Qty.Text, UInt16)
-            Dim outMsg As Byte() = ReadInputRegisters(slaveIP, slaveID, startAddress, functionCode, numOfPoints)
+            Dim outMsg As Byte() = ReadInputRegisters(transactionId, slaveID, startAddress, functionCode, numOfPoints)
             Txt_MdTcpFc02SendMSg.Text = 顯示Display_FC02(outMsg)
             Write_FC15(outMsg)
             ' Gives the controller time to answer before the single Receive call, which
@@ -227,13 +227,13 @@ Partial Public Class Form_88_PanasonicTwoWay
 
     Private Sub Btn_MdTcpFc03Read_Click(sender As Object, e As EventArgs) Handles Btn_MdTcpFc03Read.Click
         Try
-            Dim slaveIP As UShort = 1
+            Dim transactionId As UShort = 1
             Dim slaveID As Byte = 1
             Dim functionCode As Byte = 3
             Dim startAddress As UShort = CType(NmrUD_MdTcpFc03Address.Text, UInt16)
             Dim numOfPoints As UShort = 16
             numOfPoints = CType(NmrUD_MdTcpFc03Qty.Text, UInt16)
-            Dim outMsg As Byte() = ReadHoldingRegisters(slaveIP, slaveID, startAddress, functionCode, numOfPoints)
+            Dim outMsg As Byte() = ReadHoldingRegisters(transactionId, slaveID, startAddress, functionCode, numOfPoints)
             Txt_MdTcpFc03SendMSg.Text = Form_05_ModbusTcp01.Display_FC03(outMsg)
             Write_FC15(outMsg)
             Thread.Sleep(150)
