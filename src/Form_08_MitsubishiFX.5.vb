@@ -56,7 +56,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_XX.Value + 128)
 
-                    Dim No_XX As Integer = CInt(NmrUD_FX_Address_XX.Value)
                     Dim qty_XX As Integer = CInt(NmrUD_FX_qty_XX.Value)
 
                     ' The request text is "0", then a four-digit hex start address, then a
@@ -122,7 +121,6 @@ Partial Public Class Form_08_MitsubishiFX
                     ' The start is the address plus 160 = 0xA0, so address 0 gives "00A0".
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_YY.Value + 160)
 
-                    Dim No_YY As Integer = CInt(NmrUD_FX_Address_YY.Value)
                     Dim qty_YY As Integer = CInt(NmrUD_FX_qty_YY.Value)
 
                     Txt_send_YY.Text = "0" & String.Format("{0:X4}", decimalValue) & String.Format("{0:X2}", qty_YY)
@@ -172,9 +170,6 @@ Partial Public Class Form_08_MitsubishiFX
                     ' remainder dropped. M20 gives 20 \ 8 = 2, so the start is 258 = 0x0102.
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_MM.Value \ 8 + 256)
 
-                    ' Rounds down to a multiple of 8, the first bit in the byte that is read:
-                    ' address 20 gives 16.
-                    Dim No_MM As Integer = CInt(NmrUD_FX_Address_MM.Value \ 8 * 8)
                     Dim qty_MM As Integer = CInt(NmrUD_FX_qty_MM.Value)
 
                     Txt_send_MM.Text = "0" & String.Format("{0:X4}", decimalValue) & String.Format("{0:X2}", qty_MM)
@@ -222,7 +217,6 @@ Partial Public Class Form_08_MitsubishiFX
                     ' The start is the address plus 192 = 0xC0, so address 0 gives "00C0".
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_TT.Value + 192)
 
-                    Dim No_TT As Integer = CInt(NmrUD_FX_Address_TT.Value)
                     Dim qty_TT As Integer = CInt(NmrUD_FX_qty_TT.Value)
 
                     Txt_send_TT.Text = "0" & String.Format("{0:X4}", decimalValue) & String.Format("{0:X2}", qty_TT)
@@ -272,7 +266,6 @@ Partial Public Class Form_08_MitsubishiFX
                     ' The start is the address plus 448 = 0x1C0, so address 0 gives "01C0".
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_CC.Value + 448)
 
-                    Dim No_CC As Integer = CInt(NmrUD_FX_Address_CC.Value)
                     Dim qty_CC As Integer = CInt(NmrUD_FX_qty_CC.Value)
 
                     Txt_send_CC.Text = "0" & String.Format("{0:X4}", decimalValue) & String.Format("{0:X2}", qty_CC)
@@ -320,7 +313,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                     ' The start is the address plus 480 = 0x1E0, so address 0 gives "01E0".
                     Dim decimalValue As Integer = CInt(NmrUD_FX_Address_SM.Value + 480)
-                    Dim No_SM As Integer = CInt(NmrUD_FX_Address_SM.Value)
                     Dim qty_SM As Integer = CInt(NmrUD_FX_qty_SM.Value)
 
                     Txt_send_SM.Text = "0" & String.Format("{0:X4}", decimalValue) & String.Format("{0:X2}", qty_SM)

@@ -28,8 +28,8 @@ Partial Public Class Form_08_MitsubishiFX
             Dgv_FXReadTT.Visible = False
             Dgv_FXReadXX.Visible = False
             Dgv_FXReadYY.Visible = False
-            Dim TempNumString, TempReceiveHex, TempReceiveBinary As String
-            Dim i, j, lenstring As Integer
+            Dim TempNumString, TempReceiveBinary As String
+            Dim i, j As Integer
             ' An unrecognised Receive_kind decodes nothing and only shows the grids again.
             Select Case Receive_kind
                 Case "XBit"
@@ -57,7 +57,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 Chk_B(1).Checked = True '日時を表示する
 
 
-                                lenstring = NmrUD_FX_qty_XX.Value
 
                                 For i = 1 To NmrUD_FX_qty_XX.Value
 
@@ -135,7 +134,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 mReceiveByte = 0
 
 
-                                lenstring = NmrUD_FX_qty_YY.Value
                                 For i = 1 To NmrUD_FX_qty_YY.Value
 
                                     TempNumString = Mid$(Txt_Receive_YY.Text, i * 2, 2)
@@ -200,7 +198,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 ' j. With two bytes, rows 1 to 16 are filled and bit 0 of the
                                 ' second byte is row 9.
                                 Dim m As Integer = 1
-                                lenstring = NmrUD_FX_qty_TT.Value
                                 For i = 1 To NmrUD_FX_qty_TT.Value
 
                                     TempNumString = Mid$(Txt_Receive_TT.Text, i * 2, 2)
@@ -266,7 +263,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                                 Chk_B(1).Checked = True '日時を表示する
 
-                                lenstring = NmrUD_FX_qty_MM.Value
                                 For i = 1 To NmrUD_FX_qty_MM.Value
 
                                     TempNumString = Mid$(Txt_Receive_MM.Text, i * 2, 2)
@@ -325,7 +321,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                                 Chk_B(1).Checked = True '日時を表示する
 
-                                lenstring = NmrUD_FX_qty_CC.Value
                                 For i = 1 To NmrUD_FX_qty_CC.Value
 
                                     TempNumString = Mid$(Txt_Receive_CC.Text, i * 2, 2)
@@ -385,7 +380,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                                 Chk_B(1).Checked = True '日時を表示する
 
-                                lenstring = NmrUD_FX_qty_SM.Value
                                 For i = 1 To NmrUD_FX_qty_SM.Value
 
                                     TempNumString = Mid$(Txt_Receive_SM.Text, i * 2, 2)
@@ -445,8 +439,6 @@ Partial Public Class Form_08_MitsubishiFX
 
                                 mReceiveByte = 0
 
-                                TempReceiveHex = ""
-                                lenstring = NmrUD_FX_qty_DD.Value
                                 For i = 1 To NmrUD_FX_qty_DD.Value
                                     ' Each word arrives as four hex characters, low byte first, so
                                     ' the two byte pairs are swapped. Word 1 takes characters 4-5
@@ -515,8 +507,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 mReceiveByte = 0
 
 
-                                TempReceiveHex = ""
-                                lenstring = NmrUD_FX_qty_TEV.Value
                                 For i = 1 To NmrUD_FX_qty_TEV.Value
                                     ' Same low-byte-first swap as the register branch. Values are
                                     ' signed 16-bit.
@@ -560,8 +550,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 mReceiveByte = 0
 
 
-                                TempReceiveHex = ""
-                                lenstring = NmrUD_FX_qty_CEV.Value
                                 For i = 1 To NmrUD_FX_qty_CEV.Value
                                     ' Same low-byte-first swap and signed 16-bit reading as the
                                     ' register branch.
@@ -604,8 +592,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 mReceiveByte = 0
 
 
-                                TempReceiveHex = ""
-                                lenstring = NmrUD_FX_qty_CCEV.Value
                                 For i = 1 To NmrUD_FX_qty_CCEV.Value
                                     ' Each 32-bit value is eight hex characters, lowest byte
                                     ' first, so the four byte pairs are put back in reverse order.
@@ -648,8 +634,6 @@ Partial Public Class Form_08_MitsubishiFX
                                 mReceiveByte = 0
 
 
-                                TempReceiveHex = ""
-                                lenstring = NmrUD_FX_qty_SpecialD.Value
                                 For i = 1 To NmrUD_FX_qty_SpecialD.Value
                                     ' Same low-byte-first swap and signed 16-bit reading as the
                                     ' register branch.
