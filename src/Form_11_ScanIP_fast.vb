@@ -11,7 +11,7 @@ Public Class Form_11_ScanIP_fast
 
     Dim pingTable As New DataTable
     Dim ipAddress As New List(Of String)
-    Dim ipAddress_test(255) As String
+    Dim scanAddresses(255) As String
     Dim timer As System.Timers.Timer
     Dim pictureBoxList As New List(Of PictureBox)
 
@@ -103,11 +103,11 @@ Public Class Form_11_ScanIP_fast
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
-        ProgressBar_Scan.Value = jjj
-        Label6.Text = jjj
-        Label8.Text = jjj
+        ProgressBar_Scan.Value = reportedCount
+        Label6.Text = reportedCount
+        Label8.Text = reportedCount
 
-        If jjj <= 140 Then
+        If reportedCount <= 140 Then
             Label8.BackColor = Color.Gainsboro
         Else
             Label8.BackColor = Color.MediumSeaGreen
@@ -115,7 +115,7 @@ Public Class Form_11_ScanIP_fast
 
         ' 256 means every queued result has been shown; the bar's Maximum is 256, and the lists
         ' are then frozen into text boxes.
-        If jjj >= 256 Then
+        If reportedCount >= 256 Then
             Timer1.Enabled = False
             ProgressBar_Scan.Value = 255
             Label6.Text = "255"
@@ -232,10 +232,10 @@ Public Class Form_11_ScanIP_fast
 
             ' Reset before the worker starts, so the timer cannot see a finished count from a
             ' previous scan.
-            jjj = 0
+            reportedCount = 0
             '---------------資料準備區
             For i As Integer = 0 To 255
-                ipAddress_test(i) = Txt_Scan_IP.Text & i   '允許使用者輸入改變ip位置
+                scanAddresses(i) = Txt_Scan_IP.Text & i   '允許使用者輸入改變ip位置
             Next
 
             BackgroundWorker2.WorkerSupportsCancellation = True
@@ -245,20 +245,20 @@ Public Class Form_11_ScanIP_fast
         End Try
     End Sub
 
-    Dim jjj As Integer = 0
+    Dim reportedCount As Integer = 0
 
     Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
         Try
             Thread.Sleep(500)
 
-            System.Threading.Tasks.Parallel.For(0, ipAddress_test.Count,
+            System.Threading.Tasks.Parallel.For(0, scanAddresses.Count,
             Sub(i, loopstate)
                 Dim pingResult As PingReply = Nothing
                 ' The worker thread waits here until all 256 pings have returned, so the worker
                 ' ends only when the whole subnet has been tried.
                 Try
                     Using pingSender As Ping = New Ping()
-                        pingResult = pingSender.Send(ipAddress_test(i).ToString)
+                        pingResult = pingSender.Send(scanAddresses(i).ToString)
                     End Using
                 Catch pingEx As Exception
                     ' An address that cannot be pinged is listed as TimeOut.
@@ -268,18 +268,18 @@ Public Class Form_11_ScanIP_fast
                     Return
                 End If
                 ' ListBoxes may only be touched on the UI thread, so each result is queued there;
-                ' jjj is therefore only ever incremented on the UI thread, one step per address.
+                ' reportedCount is therefore only ever incremented on the UI thread, one step per address.
                 Me.BeginInvoke(Sub()
                                    If pingResult IsNot Nothing AndAlso pingResult.Status = IPStatus.Success Then
-                                       LstOutput_IP_ok.Items.Insert(LstOutput_IP_ok.Items.Count, ipAddress_test(i) & "  OK")
+                                       LstOutput_IP_ok.Items.Insert(LstOutput_IP_ok.Items.Count, scanAddresses(i) & "  OK")
                                        LstOutput_IP_ok.SelectedIndex = LstOutput_IP_ok.Items.Count - 1
                                    Else
-                                       LstOutput_IP_TimeOut.Items.Insert(LstOutput_IP_TimeOut.Items.Count, ipAddress_test(i) & "  TimeOut")
+                                       LstOutput_IP_TimeOut.Items.Insert(LstOutput_IP_TimeOut.Items.Count, scanAddresses(i) & "  TimeOut")
                                        LstOutput_IP_TimeOut.SelectedIndex = LstOutput_IP_TimeOut.Items.Count - 1
                                    End If
                                    ' Timer1_Tick polls this count; it reaches 256 only after every
                                    ' address has reported, whichever order they finish in.
-                                   jjj = jjj + 1
+                                   reportedCount = reportedCount + 1
                                End Sub)
             End Sub)
         Catch ex As Exception
