@@ -289,7 +289,7 @@ Public Class Form_11_ScanIP_fast
         End Try
     End Sub
 
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form_11_ScanIP_fast_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         BackgroundWorker2.CancelAsync()
         BackgroundWorker2.WorkerSupportsCancellation = False
 
@@ -301,7 +301,7 @@ Public Class Form_11_ScanIP_fast
         Me.Dispose()
     End Sub
 
-    Private Sub Btn_Ping_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Scan.MouseDown
+    Private Sub Btn_Scan_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Scan.MouseDown
         ' MouseDown fires before Click, so the lists are empty when Scan_Click adds its start
         ' line.
         LstOutput_IP_ok.Items.Clear()
@@ -318,18 +318,18 @@ Public Class Form_11_ScanIP_fast
     Private Sub Btn_CurrentIP_Click(sender As Object, e As EventArgs) Handles Btn_CurrentIP.Click
         Try
 
-            Dim Q As Integer = 1
+            Dim ipNumber As Integer = 1
             Dim sb As New StringBuilder
             sb.Clear()
 
-            Q = 1
+            ipNumber = 1
             For Each nic As NetworkInterface In NetworkInterface.GetAllNetworkInterfaces
                 For Each ip As IPAddressInformation In nic.GetIPProperties.UnicastAddresses
-                    ' Loopback and IPv6 addresses are left out, and Q numbers the remaining ones
+                    ' Loopback and IPv6 addresses are left out; ipNumber numbers the remaining ones
                     ' from 1.
                     If Not System.Net.IPAddress.IsLoopback(ip.Address) AndAlso Not (ip.Address.AddressFamily = AddressFamily.InterNetworkV6) Then
-                        sb.Append("IP #" & Q & ": " & ip.Address.ToString.ToUpper & vbNewLine)
-                        Q += 1
+                        sb.Append("IP #" & ipNumber & ": " & ip.Address.ToString.ToUpper & vbNewLine)
+                        ipNumber += 1
                     End If
                 Next
             Next nic
@@ -395,18 +395,18 @@ Public Class Form_11_ScanIP_fast
             Dim parts As IEnumerable(Of String) = GetSubnet().Split("."c) ' 使用 LINQ 去掉字串中的最後一個部份
             Dim result As String = parts.Take(3).Aggregate(Function(a, b) a & "." & b)
 
-            Dim a2 As String = Txt_PingIP.Text
-            Dim Pingok2 As PingReply
-            Dim pingSender2 As New Ping()
-            Pingok2 = pingSender2.Send(a2)
+            Dim pingAddress As String = Txt_PingIP.Text
+            Dim reply As PingReply
+            Dim pingSender As New Ping()
+            reply = pingSender.Send(pingAddress)
             ' The host name is looked up only for a reply, and any failure goes to TextBox1
             ' instead of a message box.
-            If Pingok2.Status = IPStatus.Success Then
+            If reply.Status = IPStatus.Success Then
 
                 'If computer responded, get its name
                 Dim hostName As String
-                Dim Enty2 As IPHostEntry = Dns.GetHostEntry(a2)
-                hostName = Enty2.HostName
+                Dim hostEntry As IPHostEntry = Dns.GetHostEntry(pingAddress)
+                hostName = hostEntry.HostName
 
                 TextBox1.AppendText(hostName & Environment.NewLine)
 
