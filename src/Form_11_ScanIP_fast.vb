@@ -63,7 +63,7 @@ Public Class Form_11_ScanIP_fast
         System.Threading.Tasks.Parallel.For(0, ipAddress.Count,
             Sub(i, loopstate)
                 Dim pingSender As Ping = New Ping()
-                Dim pingResult As PingReply = pingSender.Send(ipAddress.Item(i).ToString)
+                Dim pingResult As PingReply = pingSender.Send(ipAddress.Item(i))
                 Me.BeginInvoke(Sub()
                                    pictureBoxList(i).SizeMode = PictureBoxSizeMode.Zoom
                                    pictureBoxList(i).BackColor = If(pingResult.Status = IPStatus.Success, Color.Green, Color.Red)
@@ -258,7 +258,7 @@ Public Class Form_11_ScanIP_fast
                 ' ends only when the whole subnet has been tried.
                 Try
                     Using pingSender As Ping = New Ping()
-                        pingResult = pingSender.Send(scanAddresses(i).ToString)
+                        pingResult = pingSender.Send(scanAddresses(i))
                     End Using
                 Catch pingEx As Exception
                     ' An address that cannot be pinged is listed as TimeOut.
