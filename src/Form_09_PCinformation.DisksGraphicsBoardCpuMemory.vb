@@ -13,7 +13,7 @@ Partial Public Class Form_09_PCinformation
             ' This is the position of the current drive in the Win32_DiskDrive enumeration, used
             ' to pick its serial number. As a Byte it holds 0 to 255, so a 256th drive throws
             ' OverflowException into the catch below.
-            Dim drivelist As Byte = 0
+            Dim driveIndex As Byte = 0
             txt_DiskInfo.Text = ""
             txt_DiskInfo.AppendText("Disk_Partition" & vbCrLf & vbCrLf)
 
@@ -22,13 +22,13 @@ Partial Public Class Form_09_PCinformation
             Dim Total_partition As Integer = 0
 
             ' Iterate through each disk drive
-            For Each searcher_Disk_Drive_collection As ManagementObject In searcher_Disk_Drive.Get()
+            For Each diskDrive As ManagementObject In searcher_Disk_Drive.Get()
                 ' ToString on a missing property throws, which sends the whole drive block to the
                 ' catch below.
-                Dim model As String = searcher_Disk_Drive_collection("Model").ToString()
-                Dim interfaceType As String = searcher_Disk_Drive_collection("InterfaceType").ToString()
+                Dim model As String = diskDrive("Model").ToString()
+                Dim interfaceType As String = diskDrive("InterfaceType").ToString()
                 ' Get the disk partition information
-                Dim partitionString As String = String.Format("ASSOCIATORS OF {{Win32_DiskDrive.DeviceID='{0}'}} WHERE AssocClass=Win32_DiskDriveToDiskPartition", searcher_Disk_Drive_collection("DeviceID"))
+                Dim partitionString As String = String.Format("ASSOCIATORS OF {{Win32_DiskDrive.DeviceID='{0}'}} WHERE AssocClass=Win32_DiskDriveToDiskPartition", diskDrive("DeviceID"))
                 Dim partitionSearcher As New ManagementObjectSearcher(partitionString)
                 Dim partitionCollection As ManagementObjectCollection = partitionSearcher.Get()
 
@@ -44,9 +44,9 @@ Partial Public Class Form_09_PCinformation
                     Dim partitionSize As Double = Convert.ToInt64(partition("Size")) / (1024 * 1024 * 1024)
                     txt_DiskInfo.AppendText($"  Partition Name:    {partitionName}, Size:    {partitionSize:F3} GB{Environment.NewLine}")
                 Next
-                txt_DiskInfo.AppendText("  SerialNumber:      " + Form_00_index.Get_PscDrv_SNo(drivelist) & Environment.NewLine)
+                txt_DiskInfo.AppendText("  SerialNumber:      " + Form_00_index.Get_PscDrv_SNo(driveIndex) & Environment.NewLine)
                 Total_partition += partitionCollection.Count
-                drivelist += 1
+                driveIndex += 1
             Next
 
             txt_DiskInfo.AppendText($"Total number of partitions: {Total_partition}")

@@ -398,7 +398,7 @@ Partial Public Class Form_09_PCinformation
     ''' UpdateInfo_Battery. Keyboard activation raises only Click, which overwrites the old values
     ''' directly.
     ''' </summary>
-    Private Sub Btn_update_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Battery_update.MouseDown
+    Private Sub Btn_Battery_update_MouseDown(sender As Object, e As MouseEventArgs) Handles Btn_Battery_update.MouseDown
         tbxBatteryChargeStatus.Text = ""
         tbxBatteryFullLifetime.Text = ""
         tbxBatteryLifePercent.Text = ""
@@ -538,16 +538,16 @@ Partial Public Class Form_09_PCinformation
             ' 執行查詢並遍歷結果
             For Each drive As ManagementObject In searcher.Get()
                 ' Win32_DiskDrive 包含顯示硬碟的信息
-                Dim drivemodle As String = drive("Model").ToString()
+                Dim driveModel As String = drive("Model").ToString()
 
                 ' 獲取硬碟類型
                 Dim driveType As String = drive("InterfaceType").ToString()
 
                 ' 顯示硬碟信息
-                Me.TextBox1.Text = $"Drive Model: {drivemodle}, Type: {driveType}{Environment.NewLine}"
+                Me.TextBox1.Text = $"Drive Model: {driveModel}, Type: {driveType}{Environment.NewLine}"
                 ' Each drive overwrites both the box and the result, so only the last drive
                 ' reported is returned. No drives leaves both empty.
-                cap = $"Drive Model: {drivemodle}, Type: {driveType}{Environment.NewLine}"
+                cap = $"Drive Model: {driveModel}, Type: {driveType}{Environment.NewLine}"
             Next
         Catch ex As Exception
             ' 處理異常

@@ -178,12 +178,12 @@ Partial Public Class Form_09_PCinformation
             If (drive.IsReady = True) Then
                 Txt_NTFS.AppendText("  Volume label:                    " & drive.VolumeLabel & Environment.NewLine)
                 Txt_NTFS.AppendText("  File system:                     " & drive.DriveFormat & Environment.NewLine)
-                Dim l As Long = Val(drive.AvailableFreeSpace)
-                Txt_NTFS.AppendText("  Available space to current user: " & Long_to_Double_to_Str(l) & " G bytes" & Environment.NewLine)
-                l = Val(drive.TotalFreeSpace)
-                Txt_NTFS.AppendText("  Total available space:           " & Long_to_Double_to_Str(l) & " G bytes" & Environment.NewLine)
-                l = Val(drive.TotalSize)
-                Txt_NTFS.AppendText("  Total size of drive:             " & Long_to_Double_to_Str(l) & " G bytes" & Environment.NewLine)
+                Dim bytes As Long = Val(drive.AvailableFreeSpace)
+                Txt_NTFS.AppendText("  Available space to current user: " & Long_to_Double_to_Str(bytes) & " G bytes" & Environment.NewLine)
+                bytes = Val(drive.TotalFreeSpace)
+                Txt_NTFS.AppendText("  Total available space:           " & Long_to_Double_to_Str(bytes) & " G bytes" & Environment.NewLine)
+                bytes = Val(drive.TotalSize)
+                Txt_NTFS.AppendText("  Total size of drive:             " & Long_to_Double_to_Str(bytes) & " G bytes" & Environment.NewLine)
                 Txt_NTFS.AppendText(Environment.NewLine)
             Else
                 Txt_NTFS.AppendText("  Drive is not ready.              " & Environment.NewLine)
@@ -198,10 +198,10 @@ Partial Public Class Form_09_PCinformation
     ''' gives "500.000".
     ''' </summary>
     Private Function Long_to_Double_to_Str(num As Long) As String
-        Dim TmpIe As Double
-        TmpIe = num
-        TmpIe = TmpIe / 1024 / 1024 / 1024
-        Long_to_Double_to_Str = TmpIe.ToString("F3")
+        Dim gigabytes As Double
+        gigabytes = num
+        gigabytes = gigabytes / 1024 / 1024 / 1024
+        Long_to_Double_to_Str = gigabytes.ToString("F3")
     End Function
     Private Function GetHardwareAcceleratedGpuSchedulingStatus() As String
         Try
