@@ -168,8 +168,7 @@ Partial Public Class Form_09_PCinformation
             Next
             Txt_graphics_card.Text = Display_information
 
-            Dim ONOFF As String = GetHardwareAcceleratedGpuSchedulingStatus()
-            TextBox10.Text = ONOFF
+            TextBox10.Text = GetHardwareAcceleratedGpuSchedulingStatus()
 
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

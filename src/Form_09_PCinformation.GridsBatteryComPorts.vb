@@ -330,7 +330,7 @@ Partial Public Class Form_09_PCinformation
             Else
                 h = Val(tbxBatteryLifeRemaining.Text) \ 3600
                 m = (Val(tbxBatteryLifeRemaining.Text) Mod 3600) \ 60
-                tbxBatteryLifeRemaining.Text = CType(h, String) & "h " & m & "m"
+                tbxBatteryLifeRemaining.Text = h & "h " & m & "m"
             End If
 
         Catch ex As Exception
