@@ -42,8 +42,8 @@ Partial Public Class Form_09_PCinformation
     Friend WithEvents Txt_all As TextBox
     Friend WithEvents Label5 As Label
     ''' <summary>
-    ''' DoWork runs off the UI thread, so controls may be updated only from ProgressChanged or
-    ''' RunWorkerCompleted.
+    ''' Nothing calls RunWorkerAsync: Timer_Detect_Tick (also Btn_SystemSummary's click) calls the
+    ''' DoWork handler directly, on the UI thread, so it may fill the controls.
     ''' </summary>
     Friend WithEvents BackgroundWorker1 As System.ComponentModel.BackgroundWorker
 
