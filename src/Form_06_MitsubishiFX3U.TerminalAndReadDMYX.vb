@@ -223,9 +223,9 @@ Partial Public Class Form_06_MitsubishiFX3U
                 ' example, 5 waiting bytes give ReDim(4), which is indices 0 to 4.
                 ReDim comBuffer2(tempByte - 1)
                 'Recieve.Count = tempByte - 1はランダムに1文字目が文字化けした
-                comBuffer2_Count = RS232.Read(comBuffer2, 0, tempByte) ' ここが長いと0.xxx秒かかる
+                comBuffer2Count = RS232.Read(comBuffer2, 0, tempByte) ' ここが長いと0.xxx秒かかる
                 ' Invoke is synchronous. The worker waits here until UpdateDisplay2 has finished,
-                ' so comBuffer2 and comBuffer2_Count are not replaced while being shown.
+                ' so comBuffer2 and comBuffer2Count are not replaced while being shown.
                 Me.Invoke(UpdateFormDelegate2_allmode)
 
             End If
@@ -236,7 +236,7 @@ Partial Public Class Form_06_MitsubishiFX3U
     End Sub
 
     Private Sub UpdateDisplay2()
-        For i = 0 To comBuffer2_Count - 1
+        For i = 0 To comBuffer2Count - 1
             mReceiveByte += 1
             ' The count is raised before the check, so the byte that passes the limit starts the
             ' new page as byte 1. For example, with a limit of 100, byte 101 clears the boxes and

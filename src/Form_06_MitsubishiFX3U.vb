@@ -29,7 +29,7 @@ Partial Class Form_06_MitsubishiFX3U
     Private comBuffer2() As Byte
 
     Dim iii As Integer
-    Dim comBuffer2_Count As Integer
+    Dim comBuffer2Count As Integer
     Dim send_flag As Boolean
     Dim continus_flag As Integer
     Dim continus_flag_allmode As Integer
