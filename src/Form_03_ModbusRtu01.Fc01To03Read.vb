@@ -97,7 +97,7 @@ Partial Public Class Form_03_ModbusRtu01
                 Dgv_MdRtuFc01(0, RowsNumber).Value = Format(Now(), "d") & "  "
                 Dim rowTime As DateTime = Now()
                 Dim vMil As String = rowTime.ToString("fff")
-                Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil.Substring(Len(vMil) - 3, 3)
+                Dgv_MdRtuFc01(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil
                 For datatimes As Integer = 0 To numberOfPoints - 1
                     Txt_MdRtuFc01Result1.Text += String.Format("{0}/ ", bitValues(datatimes))
                     Dgv_MdRtuFc01(datatimes + 2, RowsNumber).Value = If(bitValues(datatimes), "ON", "OFF")
@@ -196,8 +196,6 @@ Partial Public Class Form_03_ModbusRtu01
                 ' The millisecond part is taken from the same moment as the shown time.
                 Dim rowTime As DateTime = Now()
                 vMil = rowTime.ToString("fff")
-                ' 只選取後三碼「毫秒」
-                vMil = vMil.Substring(Len(vMil) - 3, 3)
                 Dgv_MdRtuFc02(1, RowsNumber).Value = "'" & Format(rowTime, "T") & "." & vMil
                 Dim datatimes As Integer = 0
                 For Each bitValue As Boolean In bitValues       '將每個資料顯示
@@ -354,8 +352,6 @@ Partial Public Class Form_03_ModbusRtu01
                 Dim vMil As String
                 Dim rowTime As DateTime = Now()
                 vMil = rowTime.ToString("fff")
-                ' 只選取後三碼「毫秒」
-                vMil = vMil.Substring(Len(vMil) - 3, 3)
                 Dgv_MdRtuFc03(1, RowsNumber).Value = " " & Format(rowTime, "T") & "." & vMil
 
                 Dim datatimes As Integer = 0

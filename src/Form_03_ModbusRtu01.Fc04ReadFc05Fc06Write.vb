@@ -83,7 +83,6 @@ Partial Public Class Form_03_ModbusRtu01
                 Dim strMillisecond As String = rowTime.ToString("fff")
                 ' The millisecond part is taken from the same moment as the shown time, always as
                 ' 3 digits.
-                strMillisecond = strMillisecond.Substring(Len(strMillisecond) - 3, 3)
                 Dgv_MdRtuFc04(1, DgvRowsNumeric).Value = " " & Format(rowTime, "T") & "." & strMillisecond
                 '-------------------------------------------------------------------------------
                 '==========================================================

@@ -546,8 +546,7 @@ Partial Public Class Form_03_ModbusRtu01
             Dim rowTime As DateTime = Now
             Dim strMillisecond As String = rowTime.ToString("fff")
             ' The millisecond part is taken from the same moment as the shown time, always as 3
-            ' digits, so Substring keeps it whole.
-            strMillisecond = strMillisecond.Substring(Len(strMillisecond) - 3, 3)
+            ' digits.
             Dgv_MdRtuFc16(1, 1).Value = "'" & Format(rowTime, "T") & "." & strMillisecond
             '
             For c = (Length + 2) To 18

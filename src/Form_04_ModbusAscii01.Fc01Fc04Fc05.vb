@@ -191,9 +191,7 @@ Partial Public Class Form_04_ModbusAscii01
                 Dgv_MdAsciiFc01(0, rowIndex).Value = Format(Now, "d") & "  "
                 Dim timeNow As DateTime = Now
                 Dim milliseconds As String = timeNow.ToString("fff")
-                ' The milliseconds of the same moment follow the seconds; they are always three
-                ' digits, so all three are kept.
-                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
+                ' The milliseconds of the same moment follow the seconds, always three digits.
                 Dgv_MdAsciiFc01(1, rowIndex).Value = "'" & Format(timeNow, "T") & "." & milliseconds
                 Dim bitIndex As Integer = 0
                 For Each bit As Boolean In bits

@@ -100,7 +100,6 @@ Partial Public Class Form_04_ModbusAscii01
                 ' gives "14:05:32.678".
                 Dim timeNow As DateTime = Now
                 Dim milliseconds As String = timeNow.ToString("fff")
-                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
                 Dgv_MdAsciiFc02.Item(1, rowIndex).Value = "'" & Format$(timeNow, "T") & "." & milliseconds
 
                 Dim valueCount As Integer = 0
@@ -422,7 +421,6 @@ Partial Public Class Form_04_ModbusAscii01
 
             Dim timeNow As DateTime = Now
             Dim milliseconds As String = timeNow.ToString("fff")
-            milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
             Dgv_MdAsciiFc16.Item(1, 1).Value = "'" + Format$(timeNow, "T") + "." + milliseconds
 
             For i = NumberOfPoint + 2 To 18

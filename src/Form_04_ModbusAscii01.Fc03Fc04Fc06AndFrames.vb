@@ -105,10 +105,9 @@ Partial Public Class Form_04_ModbusAscii01
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (Start
                 Dgv_MdAsciiFc03(0, row).Value = Format(Now, "d") & "  "                                          ' Cell(0,n) 增加兩個空白用來判斷 日期 排序正確
                 ' The milliseconds of the same moment follow the seconds, so 14:05:32 and 456 ms
-                ' gives "14:05:32.456". They are always three digits, so all three are kept.
+                ' gives "14:05:32.456".
                 Dim timeNow As DateTime = Now
-                Dim milliseconds As String = timeNow.ToString("fff")
-                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc03(1, row).Value ，排序才是正確的
+                Dim milliseconds As String = timeNow.ToString("fff")                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc03(1, row).Value ，排序才是正確的
                 ' Format "T" is the culture's long time pattern. The leading apostrophe is part of
                 ' the cell text and goes into the CSV as is.
                 Dgv_MdAsciiFc03(1, row).Value = "'" & Format(timeNow, "T") & "." & milliseconds                ' Cell(1,n) 時間
@@ -663,8 +662,7 @@ Partial Public Class Form_04_ModbusAscii01
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (Start
                 Dgv_MdAsciiFc04(0, row).Value = Format(Now, "d") & "  "                                          ' Cell(0,n) 增加兩個空白用來判斷 日期 排序正確
                 Dim timeNow As DateTime = Now
-                Dim milliseconds As String = timeNow.ToString("fff")
-                milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc04(1, row).Value ，排序才是正確的
+                Dim milliseconds As String = timeNow.ToString("fff")                          ' 要再加上毫秒 3 位in Dgv_ AsciiFc04(1, row).Value ，排序才是正確的
                 Dgv_MdAsciiFc04(1, row).Value = "'" & Format(timeNow, "T") & "." & milliseconds                ' Cell(1,n) 時間
                 '----------要做 依時間順序排列的 Date and Time 處理 ，純作為資料排列用 (End
                 Dim j As Integer = 0

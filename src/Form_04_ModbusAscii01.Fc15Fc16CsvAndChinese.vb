@@ -79,8 +79,7 @@ Partial Public Class Form_04_ModbusAscii01
             Dgv_MdAsciiFc15.Item(0, 1).Value = Format(Now, "d") & "  " '加空白鍵
             Dim 現在時間 As DateTime = Now
             Dim milliseconds As String = 現在時間.ToString("fff")
-            ' The milliseconds are always three digits, so all three are kept.
-            milliseconds = milliseconds.Substring(Len(milliseconds) - 3, 3)
+            ' The milliseconds are always three digits.
             ' The leading apostrophe is part of the cell text and is written into the saved CSV as
             ' well.
             Dgv_MdAsciiFc15.Item(1, 1).Value = "'" & Format(現在時間, "T") & "." & milliseconds '加秒數
