@@ -149,16 +149,7 @@ Partial Public Class Form_04_ModbusAscii01
                 ' ConvertHexToBytes.
                 Dim hexText As String = receiveMsg.Substring(1, receiveMsg.Length - 2)
                 Dim frame As Byte() = ConvertHexToBytes(hexText)
-                If frame.Length < 4 OrElse frame(0) <> station OrElse frame(1) <> functionCode OrElse frame.Length <> frame(2) + 4 Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New IO.InvalidDataException("Modbus ASCII reply frame does not match the request")
-                End If
-                Dim frameBody(frame.Length - 2) As Byte
-                Array.Copy(frame, frameBody, frameBody.Length)
-                If LRC(frameBody) <> frame(frame.Length - 1) Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New IO.InvalidDataException("Modbus ASCII reply LRC does not match")
-                End If
+                CheckReply(frame, station, functionCode)
                 ' In the decoded frame, byte 2 is the byte count, after station and function code,
                 ' and data starts at byte 3. A count of 2 gives data(1): two bytes, 16 coil bits.
                 Dim data(frame(2) - 1) As Byte

@@ -38,16 +38,7 @@ Partial Public Class Form_04_ModbusAscii01
 
                 '6.convert 'item' hex string to byte array.
                 Dim dataS() As Byte = ConvertHexToBytes(item)
-                If dataS.Length < 4 OrElse dataS(0) <> Station OrElse dataS(1) <> FunctionCode OrElse dataS.Length <> dataS(2) + 4 Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New IO.InvalidDataException("Modbus ASCII reply frame does not match the request")
-                End If
-                Dim frameBody(dataS.Length - 2) As Byte
-                Array.Copy(dataS, frameBody, frameBody.Length)
-                If LRC(frameBody) <> dataS(dataS.Length - 1) Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New IO.InvalidDataException("Modbus ASCII reply LRC does not match")
-                End If
+                CheckReply(dataS, Station, FunctionCode)
 
 
                 '7.split 'MData' and 'ErrorCheck' of data.

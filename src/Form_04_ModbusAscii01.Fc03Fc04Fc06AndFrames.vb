@@ -45,16 +45,7 @@ Partial Public Class Form_04_ModbusAscii01
                 Txt_MdAsciiFc03ReceiveMsg2.Text = modbusFrameHex
                 ' convert hex to ascii 16 進位 轉成 Bytes 資料
                 Dim receivedData() As Byte = ConvertHexToBytes(modbusFrameHex)
-                If receivedData.Length < 4 OrElse receivedData(0) <> station OrElse receivedData(1) <> functionCode OrElse receivedData.Length <> receivedData(2) + 4 Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New InvalidDataException("Modbus ASCII reply frame does not match the request")
-                End If
-                Dim frameBody(receivedData.Length - 2) As Byte
-                Array.Copy(receivedData, frameBody, frameBody.Length)
-                If LRC(frameBody) <> receivedData(receivedData.Length - 1) Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New InvalidDataException("Modbus ASCII reply LRC does not match")
-                End If
+                CheckReply(receivedData, station, functionCode)
                 ' Remove Modbus Layer
                 Dim Data(receivedData(2) - 1) As Byte ' Modbus Aascii 這個格式判斷正確資料長度後少了一個( Checksum資料), 所以-1
                 ' receivedData(2) is the byte count from the reply. VB array bounds are upper
@@ -348,6 +339,23 @@ Partial Public Class Form_04_ModbusAscii01
 #Region "Checksum function  & Control Modbus Do_Nothing)"
 
     ''' <summary>
+    ''' Checks a decoded reply against its request: station, function code, the byte count in byte 2
+    ''' and the LRC in the last byte. A reply that does not match empties the input buffer and throws.
+    ''' </summary>
+    Private Sub CheckReply(ByVal frame As Byte(), ByVal station As Byte, ByVal functionCode As Byte)
+        If frame.Length < 4 OrElse frame(0) <> station OrElse frame(1) <> functionCode OrElse frame.Length <> frame(2) + 4 Then
+            AsciiSerialPort.DiscardInBuffer()
+            Throw New InvalidDataException("Modbus ASCII reply frame does not match the request")
+        End If
+        Dim frameBody(frame.Length - 2) As Byte
+        Array.Copy(frame, frameBody, frameBody.Length)
+        If LRC(frameBody) <> frame(frame.Length - 1) Then
+            AsciiSerialPort.DiscardInBuffer()
+            Throw New InvalidDataException("Modbus ASCII reply LRC does not match")
+        End If
+    End Sub
+
+    ''' <summary>
     ''' Computes the Modbus ASCII LRC over the binary frame bytes (station through data), not over
     ''' the hex text. An empty array gives 0.
     ''' </summary>
@@ -616,16 +624,7 @@ Partial Public Class Form_04_ModbusAscii01
                 Dim modbusFrameHex As String = responseData.Substring(1, responseData.Length - 2)
                 ' convert hex to ascii 16 進位 轉成 Bytes 資料
                 Dim receivedData() As Byte = ConvertHexToBytes(modbusFrameHex)
-                If receivedData.Length < 4 OrElse receivedData(0) <> station OrElse receivedData(1) <> functionCode OrElse receivedData.Length <> receivedData(2) + 4 Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New InvalidDataException("Modbus ASCII reply frame does not match the request")
-                End If
-                Dim frameBody(receivedData.Length - 2) As Byte
-                Array.Copy(receivedData, frameBody, frameBody.Length)
-                If LRC(frameBody) <> receivedData(receivedData.Length - 1) Then
-                    AsciiSerialPort.DiscardInBuffer()
-                    Throw New InvalidDataException("Modbus ASCII reply LRC does not match")
-                End If
+                CheckReply(receivedData, station, functionCode)
                 ' Remove Modbus Layer
                 Dim Data(receivedData(2) - 1) As Byte ' Modbus Aascii 這個格式判斷正確資料長度後少了一個( Checksum資料), 所以-1
                 ' As in FC03, the byte count at index 2 sizes Data, and the copy skips the three
