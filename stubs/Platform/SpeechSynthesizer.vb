@@ -77,7 +77,10 @@ Namespace Global.System.Speech.Synthesis
         Public Sub SpeakAsyncCancelAll()
             SyncLock Queue
                 Queue.Clear()
-                If Current IsNot Nothing AndAlso Not Current.HasExited Then Current.Kill()
+                Try
+                    If Current IsNot Nothing AndAlso Not Current.HasExited Then Current.Kill()
+                Catch ex As InvalidOperationException ' it ended between the check and Kill: nothing to stop
+                End Try
             End SyncLock
         End Sub
     End Class
