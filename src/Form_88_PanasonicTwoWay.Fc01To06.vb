@@ -123,8 +123,8 @@ Partial Public Class Form_88_PanasonicTwoWay
     Private Function Read_02() As Byte()
         Dim stream = New NetworkStream(mSocket)
         If stream.CanRead Then
-            ' Receive blocks until data arrive. Bytes past the received count keep whatever an
-            ' earlier reply left in the buffer.
+            ' Receive blocks until data arrive, or throws once Connect's receive timeout passes.
+            ' Bytes past the received count keep whatever an earlier reply left in the buffer.
             mSocket.Receive(buffRecei, buffRecei.Length, SocketFlags.None)
         End If
         Return buffRecei

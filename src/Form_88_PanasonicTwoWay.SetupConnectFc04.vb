@@ -569,6 +569,9 @@ Partial Public Class Form_88_PanasonicTwoWay
             ' These match the 256-byte arrays used by Read and Read_FC01.
             .ReceiveBufferSize = 256
             .SendBufferSize = 256
+            ' A device that does not answer makes Receive throw after the same 2000 ms the ping
+            ' waits, so the read ends in its handler's Catch instead of holding the form.
+            .ReceiveTimeout = 2000
         End With
 
         ' IPAddress.Parse accepts only a numeric address, so a host name that answers Ping still

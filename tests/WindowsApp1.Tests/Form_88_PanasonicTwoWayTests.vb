@@ -152,4 +152,44 @@ Public Class Form_88_PanasonicTwoWayTests
             Assert.Equal("88", f.Dgv_MdTcpFc16(3, 1).Value)
         End Sub)
     End Sub
+
+    ''' <summary>
+    ''' A device that takes the connection and never answers: the read ends in its error box and
+    ''' the form reads from the stand-in again. Should the read still wait after 15 s, the peer
+    ''' closes, so the case fails instead of hanging.
+    ''' </summary>
+    <Fact>
+    Public Sub ReadFromASilentDeviceEndsInTheErrorBox()
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim release As New Threading.ManualResetEvent(False)
+        Dim peer = Threading.Tasks.Task.Run(Sub()
+                                                  Using s = listener.AcceptSocket()
+                                                      release.WaitOne(15000)
+                                                  End Using
+                                              End Sub)
+        Try
+            Ui.Run(Sub()
+                Dim f = Connected("TabPageTcpFc04")
+                f.Btn_DisConnectMdTcpSlave.PerformClick()
+                f.Txt_MdTcpSlavePort.Text = CStr(CType(listener.LocalEndpoint, Net.IPEndPoint).Port)
+                f.Btn_ConnectMdTcpSlave.PerformClick()
+                Dim count = Ui.Messages.Count
+                Dim watch = Diagnostics.Stopwatch.StartNew()
+                f.Btn_MdTcpFc04Read.PerformClick()
+                Assert.True(watch.ElapsedMilliseconds < 10000)
+                Assert.True(Ui.Messages.Count > count)
+                Assert.StartsWith("Error: ", Ui.Messages.Last())
+                f.Btn_DisConnectMdTcpSlave.PerformClick()
+                Connected("TabPageTcpFc04")
+                f.NmrUD_MdTcpFc04Qty.Value = 2
+                f.Btn_MdTcpFc04Read.PerformClick()
+                Assert.StartsWith("00 01 00 00 00 07 01 04 04 ", f.Txt_MdTcpFc04ReceiveMsg.Text)
+            End Sub)
+        Finally
+            release.Set()
+            peer.Wait()
+            listener.Stop()
+        End Try
+    End Sub
 End Class
