@@ -381,7 +381,7 @@ Partial Public Class Form_09_PCinformation
     End Function
 
     ''' <summary>
-    ''' Codes without a Case, such as 23, 25 or anything above 37, return "Unknown".
+    ''' Codes without a Case, such as 23 or anything above 35, return "Unknown".
     ''' </summary>
     Private Function GetMemoryType(memoryType As UShort) As String
         Dim memoryTypeStr As String
@@ -437,27 +437,27 @@ Partial Public Class Form_09_PCinformation
                 memoryTypeStr = "DDR3"
             Case 26
                 memoryTypeStr = "DDR4"
-            Case 27
+            Case 25
                 memoryTypeStr = "FBD2"
-            Case 28
+            Case 26
                 memoryTypeStr = "DDR4"
-            Case 29
+            Case 27
                 memoryTypeStr = "LPDDR"
-            Case 30
+            Case 28
                 memoryTypeStr = "LPDDR2"
-            Case 31
+            Case 29
                 memoryTypeStr = "LPDDR3"
-            Case 32
+            Case 30
                 memoryTypeStr = "LPDDR4"
-            Case 33
+            Case 31
                 memoryTypeStr = "Logical non-volatile device"
-            Case 34
+            Case 32
                 memoryTypeStr = "HBM (High Bandwidth Memory)"
-            Case 35
+            Case 33
                 memoryTypeStr = "HBM2"
-            Case 36
+            Case 34
                 memoryTypeStr = "DDR5"
-            Case 37
+            Case 35
                 memoryTypeStr = "LPDDR5"
             Case Else
                 memoryTypeStr = "Unknown"

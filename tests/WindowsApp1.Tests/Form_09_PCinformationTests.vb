@@ -60,6 +60,9 @@ Public Class Form_09_PCinformationTests
                    ' a module's SMBIOSMemoryType 26 (this machine's stand-in lists none) is DDR4
                    Dim memoryType = GetType(Form_09_PCinformation).GetMethod("GetMemoryType__", BindingFlags.NonPublic Or BindingFlags.Instance)
                    Assert.Equal("DDR4", memoryType.Invoke(F, {"26"}))
+                   ' the form's other table, by number: SMBIOS 34 (0x22) is DDR5
+                   Dim memoryTypeByNumber = GetType(Form_09_PCinformation).GetMethod("GetMemoryType", BindingFlags.NonPublic Or BindingFlags.Instance)
+                   Assert.Equal("DDR5", memoryTypeByNumber.Invoke(F, {CUShort(34)}))
                End Sub)
     End Sub
 
