@@ -102,10 +102,11 @@ Partial Public Class Form_09_PCinformation
                 Dim pnpDeviceID As String = obj("PNPDeviceID").ToString()
                 Dim name As String = obj("Name").ToString()
 
-                ' The classification rests only on the substring "PCI" in the device ID. With
-                ' several controllers of one kind, the last one enumerated wins, while the NVIDIA
-                ' loop below keeps the first match.
-                If pnpDeviceID.Contains("PCI") Then
+                ' Integrated graphics lie on the PCI bus as well, so the classification rests on
+                ' the vendor in the device ID: an NVIDIA (VEN_10DE) or AMD (VEN_1002) controller
+                ' counts as dedicated. With several controllers of one kind, the last one
+                ' enumerated wins, while the NVIDIA loop below keeps the first match.
+                If pnpDeviceID.Contains("PCI\VEN_10DE") OrElse pnpDeviceID.Contains("PCI\VEN_1002") Then
                     dedicatedGPUFound = True
                     dedicatedGPUName = name
                 Else
