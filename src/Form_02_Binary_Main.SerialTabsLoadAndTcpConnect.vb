@@ -227,7 +227,11 @@ Partial Public Class Form_02_Binary_Main
     End Sub
     Private Sub DisplayText_2()
         '--顯示接收字節數--
-        Lbl_ReceiveByte.Text = mReceiveByte
+        If Lbl_ReceiveByte.InvokeRequired Then
+            Me.Invoke(New UpdateFormDelegate(AddressOf DisplayText_2))
+        Else
+            Lbl_ReceiveByte.Text = mReceiveByte
+        End If
     End Sub
     Private Sub BtnClearReceive_Click(sender As Object, e As EventArgs) Handles BtnClearReceive.Click
         TxtReceive.Text = ""

@@ -61,12 +61,16 @@ Public Class Form_02_Binary_MainTests
                    Click(f.BtnSend_Text) ' no port open yet: an error box, not an end of the program
                    Assert.Equal(n + 1, Ui.Messages.Count)
                    f.rbn_UTF8.Checked = True
+                   Dim offUiThread = False ' text mode: the worker shows the count through Invoke
+                   AddHandler f.Lbl_ReceiveByte.TextChanged, Sub() offUiThread = offUiThread Or f.Lbl_ReceiveByte.InvokeRequired
                    f.CmbCOM.SelectedItem = "/dev/ttyS80"
                    Click(f.BtnOpenComport)
                    Ui.Pump(1500) ' an idle line, longer than the worker's ReadTimeout: no error box
                    f.TxtSend_Text.Text = "溫度"
                    Click(f.BtnSend_Text)
                    Assert.True(Ui.PumpUntil(Function() f.TxtReceive.Text.Contains("溫度"), 3000), f.TxtReceive.Text)
+                   Assert.True(Ui.PumpUntil(Function() f.Lbl_ReceiveByte.Text.Trim() <> "", 1000))
+                   Assert.False(offUiThread)
                    Click(f.BtnCloseComport)
                    Ui.Pump(300)
                    Assert.Equal(n + 1, Ui.Messages.Count)
