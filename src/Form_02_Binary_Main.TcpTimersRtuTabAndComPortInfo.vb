@@ -254,7 +254,7 @@ Partial Public Class Form_02_Binary_Main
         Catch ex As Exception
             MessageBox.Show(Me, ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             TabControl_Rtu.Visible = False
-            RtuSerialPort.Close()
+            If RtuSerialPort IsNot Nothing Then RtuSerialPort.Close()
         End Try
 
     End Sub

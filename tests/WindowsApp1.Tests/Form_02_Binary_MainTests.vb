@@ -82,6 +82,10 @@ Public Class Form_02_Binary_MainTests
         Ui.Run(Sub()
                    Dim f = Open()
                    f.GroupBox_RTUcomSetup.Visible = True ' hidden by the designer, as the TCP settings
+                   Dim n = Ui.Messages.Count
+                   f.ComboBox_RTUcom.SelectedIndex = -1 ' no port chosen (a PC without one): an error box, not an end of the program
+                   Click(f.Btn_OpenRtuCom)
+                   Assert.Equal(n + 1, Ui.Messages.Count)
                    f.ComboBox_RTUcom.SelectedItem = "/dev/ttyS81"
                    Click(f.Btn_OpenRtuCom)
                    Try
