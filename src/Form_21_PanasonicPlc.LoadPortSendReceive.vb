@@ -258,8 +258,9 @@ Label1:
     Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
 
         Try
-            ' RS232 is replaced with a new, unopened SerialPort on every click.
-            Call RS232_Setup()
+            ' RS232 is replaced with a new, unopened SerialPort unless the port from an earlier click is
+            ' still open; that one is kept, and the check below says it is already open.
+            If RS232 Is Nothing OrElse RS232.IsOpen = False Then Call RS232_Setup()
             mReceiveByte = 0
 
             If RS232.IsOpen = False Then

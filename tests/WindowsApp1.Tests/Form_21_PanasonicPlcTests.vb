@@ -59,6 +59,20 @@ Public Class Form_21_PanasonicPlcTests
     End Sub
 
     <Fact>
+    Public Sub OpenAgainWhileOpenKeepsThePortWorking()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   Dim n = Ui.Messages.Count
+                   f.BtnOpenComport.PerformClick()
+                   Assert.DoesNotContain(Ui.Messages.Skip(n), Function(m) m.StartsWith("Error"))
+                   f.TxtSend_HEX.Text = "4344"
+                   Click(f.BtnSend_Hex)
+                   Expect(f, "43 44 ")
+                   Click(f.BtnCloseComport)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SendsTextFrameWithItsChecksum()
         Ui.Run(Sub()
                    Dim f = Opened()
