@@ -92,10 +92,12 @@ Partial Public Class Form_07_FX3UENETADP
             TxCommand = "01FF000A5920" & st_Temp & "1000"
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
-            ' Waits for the first bytes of the reply. DoEvents keeps the form responsive, so other
-            ' buttons can run their handlers while this one waits.
+            ' Waits for the first bytes of the reply, at most Reply_Timeout ms. DoEvents keeps the
+            ' form responsive, so other buttons can run their handlers while this one waits.
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -147,7 +149,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -449,7 +453,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -487,7 +493,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -531,7 +539,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -577,7 +587,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -621,7 +633,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -675,7 +689,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop

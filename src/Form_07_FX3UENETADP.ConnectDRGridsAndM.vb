@@ -441,10 +441,12 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Write(Buffer, 0, Buffer.Length)
             '讀取傳入的資料	
 
-            '在消息來之前無限研究
+            ' Waits for the reply, at most Reply_Timeout ms.
 
             Dim Request_Client As TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             While Not Client.GetStream().DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 ' DoEvents keeps the form painting and handling input while this loop polls for
                 ' the reply.
                 Application.DoEvents()
@@ -523,10 +525,12 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Write(Buffer, 0, Buffer.Length)
             '讀取傳入的資料	
 
-            '在消息來之前無限研究
+            ' Waits for the reply, at most Reply_Timeout ms.
 
             Dim Request_Client As TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             While Not Client.GetStream().DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
@@ -573,10 +577,12 @@ Partial Public Class Form_07_FX3UENETADP
             Client.GetStream().Write(Buffer, 0, Buffer.Length)
             '讀取傳入的資料	
 
-            '在消息來之前無限研究
+            ' Waits for the reply, at most Reply_Timeout ms.
 
             Dim Request_Client As TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             While Not Client.GetStream().DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While

@@ -232,7 +232,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
@@ -268,7 +270,9 @@ Partial Public Class Form_07_FX3UENETADP
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream.Write(Buffer, 0, Buffer.Length)
             Dim Request_Client As Net.Sockets.TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             Do Until Client.GetStream.DataAvailable
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop

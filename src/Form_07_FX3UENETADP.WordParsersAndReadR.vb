@@ -493,10 +493,12 @@ Partial Public Class Form_07_FX3UENETADP
             ' byte per character.
             Buffer = System.Text.Encoding.Default.GetBytes(TxCommand.ToCharArray())
             Client.GetStream().Write(Buffer, 0, Buffer.Length)
-            ' Spins until the first bytes arrive. DoEvents lets the form handle window messages on
-            ' each pass.
+            ' Spins until the first bytes arrive, at most Reply_Timeout ms. DoEvents lets the form
+            ' handle window messages on each pass.
             Dim Request_Client As TcpClient = Client
+            Dim Wait_Time As Stopwatch = Stopwatch.StartNew()
             While Client.GetStream().DataAvailable = False
+                If Wait_Time.ElapsedMilliseconds > Reply_Timeout Then Throw New TimeoutException()
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While

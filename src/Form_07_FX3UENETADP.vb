@@ -69,6 +69,11 @@ Partial Public Class Form_07_FX3UENETADP
     Dim Buffer() As Byte                    '定義 Buffer 為 byte 數字 
     Dim TxCommand As String                 '定義 TxCommand 為 string
     Dim RxResponse As String                '定義 RxResponse 為 string
+    ''' <summary>
+    ''' How long a request waits for its reply, in ms: the monitoring timer "000A" that every
+    ''' command sends, counted in units of 250 ms.
+    ''' </summary>
+    Const Reply_Timeout As Integer = &HA * 250
 
 
     ' ---------- 三菱FX3U網路資料輸入 ---------  

@@ -8,6 +8,35 @@ Public Class Form_07_FX3UENETADPTests
         Return f
     End Function
 
+    ''' <summary>
+    ''' A peer on a free port of 127.0.0.1 that answers the request of each new connection with the
+    ''' next reply, after the pause; a "|" in a reply splits it into TCP segments sent the pause apart.
+    ''' Returns the port.
+    ''' </summary>
+    Private Shared Function Peer(pause As Integer, ParamArray replies() As String) As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim t As New Threading.Thread(Sub()
+                                          Try
+                                              For Each r In replies
+                                                  Using c = l.AcceptTcpClient()
+                                                      Dim buf(511) As Byte
+                                                      c.GetStream().Read(buf, 0, buf.Length)
+                                                      For Each p In r.Split("|"c)
+                                                          Threading.Thread.Sleep(pause)
+                                                          c.GetStream().Write(Text.Encoding.ASCII.GetBytes(p), 0, p.Length)
+                                                      Next
+                                                      c.GetStream().Read(buf, 0, buf.Length)
+                                                  End Using
+                                              Next
+                                          Catch
+                                          End Try
+                                          l.Stop()
+                                      End Sub) With {.IsBackground = True}
+        t.Start()
+        Return CType(l.LocalEndpoint, Net.IPEndPoint).Port
+    End Function
+
     ''' <summary>Brings the button's tab page to the front and clicks it, as a user does.</summary>
     Private Shared Sub Click(b As Button)
         Dim p As Control = b
@@ -73,6 +102,19 @@ Public Class Form_07_FX3UENETADPTests
                    Assert.Equal("TN 73", f.DGV_TN(1, 64).Value)
                    f.NumUD_Address_CS.Value = 5
                    Assert.Equal("CN 5", f.DGV_CS(1, 1).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub AReadWithNoReplyInTheMonitoringTimeEndsInAnErrorBox()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   f.NumUD_PortNum.Value = Peer(6000, "8100" & New String("0"c, 256))
+                   Dim before = Ui.Messages.Count, lines = f.LstOutput_R.Items.Count
+                   Click(f.Btn_Read_R)
+                   Assert.True(Ui.PumpUntil(Function() Ui.Messages.Count > before, 1000))
+                   Assert.Contains("timed", Ui.Messages(Ui.Messages.Count - 1))
+                   Assert.Equal(lines, f.LstOutput_R.Items.Count)
                End Sub)
     End Sub
 End Class
