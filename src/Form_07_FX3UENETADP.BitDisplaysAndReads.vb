@@ -102,10 +102,9 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                ' One Read takes whatever has arrived, up to the 257 bytes of buf. GetString
-                ' decodes the whole buffer, so unfilled bytes stay as zero characters at the end
-                ' of the string.
-                Client.GetStream.Read(buf, 0, buf.Length)
+                ' Read_Reply reads until the whole reply has come. GetString decodes the whole
+                ' buffer, so unfilled bytes stay as zero characters at the end of the string.
+                Read_Reply(buf, 4 + 16 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_Y.Text = RxResponse
                 Display_Y_show(RxResponse)
@@ -156,7 +155,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + Val("&H" & Mid(st_option, 1, 2)) * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_X.Text = RxResponse
                 Display_X_show(RxResponse)
@@ -460,7 +459,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 64 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_D8000.Text = RxResponse
                 Display_D8000_show(RxResponse)
@@ -500,7 +499,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 64 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_TN.Text = RxResponse
                 Display_TN_show(RxResponse)
@@ -546,7 +545,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 64)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_TS.Text = RxResponse
                 Display_TS_show(RxResponse)
@@ -594,7 +593,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 32 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CN.Text = RxResponse
                 Display_CN_show(RxResponse)
@@ -640,7 +639,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 64 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CN200.Text = RxResponse
                 Display_CN200_show(RxResponse)
@@ -696,7 +695,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
             If Client.GetStream.DataAvailable Then
-                Client.GetStream.Read(buf, 0, buf.Length)
+                Read_Reply(buf, 4 + 32)
                 RxResponse = System.Text.Encoding.Default.GetString(buf)
                 TxtRxResponse_CS.Text = RxResponse
                 Display_CS_show(RxResponse)

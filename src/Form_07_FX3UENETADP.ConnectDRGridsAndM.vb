@@ -229,6 +229,25 @@ Partial Public Class Form_07_FX3UENETADP
         End Try
     End Sub
     ''' <summary>
+    ''' Reads the reply to the request just sent into Rx_Buffer, however many TCP segments it comes
+    ''' in: Reply_Length characters ("8x", the end code, then the data the command asks for), or on
+    ''' an end code other than "00" only that code and, after "5B", its 2-character error code.
+    ''' </summary>
+    Private Sub Read_Reply(Rx_Buffer() As Byte, Reply_Length As Integer)
+        Dim Count As Integer = 0
+        Client.ReceiveTimeout = Reply_Timeout
+        Do
+            Dim Got As Integer = Client.GetStream().Read(Rx_Buffer, Count, Rx_Buffer.Length - Count)
+            If Got = 0 Then Throw New IO.EndOfStreamException("The reply ended after " & Count & " characters.")
+            Count += Got
+            Select Case If(Count >= 4, System.Text.Encoding.Default.GetString(Rx_Buffer, 2, 2), "00")
+                Case "00"
+                Case "5B" : Reply_Length = 6
+                Case Else : Reply_Length = 4
+            End Select
+        Loop Until Count >= Reply_Length
+    End Sub
+    ''' <summary>
     ''' Rebuilds both D grids. The vertical grid is 3 rows by 66 columns. The straight grid has one
     ''' row per register: 64 registers plus header rows.
     ''' </summary>
@@ -455,9 +474,9 @@ Partial Public Class Form_07_FX3UENETADP
 
             ' Always true once the loop above exits.
             If Client.GetStream().DataAvailable Then
-                ' A single Read takes whatever has arrived, up to 513 bytes. A reply split across
-                ' packets is not reassembled here.
-                Client.GetStream().Read(Rx_Buffer, 0, Rx_Buffer.Length)
+                ' Read_Reply reads until the whole reply has come, however many packets it is
+                ' split across.
+                Read_Reply(Rx_Buffer, 4 + 32 * 4)
                 ' The string is always 513 characters long, and unused bytes decode as NUL. The
                 ' display routines read fixed offsets, so the tail is ignored.
                 RxResponse = System.Text.Encoding.Default.GetString(Rx_Buffer)
@@ -536,7 +555,7 @@ Partial Public Class Form_07_FX3UENETADP
             End While
 
             If Client.GetStream().DataAvailable Then
-                Client.GetStream().Read(Rx_Buffer, 0, Rx_Buffer.Length)
+                Read_Reply(Rx_Buffer, 4)
                 RxResponse = System.Text.Encoding.Default.GetString(Rx_Buffer)
                 ' The write reply is only shown as raw text and is not checked for a terminate
                 ' code.
@@ -588,7 +607,7 @@ Partial Public Class Form_07_FX3UENETADP
             End While
 
             If Client.GetStream().DataAvailable Then
-                Client.GetStream().Read(Rx_Buffer, 0, Rx_Buffer.Length)
+                Read_Reply(Rx_Buffer, 4 + 32 * 4)
                 RxResponse = System.Text.Encoding.Default.GetString(Rx_Buffer)
                 TxtRxResponse_M8000.Text = RxResponse
                 Display_M8000_show(RxResponse)

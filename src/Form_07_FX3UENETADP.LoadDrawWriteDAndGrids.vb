@@ -238,7 +238,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
-            Client.GetStream.Read(buf, 0, buf.Length)
+            Read_Reply(buf, 4 + 64 * 4)
             RxResponse = System.Text.Encoding.Default.GetString(buf)
             TxtRxResponse_D.Text = RxResponse
             Display_D_show(RxResponse)
@@ -276,7 +276,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Application.DoEvents()
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             Loop
-            Client.GetStream.Read(buf, 0, buf.Length)
+            Read_Reply(buf, 4)
             RxResponse = System.Text.Encoding.Default.GetString(buf)
             TxtRxResponse_D.Text = RxResponse
             LstOutput_D.Items.Add("Terminate Code=" & Mid(RxResponse, 3, 2))

@@ -503,10 +503,10 @@ Partial Public Class Form_07_FX3UENETADP
                 Client = Request_Client ' a request clicked meanwhile runs in DoEvents and replaces Client
             End While
             If Client.GetStream().DataAvailable = True Then
-                ' Only one Read is made, so the parsers see only what arrived in that one call. 64
-                ' words take 4+64*4 = 260 characters, which fits in the buffer.
-                Client.GetStream().Read(RxBuffer, 0, RxBuffer.Length)
-                ' GetString decodes the whole 513-byte buffer, including bytes the Read left at
+                ' Read_Reply reads until the whole reply has come: 64 words take 4+64*4 = 260
+                ' characters, which fits in the buffer.
+                Read_Reply(RxBuffer, 4 + 64 * 4)
+                ' GetString decodes the whole 513-byte buffer, including bytes the reads left at
                 ' zero. RxResponse is therefore always 513 characters, with trailing NUL
                 ' characters after the reply.
                 RxResponse = System.Text.Encoding.Default.GetString(RxBuffer)

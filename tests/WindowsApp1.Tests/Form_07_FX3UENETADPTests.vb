@@ -106,6 +106,17 @@ Public Class Form_07_FX3UENETADPTests
     End Sub
 
     <Fact>
+    Public Sub ReadsAReplyThatComesInTwoSegments()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   f.NumUD_PortNum.Value = Peer(300, "8100" & New String("0"c, 32) & "|" & New String("0"c, 28) & "8001")
+                   Click(f.Btn_Read_Y)
+                   Assert.Equal("ON", f.DGV_Y(9, 31).Value)
+                   Assert.Equal("ON", f.DGV_Y(2, 32).Value)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub AReadWithNoReplyInTheMonitoringTimeEndsInAnErrorBox()
         Ui.Run(Sub()
                    Dim f = Shown()
