@@ -214,7 +214,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Case "00" 'ต้องการเลือกเฉพาะ Code 00 เท่านั่น 
                     Display_Str = ""
                     For Code = 0 To 63
-                        PC_Get_str = Mid(RxResponse, (Code * 4) + 5, 1)  'ส่ง คำสั่ง1 byte จึงอ่านในแต่ละ Byteล่ะตัวเท่านั่น
+                        PC_Get_str = Mid(RxResponse, Code + 5, 1)  'ส่ง คำสั่ง1 byte จึงอ่านในแต่ละ Byteล่ะตัวเท่านั่น
                         PC_Get_val(Code) = Val("&H" & PC_Get_str)
                         If PC_Get_val(Code) = 0 Then
                             Display_Str = Display_Str & Format(PC_Get_val(Code), "#####0") & "   "
@@ -403,7 +403,7 @@ Partial Public Class Form_07_FX3UENETADP
                 Case "00" 'ต้องการเลือกเฉพาะ Code 00 เท่านั่น 
                     Display_Str = ""
                     For Code = 0 To 31
-                        PC_Get_str = Mid(RxResponse, (Code * 4) + 5, 4)
+                        PC_Get_str = Mid(RxResponse, Code + 5, 1)
                         PC_Get_val(Code) = Val("&H" & PC_Get_str)
                         If PC_Get_val(Code) = 0 Then
                             Display_Str = Display_Str & Format(PC_Get_val(Code), "#####0") & "   "

@@ -128,4 +128,19 @@ Public Class Form_07_FX3UENETADPTests
                    Assert.Equal(lines, f.LstOutput_R.Items.Count)
                End Sub)
     End Sub
+
+    <Fact>
+    Public Sub TimerAndCounterStateListsMatchTheirGrids()
+        Ui.Run(Sub()
+                   Dim f = Shown()
+                   f.NumUD_PortNum.Value = Peer(0, "8100" & New String("0"c, 256), "8000" & "0110" & New String("0"c, 60))
+                   Click(f.Btn_Read_TN)
+                   Dim states = f.LstOutput_TS.Items(f.LstOutput_TS.Items.Count - 1).ToString.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                   Assert.Equal(Enumerable.Range(1, 64).Select(Function(i) If(f.DGV_TS(2, i).Value = "ON", "1", "0")), states)
+                   f.NumUD_PortNum.Value = Peer(0, "8100" & New String("0"c, 128), "8000" & "00001" & New String("0"c, 27))
+                   Click(f.Btn_Read_CN)
+                   states = f.LstOutput_CS.Items(f.LstOutput_CS.Items.Count - 1).ToString.Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+                   Assert.Equal(Enumerable.Range(1, 32).Select(Function(i) If(f.DGV_CS(2, i).Value = "ON", "1", "0")), states)
+               End Sub)
+    End Sub
 End Class
