@@ -3,7 +3,8 @@
    Where the real call fails with ENOTTY/EINVAL, DTR/RTS are kept here and read back as on a
    loopback plug (CTS follows RTS, DSR and CD follow DTR), and parity and 7 data bits are dropped
    on the pty. With nothing waiting, a read of what is waiting returns nothing, as on Windows,
-   and a Close ends a waiting read (see poll below).
+   and a Close ends a waiting read (see poll below). It also keeps a socket's receive timeout
+   (see recvfrom) and maps backslashes in paths (see fix).
    Build: gcc -shared -fPIC -o ptyshim.so ptyshim.c -ldl */
 #define _GNU_SOURCE
 #include <dlfcn.h>
@@ -97,6 +98,37 @@ ssize_t read(int fd, void *buf, size_t count)
     if (!real) real = dlsym(RTLD_NEXT, "read");
     if (fd >= 0 && fd == quiet) { quiet = -1; return 0; }
     return real(fd, buf, count);
+}
+
+/* A socket's ReceiveTimeout: Mono restarts a receive that a signal interrupts (its collector stops
+   threads with signals), and the kernel then counts SO_RCVTIMEO afresh, so with collections more
+   often than the timeout the receive never times out. On a blocking socket with a receive timeout
+   the wait is done here against one deadline, and once it passes the receive fails with EAGAIN,
+   which Mono reports as the timeout, as Windows does. */
+#include <sys/socket.h>
+
+ssize_t recvfrom(int fd, void *buf, size_t len, int flags, struct sockaddr *from, socklen_t *fromlen)
+{
+    static ssize_t (*real)(int, void *, size_t, int, struct sockaddr *, socklen_t *);
+    static int (*rpoll)(struct pollfd *, nfds_t, int);
+    if (!real) { real = dlsym(RTLD_NEXT, "recvfrom"); rpoll = dlsym(RTLD_NEXT, "poll"); }
+    struct timeval tv;
+    socklen_t sl = sizeof tv;
+    if (!(flags & MSG_DONTWAIT) && getsockopt(fd, SOL_SOCKET, SO_RCVTIMEO, &tv, &sl) == 0
+        && (tv.tv_sec || tv.tv_usec) && !(fcntl(fd, F_GETFL) & O_NONBLOCK)) {
+        struct timespec t0, t;
+        struct pollfd p = { fd, POLLIN, 0 };
+        int timeout = tv.tv_sec * 1000 + tv.tv_usec / 1000;
+        clock_gettime(CLOCK_MONOTONIC, &t0);
+        for (;;) {
+            clock_gettime(CLOCK_MONOTONIC, &t);
+            int left = timeout - (int)((t.tv_sec - t0.tv_sec) * 1000 + (t.tv_nsec - t0.tv_nsec) / 1000000);
+            int r = left > 0 ? rpoll(&p, 1, left) : 0;
+            if (r == 0) { errno = EAGAIN; return -1; }
+            if (r > 0 || errno != EINTR) break;
+        }
+    }
+    return real(fd, buf, len, flags, from, fromlen);
 }
 
 /* Also stands in for MONO_IOMAP, which this Mono no longer honours: the forms open paths such as
