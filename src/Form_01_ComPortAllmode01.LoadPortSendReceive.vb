@@ -76,7 +76,7 @@ Partial Public Class Form_01_ComPortAllmode01
 
     Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
         Try
-            RS232 = New System.IO.Ports.SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem, [Enum].Parse(GetType(System.IO.Ports.Parity), CmbParity.SelectedItem), CmbDataBit.SelectedItem, [Enum].Parse(GetType(System.IO.Ports.StopBits), CmbStopBit.SelectedItem))
+            If RS232 Is Nothing OrElse RS232.IsOpen = False Then RS232 = New System.IO.Ports.SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem, [Enum].Parse(GetType(System.IO.Ports.Parity), CmbParity.SelectedItem), CmbDataBit.SelectedItem, [Enum].Parse(GetType(System.IO.Ports.StopBits), CmbStopBit.SelectedItem))
             mReceiveByte = 0
             RS232.Open()
             If rbn_ASCII.Checked = True Then RS232.Encoding = New System.Text.ASCIIEncoding

@@ -46,6 +46,22 @@ Public Class Form_01_ComPortAllmode01Tests
     End Sub
 
     <Fact>
+    Public Sub OpenAgainWhileOpenKeepsThePortWorking()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   Dim port = CType(GetType(Form_01_ComPortAllmode01).GetProperty("RS232", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(f), IO.Ports.SerialPort)
+                   Dim n = Ui.Messages.Count
+                   f.BtnOpenComport.PerformClick() ' the port is already open: the form's error box
+                   Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
+                   f.TxtSend_HEX.Text = "4344"
+                   f.Btn_Send_Hex.PerformClick()
+                   Expect(f, "43 44 ")
+                   f.BtnCloseComport.PerformClick()
+                   Assert.False(port.IsOpen) ' the close released the port the first click opened
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ReceivesAsHexAndTextWithCounterAutoClearAndClear()
         Ui.Run(Sub()
                    Dim f = Opened()
