@@ -638,7 +638,7 @@ Partial Public Class Form_02_Binary_Main
     '------------- AllMode (RS232)
     Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
         Try
-            Call RS232_Setup()
+            If RS232 Is Nothing OrElse RS232.IsOpen = False Then Call RS232_Setup()
             mReceiveByte = 0
             RS232.Open()
             If rbn_ASCII.Checked = True Then RS232.Encoding = New System.Text.ASCIIEncoding

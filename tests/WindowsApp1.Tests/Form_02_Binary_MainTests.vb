@@ -78,6 +78,23 @@ Public Class Form_02_Binary_MainTests
     End Sub
 
     <Fact>
+    Public Sub AllModeTerminal_OpenAgainWhileOpenKeepsThePortWorking()
+        Ui.Run(Sub()
+                   Dim f = Open()
+                   f.CmbCOM.SelectedItem = "/dev/ttyS80"
+                   Click(f.BtnOpenComport)
+                   Dim port = f.RS232, n = Ui.Messages.Count
+                   Click(f.BtnOpenComport) ' the port is already open: the form's error box
+                   Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
+                   f.TxtSend_HEX.Text = "4344"
+                   Click(f.BtnSend_Hex)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text.Contains("43 44 "), 3000), f.TxtReceiveHex.Text)
+                   Click(f.BtnCloseComport)
+                   Assert.False(port.IsOpen) ' the close released the port the first click opened
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub RtuTab_ReadsAndWrites()
         Ui.Run(Sub()
                    Dim f = Open()
