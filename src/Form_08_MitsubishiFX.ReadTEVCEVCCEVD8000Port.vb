@@ -403,7 +403,7 @@ Partial Public Class Form_08_MitsubishiFX
 
     Private Sub BtnOpenComport_Click(sender As Object, e As EventArgs) Handles BtnOpenComport.Click
         Try
-            RS232 = New SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem, [Enum].Parse(GetType(Parity), CmbParity.SelectedItem), CmbDataBit.SelectedItem, [Enum].Parse(GetType(StopBits), CmbStopBit.SelectedItem))
+            If RS232 Is Nothing OrElse RS232.IsOpen = False Then RS232 = New SerialPort(CmbCOM.SelectedItem.ToString, CmbBaud.SelectedItem, [Enum].Parse(GetType(Parity), CmbParity.SelectedItem), CmbDataBit.SelectedItem, [Enum].Parse(GetType(StopBits), CmbStopBit.SelectedItem))
             mReceiveByte = 0
             RS232.Open()
             If rbn_ASCII.Checked = True Then RS232.Encoding = New System.Text.ASCIIEncoding

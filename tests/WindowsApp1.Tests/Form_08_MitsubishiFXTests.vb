@@ -95,6 +95,29 @@ Public Class Form_08_MitsubishiFXTests
     End Sub
 
     <Fact>
+    Public Sub TerminalOpenAgainWhileOpenKeepsThePortWorking()
+        Ui.Run(Sub()
+                   Dim f = Opened()
+                   f.BtnCloseComport.PerformClick()
+                   Ui.Pump(300)
+                   f.CmbCOM.SelectedItem = "/dev/ttyS80" ' the answering line, which sends back what it gets
+                   f.BtnOpenComport.PerformClick()
+                   Dim port = f.RS232, n = Ui.Messages.Count
+                   f.BtnOpenComport.PerformClick() ' the port is already open: the form's error box
+                   Assert.StartsWith("Error", Ui.Messages.Skip(n).Single())
+                   Click(f.BtnClearReceive)
+                   f.TxtSend_HEX.Text = "4344"
+                   Click(f.BtnSend_Hex)
+                   Assert.True(Ui.PumpUntil(Function() f.TxtReceiveHex.Text = "43 44 ", 2000), f.TxtReceiveHex.Text)
+                   Click(f.BtnClearReceive)
+                   f.TxtReceive_2.Text = "" ' the echo went to the FX reply box too, which only a decoded reply clears
+                   Click(f.BtnCloseComport)
+                   Assert.False(port.IsOpen) ' the close released the port the first click opened
+                   Ui.Pump(300)
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub TerminalSendsFramesAndCalculates()
         Ui.Run(Sub()
                    Dim f = Opened()
