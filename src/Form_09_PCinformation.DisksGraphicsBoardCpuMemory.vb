@@ -440,8 +440,6 @@ Partial Public Class Form_09_PCinformation
                 memoryTypeStr = "DDR4"
             Case 25
                 memoryTypeStr = "FBD2"
-            Case 26
-                memoryTypeStr = "DDR4"
             Case 27
                 memoryTypeStr = "LPDDR"
             Case 28
